@@ -1,0 +1,528 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class NewMelsaDexDBDataSet1
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class PostDEPOSITDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PostDEPOSITRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ActValColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActVal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PostStatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPostStat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CompNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TransNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TransTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EntityNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEntityNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PostDEPOSITRow
+            Get
+                Return CType(Me.Rows(index),PostDEPOSITRow)
+            End Get
+        End Property
+        
+        Public Event PostDEPOSITRowChanging As PostDEPOSITRowChangeEventHandler
+        
+        Public Event PostDEPOSITRowChanged As PostDEPOSITRowChangeEventHandler
+        
+        Public Event PostDEPOSITRowDeleting As PostDEPOSITRowChangeEventHandler
+        
+        Public Event PostDEPOSITRowDeleted As PostDEPOSITRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddPostDEPOSITRow(ByVal row As PostDEPOSITRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddPostDEPOSITRow(ByVal JorNum As String, ByVal TransDate As Date, ByVal ActNum As String, ByVal ActVal As Decimal, ByVal PostStat As String, ByVal CompName As String, ByVal TransNum As String, ByVal TransType As String, ByVal EntityNum As String) As PostDEPOSITRow
+            Dim rowPostDEPOSITRow As PostDEPOSITRow = CType(Me.NewRow,PostDEPOSITRow)
+            Dim columnValuesArray() As Object = New Object() {JorNum, TransDate, ActNum, ActVal, PostStat, CompName, TransNum, TransType, EntityNum}
+            rowPostDEPOSITRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPostDEPOSITRow)
+            Return rowPostDEPOSITRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PostDEPOSITDataTable = CType(MyBase.Clone,PostDEPOSITDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PostDEPOSITDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnJorNum = MyBase.Columns("JorNum")
+            Me.columnTransDate = MyBase.Columns("TransDate")
+            Me.columnActNum = MyBase.Columns("ActNum")
+            Me.columnActVal = MyBase.Columns("ActVal")
+            Me.columnPostStat = MyBase.Columns("PostStat")
+            Me.columnCompName = MyBase.Columns("CompName")
+            Me.columnTransNum = MyBase.Columns("TransNum")
+            Me.columnTransType = MyBase.Columns("TransType")
+            Me.columnEntityNum = MyBase.Columns("EntityNum")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnJorNum = New Global.System.Data.DataColumn("JorNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJorNum)
+            Me.columnTransDate = New Global.System.Data.DataColumn("TransDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransDate)
+            Me.columnActNum = New Global.System.Data.DataColumn("ActNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActNum)
+            Me.columnActVal = New Global.System.Data.DataColumn("ActVal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActVal)
+            Me.columnPostStat = New Global.System.Data.DataColumn("PostStat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPostStat)
+            Me.columnCompName = New Global.System.Data.DataColumn("CompName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompName)
+            Me.columnTransNum = New Global.System.Data.DataColumn("TransNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransNum)
+            Me.columnTransType = New Global.System.Data.DataColumn("TransType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransType)
+            Me.columnEntityNum = New Global.System.Data.DataColumn("EntityNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEntityNum)
+            Me.columnJorNum.MaxLength = 50
+            Me.columnActNum.MaxLength = 50
+            Me.columnPostStat.MaxLength = 50
+            Me.columnCompName.MaxLength = 50
+            Me.columnTransNum.MaxLength = 50
+            Me.columnTransType.MaxLength = 50
+            Me.columnEntityNum.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewPostDEPOSITRow() As PostDEPOSITRow
+            Return CType(Me.NewRow,PostDEPOSITRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PostDEPOSITRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PostDEPOSITRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.PostDEPOSITRowChangedEvent) Is Nothing) Then
+                RaiseEvent PostDEPOSITRowChanged(Me, New PostDEPOSITRowChangeEvent(CType(e.Row,PostDEPOSITRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.PostDEPOSITRowChangingEvent) Is Nothing) Then
+                RaiseEvent PostDEPOSITRowChanging(Me, New PostDEPOSITRowChangeEvent(CType(e.Row,PostDEPOSITRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.PostDEPOSITRowDeletedEvent) Is Nothing) Then
+                RaiseEvent PostDEPOSITRowDeleted(Me, New PostDEPOSITRowChangeEvent(CType(e.Row,PostDEPOSITRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.PostDEPOSITRowDeletingEvent) Is Nothing) Then
+                RaiseEvent PostDEPOSITRowDeleting(Me, New PostDEPOSITRowChangeEvent(CType(e.Row,PostDEPOSITRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovePostDEPOSITRow(ByVal row As PostDEPOSITRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As NewMelsaDexDBDataSet1 = New NewMelsaDexDBDataSet1()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "PostDEPOSITDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class postGENJORDataTable
+        Inherits Global.System.Data.TypedTableBase(Of postGENJORRow)
+        
+        Private columnJorNum As Global.System.Data.DataColumn
+        
+        Private columnTransDate As Global.System.Data.DataColumn
+        
+        Private columnActNum As Global.System.Data.DataColumn
+        
+        Private columnActVal As Global.System.Data.DataColumn
+        
+        Private columnPostStat As Global.System.Data.DataColumn
+        
+        Private columnCompName As Global.System.Data.DataColumn
+        
+        Private columnTransNum As Global.System.Data.DataColumn
+        
+        Private columnTransType As Global.System.Data.DataColumn
+        
+        Private columnEntityNum As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "postGENJOR"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property JorNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnJorNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TransDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ActNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ActValColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActVal
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property PostStatColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPostStat
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CompNameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCompName
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TransNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property TransTypeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTransType
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property EntityNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEntityNum
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As postGENJORRow
+            Get
+                Return CType(Me.Rows(index),postGENJORRow)
+            End Get
+        End Property
+        
+        Public Event postGENJORRowChanging As postGENJORRowChangeEventHandler
+        
+        Public Event postGENJORRowChanged As postGENJORRowChangeEventHandler
+        
+        Public Event postGENJORRowDeleting As postGENJORRowChangeEventHandler
+        
+        Public Event postGENJORRowDeleted As postGENJORRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddpostGENJORRow(ByVal row As postGENJORRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddpostGENJORRow(ByVal JorNum As String, ByVal TransDate As Date, ByVal ActNum As String, ByVal ActVal As Decimal, ByVal PostStat As String, ByVal CompName As String, ByVal TransNum As String, ByVal TransType As String, ByVal EntityNum As String) As postGENJORRow
+            Dim rowpostGENJORRow As postGENJORRow = CType(Me.NewRow,postGENJORRow)
+            Dim columnValuesArray() As Object = New Object() {JorNum, TransDate, ActNum, ActVal, PostStat, CompName, TransNum, TransType, EntityNum}
+            rowpostGENJORRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowpostGENJORRow)
+            Return rowpostGENJORRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As postGENJORDataTable = CType(MyBase.Clone,postGENJORDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New postGENJORDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnJorNum = MyBase.Columns("JorNum")
+            Me.columnTransDate = MyBase.Columns("TransDate")
+            Me.columnActNum = MyBase.Columns("ActNum")
+            Me.columnActVal = MyBase.Columns("ActVal")
+            Me.columnPostStat = MyBase.Columns("PostStat")
+            Me.columnCompName = MyBase.Columns("CompName")
+            Me.columnTransNum = MyBase.Columns("TransNum")
+            Me.columnTransType = MyBase.Columns("TransType")
+            Me.columnEntityNum = MyBase.Columns("EntityNum")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnJorNum = New Global.System.Data.DataColumn("JorNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnJorNum)
+            Me.columnTransDate = New Global.System.Data.DataColumn("TransDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransDate)
+            Me.columnActNum = New Global.System.Data.DataColumn("ActNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActNum)
+            Me.columnActVal = New Global.System.Data.DataColumn("ActVal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActVal)
+            Me.columnPostStat = New Global.System.Data.DataColumn("PostStat", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPostStat)
+            Me.columnCompName = New Global.System.Data.DataColumn("CompName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCompName)
+            Me.columnTransNum = New Global.System.Data.DataColumn("TransNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransNum)
+            Me.columnTransType = New Global.System.Data.DataColumn("TransType", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTransType)
+            Me.columnEntityNum = New Global.System.Data.DataColumn("EntityNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEntityNum)
+            Me.columnJorNum.MaxLength = 50
+            Me.columnActNum.MaxLength = 50
+            Me.columnPostStat.MaxLength = 50
+            Me.columnCompName.MaxLength = 50
+            Me.columnTransNum.MaxLength = 50
+            Me.columnTransType.MaxLength = 50
+            Me.columnEntityNum.MaxLength = 50
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewpostGENJORRow() As postGENJORRow
+            Return CType(Me.NewRow,postGENJORRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New postGENJORRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(postGENJORRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.postGENJORRowChangedEvent) Is Nothing) Then
+                RaiseEvent postGENJORRowChanged(Me, New postGENJORRowChangeEvent(CType(e.Row,postGENJORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.postGENJORRowChangingEvent) Is Nothing) Then
+                RaiseEvent postGENJORRowChanging(Me, New postGENJORRowChangeEvent(CType(e.Row,postGENJORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.postGENJORRowDeletedEvent) Is Nothing) Then
+                RaiseEvent postGENJORRowDeleted(Me, New postGENJORRowChangeEvent(CType(e.Row,postGENJORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.postGENJORRowDeletingEvent) Is Nothing) Then
+                RaiseEvent postGENJORRowDeleting(Me, New postGENJORRowChangeEvent(CType(e.Row,postGENJORRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemovepostGENJORRow(ByVal row As postGENJORRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+    End Class
+    
+End Class
