@@ -14,11 +14,11 @@ Partial Public Class CheckRegister
     ''' Constructing the report also prints it: the rows are loaded and bound, then sent at once to
     ''' the printer from a default PrinterSettings.
     ''' </summary>
-    Public Sub New(ByVal startdate As DateTime, ByVal enddate As DateTime, ByVal con As OleDb.OleDbConnection)
+    Public Sub New(ByVal startdate As DateTime, ByVal enddate As DateTime, ByVal con As IDbConnection)
         ' This call is required by the designer.
         InitializeComponent()
         
-        CONN = con
+        CONN = New OleDb.OleDbConnection(con.ConnectionString)
      
         txtStartDate.Value = startdate
         txtEndDate.Value = enddate

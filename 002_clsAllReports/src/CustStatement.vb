@@ -42,13 +42,12 @@ Partial Public Class CustStatement
     ''' Each row of DT must carry billname, billaddress, billcity, billstate, billzip, custnum and
     ''' ArBal, which MakeStatement reads.
     ''' </summary>
-    Sub New(DT As DataTable, _Mode As String, con As OleDbConnection, rcon As OleDbConnection)
+    Sub New(DT As DataTable, _Mode As String, con As IDbConnection, rcon As IDbConnection)
         CustMast = DT
         Mode = _Mode
 
-        Conn = New OleDbConnection
-        Conn.ConnectionString = "Provider = Microsoft.ACE.OLEDB.12.0;data source = C:\MelsaDexDB\MelsaDexDB.accdb"
-        RdrConn = New OleDbConnection(Conn.ConnectionString)
+        Conn = New OleDbConnection(con.ConnectionString)
+        RdrConn = New OleDbConnection(rcon.ConnectionString)
         ' This call is required by the designer.
         InitializeComponent()
 

@@ -28,14 +28,14 @@ Public Class Invoice
     ''' Only stores the transaction number and connection. Nothing is queried until MakeInvoice is
     ''' called, and MakeInvoice expects the connection to be closed or closable between steps.
     ''' </summary>
-    Public Sub New(ByVal trans As String, ByVal dbConn As OleDbConnection)
+    Public Sub New(ByVal trans As String, ByVal dbConn As IDbConnection)
         MyBase.New()
 
         'This call is required by the telerik Report designer.
         InitializeComponent()
 
         Transnum = trans
-        CONN = dbConn
+        CONN = New OleDbConnection(dbConn.ConnectionString)
 
     End Sub
 

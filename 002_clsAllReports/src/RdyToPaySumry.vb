@@ -21,16 +21,15 @@ Partial Public Class RdyToPaySumry : Inherits Telerik.Reporting.Report
     Public Event RptFinished()
 
     ''' <summary>
-    ''' The connection passed in is stored and later opened and closed by PrintIt, so it must be
-    ''' closed whenever PrintIt is called.
+    ''' PrintIt opens and closes its own connection on the database of the connection passed in.
     ''' </summary>
-    Public Sub New(ByVal tbl As DataTable, ByVal _Vendor As String, ByVal _SetDate As Date, ByVal con As OleDb.OleDbConnection)
+    Public Sub New(ByVal tbl As DataTable, ByVal _Vendor As String, ByVal _SetDate As Date, ByVal con As IDbConnection)
 
         CustMast = tbl
         SetDate = _SetDate
 
         InitializeComponent()
-        sqlconn = con
+        sqlconn = New OleDb.OleDbConnection(con.ConnectionString)
     End Sub
 
     Public Sub PrintIt()

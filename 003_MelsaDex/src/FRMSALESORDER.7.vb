@@ -66,6 +66,7 @@ Partial Public Class frmSalesOrder
         'OPEN CONNECTION TO WRITE TO POSTSALES
 
         If CONN.State = ConnectionState.Closed Then CONN.Open()
+        CMD.Connection = CONN
 
         'WRITE TO POSTSALES
 
@@ -134,8 +135,8 @@ Partial Public Class frmSalesOrder
         CMD.Parameters.AddWithValue("?", If(Transnum, ""))
 
         ' INSERT … SELECT * only works if SALESJOUR has the same columns in the same order as
-        ' SALESORD. It copies the row SaveAll just stored, so the journal receives the negated
-        ' credit memo values.
+        ' SALESORD. A billed invoice was read from SALESJOUR, so SaveAll has already written the
+        ' negated credit memo values back to its journal row, and there is no SALESORD row to copy.
         SQ = "INSERT INTO SALESJOUR SELECT * FROM SALESORD WHERE TRANSNUM = ?"
         CMD.CommandText = SQ
         CMD.ExecuteNonQuery()
@@ -152,16 +153,18 @@ Partial Public Class frmSalesOrder
         CMD.CommandText = SQ
         CMD.ExecuteNonQuery()
 
-        ' Cleared so the AR statement below, which has no placeholders, runs with no bound values.
+        ' Cleared so the AR statement below binds only its own two values.
         CMD.Parameters.Clear()
 
-        'IF CREDIT THEN UPDATE ARBAL FIELD OF CUSTMST TO REFLECT NEW STATUS
+        'IF CREDIT THEN UPDATE ARBAL FIELD OF CUSTMAST TO REFLECT NEW STATUS
 
         If cmbSOTerms.Text <> "COD" Then
-            ' CrAmt is concatenated into the SQL as text and added to ARbal. This step is skipped
-            ' when the terms combo text is exactly "COD".
-            SQ = "UPDATE CUSTMST SET ARbal = ARbal + " & CrAmt
+            ' CrAmt is added to this customer's ARbal. This step is skipped when the terms combo
+            ' text is exactly "COD".
+            SQ = "UPDATE CUSTMAST SET ARbal = ARbal + ? WHERE custnum = ?"
             CMD.CommandText = SQ
+            CMD.Parameters.AddWithValue("?", CrAmt)
+            CMD.Parameters.AddWithValue("?", If(CustNum, ""))
             CMD.ExecuteNonQuery()
         End If
 
@@ -220,6 +223,8 @@ Partial Public Class frmSalesOrder
             ' Transnum is form-level state. Payment_CreditPosted later uses it for the postsales,
             ' SALESJOUR, delete and report steps.
             Transnum = txtBillNo.Text
+            ' SaveAll writes a billed invoice back to the journal it is read from.
+            SQWKOR = "SELECT * FROM SALESJOUR"
 
             Using CONN As OleDb.OleDbConnection = GetConnection()
                 CONN.Open()
@@ -374,12 +379,13 @@ Partial Public Class frmSalesOrder
     Private Sub NumericUpDown1_KeyDown(ByVal sender As System.Object, _
                                    ByVal e As System.Windows.Forms.KeyEventArgs) Handles NumericUpDown1.KeyDown
 
-        ' Escape commits the value just as Enter does. Focus goes to btnSaveSo and then to
-        ' SelOpnWo, so SelOpnWo ends up focused.
+        ' Escape commits the value just as Enter does, and the totals are worked out again with
+        ' it. Focus goes to btnSaveSo and then to SelOpnWo, so SelOpnWo ends up focused.
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Escape Then
 
             btnDiscount.Visible = True
             DS.Tables("salesord").Rows(0).Item("discountperc") = NumericUpDown1.Value
+            ReCalc()
             btnSaveSo.Focus()
             SelOpnWo.Focus()
 

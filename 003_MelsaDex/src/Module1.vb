@@ -10,7 +10,7 @@ Module Module1
     ''' <summary>
     ''' Assigned only in DBSetUp, so DBSetUp must run before GetConnection is called.
     ''' </summary>
-    Private ConnString As String
+    Friend ConnString As String
     Public RdrConn As New OleDbConnection
     Private ReadCMD As New OleDbCommand
     Private READER As OleDbDataReader
@@ -45,13 +45,16 @@ Module Module1
 
     ''' <summary>
     ''' Closes the shared CONN if it is open and replaces it with a new connection object. Then it
-    ''' sets the database path and records this machine's name in CompName.
+    ''' sets the database path, gives it to CONN and RdrConn, and records this machine's name in
+    ''' CompName.
     ''' </summary>
     Public Sub DBSetUp()
 
         If CONN.State = ConnectionState.Open Then CONN.Close()
         CONN = New OleDbConnection
         ConnString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source= C:\MelsaDexDB\NewMelsaDexDB.accdb"
+        CONN.ConnectionString = ConnString
+        RdrConn.ConnectionString = ConnString
         CompName = My.Computer.Name
 
     End Sub
@@ -68,6 +71,14 @@ Module Module1
                                           SmWin.Width,
                                           SmWin.Height)
 
+    End Function
+    ''' <summary>
+    ''' Centres a rectangle Part times the size of Area over Area, as PlaceWindow centres a window:
+    ''' Part 0.5 of Left 0, Width 800 gives Left 200, Width 400.
+    ''' </summary>
+    Public Function PartOfBounds(ByVal Area As Rectangle, ByVal Part As Double) As Rectangle
+        Return New Rectangle(CInt(Area.Left + Area.Width * (1 - Part) / 2), CInt(Area.Top + Area.Height * (1 - Part) / 2),
+                             CInt(Area.Width * Part), CInt(Area.Height * Part))
     End Function
     ''' <summary>
     ''' Reads the NUMTBL row whose trantype matches Code. It returns that row's PREFIX followed by

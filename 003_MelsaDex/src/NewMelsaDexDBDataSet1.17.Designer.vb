@@ -7,8 +7,6 @@ Partial Public Class NewMelsaDexDBDataSet1
     Partial Public Class COMPUTERNAMESDataTable
         Inherits Global.System.Data.TypedTableBase(Of COMPUTERNAMESRow)
         
-        Private columnShowMelranorTime As Global.System.Data.DataColumn
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Private Sub InitClass()
             Me.columnComputerName = New Global.System.Data.DataColumn("ComputerName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -19,8 +17,8 @@ Partial Public Class NewMelsaDexDBDataSet1
             MyBase.Columns.Add(Me.columnReminders)
             Me.columnAutoBak = New Global.System.Data.DataColumn("AutoBak", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAutoBak)
-            Me.columnShowMelranorTime = New Global.System.Data.DataColumn("ShowMelranorTime", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnShowMelranorTime)
+            Me.columnShowAlanTime = New Global.System.Data.DataColumn("ShowAlanTime", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnShowAlanTime)
             Me.columnPostCards = New Global.System.Data.DataColumn("PostCards", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPostCards)
             Me.columnDaily = New Global.System.Data.DataColumn("Daily", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)

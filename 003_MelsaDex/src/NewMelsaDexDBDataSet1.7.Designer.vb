@@ -2,7 +2,7 @@ Partial Public Class NewMelsaDexDBDataSet1
     Inherits Global.System.Data.DataSet
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-    Friend Sub InitVars(ByVal initTable As Boolean)
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
         Me.tableACCUMULATOR = CType(MyBase.Tables("ACCUMULATOR"),ACCUMULATORDataTable)
         If (initTable = true) Then
             If (Not (Me.tableACCUMULATOR) Is Nothing) Then

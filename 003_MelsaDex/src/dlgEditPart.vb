@@ -70,7 +70,7 @@ Public Class dlgEditPart
         Using conn As OleDbConnection = GetConnection()
             conn.Open()
             SQpart = "Select syspartid,partno,partname,lastcost,listprice,pricetype,vendnum,vendname," & _
-                    "taxable,margin,unitmeas,stockitem,minimum,maximum,stdpak,multicolor,colorcode" & _
+                    "taxable,margin,unitmeas,stockitem,minimum,maximum,stdpak,multicolor,colorcode,onhand" & _
                     " from itemlist where partno = ?"
             Using adapter As OleDbDataAdapter = GetDataAdapter(SQpart, conn)
                 adapter.SelectCommand.Parameters.AddWithValue("@partno", Partno)
@@ -262,6 +262,8 @@ Public Class dlgEditPart
             chkMultiColors.DataBindings.Add("Checked", BSitems, "multicolor", True, DataSourceUpdateMode.OnPropertyChanged)
             chkStockItem.DataBindings.Clear()
             chkStockItem.DataBindings.Add("Checked", BSitems, "stockitem", True, DataSourceUpdateMode.OnPropertyChanged)
+            txtOnHand.DataBindings.Clear()
+            txtOnHand.DataBindings.Add("Text", BSitems, "onhand", True, DataSourceUpdateMode.OnPropertyChanged)
             ' Cost and list price are shown as currency with 2 decimals, and DBNull is shown as 0.
             ' These values are set after binding, so they also flow back into the row.
             txtLastCost.Text = FormatCurrency(If(DS.Tables("ITEMLIST").Rows(0).Item("lastcost") Is DBNull.Value, "0", DS.Tables("ITEMLIST").Rows(0).Item("lastcost").ToString), 2)

@@ -67,7 +67,7 @@ Public Class dlgFindPart
     ''' search uses the "partno" field and the text as typed.
     ''' </summary>
     Private Sub txtPartNum_UsrEntry(ByVal Ctrl As Object, ByVal er As String) Handles txtPartNum.UsrEntry
-        CONN.ConnectionString = "Provider = Microsoft.ACE.OLEDB.12.0;data source = C:\MelsaDexDB\MelsaDexDB.accdb"
+        CONN.ConnectionString = ConnString
         MyFindPartsGrid1.AutoGenerateColumns = False
         MyFindPartsGrid1.setuppg("partno", txtPartNum.Text)
     End Sub

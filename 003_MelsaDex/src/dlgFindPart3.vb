@@ -57,7 +57,7 @@ Public Class dlgFindPart3
     ''' their DataPropertyName values.
     ''' </summary>
     Private Sub txtPartNum_UsrEntry(ByVal Ctrl As Object, ByVal er As String) Handles txtPartNum.UsrEntry
-        CONN.ConnectionString = "Provider = Microsoft.ACE.OLEDB.12.0;data source = C:\MelsaDexDB\NewMelsaDexDB.accdb"
+        CONN.ConnectionString = ConnString
         MyFindPartsGrid1.AutoGenerateColumns = False
         MyFindPartsGrid1.setuppg("partno", txtPartNum.Text)
 
@@ -132,7 +132,7 @@ Public Class dlgFindPart3
     ''' Entry in the description box runs the same search on the "partname" field.
     ''' </summary>
     Private Sub txtFindDescription_UsrEntry(ByVal Ctrl As Object, ByVal er As String) Handles txtDescription.UsrEntry
-        CONN.ConnectionString = "Provider = Microsoft.ACE.OLEDB.12.0;data source = C:\MelsaDexDB\MelsaDex.accdb"
+        CONN.ConnectionString = ConnString
         MyFindPartsGrid1.AutoGenerateColumns = False
         MyFindPartsGrid1.setuppg("partname", txtDescription.Text)
 

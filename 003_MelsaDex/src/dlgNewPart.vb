@@ -25,8 +25,8 @@ Public Class dlgNewPart
     Private Reader As OleDbDataReader
 
     ''' <summary>
-    ''' Row key used in the itemlist select and delete; it is reset to 0 after a vendor pick, after
-    ''' a save and for each extra part.
+    ''' Row key used in the itemlist select and delete; a vendor pick sets it to the new stub row's
+    ''' key, and a save or an extra part resets it to 0.
     ''' </summary>
     Dim SysPartId As Integer
     Public Event UserEnterdNewPart(ByVal er As String)
@@ -75,12 +75,14 @@ Public Class dlgNewPart
 
     End Sub
     ''' <summary>
-    ''' Runs after the form is visible. For frmPartReceipts it only refills the part number; every
-    ''' other caller gets a modal vendor finder positioned over this dialog.
+    ''' Runs after the form is visible. For frmPartReceipts the receipt's vendor starts the new row
+    ''' and the part number is refilled; every other caller gets a modal vendor finder positioned
+    ''' over this dialog.
     ''' </summary>
     Private Sub dlgNewPart_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         Select Case LclCalledBy
             Case "frmPartReceipts"
+                FindVend_UserSelect(vendnum, vendname, "")
                 txtPartNum.Text = LclPartNum
                 txtPartNum.Focus()
             Case Else
@@ -98,9 +100,9 @@ Public Class dlgNewPart
     End Sub
     ''' <summary>
     ''' Enables every TextBox and ComboBox directly on the form, records the vendor and inserts a
-    ''' stub itemlist row holding only the vendor number and name. It then reloads ITEMLIST with the
-    ''' rows whose syspartid equals SysPartId, which is always 0 here, binds the controls and opens
-    ''' an edit on row 0. That row must exist or Rows(0) throws.
+    ''' stub itemlist row holding only the vendor number and name. SysPartId takes that row's new
+    ''' key, and ITEMLIST is reloaded with that one row, bound to the controls, with an edit opened
+    ''' on row 0.
     ''' </summary>
     Private Sub FindVend_UserSelect(ByVal vend_num, ByVal vend_name, ByVal vendtype) Handles FindVend.UserSelect
         Dim ctl
@@ -109,7 +111,7 @@ Public Class dlgNewPart
                 ctl.Enabled = True
             End If
         Next
-        FindVend.Close()
+        If FindVend IsNot Nothing Then FindVend.Close()
         txtVendNum.Text = vend_num
         vendnum = vend_num
         vendname = vend_name
@@ -128,6 +130,10 @@ Public Class dlgNewPart
                 CMD.Parameters.AddWithValue("?", vendname)
                 CMD.CommandText = SQ
                 CMD.ExecuteNonQuery()
+            End Using
+            ' The new row's key, read on the connection that inserted it.
+            Using CMD As OleDb.OleDbCommand = GetCommand("SELECT @@IDENTITY", cn)
+                SysPartId = CMD.ExecuteScalar()
             End Using
         End Using
 

@@ -248,17 +248,20 @@ Public Class dlgServItems
         End If
         Select Case EditType
             Case "NEW"
-                SQ = "INSERT INTO ITEMLIST (partno,partname,unitmeas,taxable) values "
-                SQ = SQ & "('FREIGHT',?,'UNITS',?)"
+                If IsNumeric(txtLastCost.Text) = False Then txtLastCost.Text = 1
+                SQ = "INSERT INTO ITEMLIST (partno,partname,lastcost,listprice,unitmeas,taxable) values "
+                SQ = SQ & "('SERVICE',?,?,?,'HOURS',?)"
                 If CONN.State = ConnectionState.Closed Then CONN.Open()
                 CMD.Connection = CONN
                 CMD.CommandText = SQ
                 CMD.Parameters.Clear()
                 CMD.Parameters.AddWithValue("@partname", txtPartName.Text)
+                CMD.Parameters.AddWithValue("@lastcost", CDec(txtLastCost.Text))
+                CMD.Parameters.AddWithValue("@listprice", CDec(txtListPrice.Text))
                 CMD.Parameters.AddWithValue("@taxable", chkTaxable.Checked)
                 CMD.ExecuteNonQuery()
                 CMD.Parameters.Clear()
-                Me.Close()
+                CONN.Close()
 
         End Select
         ' Called directly to reapply the control visibility for whichever radio button is checked.
@@ -270,7 +273,7 @@ Public Class dlgServItems
         Select Case EditType
             Case "NEW"
                 SQ = "INSERT INTO ITEMLIST (partno,partname,unitmeas,taxable) values "
-                SQ = SQ & "('FREIGHT',?,'UNITS',?)"
+                SQ = SQ & "('SERVICE',?,'HOURS',?)"
                 If CONN.State = ConnectionState.Closed Then CONN.Open()
                 CMD.Connection = CONN
                 CMD.CommandText = SQ

@@ -26,6 +26,26 @@ Public Class frmAccountingMain
         AddHandler Me.Move, AddressOf frmAccountingMain_Move
     End Sub
 
+    ''' <summary>
+    ''' Coming back to the menu after a screen closes enables it again, puts its colours back and
+    ''' measures the screens' bounds anew.
+    ''' </summary>
+    Private Sub frmAccountingMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+        EnableAllButtons()
+        ResetColorOnMainButtons()
+        frmAccountingMain_Move(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The screens open over the menu's white main area (shapeMain): whole, three-quarter or half
+    ''' its size, centred.
+    ''' </summary>
+    Private Sub frmAccountingMain_Move(ByVal sender As Object, ByVal e As System.EventArgs)
+        SecFrmBounds = RectangleToScreen(New Rectangle(shapeMain.Location, shapeMain.Size))
+        ThreeQtrSecFrmBounds = PartOfBounds(SecFrmBounds, 0.75)
+        HalfSecFrmBounds = PartOfBounds(SecFrmBounds, 0.5)
+    End Sub
+
     Private Sub SALESToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SALESToolStripMenuItem.Click
         ' The menu closes itself before showing the default instance of the sales form.
         Me.Close()
@@ -110,6 +130,13 @@ Public Class frmAccountingMain
         Me.AddOwnedForm(frmNotesPayable)
         frmNotesPayable.DesktopBounds = SecFrmBounds
         frmNotesPayable.Show()
+    End Sub
+
+    Private Sub ViewCheckBookToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewCheckBookToolStripMenuItem.Click
+        CType(sender, ToolStripMenuItem).BackColor = Color.Red
+        Me.AddOwnedForm(frmCheckBook)
+        frmCheckBook.DesktopBounds = SecFrmBounds
+        frmCheckBook.Show()
     End Sub
 
     Private Sub ScheduleForPaymentToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

@@ -25,7 +25,7 @@ Public Class frmPartReceipts
     Private WithEvents FindVend As New dlgFindVend("VENDORS")
     ''' <summary>
     ''' Set only by the part searches, this is the value PutInDataGrid writes into the syspartid
-    ''' column; PostIt inserts it into every partstraffic row it writes.
+    ''' column of each new line; PostIt inserts each line's own value.
     ''' </summary>
     Dim Reader As OleDbDataReader
     Public syspartid As Long
@@ -145,6 +145,21 @@ Public Class frmPartReceipts
                 pnlParts.Visible = True
                 Me.txtPartNum.Focus()
         End Select
+    End Sub
+
+    ''' <summary>
+    ''' The invoice date becomes the receipt's date, and its due date follows from the vendor's
+    ''' terms (cut-off day 31, as payables uses when a vendor has none); focus then moves to the PO.
+    ''' </summary>
+    Private Sub SmartDate1_ReturnDate(ByVal DateOut As Date, ByVal ValidDate As Boolean, ByVal Future As Boolean, ByVal BackDate As Boolean) Handles SmartDate1.ReturnDate
+        If ValidDate Then
+            SmartDate1.Text = DateOut
+            TransDate = DateOut
+            DueDate = GetDueDate(VendTerms, TransDate, 31)
+            txtPOnum.Focus()
+        Else
+            MsgBox("Invalid Date") : SmartDate1.Text = "" : SmartDate1.Focus()
+        End If
     End Sub
 
     Private Sub txtPartNum_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPartNum.GotFocus
@@ -448,7 +463,7 @@ Public Class frmPartReceipts
             CMD.CommandText = SQ
             CMD.Parameters.Clear()
             AddParam(CStr(TransDate))
-            AddParam(syspartid)
+            AddParam(CType(dgTraffic.Rows(RowNum).DataBoundItem, DataRowView).Item("syspartid"))
             AddParam(VendNum)
             AddParam(Pono)
             AddParam(PartNo)
@@ -474,7 +489,7 @@ Public Class frmPartReceipts
         SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
         SQ += "(?,"
         SQ += "?,'Purchase',"
-        SQ += "?,'"
+        SQ += "?,"
         SQ += "?,'500','Merchandise Purchased',"
         SQ += "?,'PENDING',?)"
         CMD.CommandText = SQ
@@ -490,7 +505,7 @@ Public Class frmPartReceipts
         SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
         SQ += "(?,"
         SQ += "?,'Purchase',"
-        SQ += "?,'"
+        SQ += "?,"
         SQ += "?,'201','Accounts Payable',"
         SQ += "?,'PENDING',?)"
         CMD.CommandText = SQ
@@ -510,7 +525,7 @@ Public Class frmPartReceipts
             SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
             SQ += "(?,"
             SQ += "?,'Purchase',"
-            SQ += "?,'"
+            SQ += "?,"
             SQ += "?,'509','Incomming Frt & Adj Costs',"
             SQ += "?,'PENDING',?)"
             CMD.CommandText = SQ
@@ -530,7 +545,7 @@ Public Class frmPartReceipts
             SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
             SQ += "(?,"
             SQ += "?,'Purchase',"
-            SQ += "?,'"
+            SQ += "?,"
             SQ += "?,'505A','SubLet Labor Cost',"
             SQ += "?,'PENDING',?)"
             CMD.CommandText = SQ

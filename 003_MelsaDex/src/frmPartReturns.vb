@@ -141,6 +141,22 @@ Public Class frmPartReturns
     End Sub
 
     ''' <summary>
+    ''' The credit memo date becomes the return's date, with its due date from the vendor's terms as
+    ''' on a receipt, and the parts panel opens for the lines.
+    ''' </summary>
+    Private Sub SmartDate1_ReturnDate(ByVal DateOut As Date, ByVal ValidDate As Boolean, ByVal Future As Boolean, ByVal BackDate As Boolean) Handles SmartDate1.ReturnDate
+        If ValidDate Then
+            SmartDate1.Text = DateOut
+            TransDate = DateOut
+            DueDate = GetDueDate(VendTerms, TransDate, 31)
+            pnlParts.Visible = True
+            txtPartNum.Focus()
+        Else
+            MsgBox("Invalid Date") : SmartDate1.Text = "" : SmartDate1.Focus()
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Each new part line starts with a blank quantity, so the previous line's count is not carried
     ''' over on screen.
     ''' </summary>

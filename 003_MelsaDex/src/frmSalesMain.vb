@@ -39,6 +39,26 @@ Public Class frmSalesMain
         AddHandler Me.Move, AddressOf sServiceMain_Move
     End Sub
 
+    ''' <summary>
+    ''' Coming back to the menu after a screen closes enables it again, puts its colours back and
+    ''' measures the screens' bounds anew.
+    ''' </summary>
+    Private Sub sServiceMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+        EnableAllButtons()
+        ResetColorOnMainButtons()
+        sServiceMain_Move(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The screens open over the menu's white main area (shapeMain): whole, three-quarter or half
+    ''' its size, centred.
+    ''' </summary>
+    Private Sub sServiceMain_Move(ByVal sender As Object, ByVal e As System.EventArgs)
+        SecFrmBounds = RectangleToScreen(New Rectangle(shapeMain.Location, shapeMain.Size))
+        ThreeQtrSecFrmBounds = PartOfBounds(SecFrmBounds, 0.75)
+        HalfSecFrmBounds = PartOfBounds(SecFrmBounds, 0.5)
+    End Sub
+
     Private Sub sServiceMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The database setup runs before anything else on the form, and test mode starts off on
@@ -126,9 +146,10 @@ Public Class frmSalesMain
         ' back.
         btnInvoices.BackColor = Color.Red
         DisableBlueButton()
+        SalesOrder = New frmSalesOrder
         SalesOrder.DesktopBounds = ThreeQtrSecFrmBounds
         SalesOrder.StartUpMode = "BILLED"
-        frmSalesOrder.Show()
+        SalesOrder.Show(Me)
     End Sub
 
     Private Sub btnPartsReceipts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPartsReceipts.Click

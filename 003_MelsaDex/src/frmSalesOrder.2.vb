@@ -25,7 +25,7 @@ Partial Public Class frmSalesOrder
     ''' <summary>
     ''' The blink timer works with BlinkCycles, which the constructor starts at zero.
     ''' </summary>
-    Dim blinkTimer As New System.Windows.Forms.Timer
+    Private WithEvents blinkTimer As New System.Windows.Forms.Timer
 
     ''' <summary>
     ''' Every state flag is set before InitializeComponent runs, so any event that fires while the
@@ -217,6 +217,7 @@ Partial Public Class frmSalesOrder
                 pnlCustomer.Enabled = True
                 CustomerBorder.Visible = True
                 CtrlPanel.Enabled = False
+                pnlReference.Enabled = False
             ' The estimate and sales order modes open the same picker with an empty customer
             ' filter. Line items are blocked through IgnorecellEnter and the instruction text
             ' until a specific record is selected.
@@ -422,6 +423,155 @@ Partial Public Class frmSalesOrder
             CtrlPanelBorder.Visible = True
         Else
             CompleteNewSetup()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Starts the order for the picked customer: draws its transaction number, writes its salesord
+    ''' header (customer, terms, tax, zero amounts, status NEW), so the order exists from here on,
+    ''' readies its empty so_items table, binds header, totals and grid, and opens the reference
+    ''' panel, with its border, at the date.
+    ''' </summary>
+    Private Sub CompleteNewSetup()
+        Transnum = NextNum("JOURNAL", True)
+        ' SaveAll's command builder writes the header through this select.
+        SQWKOR = "SELECT * FROM SALESORD"
+        Using conn As OleDbConnection = Module1.GetConnection()
+            conn.Open()
+            ' Nothing matches the new number yet; the selects bring the tables' columns.
+            SQ = "SELECT * FROM SALESORD WHERE transnum = ?"
+            Using adapter As OleDbDataAdapter = Module1.GetDataAdapter(SQ, conn)
+                adapter.SelectCommand.Parameters.AddWithValue("?", Transnum)
+                adapter.Fill(DS, "salesord")
+            End Using
+            SQ = "SELECT * FROM SO_ITEMS WHERE transnum = ? order by tasknum"
+            Using adapter As OleDbDataAdapter = Module1.GetDataAdapter(SQ, conn)
+                adapter.SelectCommand.Parameters.AddWithValue("?", Transnum)
+                adapter.Fill(DS, "so_items")
+            End Using
+        End Using
+        Dim header As DataRow = DS.Tables("salesord").NewRow
+        With header
+            .Item("transnum") = Transnum
+            .Item("custnum") = CustNum
+            .Item("transtype") = Status
+            .Item("status") = Status
+            .Item("SOterms") = Terms
+            .Item("taxcode") = TaxCode
+            .Item("taxrate") = TaxRate
+            .Item("deposit") = 0
+            .Item("parts") = 0
+            .Item("labor") = 0
+            .Item("freight") = 0
+            .Item("discount") = 0
+            .Item("discountperc") = 0
+            .Item("salestax") = 0
+            .Item("totalinv") = 0
+            .Item("baldue") = 0
+        End With
+        DS.Tables("salesord").Rows.Add(header)
+        SaveAll()
+        LastTaskNum = 0
+        BindReference()
+        BindTotals()
+        BSItems = New BindingSource
+        BSItems.DataSource = DS.Tables("so_items")
+        DgItems.DataSource = BSItems
+        lblStatus.Text = Status
+        pnlReference.Enabled = True
+        CtrlPanel.Enabled = True
+        btnDeposit.Enabled = True
+        ReferenceBorder.Visible = True
+        lblRightCorner.Text = "Enter the date, who wrote it, the terms and any PO, then proceed to the item list."
+        txtOrigDate.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' The reference entries run date, writer, terms, PO, then "Proceed to Item List". Each one
+    ''' stores its value in the order's salesord row and moves the entry on; a list opens on focus
+    ''' while empty, and the panel's border shows while its fields are being entered.
+    ''' </summary>
+    Private Sub txtOrigDate_ReturnDate(ByVal DateOut As Date, ByVal ValidDate As Boolean, ByVal Future As Boolean, ByVal BackDate As Boolean) Handles txtOrigDate.ReturnDate
+        If ValidDate Then
+            txtOrigDate.Text = DateOut
+            DS.Tables("salesord").Rows(0).Item("originaldate") = DateOut
+            cmbWritBy.Focus()
+            Exit Sub
+        End If
+        MsgBox("Invalid Date")
+        txtOrigDate.Focus()
+    End Sub
+
+    Private Sub txtOrigDate_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtOrigDate.LostFocus
+        If IsDate(txtOrigDate.Text) Then DS.Tables("salesord").Rows(0).Item("originaldate") = CDate(txtOrigDate.Text)
+    End Sub
+
+    Private Sub cmbWritBy_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles cmbWritBy.GotFocus
+        ReferenceBorder.Visible = True
+        If cmbWritBy.Text = "" Then cmbWritBy.DroppedDown = True
+    End Sub
+
+    Private Sub cmbWritBy_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cmbWritBy.DropDownClosed
+        cmbWritBy.Text = cmbWritBy.SelectedItem
+        DS.Tables("salesord").Rows(0).Item("wrtby") = cmbWritBy.Text
+        cmbSOTerms.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Enter only moves focus; LostFocus then stores the typed text.
+    ''' </summary>
+    Private Sub cmbWritBy_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbWritBy.KeyDown
+        If e.KeyData = Keys.Enter Then cmbSOTerms.Focus()
+    End Sub
+
+    Private Sub cmbWritBy_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles cmbWritBy.LostFocus
+        DS.Tables("salesord").Rows(0).Item("wrtby") = cmbWritBy.Text
+    End Sub
+
+    Private Sub cmbSOTerms_GotFocus(ByVal sender As Object, ByVal e As EventArgs) Handles cmbSOTerms.GotFocus
+        ReferenceBorder.Visible = True
+        If cmbSOTerms.Text = "" Then cmbSOTerms.DroppedDown = True
+    End Sub
+
+    Private Sub cmbSOTerms_DropDownClosed(ByVal sender As Object, ByVal e As EventArgs) Handles cmbSOTerms.DropDownClosed
+        cmbSOTerms.Text = cmbSOTerms.SelectedItem
+        DS.Tables("salesord").Rows(0).Item("SOterms") = cmbSOTerms.Text
+        txtPo.Focus()
+    End Sub
+
+    Private Sub cmbSOTerms_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles cmbSOTerms.KeyDown
+        If e.KeyData = Keys.Enter Then txtPo.Focus()
+    End Sub
+
+    Private Sub cmbSOTerms_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles cmbSOTerms.LostFocus
+        DS.Tables("salesord").Rows(0).Item("SOterms") = cmbSOTerms.Text
+    End Sub
+
+    Private Sub txtPo_UsrEntry(ByVal Ctrl As Object, ByVal er As String) Handles txtPo.UsrEntry
+        DS.Tables("salesord").Rows(0).Item("po") = er
+        GoToItemList.Focus()
+    End Sub
+
+    Private Sub txtPo_LostFocus(ByVal sender As Object, ByVal e As EventArgs) Handles txtPo.LostFocus
+        DS.Tables("salesord").Rows(0).Item("po") = txtPo.Text
+    End Sub
+
+    ''' <summary>
+    ''' Once the required reference fields are in, the border moves to the item grid, which opens
+    ''' with the entry help, on a first blank line when the order has none.
+    ''' </summary>
+    Private Sub GoToItemList_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GoToItemList.Click
+        If Not CheckRequiredBoxes() Then Exit Sub
+        IgnoreLostFocus = True
+        ReferenceBorder.Visible = False
+        ItemBorder.Visible = True
+        SOGRIDINSTRUCTIONS.Text = SV_INS
+        DgItems.Enabled = True
+        DgItems.Focus()
+        If DS.Tables("so_items").Rows.Count = 0 Then
+            dgItems_UserAddDRow(0)
+        Else
+            DgItems.CurrentCell = DgItems(0, 0)
         End If
     End Sub
 

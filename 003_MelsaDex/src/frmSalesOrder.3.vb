@@ -106,6 +106,19 @@ Partial Public Class frmSalesOrder
     End Sub
 
     ''' <summary>
+    ''' Leaving the quantity or the price prices the line: extprice is quan times price and
+    ''' partscost quan times cost, which ReCalc totals.
+    ''' </summary>
+    Private Sub DgItems_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellLeave
+        If Not (e.ColumnIndex = 2 Or e.ColumnIndex = 6) Then Exit Sub
+        With DS.Tables("so_items").Rows(e.RowIndex)
+            If IsDBNull(.Item("quan")) Or IsDBNull(.Item("price")) Then Exit Sub
+            .Item("extprice") = .Item("quan") * .Item("price")
+            If Not IsDBNull(.Item("cost")) Then .Item("partscost") = .Item("quan") * .Item("cost")
+        End With
+    End Sub
+
+    ''' <summary>
     ''' Builds a new so_items row with zero quantity, price, extended price and margin, tied to
     ''' Transnum. It then moves the cursor to column 0 of RowNum in edit mode. For example, with
     ''' LastTaskNum = 3 the row gets TaskNum 4 and LastTaskNum becomes 4.
@@ -415,7 +428,7 @@ Partial Public Class frmSalesOrder
     ''' Cancelling FindPart sets BypassSelPart when bypass is True, flags UserExitedFindParts,
     ''' closes the dialog, and starts the same 100 ms Timer1 cleanup as the description dialog.
     ''' </summary>
-    Public Sub FindPart_usrBuggedOut(ByVal bypass) 'bypass is true when on same row and new part selected
+    Public Sub FindPart_usrBuggedOut(ByVal bypass) Handles FindPart.usrBuggedOut 'bypass is true when on same row and new part selected
         If bypass = True Then bypass = False : BypassSelPart = True
         UserExitedFindParts = True ' set variable to suppress messagebox
         Dim thisrow As Integer = DgItems.CurrentCell.RowIndex
@@ -485,7 +498,7 @@ Partial Public Class frmSalesOrder
         txtParts.Text = FormatCurrency(txtParts.Text)
         txtDiscount.DataBindings.Add(New Binding("Text", DS, "salesord.Discount"))
         NumericUpDown1.DataBindings.Add(New Binding("Text", DS, "salesord.discountperc"))
-        NumericUpDown1.DataBindings.Add(New Binding("Text", DS, "salesord.labor"))
+        txtLabor.DataBindings.Add(New Binding("Text", DS, "salesord.labor"))
         txtFreight.DataBindings.Add(New Binding("Text", DS, "salesord.freight"))
 
         txtSalesTax.DataBindings.Add(New Binding("Text", DS, "salesord.salestax"))

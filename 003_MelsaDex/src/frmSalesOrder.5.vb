@@ -244,11 +244,12 @@ Partial Public Class frmSalesOrder
 
                 If cmbSOTerms.Text <> "COD" Then
 
-                    SQ = "UPDATE CUSTMAST SET ARbal = ARbal + ?"
+                    SQ = "UPDATE CUSTMAST SET ARbal = ARbal + ? WHERE custnum = ?"
                     Using MyCommand As New OleDb.OleDbCommand(SQ, MyConn, MyTrans)
 
                         With MyCommand
                             .Parameters.Add("totalinv", OleDb.OleDbType.Decimal).Value = MyRow("totalinv")
+                            .Parameters.Add("custnum", OleDb.OleDbType.VarChar).Value = CustNum
                             .ExecuteNonQuery()
                         End With
                     End Using

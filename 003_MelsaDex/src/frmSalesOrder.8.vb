@@ -78,6 +78,64 @@ Partial Public Class frmSalesOrder
         ClearDialogForms()
         Me.Close()
     End Sub
+
+    ''' <summary>
+    ''' Moving to an estimate, order or invoice in the picker loads it: its header, its customer and
+    ''' its items, bound to the screen. A billed invoice comes from the journal through the
+    ''' txtBillNo lookup. Choosing an estimate or order (Enter) opens its items for editing.
+    ''' </summary>
+    Private Sub SelOpnWo_UserAction(ByVal er As String, ByVal selected As Boolean) Handles SelOpnWo.UserAction
+        For Each tbl As String In New String() {"salesord", "custmast", "so_items"}
+            If DS.Tables.Contains(tbl) Then DS.Tables(tbl).Clear()
+        Next
+        If StartUpMode = "BILLED" Then
+            txtBillNo.Text = er
+            txtBillNo_KeyUp(txtBillNo, New KeyEventArgs(Keys.Enter))
+            Exit Sub
+        End If
+        Transnum = er
+        ' SaveAll's command builder writes the header through this select.
+        SQWKOR = "SELECT * FROM SALESORD"
+        Using Cn As OleDbConnection = GetConnection()
+            Cn.Open()
+            SQ = "SELECT * FROM SALESORD WHERE transnum = ?"
+            Using Da As OleDbDataAdapter = GetDataAdapter(SQ, Cn)
+                Da.SelectCommand.Parameters.AddWithValue("?", Transnum)
+                Da.Fill(DS, "salesord")
+            End Using
+            CustNum = DS.Tables("salesord").Rows(0).Item("custnum")
+            SQ = "SELECT * FROM custmast WHERE custnum = ?"
+            Using Da As OleDbDataAdapter = GetDataAdapter(SQ, Cn)
+                Da.SelectCommand.Parameters.AddWithValue("?", CustNum)
+                Da.Fill(DS, "custmast")
+            End Using
+            SQ = "SELECT * FROM so_items WHERE transnum = ? order by tasknum"
+            Using Da As OleDbDataAdapter = GetDataAdapter(SQ, Cn)
+                Da.SelectCommand.Parameters.AddWithValue("?", Transnum)
+                Da.Fill(DS, "so_items")
+            End Using
+        End Using
+        billname = DS.Tables("custmast").Rows(0).Item("billname")
+        TaxCode = DS.Tables("custmast").Rows(0).Item("taxcode")
+        TaxRate = CSng(GetTaxRate(TaxCode))
+        LastTaskNum = DS.Tables("so_items").Rows.Count
+        BindReference()
+        BindCustmast()
+        BindTotals()
+        BSItems = New BindingSource
+        BSItems.DataSource = DS.Tables("so_items")
+        DgItems.DataSource = BSItems
+        lblStatus.Text = DS.Tables("salesord").Rows(0).Item("status")
+        btnDeposit.Enabled = True
+        If selected Then GoToItemList_Click(Me, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' With nothing to pick the picker has already said so, and the screen closes as on Escape.
+    ''' </summary>
+    Private Sub SelOpnWo_NoTransactions() Handles SelOpnWo.NoTransactions
+        SelOpnWo_UserEscape()
+    End Sub
     Private Sub FindCust_UsrEscCustSearch() Handles FindCust.UsrEscCustSearch
         SelOpnWo_UserEscape()
     End Sub

@@ -18,6 +18,15 @@ Partial Public Class frmSalesOrder
     ''' data, and dwExtraInfo is passed through as extra message information.
     ''' </summary>
     Private Declare Sub mouse_event Lib "user32.dll" Alias "mouse_event" (ByVal dwFlags As Int32, ByVal dx As Int32, ByVal dy As Int32, ByVal cButtons As Int32, ByVal dwExtraInfo As IntPtr)
+    ''' <summary>
+    ''' The dwFlags values of mouse_event for the button presses and releases PerformMouseClick sends.
+    ''' </summary>
+    Private Enum MouseEventFlag As Int32
+        LeftDown = &H2
+        LeftUp = &H4
+        RightDown = &H8
+        RightUp = &H10
+    End Enum
 
     ''' <summary>
     ''' Not WithEvents, so events of the customer form can only be handled here through AddHandler.

@@ -48,7 +48,6 @@ Partial Class frmSalesOrder
     Friend WithEvents colorcode As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents Timer4 As System.Windows.Forms.Timer
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    Private WithEvents blinkTimer As System.Windows.Forms.Timer
 
     Public Event UserEscape As frmSalesOrder.UserEscapeEventHandler
 End Class

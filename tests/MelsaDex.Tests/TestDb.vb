@@ -1,0 +1,39 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Gives each test a fresh run folder holding C:/MelsaDexDB/NewMelsaDexDB.accdb built from the
+''' schema that ships with the program, makes it the working directory (where the program's
+''' Windows paths resolve) and runs the program's own start-up steps, ReadSetUp and DBSetUp.
+''' </summary>
+Public Module TestDb
+    Public Function NewRunFolder() As String
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "melsadex-test-" & Guid.NewGuid().ToString("N"))
+        For Each d In {"C:/MelsaDexDB", "C:/MyPdfFiles", "C:/UTPM", "C:/WSUTPM/WSUTPM"}
+            IO.Directory.CreateDirectory(IO.Path.Combine(dir, d))
+        Next
+        Dim script As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NewMelsaDexDB.sql")).Replace("TB26", "TB" & Now.ToString("yy"))
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(dir, "C:/MelsaDexDB/NewMelsaDexDB.accdb"))
+            cn.Open()
+            Using cmd = cn.CreateCommand()
+                cmd.CommandText = script
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Environment.CurrentDirectory = dir
+        MelsaDex.GlobVariables.ReadSetUp()
+        MelsaDex.Module1.DBSetUp()
+        Return dir
+    End Function
+
+    ''' <summary>Runs a query on the test database and returns its rows.</summary>
+    Public Function Rows(sql As String) As DataRowCollection
+        Dim dt As New DataTable
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "C:/MelsaDexDB/NewMelsaDexDB.accdb"))
+            cn.Open()
+            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
+                da.Fill(dt)
+            End Using
+        End Using
+        Return dt.Rows
+    End Function
+End Module

@@ -1,0 +1,59 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's forms from a test as a user would: calls their handlers, reads their
+''' fields, and answers the message boxes they show (the answer is given with AnswerBoxes).
+''' </summary>
+Public Module TestUi
+    Private Const Any As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
+    Private WithEvents Answerer As Timer
+    Private Answer As DialogResult = DialogResult.OK
+    Public BoxTexts As New List(Of String)
+
+    Public Function CallPrivate(target As Object, name As String, ParamArray args() As Object) As Object
+        Dim t As Type = target.GetType()
+        Do
+            Dim m = t.GetMethod(name, Any Or BindingFlags.DeclaredOnly)
+            If m IsNot Nothing Then Return m.Invoke(target, args)
+            t = t.BaseType
+        Loop
+    End Function
+
+    Public Function GetPrivate(target As Object, name As String) As Object
+        Dim t As Type = target.GetType()
+        Do
+            Dim f = t.GetField(name, Any Or BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then Return f.GetValue(target)
+            Dim p = t.GetProperty(name, Any Or BindingFlags.DeclaredOnly)
+            If p IsNot Nothing Then Return p.GetValue(target, Nothing)
+            t = t.BaseType
+        Loop
+    End Function
+
+    ''' <summary>From now on every message box is closed with this answer, and its text kept in BoxTexts.</summary>
+    Public Sub AnswerBoxes(result As DialogResult)
+        Answer = result
+        If Answerer Is Nothing Then
+            Answerer = New Timer With {.Interval = 100}
+            Answerer.Start()
+        End If
+    End Sub
+
+    Private Sub Answerer_Tick(sender As Object, e As EventArgs) Handles Answerer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If f.GetType().Name.Contains("MessageBox") Then
+                BoxTexts.Add(String.Join(" ", f.Controls.Cast(Of Control)().Select(Function(c) c.Text)) & " " & f.Text)
+                f.DialogResult = Answer
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Lets the forms handle their pending events (Shown, timers) for a while.</summary>
+    Public Sub Pump(Optional ms As Integer = 300)
+        Dim until As Date = Now.AddMilliseconds(ms)
+        Do While Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+End Module
