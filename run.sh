@@ -21,4 +21,6 @@ bash stubs/smtp/setup.sh "$RUN/smtp-cert" "$RUN/mail" >/dev/null
 cd "$RUN"
 export MONO_IOMAP=all LANG=en_US.UTF-8
 EXE="$ROOT/003_MelsaDex/src/bin/Debug/net48/MelsaDex.exe"
-if [ -z "$DISPLAY" ]; then exec xvfb-run -a mono "$EXE"; else exec mono "$EXE"; fi
+# Without a display it runs in Xvfb, with a window manager (the menus come back enabled when a
+# screen closes, on its Activated event).
+if [ -z "$DISPLAY" ]; then exec xvfb-run -a bash -c "twm & exec mono '$EXE'"; else exec mono "$EXE"; fi

@@ -106,6 +106,7 @@ Public Class dlgTimeClockTree
             SV = "This seems to be your very first punch.  If you continue it will be automatically posted as "
             SV &= "morning punch, at the current time.  Continue?"
             If MsgBox(SV, vbYesNo) = MsgBoxResult.No Then
+                TimeClock.EnableMe()
                 Me.Close()
                 Exit Sub
             End If
@@ -126,6 +127,7 @@ Public Class dlgTimeClockTree
             DrW1.Item("NAME") = TaskNum
             DrW1.Item("PUNCHDATE") = FormatDateTime(Now, DateFormat.ShortDate)
             DrW1.Item("TIME1") = FormatDateTime(Now, DateFormat.ShortTime)
+            DrW1.Item("DURATIONCODE") = "MR"
             DrW1.Item("ELAPSED") = 0
             DrW1.Item("MISSPUNCH") = 0
             DS.Tables("timesheet").Rows.Add(DrW1)
@@ -147,6 +149,7 @@ Public Class dlgTimeClockTree
 
             End Try
 
+            TimeClock.EnableMe()
             Me.Close()
             Exit Sub
 
@@ -382,8 +385,7 @@ Public Class dlgTimeClockTree
             End If
         End If
 
-        ' TK, sent from cmdLogSelected, matches no case. No row is changed or added for it, but
-        ' the Update below still runs.
+        ' TK, sent from cmdLogSelected, opens its row with the work order and the task string.
         Select Case NewStatCode
             Case "MR"
 
@@ -398,7 +400,7 @@ Public Class dlgTimeClockTree
 
                 DS.Tables("timesheet").Rows.Add(DrW1)
 
-            Case "OL", "BL"
+            Case "OL", "BL", "CM", "VD", "AD", "TK"
 
                 ' Closes the current row at the current time and opens a new row with the new
                 ' code. For example, OL at 12:00 on a row opened by MR at 08:00 gives MR 08:00 to
@@ -415,6 +417,7 @@ Public Class dlgTimeClockTree
                 DrW2.Item("TIME1") = FormatDateTime(Now, DateFormat.ShortTime)
                 DrW2.Item("DURATIONCODE") = NewStatCode
                 DrW2.Item("MISSPUNCH") = 0
+                If NewStatCode = "TK" Then DrW2.Item("WORKORDER") = TransNo : DrW2.Item("TASKSTRING") = TaskString
                 DS.Tables("timesheet").Rows.Add(DrW2)
 
             Case "ED"
@@ -536,9 +539,7 @@ Public Class dlgTimeClockTree
 
         SQ = "select * from schedule where startdate <= '" & FormatDateTime(Now, DateFormat.ShortDate) & _
              "' and technum = ?"
-        ' Empno is passed with one trailing space appended, so the match is made against that
-        ' padded value.
-        SetCommandText(SQ, Empno & " ")
+        SetCommandText(SQ, Empno)
         DA.SelectCommand = CMD
         CONN.Open()
         DA.Fill(DS, "schedule")

@@ -86,6 +86,7 @@ Public Class frmDisbursments
         BSvchrs.DataSource = ds.Tables("vchrmast")
         dgVchrMast.DataSource = BSvchrs
         dgVchrMast.ClearSelection()
+        CMD.Connection = CONN
 
         ' Kept in CheckNum as well as shown in the box, so txtCheckNum_UsrEntry can tell whether
         ' the user changed it.
@@ -590,6 +591,7 @@ Public Class frmDisbursments
                         rpcmd.CommandText = SQ
                         rpcmd.Parameters.AddWithValue("@vendnum", BSvchrs.Current("VendNum"))
                         rpcmd.Parameters.AddWithValue("@vchrnum", BSvchrs.Current("VchrNum"))
+                        If RdrConn.State = ConnectionState.Closed Then RdrConn.Open()
                         rp = rpcmd.ExecuteReader
                         While rp.Read
                             SQ = "update PURCHASEJOUR set "
@@ -603,13 +605,14 @@ Public Class frmDisbursments
                                 BSvchrs.Current("CheckNum"), rp("Jornum"))
                         End While
                         rp.Close()
-                        ' After the detail rows, the vendor's ApBal is raised by TotInv. NOTEPMT
+                        RdrConn.Close()
+                        ' After the detail rows, the vendor's ApBal is lowered by TotInv. NOTEPMT
                         ' vouchers get only this balance change.
-                        SQ = "update vendmast set ApBal = (ApBal + ?) where " &
+                        SQ = "update vendmast set ApBal = (ApBal - ?) where " &
                             "vendnum = ?"
                         RunCmd(SQ, BSvchrs.Current("TotInv"), BSvchrs.Current("VendNum"))
                     Case "NOTEPMT"
-                        SQ = "update vendmast set ApBal = (ApBal + ?) where " &
+                        SQ = "update vendmast set ApBal = (ApBal - ?) where " &
                            "vendnum = ?"
                         RunCmd(SQ, BSvchrs.Current("TotInv"), BSvchrs.Current("VendNum"))
                 End Select
@@ -637,10 +640,10 @@ Public Class frmDisbursments
                     SQ2 = "insert into notespbl (jornum,vendnum,vendname,transdate,transnum,transtype,actval) values "
                     SQ2 = SQ2 & "(?,?,?,?,?,'VENDPMT',?)"
                     ' The card vendor goes in vendnum, the original vendor number in transnum, and
-                    ' the card vendor's ApBal is lowered by TotInv.
+                    ' the card vendor's ApBal is raised by TotInv.
                     RunCmd(SQ2, BSvchrs.Current("pmtjor"), BSvchrs.Current("checknum"), t1, ChkDat,
                         BSvchrs.Current("vendnum"), BSvchrs.Current("NETCHK"))
-                    SQ2 = "update vendmast set ApBal = (ApBal - ?) where " &
+                    SQ2 = "update vendmast set ApBal = (ApBal + ?) where " &
                         "vendnum = ?"
                     RunCmd(SQ2, BSvchrs.Current("TotInv"), BSvchrs.Current("checknum"))
 

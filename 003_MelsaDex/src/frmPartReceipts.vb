@@ -334,9 +334,8 @@ Public Class frmPartReceipts
         PartNo = ""
         ' PartNo is reset and focus returns to the part number, so the next line starts clean.
         txtPartNum.Focus()
-        ' CurrentCell must be set for this line to work, which holds after a row has been added to
-        ' the bound table.
-        dgTraffic.CurrentCell.Selected = False
+        ' No cell of the grid is left highlighted (Mono sets no current cell for added rows).
+        dgTraffic.ClearSelection()
     End Sub
 
     Private Sub lblMyExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblMyExit.Click

@@ -336,9 +336,8 @@ Public Class frmPartReturns
         txtUnitMeas.Text = ""
         PartNo = ""
         txtPartNum.Focus()
-        ' CurrentCell exists here because a row was just added; clearing its selection leaves no
-        ' highlighted cell.
-        dgTraffic.CurrentCell.Selected = False
+        ' No cell of the grid is left highlighted (Mono sets no current cell for added rows).
+        dgTraffic.ClearSelection()
     End Sub
 
 

@@ -676,7 +676,7 @@ Handles dg1.RowHeaderMouseClick
             If RdrConn.State = ConnectionState.Closed Then RdrConn.Open()
             RdrCmd.Connection = RdrConn
             RdrCmd.CommandText = SQ
-            CONN.Open()
+            If CONN.State = ConnectionState.Closed Then CONN.Open()
             CMD.Connection = CONN
             RDR = RdrCmd.ExecuteReader()
             If RDR.Read Then

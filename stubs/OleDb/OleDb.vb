@@ -15,12 +15,12 @@ Namespace Global.System.Data.OleDb
         VarChar = 200
     End Enum
 
-    ''' <summary>An error reported by the database engine, carrying SQLite's message and code.</summary>
+    ''' <summary>An error reported by the database engine: SQLite's message; ErrorCode is E_FAIL, as Access mostly gives.</summary>
     Public Class OleDbException
         Inherits Common.DbException
 
         Friend Sub New(ex As Exception)
-            MyBase.New(ex.Message, If(TypeOf ex Is Common.DbException, CType(ex, Common.DbException).ErrorCode, -1))
+            MyBase.New(ex.Message, ex)
             Source = ex.Source
         End Sub
     End Class

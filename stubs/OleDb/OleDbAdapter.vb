@@ -86,7 +86,10 @@ Namespace Global.System.Data.OleDb
 
     ''' <summary>
     ''' Writes INSERT, UPDATE and DELETE for the adapter's select from the key and column information
-    ''' of its result (DbCommandBuilder), with [ ] around names and "?" placeholders.
+    ''' of its result (DbCommandBuilder), with [ ] around names and "?" placeholders. UPDATE and DELETE
+    ''' find the row by its key only: SQLite keeps Currency as a floating-point number, so after
+    ''' "apbal = apbal + ?" the stored value no longer equals the Decimal read back, and the
+    ''' all-values comparison Access can afford would report a concurrency violation.
     ''' </summary>
     Public Class OleDbCommandBuilder
         Inherits Common.DbCommandBuilder
@@ -94,6 +97,7 @@ Namespace Global.System.Data.OleDb
         Public Sub New()
             QuotePrefix = "["
             QuoteSuffix = "]"
+            ConflictOption = ConflictOption.OverwriteChanges
         End Sub
 
         Public Sub New(adapter As OleDbDataAdapter)

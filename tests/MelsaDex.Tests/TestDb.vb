@@ -7,6 +7,9 @@
 ''' </summary>
 Public Module TestDb
     Public Function NewRunFolder() As String
+        ' The program builds US dates and amounts with CStr and Format, as under the start command's LANG.
+        Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("en-US")
+        Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
         Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "melsadex-test-" & Guid.NewGuid().ToString("N"))
         For Each d In {"C:/MelsaDexDB", "C:/MyPdfFiles", "C:/UTPM", "C:/WSUTPM/WSUTPM"}
             IO.Directory.CreateDirectory(IO.Path.Combine(dir, d))
