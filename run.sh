@@ -2,7 +2,7 @@
 # Starts MelsaDex the way its users run it: builds what is needed, prepares the run folder in which
 # the program's Windows paths (C:\MelsaDexDB\..., C:\MyPdfFiles\..., C:\UTPM\..., C:\WSUTPM\WSUTPM\...)
 # resolve under MONO_IOMAP=all, creates the database from the shipped schema when it is absent,
-# starts the stand-ins (SMTP server) and runs MelsaDex.exe under Mono.
+# starts the stand-ins (SMTP server) and runs MelsaDex.exe under Mono; --prepare does all but the last.
 set -e
 ROOT="$(cd "$(dirname "$0")" && pwd)"
 RUN="$ROOT/run"
@@ -18,6 +18,8 @@ DB="$RUN/C:/MelsaDexDB/NewMelsaDexDB.accdb"
 [ -f "$RUN/C:/UTPM/UTPM.exe" ] || ( cd stubs/UTPM/bin/Debug/net48 && mkbundle --simple --i18n none -L /usr/lib/mono/4.5 --runtime /usr/bin/mono-sgen -o "$RUN/C:/UTPM/UTPM.exe" UTPM.exe >/dev/null )
 ln -sfn "$RUN/C:/UTPM" /UTPM
 bash stubs/smtp/setup.sh "$RUN/smtp-cert" "$RUN/mail" >/dev/null
+# "./run.sh --prepare" stops here: the tests use the same stand-ins.
+[ "$1" = "--prepare" ] && exit 0
 cd "$RUN"
 export MONO_IOMAP=all LANG=en_US.UTF-8
 EXE="$ROOT/003_MelsaDex/src/bin/Debug/net48/MelsaDex.exe"

@@ -165,7 +165,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@JorNum", .Item("Jornum").ToString())
                 CMD.Parameters.AddWithValue("@CustNum", .Item("Custnum").ToString())
                 CMD.Parameters.AddWithValue("@TransType", .Item("TransType").ToString())
-                CMD.Parameters.AddWithValue("@Link", .Item("LINK").ToString())
+                CMD.Parameters.AddWithValue("@Link", "")
                 ' The date is passed as text in the current culture's short-date form, not as a
                 ' Date value.
                 CMD.Parameters.AddWithValue("@TransDate", Format(.Item("Transdate"), "Short Date"))
@@ -178,7 +178,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@Credit", Debit)
                 ' Open amount per invoice. For example, totalinv 150 with amtpaid 100 stores 50.
                 CMD.Parameters.AddWithValue("@Unpaid", Math.Round(.Item("totalinv") - .Item("amtpaid"), 2))
-                CMD.Parameters.AddWithValue("@PayMeth", .Item("paymeth").ToString())
+                CMD.Parameters.AddWithValue("@PayMeth", "")
                 CMD.ExecuteNonQuery()
 
             End With
@@ -206,8 +206,8 @@ Partial Public Class CustStatement
                 ' Tags receipt lines in TblRef. Sorting TblRef descending puts SALESJOUR invoices
                 ' before these receipts on the same date.
                 Dim billname As String = "CSHONHND"
-                Dim _transtype As String = .Item("TypeRecv")
-                refnum = .Item("RefNum")
+                Dim _transtype As String = .Item("TypeRecv").ToString()
+                refnum = .Item("RefNum").ToString()
 
                 ' After the same crossing, receipts land opposite to invoices. amtrecv 100 gives
                 ' CREDIT 100 and ACTVAL -100; amtrecv -30 gives DEBIT 30.
@@ -230,7 +230,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@JorNum", .Item("Jornum").ToString())
                 CMD.Parameters.AddWithValue("@CustNum", .Item("SourceID").ToString())
                 CMD.Parameters.AddWithValue("@TransType", _transtype)
-                CMD.Parameters.AddWithValue("@Link", .Item("LINK").ToString())
+                CMD.Parameters.AddWithValue("@Link", "")
                 CMD.Parameters.AddWithValue("@TransDate", Format(.Item("DateRecv"), "Short Date"))
                 CMD.Parameters.AddWithValue("@RefNum", refnum)
                 CMD.Parameters.AddWithValue("@ActVal", .Item("amtrecv") * -1)
@@ -265,7 +265,7 @@ Partial Public Class CustStatement
 
                 Dim billname As String = "CSHONHND"
                 Dim _transtype As String = "Unappl Recpt"
-                refnum = .Item("RefNum")
+                refnum = .Item("RefNum").ToString()
                 Debit = .Item("Unapplied")
                 Credit = 0
                 Amt = .Item("amtrecv") * -1
@@ -279,7 +279,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@JorNum", .Item("Jornum").ToString())
                 CMD.Parameters.AddWithValue("@CustNum", .Item("SourceID").ToString())
                 CMD.Parameters.AddWithValue("@TransType", _transtype)
-                CMD.Parameters.AddWithValue("@Link", .Item("LINK").ToString())
+                CMD.Parameters.AddWithValue("@Link", "")
                 CMD.Parameters.AddWithValue("@TransDate", Format(.Item("DateRecv"), "Short Date"))
                 CMD.Parameters.AddWithValue("@RefNum", refnum)
                 CMD.Parameters.AddWithValue("@ActVal", .Item("amtrecv") * -1)

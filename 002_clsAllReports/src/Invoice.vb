@@ -246,13 +246,12 @@ Public Class Invoice
             ' =Price, =extPrice) resolve against the columns of this table, one printed line per
             ' row.
             DataSource = DS.Tables("so_items")
+            txtTheDate.Value = FormatDateTime(Now, DateFormat.ShortDate)
             RaiseEvent RptRdy(Me)
         Else
             ' On this path no event is raised, so a caller waiting on RptRdy receives nothing.
             MsgBox("No invoice data found for Transnum: " & Transnum)
         End If
-        ' Runs on both branches, after RptRdy has already been raised when data was found.
-        txtTheDate.Value = FormatDateTime(Now, DateFormat.ShortDate)
     End Sub
 
 End Class

@@ -135,8 +135,8 @@ Partial Public Class frmSalesOrder
         CMD.Parameters.AddWithValue("?", If(Transnum, ""))
 
         ' INSERT … SELECT * only works if SALESJOUR has the same columns in the same order as
-        ' SALESORD. A billed invoice was read from SALESJOUR, so SaveAll has already written the
-        ' negated credit memo values back to its journal row, and there is no SALESORD row to copy.
+        ' SALESORD. It copies the row SaveAll just stored, so the journal receives the negated
+        ' credit memo values.
         SQ = "INSERT INTO SALESJOUR SELECT * FROM SALESORD WHERE TRANSNUM = ?"
         CMD.CommandText = SQ
         CMD.ExecuteNonQuery()
@@ -223,8 +223,8 @@ Partial Public Class frmSalesOrder
             ' Transnum is form-level state. Payment_CreditPosted later uses it for the postsales,
             ' SALESJOUR, delete and report steps.
             Transnum = txtBillNo.Text
-            ' SaveAll writes a billed invoice back to the journal it is read from.
-            SQWKOR = "SELECT * FROM SALESJOUR"
+            ' SaveAll's command builder writes the header through this select.
+            SQWKOR = "SELECT * FROM SALESORD"
 
             Using CONN As OleDb.OleDbConnection = GetConnection()
                 CONN.Open()
@@ -232,7 +232,10 @@ Partial Public Class frmSalesOrder
                 Using DA As OleDb.OleDbDataAdapter = GetDataAdapter(SQ, CONN)
                     DA.SelectCommand.Parameters.AddWithValue("?", Transnum)
                     ' Journal rows are filled into a table named "salesord" so the existing
-                    ' bindings and Payment_CreditPosted can work on them unchanged.
+                    ' bindings and Payment_CreditPosted can work on them unchanged. They come in
+                    ' as new rows, so SaveAll stores a credit memo made of one as a new SALESORD
+                    ' row, which Payment_CreditPosted then moves to SALESJOUR.
+                    DA.AcceptChangesDuringFill = False
                     DA.Fill(DS, "salesord")
                 End Using
             End Using

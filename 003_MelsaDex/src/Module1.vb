@@ -73,14 +73,6 @@ Module Module1
 
     End Function
     ''' <summary>
-    ''' Centres a rectangle Part times the size of Area over Area, as PlaceWindow centres a window:
-    ''' Part 0.5 of Left 0, Width 800 gives Left 200, Width 400.
-    ''' </summary>
-    Public Function PartOfBounds(ByVal Area As Rectangle, ByVal Part As Double) As Rectangle
-        Return New Rectangle(CInt(Area.Left + Area.Width * (1 - Part) / 2), CInt(Area.Top + Area.Height * (1 - Part) / 2),
-                             CInt(Area.Width * Part), CInt(Area.Height * Part))
-    End Function
-    ''' <summary>
     ''' Reads the NUMTBL row whose trantype matches Code. It returns that row's PREFIX followed by
     ''' the NextNum value as it was read. When UpDate is True, it also stores NextNum + 1, so the
     ''' next caller gets a new number. With UpDate False the number is only previewed. Example:

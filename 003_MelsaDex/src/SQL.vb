@@ -24,8 +24,8 @@ Public Class SQL
         Using UsingConnection As OleDbConnection = GetConnection()
             UsingConnection.Open()
             Using UsingAdapter As OleDbDataAdapter = GetDataAdapter(SQ, UsingConnection)
-                ' Fill reuses the UnivTbl table already in DS, so nothing clears earlier results
-                ' first.
+                ' Each run gets a new UnivTbl, so the grid shows only this query's rows and columns.
+                If DS.Tables.Contains("UnivTbl") Then DS.Tables.Remove("UnivTbl")
                 UsingAdapter.Fill(DS, "UnivTbl")
             End Using
         End Using

@@ -20,7 +20,8 @@ Public Class dlgPartsTraffic
     Private Reader As OleDb.OleDbDataReader
 
     ''' <summary>
-    ''' The finder opens only once this form is on screen, placed relative to it.
+    ''' The finder opens only once this form is on screen, placed relative to it, and modal, as
+    ''' this window is.
     ''' </summary>
     Private Sub dlgPartsTraffic_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         FindPart = New dlgFindPart3("dgPartsTraffic.vb", "bozo", "donkey", "")
@@ -28,7 +29,7 @@ Public Class dlgPartsTraffic
         FindPart.Top = Me.Top
         FindPart.Width = 390
         FindPart.Height = 250
-        FindPart.Show()
+        FindPart.ShowDialog()
 
     End Sub
 
@@ -119,7 +120,7 @@ Public Class dlgPartsTraffic
             FindPart.Top = Me.Top
             FindPart.Width = 457
             FindPart.Height = 250
-            FindPart.Show()
+            FindPart.ShowDialog()
             Return
         End If
     End Sub
@@ -134,7 +135,7 @@ Public Class dlgPartsTraffic
         FindPart.Top = Me.Top
         FindPart.Width = 457
         FindPart.Height = 250
-        FindPart.Show()
+        FindPart.ShowDialog()
     End Sub
 
     Private Sub btnExitIcon_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExitIcon.Click

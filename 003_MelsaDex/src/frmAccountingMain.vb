@@ -37,13 +37,10 @@ Public Class frmAccountingMain
     End Sub
 
     ''' <summary>
-    ''' The screens open over the menu's white main area (shapeMain): whole, three-quarter or half
-    ''' its size, centred.
+    ''' The screens open over the menu's white main area (shapeMain).
     ''' </summary>
     Private Sub frmAccountingMain_Move(ByVal sender As Object, ByVal e As System.EventArgs)
         SecFrmBounds = RectangleToScreen(New Rectangle(shapeMain.Location, shapeMain.Size))
-        ThreeQtrSecFrmBounds = PartOfBounds(SecFrmBounds, 0.75)
-        HalfSecFrmBounds = PartOfBounds(SecFrmBounds, 0.5)
     End Sub
 
     Private Sub SALESToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SALESToolStripMenuItem.Click

@@ -175,7 +175,7 @@ Public Class frmCheckBook
 
         BScash.Current("balance") = RunningBal
 
-        Do Until BScash.Position = 0
+        Do
             RunningBal = RunningBal - BScash.Current("Actval")
             If CDec(BScash.Current("actval")) < 0 Then
                 BScash.Current("creditval") = CDec(BScash.Current("actval") * (-1))
@@ -184,6 +184,7 @@ Public Class frmCheckBook
                 BScash.Current("debitval") = BScash.Current("actval")
                 BScash.Current("creditval") = DBNull.Value
             End If
+            If BScash.Position = 0 Then Exit Do
             BScash.MovePrevious()
             BScash.Current("balance") = RunningBal
         Loop

@@ -64,8 +64,8 @@ Public Class frmCustMast
     End Sub
 
     ''' <summary>
-    ''' Other callers get the search dialog. It is an owned form, so it stays above this form and
-    ''' opens over the panel.
+    ''' Other callers get the search dialog, owned and modal (Mono gives no keys to a modeless form
+    ''' opened from a modal one), over the panel; the customer is loaded before it returns.
     ''' </summary>
     Private Sub CustFrm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If CalledBy = "SalesOrder" Then
@@ -79,7 +79,7 @@ Public Class frmCustMast
         FindCust.Top = Me.Top + 80
         FindCust.Width = 440
         FindCust.Height = 240
-        FindCust.Show()
+        FindCust.ShowDialog()
         FindCust.txtCustSearch.Focus()
         Mode = "EXISTING"
         lblCustInfo.ForeColor = Color.Red
@@ -331,7 +331,7 @@ Public Class frmCustMast
         FindCust.Top = Me.Top + 80
         FindCust.Width = 420
         FindCust.Height = 230
-        FindCust.Show()
+        FindCust.ShowDialog()
         FindCust.txtCustSearch.Focus()
         Mode = "EXISTING"
         lblCustInfo.ForeColor = Color.Red

@@ -465,6 +465,7 @@ Public Class frmDisbursments
         ' The loops read BSvchrs.Current and advance with MoveNext, so they walk only this
         ' filtered view. The counter serves only to count.
         BSvchrs.Filter = "Status = 'PAID'"
+        BSvchrs.MoveFirst()
 
         ' Begun before the Try so the Catch can roll it back.
         Dim trans As OleDb.OleDbTransaction = CONN.BeginTransaction()

@@ -20,8 +20,9 @@ Public Class frmItemsMenu
     ''' <summary>
     ''' Each menu button follows the same steps: reset the highlights, mark the chosen button red,
     ''' disable exit, then place the window over the screen position of pnlLocator (form Left plus
-    ''' panel Left, so a form at Left 100 puts it at 100 + 540 = 640). Show is not modal, so exit
-    ''' stays disabled until Activated runs again.
+    ''' panel Left, so a form at Left 100 puts it at 100 + 540 = 640). Every window opens modally
+    ''' (Mono gives no keys to a modeless form opened from this modal menu); exit stays disabled
+    ''' until Activated runs again.
     ''' </summary>
     Private Sub btnEditParts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditParts.Click
         RecolorButtons()
@@ -30,7 +31,7 @@ Public Class frmItemsMenu
         EditPart = New dlgEditPart
         EditPart.Left = Me.Left + pnlLocator.Left
         EditPart.Top = Me.Top + pnlLocator.Top
-        EditPart.Show()
+        EditPart.ShowDialog()
 
     End Sub
 
@@ -44,7 +45,7 @@ Public Class frmItemsMenu
         ' This is the same window as View / Edit Parts. TypeUse is set to "EditOnhand" before Show
         ' so the dialog already has it when it opens.
         EditPart.TypeUse = "EditOnhand"
-        EditPart.Show()
+        EditPart.ShowDialog()
 
     End Sub
 
@@ -55,7 +56,7 @@ Public Class frmItemsMenu
         PartsTraffic = New dlgPartsTraffic
         PartsTraffic.Left = Me.Left + pnlLocator.Left
         PartsTraffic.Top = Me.Top + pnlLocator.Top
-        PartsTraffic.Show()
+        PartsTraffic.ShowDialog()
 
     End Sub
 

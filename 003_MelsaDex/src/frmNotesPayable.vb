@@ -117,6 +117,7 @@ Partial Public Class frmNotesPayable
         CMD.Parameters.AddWithValue("vendnum", vendnum)
         DA.SelectCommand = CMD
         CONN.Open()
+        If DS.Tables("vendmast") IsNot Nothing Then DS.Tables("vendmast").Clear()
         DA.Fill(DS, "vendmast")
         ' apbal is the current balance that GetTransactions uses as the newest row's balance.
         ' liabacct becomes the account for the head distribution row and for the voucher's GL
@@ -826,8 +827,7 @@ Partial Public Class frmNotesPayable
             CONN.Close()
         End Try
         btnPostTrans.BackColor = SystemColors.GradientInactiveCaption
-        ' No closes the form. Yes clears the screen and reopens the picker, this time with the
-        ' argument VENDOR.
+        ' No closes the form. Yes clears the screen and reopens the note-holder picker.
         If MsgBox("Post Another", vbYesNo) = vbNo Then
             Me.Close()
             Exit Sub
@@ -837,7 +837,7 @@ Partial Public Class frmNotesPayable
             DeleteAll()
 
         End If
-        FindVend = New dlgFindVend("VENDOR")
+        FindVend = New dlgFindVend("NOTEHOLDER")
         ReturnFromFindVend = True
         Me.AddOwnedForm(FindVend)
         FindVend.Left = Me.Left + 80
@@ -875,8 +875,8 @@ Partial Public Class frmNotesPayable
             End If
             dgTransactions.DataSource = Nothing
             dgTransactions.Rows.Clear()
-            DS.Tables("POSTPBLS").Clear()
             dgPblDist.DataSource = Nothing
+            DS.Tables("POSTPBLS").Clear()
         Next
 
     End Sub

@@ -661,6 +661,14 @@ Public Class frmPartReceipts
     End Sub
     
     ''' <summary>
+    ''' Mono validates every box when a form closes (Windows only the one being left), so the
+    ''' quantity box, empty between lines, would otherwise keep the form from ever closing.
+    ''' </summary>
+    Private Sub frmPartReceipts_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
+
+    ''' <summary>
     ''' An empty quantity cancels validation, which keeps focus in the field until a count is typed.
     ''' </summary>
     Private Sub txtQuantity_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtQuantity.Validating

@@ -634,6 +634,14 @@ Public Class frmPartReturns
 
     End Sub
 
+    ''' <summary>
+    ''' Mono validates every box when a form closes (Windows only the one being left), so the
+    ''' quantity box, empty between lines, would otherwise keep the form from ever closing.
+    ''' </summary>
+    Private Sub frmPartReturns_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = False
+    End Sub
+
     Private Sub txtQuantity_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles txtQuantity.Validating
         ' A blank quantity cancels validation, which holds focus in the box until a number is
         ' typed.

@@ -50,13 +50,14 @@ Public Class frmSalesMain
     End Sub
 
     ''' <summary>
-    ''' The screens open over the menu's white main area (shapeMain): whole, three-quarter or half
-    ''' its size, centred.
+    ''' The full-size screens open over the menu's white main area (shapeMain); the three-quarter
+    ''' sales order screen and the half-size customer screen keep their own size, centred over the menu.
     ''' </summary>
     Private Sub sServiceMain_Move(ByVal sender As Object, ByVal e As System.EventArgs)
         SecFrmBounds = RectangleToScreen(New Rectangle(shapeMain.Location, shapeMain.Size))
-        ThreeQtrSecFrmBounds = PartOfBounds(SecFrmBounds, 0.75)
-        HalfSecFrmBounds = PartOfBounds(SecFrmBounds, 0.5)
+        ThreeQtrSecFrmBounds = PlaceWindow(Me, SalesOrder)
+        If CustMast Is Nothing Then CustMast = New frmCustMast("frmSalesMain")
+        HalfSecFrmBounds = PlaceWindow(Me, CustMast)
     End Sub
 
     Private Sub sServiceMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load

@@ -105,7 +105,8 @@ Partial Public Class frmSalesOrder
         Dim sqlText As String
         Using conn As OleDbConnection = Module1.GetConnection()
             conn.Open()
-            ' This first pass removes line items whose transnum has no SALESORD header. The query
+            ' This first pass removes line items whose transnum has no SALESORD header and no billed
+            ' SALESJOUR invoice (whose lines the invoice views and reprints read). The query
             ' is not DISTINCT, so a transnum with three item rows is checked three times; after
             ' the first delete the later checks find no header again and delete nothing more.
             sqlText = "SELECT transnum FROM SO_ITEMS"
@@ -118,6 +119,10 @@ Partial Public Class frmSalesOrder
                         Dim itemTransnum As String = row("transnum").ToString()
                         ' A single row read from the header table is enough to prove the header
                         ' exists; the row contents are never used.
+                        Using billCmd As OleDbCommand = Module1.GetCommand("SELECT count(*) FROM SALESJOUR WHERE transnum = ?", conn)
+                            billCmd.Parameters.AddWithValue("?", itemTransnum)
+                            If billCmd.ExecuteScalar() > 0 Then Continue For
+                        End Using
                         sqlText = "SELECT * FROM SALESORD WHERE transnum = ?"
                         Using chkCmd As OleDbCommand = Module1.GetCommand(sqlText, conn)
                             chkCmd.Parameters.AddWithValue("?", itemTransnum)
@@ -470,13 +475,13 @@ Partial Public Class frmSalesOrder
             .Item("baldue") = 0
         End With
         DS.Tables("salesord").Rows.Add(header)
-        SaveAll()
         LastTaskNum = 0
         BindReference()
         BindTotals()
         BSItems = New BindingSource
         BSItems.DataSource = DS.Tables("so_items")
         DgItems.DataSource = BSItems
+        SaveAll()
         lblStatus.Text = Status
         pnlReference.Enabled = True
         CtrlPanel.Enabled = True

@@ -288,7 +288,7 @@ Partial Public Class frmSalesOrder
         ' A quantity below 0.1, such as 0 or 0.05, shows a message. e.Cancel is not set, so the
         ' value is still accepted.
         If e.ColumnIndex = 2 Then
-            If DgItems.CurrentCell.Value < 0.1 Then
+            If Val(e.FormattedValue) < 0.1 Then
                 MsgBox("Quantity cannot be 0, click on quantity and edit the value")
             End If
         End If

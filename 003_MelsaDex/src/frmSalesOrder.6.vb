@@ -220,6 +220,12 @@ Partial Public Class frmSalesOrder
     Private Sub SaveAll()
         ' IgnorecellEnter stays set for the whole save and is cleared again at the end.
         IgnorecellEnter = True
+        ' Edits the bound boxes and the grid still hold open are ended, so the adapters see them.
+        For Each tbl As String In New String() {"salesord", "so_items"}
+            For Each R As DataRow In DS.Tables(tbl).Rows
+                R.EndEdit()
+            Next
+        Next
 
         Using cn As OleDb.OleDbConnection = GetConnection()
             cn.Open()
@@ -450,8 +456,8 @@ Partial Public Class frmSalesOrder
 
     ''' <summary>
     ''' Turns the order into a credit memo. If the user declines a refund, the total is passed to
-    ''' Payment_CreditPosted. If the user accepts, the refund warning is shown and then the payment
-    ''' dialog opens.
+    ''' Payment_CreditPosted as a credit (negative, as the payment dialog passes it). If the user
+    ''' accepts, the refund warning is shown and then the payment dialog opens.
     ''' </summary>
     Private Sub btnSaveAsCM_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveAsCM.Click
         Dim ws As String
@@ -461,7 +467,7 @@ Partial Public Class frmSalesOrder
         IsCreditMemo = True
         ws = ("Would you like to issue a refund at this time? (Usually only with COD accounts)")
         If MsgBox(ws, MsgBoxStyle.YesNo) = MsgBoxResult.No Then
-            Payment_CreditPosted(Me.txtTotal.Text)
+            Payment_CreditPosted(-CDec(Me.txtTotal.Text))
             Exit Sub
         Else 'refund given
             IsRefund = True

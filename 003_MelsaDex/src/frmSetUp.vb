@@ -63,9 +63,10 @@ Public Class frmSetUp
             myConnection.Open()
 
             If DS.Tables("SETUPTBL") IsNot Nothing Then
-                ' Commits the value still being edited in the current cell before Update reads the
-                ' table.
+                ' Commits the value still being edited in the current cell, and its row, before
+                ' Update reads the table.
                 dgSetup.EndEdit()
+                BSsetup.EndEdit()
 
                 Using daF As OleDbDataAdapter = GetDataAdapter(SQUNIVERSAL, myConnection)
                     ' The builder attaches itself to the adapter and derives its UPDATE from the

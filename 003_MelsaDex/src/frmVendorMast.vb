@@ -290,7 +290,7 @@ Public Class frmVendorMast
     End Sub
 
     ''' <summary>
-    ''' Saves and clears the current vendor, then opens a fresh picker without blocking. The length
+    ''' Saves and clears the current vendor, then opens a fresh picker, modal as in Shown. The length
     ''' test treats a vendor number longer than three characters as a loaded vendor; numbers made by
     ''' AsignNum, three letters plus three digits, pass it.
     ''' </summary>
@@ -312,7 +312,7 @@ Public Class frmVendorMast
         FindVend.Top = Me.Top + 20 ' relative to the parent
         FindVend.Width = 400
         FindVend.Height = 190
-        FindVend.Show()
+        FindVend.ShowDialog()
     End Sub
 
     ''' <summary>
@@ -644,25 +644,25 @@ Public Class frmVendorMast
                 cmbVendType.Focus()
             Case "txtPriAddress"
                 txtPriAddress.Text = er
-                ' New vendors get each primary address line copied to the matching remit box;
-                ' existing vendors keep their remit address.
-                If Mode = Modes.ISNEW Then txtRmtAddress.Text = er
+                ' New vendors get each primary address line copied to the matching remit column,
+                ' which its bound box then shows; existing vendors keep their remit address.
+                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtaddress") = er
                 txtPriAddress2.Focus()
             Case "txtPriAddress2"
                 txtPriAddress2.Text = er
-                If Mode = Modes.ISNEW Then txtRmtAddress2.Text = er
+                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtaddress2") = er
                 txtPriCity.Focus()
             Case "txtPriCity"
                 txtPriCity.Text = er
-                If Mode = Modes.ISNEW Then txtRmtCity.Text = er
+                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtcity") = er
                 txtPriState.Focus()
             Case "txtPriState"
                 txtPriState.Text = er
-                If Mode = Modes.ISNEW Then txtRmtState.Text = er
+                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtstate") = er
                 txtPriZip.Focus()
             Case "txtPriZip"
                 txtPriZip.Text = er
-                If Mode = Modes.ISNEW Then txtRmtZip.Text = er
+                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtzip") = er
                 txtFax.Focus()
             Case "txtFax"
                 txtFax.Text = er

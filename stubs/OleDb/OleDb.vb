@@ -271,7 +271,7 @@ Namespace Global.System.Data.OleDb
         Protected Overrides Function ExecuteDbDataReader(behavior As CommandBehavior) As Common.DbDataReader
             Dim c = MakeCommand()
             Try
-                Return New OleDbDataReader(c.ExecuteReader(behavior))
+                Return New OleDbDataReader(c.ExecuteReader(behavior), c)
             Catch ex As Mono.Data.Sqlite.SqliteException
                 Throw New OleDbException(ex)
             End Try
@@ -298,7 +298,7 @@ Namespace Global.System.Data.OleDb
             c.CommandText = Translate(CommandText, n)
             If Conn.Tx IsNot Nothing Then c.Transaction = Conn.Tx.SqliteTx
             For i = 0 To n - 1
-                c.Parameters.AddWithValue("@p" & i, If(i < Params.Count, ToDb(Params(i).Value), DBNull.Value))
+                c.Parameters.AddWithValue("@p" & i, If(i < Params.Count, ToDb(Params.L(i).Value), DBNull.Value))
             Next
             Return c
         End Function
@@ -407,31 +407,22 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbParameterCollection
         Inherits Common.DbParameterCollection
 
-        Private ReadOnly L As New List(Of OleDbParameter)
+        Friend ReadOnly L As New List(Of OleDbParameter)
 
         Public Function AddWithValue(parameterName As String, value As Object) As OleDbParameter
-            Return Add(New OleDbParameter With {.ParameterName = parameterName, .Value = value})
+            L.Add(New OleDbParameter With {.ParameterName = parameterName, .Value = value})
+            Return L(L.Count - 1)
         End Function
 
         Public Overloads Function Add(parameterName As String, oleDbType As OleDbType, Optional size As Integer = 0) As OleDbParameter
-            Return Add(New OleDbParameter With {.ParameterName = parameterName, .Size = size})
-        End Function
-
-        Public Overloads Function Add(p As OleDbParameter) As OleDbParameter
-            L.Add(p)
-            Return p
+            L.Add(New OleDbParameter With {.ParameterName = parameterName, .Size = size})
+            Return L(L.Count - 1)
         End Function
 
         Public Overloads Overrides Function Add(value As Object) As Integer
             L.Add(CType(value, OleDbParameter))
             Return L.Count - 1
         End Function
-
-        Default Public Shadows ReadOnly Property Item(index As Integer) As OleDbParameter
-            Get
-                Return L(index)
-            End Get
-        End Property
 
         Public Overrides ReadOnly Property Count As Integer
             Get
@@ -520,9 +511,12 @@ Namespace Global.System.Data.OleDb
         Inherits Common.DbDataReader
 
         Private ReadOnly R As Mono.Data.Sqlite.SqliteDataReader
+        ''' <summary>The SQLite command behind the reader, let go with it so that the file is not kept open.</summary>
+        Private ReadOnly Cmd As Mono.Data.Sqlite.SqliteCommand
 
-        Friend Sub New(reader As Mono.Data.Sqlite.SqliteDataReader)
+        Friend Sub New(reader As Mono.Data.Sqlite.SqliteDataReader, command As Mono.Data.Sqlite.SqliteCommand)
             R = reader
+            Cmd = command
         End Sub
 
         Default Public Overloads Overrides ReadOnly Property Item(name As String) As Object
@@ -571,10 +565,11 @@ Namespace Global.System.Data.OleDb
 
         Public Overrides Sub Close()
             R.Close()
+            Cmd.Dispose()
         End Sub
 
         Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then R.Close()
+            If disposing Then Close()
             MyBase.Dispose(disposing)
         End Sub
 

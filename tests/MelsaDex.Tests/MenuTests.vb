@@ -1,6 +1,6 @@
 Public Class MenuTests
     <Fact>
-    Public Sub MenuOpensScreensCentredOverItsMainAreaAndComesBackEnabled()
+    Public Sub MenuOpensScreensCentredOverItAndComesBackEnabled()
         Dim menu As New MelsaDex.frmSalesMain
         menu.Show()
         menu.Location = New Point(40, 30)
@@ -12,14 +12,12 @@ Public Class MenuTests
         Assert.True(menu.Enabled)
         Assert.Equal(SystemColors.GradientInactiveCaption, menu.btnCustInfo.BackColor)
 
-        Dim area As Rectangle = menu.RectangleToScreen(New Rectangle(menu.shapeMain.Location, menu.shapeMain.Size))
-        Assert.Equal(area, MelsaDex.GlobVariables.SecFrmBounds)
-        For Each b In {menu.HalfSecFrmBounds, menu.ThreeQtrSecFrmBounds}
-            Assert.InRange(b.Left + b.Width \ 2 - (area.Left + area.Width \ 2), -1, 1)
-            Assert.InRange(b.Top + b.Height \ 2 - (area.Top + area.Height \ 2), -1, 1)
+        Assert.Equal(menu.RectangleToScreen(New Rectangle(menu.shapeMain.Location, menu.shapeMain.Size)), MelsaDex.GlobVariables.SecFrmBounds)
+        For Each pair In {({menu.ThreeQtrSecFrmBounds, New MelsaDex.frmSalesOrder().Bounds}), ({menu.HalfSecFrmBounds, New MelsaDex.frmCustMast("frmSalesMain").Bounds})}
+            Assert.Equal(pair(1).Size, pair(0).Size)
+            Assert.InRange(pair(0).Left + pair(0).Width \ 2 - (menu.Left + menu.Width \ 2), -1, 1)
+            Assert.InRange(pair(0).Top + pair(0).Height \ 2 - (menu.Top + menu.Height \ 2), -1, 1)
         Next
-        Assert.Equal(area.Width \ 2, menu.HalfSecFrmBounds.Width)
-        Assert.Equal(CInt(area.Height * 0.75), menu.ThreeQtrSecFrmBounds.Height)
         menu.Close()
     End Sub
 End Class

@@ -15,7 +15,7 @@ Public Module TestDb
             IO.Directory.CreateDirectory(IO.Path.Combine(dir, d))
         Next
         Dim script As String = IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "NewMelsaDexDB.sql")).Replace("TB26", "TB" & Now.ToString("yy"))
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(dir, "C:/MelsaDexDB/NewMelsaDexDB.accdb"))
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(dir, "C:/MelsaDexDB/NewMelsaDexDB.accdb") & ";Journal Mode=WAL")
             cn.Open()
             Using cmd = cn.CreateCommand()
                 cmd.CommandText = script
@@ -31,7 +31,7 @@ Public Module TestDb
     ''' <summary>Runs a query on the test database and returns its rows.</summary>
     Public Function Rows(sql As String) As DataRowCollection
         Dim dt As New DataTable
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "C:/MelsaDexDB/NewMelsaDexDB.accdb"))
+        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "C:/MelsaDexDB/NewMelsaDexDB.accdb") & ";Journal Mode=WAL")
             cn.Open()
             Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
                 da.Fill(dt)
