@@ -72,10 +72,10 @@ Public Class dlgLaborDescription
             ' Widths follow the query's column list: SEARCH has two columns (100 + 225), the
             ' others only partname (325), and both totals fit the 350-wide grid.
             If TypePart = "SEARCH" Then
-                MyGridSelect2.Columns("partno").Width = 100
-                MyGridSelect2.Columns("partname").Width = 225
+                MyGridSelect2.Columns("PartNo").Width = 100
+                MyGridSelect2.Columns("PartName").Width = 225
             Else
-                MyGridSelect2.Columns("partname").Width = 325
+                MyGridSelect2.Columns("PartName").Width = 325
             End If
             MyGridSelect2.Focus()
             MyGridSelect2.SelectionMode = DataGridViewSelectionMode.RowHeaderSelect
@@ -94,7 +94,7 @@ Public Class dlgLaborDescription
         ' The column read must be one the query returned, since FREIGHT and SERVICE rows carry no
         ' partno.
         If TypePart = "SEARCH" Then     'Different part of grid gets looked at
-            er2 = MyGridSelect2.Rows(er).Cells("PartNO").Value.ToString
+            er2 = MyGridSelect2.Rows(er).Cells("PartNo").Value.ToString
         Else                    'Actually, SERVICE and FREIGHT get value in exchange for part (although PartType is Part No)
             er2 = MyGridSelect2.Rows(er).Cells("PartName").Value.ToString
         End If

@@ -337,7 +337,7 @@ Public Class frmDisbursments
     End Sub
     ''' <summary>
     ''' Only a "CK" or "ck" prefix is stripped. For example, "CK1045" becomes "1045"; once the user
-    ''' confirms, numtbl lastnum for CHECK becomes 1045 and the function returns "CK1045". An input
+    ''' confirms, numtbl nextnum for CHECK becomes 1045 and the function returns "CK1045". An input
     ''' of "ck12a" leaves "12a", which is not numeric, so it returns "Invalid" and nothing is
     ''' written.
     ''' </summary>
@@ -357,7 +357,7 @@ Public Class frmDisbursments
             ' A numeric value too large for Integer throws an OverflowException here.
             i = CType(NewChkNum, Integer)
             CONN.Open()
-            SQ = "update numtbl set lastnum = " & i & " where trantype = 'CHECK'"
+            SQ = "update numtbl set nextnum = " & i & " where trantype = 'CHECK'"
             UnivCmd.CommandText = SQ
             UnivCmd.Connection = CONN
             UnivCmd.ExecuteNonQuery()
@@ -372,7 +372,7 @@ Public Class frmDisbursments
         End If
 
         ' By this point NewChkNum is CK followed by numeric text, so the Else branch runs and
-        ' writes the same lastnum a second time.
+        ' writes the same nextnum a second time.
         If Mid(NewChkNum, 1, 2) <> "CK" Then
             MsgBox("Invalid entry for check number.")
         ElseIf Not IsNumeric(Mid(NewChkNum, 3)) Then
@@ -380,7 +380,7 @@ Public Class frmDisbursments
         Else
             i = CType(Mid(NewChkNum, 3), Integer)
             CONN.Open()
-            SQ = "update numtbl set lastnum = " & i & " where trantype = 'CHECK'"
+            SQ = "update numtbl set nextnum = " & i & " where trantype = 'CHECK'"
             UnivCmd.CommandText = SQ
             UnivCmd.Connection = CONN
             UnivCmd.ExecuteNonQuery()

@@ -662,7 +662,7 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
                     accumFinCmd.ExecuteNonQuery()
                 End Using
 
-                Using insertPurCmd As New OleDb.OleDbCommand("INSERT INTO purchasejour (jornum, vendnum, vendname, transdate, transnum, actval, vendterms, duedate, paycode) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)", CONN, Trans)
+                Using insertPurCmd As New OleDb.OleDbCommand("INSERT INTO purchasejour (jornum, vendnum, vendname, transdate, transnum, actval, vendterms, duedate, paycode, vchrnum) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?, ?)", CONN, Trans)
                     ' Text values are cut to their column sizes, so a 12-character journal number
                     ' keeps its first 10 characters; empty or Nothing becomes "".
                     insertPurCmd.Parameters.Add("jornum", OleDb.OleDbType.VarChar, 10).Value = If(String.IsNullOrEmpty(Me.JorNum), "", Me.JorNum.Substring(0, Math.Min(10, Me.JorNum.Length)))
@@ -674,6 +674,7 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
                     insertPurCmd.Parameters.Add("vendterms", OleDb.OleDbType.VarChar, 15).Value = If(String.IsNullOrEmpty(Me.VendTerms), "", Me.VendTerms.Substring(0, Math.Min(15, Me.VendTerms.Length)))
                     insertPurCmd.Parameters.Add("duedate", OleDb.OleDbType.Date).Value = Me.DueDate
                     insertPurCmd.Parameters.Add("paycode", OleDb.OleDbType.VarChar, 1).Value = PayCode
+                    insertPurCmd.Parameters.Add("vchrnum", OleDb.OleDbType.VarChar, 50).Value = If(AutoVoucher, CObj(vchrnum), DBNull.Value)
 
                     insertPurCmd.ExecuteNonQuery()
                 End Using
