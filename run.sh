@@ -25,4 +25,4 @@ export MONO_IOMAP=all LANG=en_US.UTF-8
 EXE="$ROOT/003_MelsaDex/src/bin/Debug/net48/MelsaDex.exe"
 # Without a display it runs in Xvfb, with a window manager (the menus come back enabled when a
 # screen closes, on its Activated event).
-if [ -z "$DISPLAY" ]; then exec xvfb-run -a bash -c "twm & exec mono '$EXE'"; else exec mono "$EXE"; fi
+if [ -z "$DISPLAY" ]; then exec xvfb-run -a bash -c "jwm & exec mono '$EXE'"; else exec mono "$EXE"; fi

@@ -165,7 +165,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@JorNum", .Item("Jornum").ToString())
                 CMD.Parameters.AddWithValue("@CustNum", .Item("Custnum").ToString())
                 CMD.Parameters.AddWithValue("@TransType", .Item("TransType").ToString())
-                CMD.Parameters.AddWithValue("@Link", "")
+                CMD.Parameters.AddWithValue("@Link", .Item("LINK").ToString())
                 ' The date is passed as text in the current culture's short-date form, not as a
                 ' Date value.
                 CMD.Parameters.AddWithValue("@TransDate", Format(.Item("Transdate"), "Short Date"))
@@ -178,7 +178,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@Credit", Debit)
                 ' Open amount per invoice. For example, totalinv 150 with amtpaid 100 stores 50.
                 CMD.Parameters.AddWithValue("@Unpaid", Math.Round(.Item("totalinv") - .Item("amtpaid"), 2))
-                CMD.Parameters.AddWithValue("@PayMeth", "")
+                CMD.Parameters.AddWithValue("@PayMeth", .Item("paymeth").ToString())
                 CMD.ExecuteNonQuery()
 
             End With
@@ -230,7 +230,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@JorNum", .Item("Jornum").ToString())
                 CMD.Parameters.AddWithValue("@CustNum", .Item("SourceID").ToString())
                 CMD.Parameters.AddWithValue("@TransType", _transtype)
-                CMD.Parameters.AddWithValue("@Link", "")
+                CMD.Parameters.AddWithValue("@Link", .Item("LINK").ToString())
                 CMD.Parameters.AddWithValue("@TransDate", Format(.Item("DateRecv"), "Short Date"))
                 CMD.Parameters.AddWithValue("@RefNum", refnum)
                 CMD.Parameters.AddWithValue("@ActVal", .Item("amtrecv") * -1)
@@ -279,7 +279,7 @@ Partial Public Class CustStatement
                 CMD.Parameters.AddWithValue("@JorNum", .Item("Jornum").ToString())
                 CMD.Parameters.AddWithValue("@CustNum", .Item("SourceID").ToString())
                 CMD.Parameters.AddWithValue("@TransType", _transtype)
-                CMD.Parameters.AddWithValue("@Link", "")
+                CMD.Parameters.AddWithValue("@Link", .Item("LINK").ToString())
                 CMD.Parameters.AddWithValue("@TransDate", Format(.Item("DateRecv"), "Short Date"))
                 CMD.Parameters.AddWithValue("@RefNum", refnum)
                 CMD.Parameters.AddWithValue("@ActVal", .Item("amtrecv") * -1)

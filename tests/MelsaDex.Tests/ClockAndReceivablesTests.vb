@@ -1,0 +1,213 @@
+''' <summary>
+''' The time clock and its work-order tasks, receivables (on-account payment, one statement, all
+''' statements) and the SQL window, each driven through the screen's own handlers as a user works it.
+''' Employees and work orders are rows no screen of the program writes, and billed invoices come
+''' from the sales order screen, so they are entered here with parameterized SQL.
+''' </summary>
+Public Class ClockAndReceivablesTests
+
+    Public Sub New()
+        NewRunFolder()
+        AnswerBoxes(DialogResult.Yes)
+    End Sub
+
+    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using cn = MelsaDex.Module1.GetConnection()
+            cn.Open()
+            Using cmd = MelsaDex.Module1.GetCommand(sql, cn)
+                For Each v In values
+                    cmd.Parameters.AddWithValue("?", v)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>An hourly employee shown on the clock; returns the new empno.</summary>
+    Private Shared Function AddEmployee(shortName As String, isMech As Boolean) As String
+        Exec("insert into emplmast (emplname,shortname,active,paytype,showonclock,ismech) values (?,?,1,'HOURLY',1,?)", shortName & " Smith", shortName, isMech)
+        Return CStr(Rows("select max(empno) from emplmast")(0)(0))
+    End Function
+
+    Private Shared Sub AddCustomer(num As String, name As String, arbal As Decimal)
+        Exec("insert into custmast (custnum,billname,billaddress,billcity,billstate,billzip,shipname,arbal) values (?,?,'5 Elm St','Fresno','CA','93701',?,?)", num, name, name, arbal)
+    End Sub
+
+    Private Shared Sub AddInvoice(custnum As String, transnum As String, billed As Date, total As Decimal)
+        Exec("insert into salesjour (jornum,transnum,transtype,status,custnum,originaldate,transdate,totalinv,baldue,unpaid,paidinfull) values (?,?,'INVOICE','BILLED',?,?,?,?,?,?,0)",
+             "J" & transnum, transnum, custnum, billed, billed, total, total, total)
+    End Sub
+
+    Private Shared Function Clock() As MelsaDex.TimeClock
+        Dim f = MelsaDex.My.MyProject.Forms.TimeClock
+        f.Show() : Pump()
+        Activated(f)
+        Return f
+    End Function
+
+    ''' <summary>The clock is activated, as the window manager does on Show and when the dialog closes.</summary>
+    Private Shared Sub Activated(f As MelsaDex.TimeClock)
+        CallPrivate(f, "TimeClock_Activated", f, EventArgs.Empty)
+    End Sub
+
+    Private Shared Function PunchDialog(f As MelsaDex.TimeClock) As MelsaDex.dlgTimeClockTree
+        f.Button0.PerformClick() : Pump()
+        Return CType(GetPrivate(f, "TimeClockTree"), MelsaDex.dlgTimeClockTree)
+    End Function
+
+    <Fact>
+    Public Sub TimeClockPunchesMorningThenLunch()
+        Dim empno = AddEmployee("Bob", False)
+        Dim f = Clock()
+        Assert.Equal("Bob", f.Button0.Text)
+        PunchDialog(f)
+        Assert.True(f.Enabled)
+        PunchDialog(f).btn2.PerformClick() : Pump()
+        Dim ts = Rows("select * from timesheet order by [lineno]")
+        Assert.Equal(2, ts.Count)
+        Assert.Equal("MR", ts(0)("durationcode"))
+        Assert.False(IsDBNull(ts(0)("time2")))
+        Assert.Equal("OL", ts(1)("durationcode"))
+        Assert.Equal(empno, ts(1)("empno"))
+        f.Close()
+    End Sub
+    <Fact>
+    Public Sub TimeClockLogsOnToScheduledTask()
+        Dim empno = AddEmployee("Al", True)
+        AddCustomer("C100", "Acme Motors", 0)
+        Exec("insert into vehicles (custnum,make,model,unit) values ('C100','Ford','F150','7')")
+        Exec("insert into salesord (transnum,transtype,status,custnum,sysvehid,schtime) values ('10234','SO','ACTIVE','C100',1,?)", Now)
+        Exec("insert into schedule (technum,refnum,startdate) values (?,'10234',?)", empno, Today)
+        Exec("insert into wo_labor (transnum,tasknum,linecode,status,txtfld,flag) values ('10234',3,'TN','PND','Brakes',0)")
+        Exec("insert into wo_labor (transnum,tasknum,linecode,status,txtfld,flag) values ('10234',5,'TN','PND','Rotate tires',0)")
+        Dim f = Clock()
+        PunchDialog(f)
+        Dim d = PunchDialog(f)
+        d.btn5.PerformClick() : Pump()
+        Assert.Equal("WO10234 Ford F150 : Acme Motors", d.TV1.Nodes(0).Text)
+        Dim task = d.TV1.Nodes(0).Nodes(0)
+        Assert.Equal("10234-3 Brakes", task.Text)
+        task.Checked = True
+        CallPrivate(d, "TV1_NodeMouseClick", d.TV1, New TreeNodeMouseClickEventArgs(task, MouseButtons.Left, 1, 0, 0))
+        d.cmdLogSelected.PerformClick() : Pump()
+        Assert.Equal({"ACT", "PND"}, Rows("select status from wo_labor order by tasknum").Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Dim last = Rows("select * from timesheet order by [lineno] desc")(0)
+        Assert.Equal("TK", last("durationcode"))
+        Assert.Equal("10234", last("workorder"))
+        Assert.Equal("03", last("taskstring"))
+        d.btn9.PerformClick() : Pump()
+        f.Close()
+    End Sub
+
+    ''' <summary>Opens receivables and picks the customer in its finder, as the user types the name.</summary>
+    Private Shared Function Receivables(name As String) As MelsaDex.frmAcctsReceivable
+        Dim f As New MelsaDex.frmAcctsReceivable
+        f.Show() : Pump()
+        Dim fc = CType(GetPrivate(f, "FindCust"), MelsaDex.dlgFindCust)
+        fc.txtCustSearch.Text = name
+        CallPrivate(fc, "txtCustSearch_UsrEntry", fc.txtCustSearch, name)
+        CallPrivate(fc, "MyGridSelect3_UserSelect", 0)
+        Pump()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub ReceivablesPostsCheckAgainstInvoice()
+        AddCustomer("C200", "Baker Farms", 230D)
+        AddInvoice("C200", "20001", #3/2/2026#, 150D)
+        AddInvoice("C200", "20002", #3/5/2026#, 80D)
+        Dim f = Receivables("Baker")
+        Assert.Equal(2, f.dgAR.Rows.Count)
+        f.SmartDate1.Text = "3/10/2026"
+        CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
+        f.cmbPmtType.SelectedItem = "CHECK"
+        CallPrivate(f, "cmbPmtType_DropDownClosed", f.cmbPmtType, EventArgs.Empty)
+        f.txtChkNum.Text = "4455"
+        CallPrivate(f, "txtChkNum_UsrEntry", f.txtChkNum, "4455")
+        CallPrivate(f, "txtAllowance_UsrEntry", f.txtAllowance, "")
+        f.txtFundsRecv.Text = "150"
+        CallPrivate(f, "txtFundsRecv_UsrEntry", f.txtFundsRecv, "150")
+        f.btnPost.PerformClick() : Pump()
+        Dim coh = Rows("select * from cohjour")(0)
+        Assert.Equal(150D, CDec(coh("amtrecv")))
+        Assert.Equal("CHECK", coh("paymeth"))
+        Assert.Equal(#3/10/2026#, CDate(coh("daterecv")))
+        Dim inv = Rows("select transnum, paidinfull, unpaid from salesjour order by transnum")
+        Assert.Equal({True, False}, inv.Cast(Of DataRow).Select(Function(r) CBool(r("paidinfull"))))
+        Assert.Equal(80D, CDec(Rows("select arbal from custmast")(0)(0)))
+        Assert.Equal({"101 150", "120 150"}, Rows("select actnum, actval from postdeposit order by actnum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
+    End Sub
+
+    <Fact>
+    Public Sub ReceivablesPrintsStatement()
+        AddCustomer("C300", "Cole Ranch", 95D)
+        AddInvoice("C300", "30001", #3/2/2026#, 95D)
+        AddInvoice("C300", "30002", #3/4/2026#, 20D)
+        ' A check posted on account, as the Post button writes it (no refnum, no typerecv).
+        Exec("insert into cohjour (jornum,sourceid,sourcename,daterecv,paymeth,amtrecv,transnum,applied,appliedamt) values ('J9','C300','Cole Ranch',?,'CHECK',20,'812',1,20)", #3/6/2026#)
+        Exec("update salesjour set paidinfull = 1, credit = 20, unpaid = 0 where transnum = '30002'")
+        Dim f = Receivables("Cole")
+        f.rbHist.Checked = True : Pump()
+        f.btnPrint.PerformClick() : Pump()
+        Dim printed = IO.Directory.GetFiles("printer")
+        Assert.Single(printed)
+        Dim text = IO.File.ReadAllText(printed(0))
+        Assert.Contains("Cole Ranch", text)
+        Assert.Contains("30001", text)
+        Assert.Contains("30002", text)
+        Assert.Contains("3/6/2026", text)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AccountingPrintsAllStatementsWithBalance()
+        AddCustomer("C400", "Dale Farms", 40D)
+        AddInvoice("C400", "40001", #3/2/2026#, 40D)
+        AddCustomer("C500", "Eden Farms", 60D)
+        AddInvoice("C500", "50001", #3/3/2026#, 60D)
+        AddCustomer("C600", "Ford Farms", 0D)
+        Dim m As New MelsaDex.frmAccountingMain
+        m.Show() : Pump()
+        m.PrintStatementsToolStripMenuItem.PerformClick() : Pump()
+        Dim printed = IO.Directory.GetFiles("printer").Select(Function(p) IO.File.ReadAllText(p)).ToList()
+        Assert.Equal(2, printed.Count)
+        Assert.Contains(printed, Function(t) t.Contains("Dale Farms") AndAlso t.Contains("40001"))
+        Assert.Contains(printed, Function(t) t.Contains("Eden Farms") AndAlso t.Contains("50001"))
+        m.Close()
+    End Sub
+
+    <Fact>
+    Public Sub SqlWindowExecutesAndRunsQuery()
+        Dim f As New MelsaDex.SQL
+        f.Show() : Pump()
+        f.txtSql.Text = "insert into setuptbl (groupname, txtstr) values ('NOTE', 'hello')"
+        f.Button5.PerformClick()
+        f.txtSql.Text = "select txtstr from setuptbl where groupname = 'NOTE'"
+        f.runsql.PerformClick() : Pump()
+        Assert.Equal("hello", f.dgSQL.Rows(0).Cells(0).Value)
+        f.txtSql.Text = "select trantype, nextnum from numtbl order by trantype"
+        f.runsql.PerformClick() : Pump()
+        Assert.Equal("CHECK", f.dgSQL.Rows(0).Cells(0).Value)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TimeClockMorningPunchTotalsLastDay()
+        Dim empno = AddEmployee("Cy", False)
+        Dim y = Today.AddDays(-1)
+        For Each p In {Tuple.Create("MR", 8, 12), Tuple.Create("OL", 12, 13), Tuple.Create("BL", 13, 17)}
+            Exec("insert into timesheet (empno,punchdate,time1,time2,durationcode) values (?,?,?,?,?)", empno, y, y.AddHours(p.Item2), y.AddHours(p.Item3), p.Item1)
+        Next
+        Exec("insert into timesheet (empno,punchdate,time1,durationcode) values (?,?,?,'ED')", empno, y, y.AddHours(17))
+        Dim f = Clock()
+        Dim d = PunchDialog(f)
+        Assert.False(d.btn4.Enabled)
+        d.btn1.PerformClick() : Pump()
+        Assert.Equal({4.0, 1.0, 4.0}, Rows("select elapsed from timesheet where durationcode <> 'ED' and elapsed is not null order by [lineno]").Cast(Of DataRow).Select(Function(r) CDbl(r(0))))
+        Dim last = Rows("select * from timesheet order by [lineno] desc")(0)
+        Assert.Equal("MR", last("durationcode"))
+        Assert.Equal(Today, CDate(last("punchdate")))
+        Assert.True(f.Enabled)
+        f.Close()
+    End Sub
+End Class
