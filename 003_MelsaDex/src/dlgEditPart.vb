@@ -40,7 +40,8 @@ Public Class dlgEditPart
         FindPart.MyFindPartsGrid1.Visible = False
         FindPart.Height = 245
         FindPart.ShowDialog()
-        If TypeUse = "EditOnhand" Then txtOnHand.Focus() Else txtPartName.Focus()
+        ' The on-hand box is opened here too: Mono raises no Activated when the finder closes.
+        If TypeUse = "EditOnhand" Then txtOnHand.ReadOnly = False : txtOnHand.Focus() Else txtPartName.Focus()
     End Sub
     Private Sub FindPart_NoMatch() Handles FindPart.NoMatch
         MsgBox("No match to your entry. Press ESC or try by description.")

@@ -437,7 +437,6 @@ Partial Class frmCustMast
         'cmbTaxCode
         '
         Me.cmbTaxCode.FormattingEnabled = True
-        Me.cmbTaxCode.ItemHeight = 13
         Me.cmbTaxCode.Location = New System.Drawing.Point(550, 251)
         Me.cmbTaxCode.Name = "cmbTaxCode"
         Me.cmbTaxCode.Size = New System.Drawing.Size(245, 21)

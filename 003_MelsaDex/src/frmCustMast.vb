@@ -340,8 +340,8 @@ Public Class frmCustMast
     ''' <summary>
     ''' A "custmast.column" path on the DataSet binds to the table's current row through the form's
     ''' BindingContext. Adding a binding for a property that is already bound throws, so this must
-    ''' only run after DeleteAll or on a fresh form. Payment terms and tax code get both a Text
-    ''' binding and a DisplayMember binding.
+    ''' only run after DeleteAll or on a fresh form. The lists bind Text only: a DisplayMember bound
+    ''' to the same column would write its old value back over a pick (as Mono does).
     ''' </summary>
     Public Sub BindCustmast()
         txCustNum.DataBindings.Add(New Binding("Text", DS, "custmast.custnum"))
@@ -363,13 +363,11 @@ Public Class frmCustMast
         txFax.DataBindings.Add(New Binding("Text", DS, "custmast.fax"))
         chkEmailInvoice.DataBindings.Add(New Binding("Checked", DS, "custmast.emailinvoice"))
         chkEmailStatements.DataBindings.Add(New Binding("checked", DS, "custmast.emailstatement"))
-        cmbPaymentTerms.DataBindings.Add(New Binding("displaymember", DS, "custmast.paymentterms"))
         txtEmailInvoiceAdr.DataBindings.Add(New Binding("text", DS, "custmast.emailinvoiceadr"))
         txtEmailStatementAdr.DataBindings.Add(New Binding("text", DS, "custmast.emailstatementadr"))
         txtEmailOtherAdr.DataBindings.Add(New Binding("text", DS, "custmast.emailotheradr"))
         txtLaborDisc.DataBindings.Add(New Binding("text", DS, "custmast.labordisc"))
         txtPartsDisc.DataBindings.Add(New Binding("text", DS, "custmast.partsdisc"))
-        cmbTaxCode.DataBindings.Add(New Binding("displaymember", DS, "custmast.taxcode"))
         txCustMemo.DataBindings.Add(New Binding("text", DS, "custmast.custmemo"))
     End Sub
 

@@ -22,7 +22,7 @@ Public Class frmItemsMenu
     ''' disable exit, then place the window over the screen position of pnlLocator (form Left plus
     ''' panel Left, so a form at Left 100 puts it at 100 + 540 = 640). Every window opens modally
     ''' (Mono gives no keys to a modeless form opened from this modal menu); exit stays disabled
-    ''' until Activated runs again.
+    ''' until the window closes, when the Activated steps run (Mono raises no Activated then).
     ''' </summary>
     Private Sub btnEditParts_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEditParts.Click
         RecolorButtons()
@@ -32,6 +32,7 @@ Public Class frmItemsMenu
         EditPart.Left = Me.Left + pnlLocator.Left
         EditPart.Top = Me.Top + pnlLocator.Top
         EditPart.ShowDialog()
+        sPartsMenu_Activated(Me, e)
 
     End Sub
 
@@ -46,6 +47,7 @@ Public Class frmItemsMenu
         ' so the dialog already has it when it opens.
         EditPart.TypeUse = "EditOnhand"
         EditPart.ShowDialog()
+        sPartsMenu_Activated(Me, e)
 
     End Sub
 
@@ -57,6 +59,7 @@ Public Class frmItemsMenu
         PartsTraffic.Left = Me.Left + pnlLocator.Left
         PartsTraffic.Top = Me.Top + pnlLocator.Top
         PartsTraffic.ShowDialog()
+        sPartsMenu_Activated(Me, e)
 
     End Sub
 
@@ -75,6 +78,7 @@ Public Class frmItemsMenu
         NewPart.Top = Me.Top + pnlLocator.Top
 
         NewPart.ShowDialog()
+        sPartsMenu_Activated(Me, e)
 
     End Sub
 
@@ -89,6 +93,7 @@ Public Class frmItemsMenu
         ServItems.Top = Me.Top + pnlLocator.Top
 
         ServItems.ShowDialog()
+        sPartsMenu_Activated(Me, e)
     End Sub
 
     Private Sub btnFreight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFreight.Click
@@ -102,6 +107,7 @@ Public Class frmItemsMenu
         FreightItems.Top = Me.Top + pnlLocator.Top
 
         FreightItems.ShowDialog()
+        sPartsMenu_Activated(Me, e)
     End Sub
 
     Private Sub btnExitIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExitIcon.Click

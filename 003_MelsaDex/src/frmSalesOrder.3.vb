@@ -450,6 +450,8 @@ Partial Public Class frmSalesOrder
         getlabor = Nothing
         FindPart = Nothing
         Dim pp1 As Integer = DS.Tables("SO_ITEMS").Rows.Count
+        ' The grid leaves the line before it is removed, so it never stands on a row that is gone.
+        DgItems.CurrentCell = Nothing
         DS.Tables("SO_ITEMS").Rows.RemoveAt(pp1 - 1)
         MYROW = DgItems.RowCount
         dgItems_UserAddDRow(MYROW - 1)

@@ -127,6 +127,7 @@ Partial Public Class frmSalesOrder
     Private Sub Payment_DepositPosted(ByVal Deposit As Decimal) Handles payment.DepositPosted
         With DS.Tables("salesord").Rows(0)
             .Item("deposit") -= Deposit
+            .Item("baldue") = .Item("totalinv") + .Item("deposit")
             txtDeposit.Text = FormatCurrency(.Item("deposit"))
             txtBalDue.Text = FormatCurrency(.Item("totalinv") + txtDeposit.Text)
         End With

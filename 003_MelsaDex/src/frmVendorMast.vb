@@ -389,6 +389,8 @@ Public Class frmVendorMast
         chkPartsOnly.DataBindings.Add(New System.Windows.Forms.Binding("checked", DS, "vendmast.partsonly"))
         chkRents.DataBindings.Add(New System.Windows.Forms.Binding("checked", DS, "vendmast.legalmedicalrents"))
         txtContact1.DataBindings.Add(New System.Windows.Forms.Binding("Text", DS, "vendmast.contact1"))
+        txtTitle.DataBindings.Add(New System.Windows.Forms.Binding("Text", DS, "vendmast.title1"))
+        txtPh1.DataBindings.Add(New System.Windows.Forms.Binding("Text", DS, "vendmast.ph1"))
 
         ' The three combos bind Text rather than a selected item, so whatever text they show is
         ' written to the column.
@@ -644,25 +646,26 @@ Public Class frmVendorMast
                 cmbVendType.Focus()
             Case "txtPriAddress"
                 txtPriAddress.Text = er
-                ' New vendors get each primary address line copied to the matching remit column,
-                ' which its bound box then shows; existing vendors keep their remit address.
-                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtaddress") = er
+                ' New vendors get each primary address line copied to the matching remit box and
+                ' its column (the box is never left, so its binding would not save it); existing
+                ' vendors keep their remit address.
+                If Mode = Modes.ISNEW Then txtRmtAddress.Text = er : DS.Tables("vendmast").Rows(0).Item("rmtaddress") = er
                 txtPriAddress2.Focus()
             Case "txtPriAddress2"
                 txtPriAddress2.Text = er
-                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtaddress2") = er
+                If Mode = Modes.ISNEW Then txtRmtAddress2.Text = er : DS.Tables("vendmast").Rows(0).Item("rmtaddress2") = er
                 txtPriCity.Focus()
             Case "txtPriCity"
                 txtPriCity.Text = er
-                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtcity") = er
+                If Mode = Modes.ISNEW Then txtRmtCity.Text = er : DS.Tables("vendmast").Rows(0).Item("rmtcity") = er
                 txtPriState.Focus()
             Case "txtPriState"
                 txtPriState.Text = er
-                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtstate") = er
+                If Mode = Modes.ISNEW Then txtRmtState.Text = er : DS.Tables("vendmast").Rows(0).Item("rmtstate") = er
                 txtPriZip.Focus()
             Case "txtPriZip"
                 txtPriZip.Text = er
-                If Mode = Modes.ISNEW Then DS.Tables("vendmast").Rows(0).Item("rmtzip") = er
+                If Mode = Modes.ISNEW Then txtRmtZip.Text = er : DS.Tables("vendmast").Rows(0).Item("rmtzip") = er
                 txtFax.Focus()
             Case "txtFax"
                 txtFax.Text = er

@@ -3,6 +3,25 @@ Imports System.Data.OleDb
 
 
 ''' <summary>
+''' Mono's DataGridView (6.8) neither raises RowHeaderMouseClick nor makes the clicked row current
+''' when a row header is clicked, so the screens' row-header picks never ran there. The grids below
+''' call Click from OnMouseClick: under Mono a left click on a row header makes that row current and
+''' goes to the grid's OnRowHeaderMouseClick, as on .NET, which already raises it itself.
+''' </summary>
+Friend Module MonoRowHeader
+    Friend ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
+
+    Friend Sub Click(ByVal grid As DataGridView, ByVal e As MouseEventArgs, ByVal onRowHeaderMouseClick As Action(Of DataGridViewCellMouseEventArgs))
+        If Not OnMono OrElse e.Button <> MouseButtons.Left Then Exit Sub
+        Dim hit As DataGridView.HitTestInfo = grid.HitTest(e.X, e.Y)
+        If hit.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub
+        grid.CurrentCell = grid(If(grid.CurrentCell Is Nothing, grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index, grid.CurrentCell.ColumnIndex), hit.RowIndex)
+        Dim r As Rectangle = grid.GetRowDisplayRectangle(hit.RowIndex, False)
+        onRowHeaderMouseClick(New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X - r.X, e.Y - r.Y, e))
+    End Sub
+End Module
+
+''' <summary>
 ''' Grid with only the shared styling and no behaviour overrides; users cannot add, delete or edit
 ''' rows because editing is programmatic only.
 ''' </summary>
@@ -27,6 +46,13 @@ Public Class MyGridUnMofified
         Me.EditMode = DataGridViewEditMode.EditProgrammatically
         Me.ColumnHeadersDefaultCellStyle.BackColor = SystemColors.GradientInactiveCaption
         Me.RowHeadersDefaultCellStyle.BackColor = SystemColors.GradientInactiveCaption
+    End Sub
+    ''' <summary>
+    ''' Under Mono a row-header click reaches OnRowHeaderMouseClick only through MonoRowHeader.
+    ''' </summary>
+    Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseClick(e)
+        MonoRowHeader.Click(Me, e, AddressOf OnRowHeaderMouseClick)
     End Sub
 
 
@@ -106,6 +132,13 @@ Public Class MyGridSelect
         RaiseEvent UserSelect(e.RowIndex)
     End Sub
     ''' <summary>
+    ''' Under Mono a row-header click reaches OnRowHeaderMouseClick only through MonoRowHeader.
+    ''' </summary>
+    Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseClick(e)
+        MonoRowHeader.Click(Me, e, AddressOf OnRowHeaderMouseClick)
+    End Sub
+    ''' <summary>
     ''' Header-row clicks (row index -1) are ignored; the base handler is not called, so a cell
     ''' click toggles that row's selection instead of the default mouse-down handling.
     ''' </summary>
@@ -162,6 +195,13 @@ Public Class ReceiversGrid
     ''' </summary>
     Protected Overrides Sub OnCellMouseUp(ByVal e As DataGridViewCellMouseEventArgs)
 
+    End Sub
+    ''' <summary>
+    ''' Under Mono a row-header click reaches OnRowHeaderMouseClick only through MonoRowHeader.
+    ''' </summary>
+    Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseClick(e)
+        MonoRowHeader.Click(Me, e, AddressOf OnRowHeaderMouseClick)
     End Sub
 
 End Class
@@ -381,6 +421,14 @@ Public Class MyFindPartsGrid
     ''' </summary>
     Protected Overrides Sub OnRowHeaderMouseClick(ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
         RaiseEvent UserSelect(DS.Tables("ITEMLIST").Rows(RowId)("partno"))
+    End Sub
+
+    ''' <summary>
+    ''' Under Mono a row-header click reaches OnRowHeaderMouseClick only through MonoRowHeader.
+    ''' </summary>
+    Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseClick(e)
+        MonoRowHeader.Click(Me, e, AddressOf OnRowHeaderMouseClick)
     End Sub
 
     'Add

@@ -1,0 +1,264 @@
+Imports MelsaDex
+
+''' <summary>
+''' The sales order screen's jobs, driven through frmSalesOrder's own handlers as a user would, on a
+''' COD customer, two NET30 customers and a stock part that the setup writes into the database.
+''' </summary>
+Public Class SalesOrderTests
+    Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private Shared WithEvents Stepper As Timer
+
+    Public Sub New()
+        NewRunFolder()
+        AnswerBoxes(DialogResult.Yes)
+        Steps.Clear()
+        Exec("INSERT INTO CUSTMAST (CustNum, BillName, PaymentTerms, taxcode, ArBal) VALUES (?, ?, ?, ?, ?)", "COD001", "Cash Buyer", "COD", "CA", 0)
+        Exec("INSERT INTO CUSTMAST (CustNum, BillName, PaymentTerms, taxcode, ArBal) VALUES (?, ?, ?, ?, ?)", "NET001", "Fleet Account", "NET30", "CA", 100)
+        Exec("INSERT INTO CUSTMAST (CustNum, BillName, PaymentTerms, taxcode, ArBal) VALUES (?, ?, ?, ?, ?)", "NET002", "Other Account", "NET30", "CA", 40)
+        Exec("INSERT INTO ITEMLIST (PartNo, PartName, OnHand, LastCost, ListPrice, UnitMeas, Taxable, VendNum) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", "P100", "WIPER BLADE", 10, 5, 12.5, "EA", True, "V1")
+    End Sub
+
+    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
+        Using cn = Module1.GetConnection()
+            cn.Open()
+            Using cmd = Module1.GetCommand(sql, cn)
+                For Each v In values
+                    cmd.Parameters.AddWithValue("?", v)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Reads rows back through the program's own connection.</summary>
+    Private Shared Function Q(sql As String) As DataRowCollection
+        Dim t As New DataTable
+        Using cn = Module1.GetConnection()
+            cn.Open()
+            Module1.GetDataAdapter(sql, cn).Fill(t)
+        End Using
+        Return t.Rows
+    End Function
+
+    Private Shared Function Val(sql As String) As Decimal
+        Return CDec(Q(sql)(0)(0))
+    End Function
+
+    Private Shared Function Printed() As Integer
+        Return If(IO.Directory.Exists("printer"), IO.Directory.GetFiles("printer").Length, 0)
+    End Function
+
+    ''' <summary>Runs act (posted, so it may open dialogs) once a form of type T is the topmost open form.</summary>
+    Private Shared Sub OnTop(Of T As Form)(act As Action(Of T))
+        Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) act(CType(f, T))))
+        If Stepper Is Nothing Then Stepper = New Timer With {.Interval = 100} : Stepper.Start()
+    End Sub
+
+    Private Shared Sub Stepper_Tick(sender As Object, e As EventArgs) Handles Stepper.Tick
+        If Steps.Count = 0 Then Return
+        Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
+        If top IsNot Nothing AndAlso top.GetType() Is Steps.Peek().Key Then
+            Dim s = Steps.Dequeue()
+            top.BeginInvoke(Sub() s.Value.Invoke(top))
+        End If
+    End Sub
+
+    Private Shared Sub Click(form As Object, handler As String)
+        CallPrivate(form, handler, form, EventArgs.Empty)
+        Pump(100)
+    End Sub
+
+    ''' <summary>Types into the line's cell and commits it, as Enter does in the grid.</summary>
+    Private Shared Sub TypeIn(f As frmSalesOrder, col As Integer, row As Integer, text As String)
+        f.DgItems.CurrentCell = f.DgItems(col, row)
+        f.DgItems.BeginEdit(True)
+        f.DgItems.EditingControl.Text = text
+        f.DgItems.EndEdit()
+        Pump(100)
+    End Sub
+
+    ''' <summary>Types a quantity or price and leaves the cell.</summary>
+    Private Shared Sub Cell(f As frmSalesOrder, col As Integer, row As Integer, text As String)
+        TypeIn(f, col, row, text)
+        f.DgItems.CurrentCell = f.DgItems(col + 1, row)
+    End Sub
+
+    ''' <summary>A SERVICE or FREIGHT line: the keyword, then a description picked from the list.</summary>
+    Private Shared Sub DescribedLine(f As frmSalesOrder, row As Integer, keyword As String, search As String)
+        CallPrivate(f, "dgItems_UserAddDRow", row)
+        TypeIn(f, 0, row, keyword)
+        OnTop(Of dlgLaborDescription)(Sub(d) CallPrivate(d, "MyGridSelect2_UserSelect", 0))
+        TypeIn(f, 1, row, search)
+    End Sub
+
+    ''' <summary>
+    ''' "Create New Estimate / Sales Order": the customer, the date, then a line of 2 wiper blades,
+    ''' 1.5 hours of SERVICE and a FREIGHT line priced at 15, Esc out of the grid and save.
+    ''' </summary>
+    Private Shared Function NewOrder(cust As String, Optional save As String = "btnSaveSo_Click") As String
+        Dim f As New frmSalesOrder With {.StartUpMode = "NEW"}
+        f.Show() : Pump()
+        f.FindCust_UserAction(cust, True)
+        f.txtOrigDate.Text = Today.ToString("M/d/yyyy")
+        CallPrivate(f.txtOrigDate, "ProcessCmdKey", New Message(), Keys.Enter)
+        Click(f, "GoToItemList_Click")
+        TypeIn(f, 0, 0, "P100")
+        Cell(f, 2, 0, "2")
+        DescribedLine(f, 1, "SERVICE", "LABOR")
+        Cell(f, 2, 1, "1.5")
+        DescribedLine(f, 2, "FREIGHT", "DELIV")
+        Cell(f, 2, 2, "1")
+        Cell(f, 6, 2, "15")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Dim trans = f.Transnum
+        Click(f, save)
+        Return trans
+    End Function
+
+    ''' <summary>Opens the screen in a mode that starts with the picker and chooses the first entry.</summary>
+    Private Shared Function Reopen(mode As String) As frmSalesOrder
+        Dim f As New frmSalesOrder With {.StartUpMode = mode}
+        f.Show() : Pump()
+        CallPrivate(GetPrivate(f, "SelOpnWo"), "MyGridSelect2_UserSelect", 0)
+        Pump()
+        Return f
+    End Function
+
+    ''' <summary>Reopens the customer's saved order and bills it out on its own terms.</summary>
+    Private Shared Function BillOut(cust As String) As String
+        Dim trans = NewOrder(cust)
+        Dim f = Reopen("SALESORDERS")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        OnTop(Of dlgPayment)(Sub(d) Pay(d, d.txtPmtAmt1.Text))
+        Click(f, "btnBillOut_Click")
+        Return trans
+    End Function
+
+    ''' <summary>Pays by cash in the payment dialog: method, amount, Enter.</summary>
+    Private Shared Sub Pay(d As dlgPayment, amount As String)
+        d.cmbPmtMeth1.Text = "CASH"
+        d.txtPmtRef1.Text = "CASH"
+        d.txtPmtAmt1.Text = amount
+        d.ActiveControl = d.txtPmtAmt1
+        CallPrivate(d, "txtPmtAmt1_KeyUp", d.txtPmtAmt1, New KeyEventArgs(Keys.Enter))
+    End Sub
+
+    <Fact>
+    Public Sub CreateAndSaveSalesOrder()
+        Dim trans = NewOrder("COD001")
+        Dim h = Q("select * from salesord")(0)
+        Assert.Equal({trans, "COD001", "SALESORDER", "COD"}, {h("transnum"), h("custnum"), h("status"), h("soterms")})
+        ' 2 x 12.50 parts, 7.25 % tax on them, 1.5 x 110 labor, 15 freight.
+        Assert.Equal({25D, 165D, 15D, 1.81D, 206.81D}, {h("parts"), h("labor"), h("freight"), Math.Round(CDec(h("salestax")), 2), h("totalinv")})
+        Dim items = Q("select partno, extprice from so_items where transnum = '" & trans & "' order by tasknum")
+        Assert.Equal({"P100", "SERVICE", "FREIGHT"}, items.Cast(Of DataRow).Select(Function(r) r("partno")))
+        Assert.Equal({25D, 165D, 15D}, items.Cast(Of DataRow).Select(Function(r) CDec(r("extprice"))))
+    End Sub
+
+    <Fact>
+    Public Sub ReopenSalesOrderChangeQuantityAndSave()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        Cell(f, 2, 0, "3")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal(3D, Val("select quan from so_items where partno = 'P100'"))
+        Assert.Equal({37.5D, 220.22D}, {Val("select parts from salesord"), Val("select totalinv from salesord")})
+        Assert.Equal(3, Q("select * from so_items").Count)
+    End Sub
+
+    <Fact>
+    Public Sub EstimateIsSavedReopenedAndChanged()
+        NewOrder("COD001", "btnSaveEST_Click")
+        Assert.Equal("ESTIMATE", Q("select status from salesord")(0)(0))
+        Dim f = Reopen("ESTIMATES")
+        Cell(f, 2, 1, "2")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnSaveEST_Click")
+        Assert.Equal({"ESTIMATE", "220"}, {Q("select status from salesord")(0)(0), Val("select labor from salesord").ToString()})
+    End Sub
+
+    <Fact>
+    Public Sub DepositIsTakenOnCodOrder()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        OnTop(Of dlgPayment)(Sub(d) Pay(d, "50"))
+        Click(f, "btnDeposit_Click")
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal({-50D, 156.81D}, {Val("select deposit from salesord"), Val("select baldue from salesord")})
+        Assert.Equal({50D, -50D}, Q("select actval from postroa order by actnum").Cast(Of DataRow).Select(Function(r) CDec(r(0))))
+        Assert.Equal(50D, Val("select amtrecv from cohjour"))
+    End Sub
+
+    <Fact>
+    Public Sub CodOrderIsBilledOut()
+        Dim trans = BillOut("COD001")
+        Dim j = Q("select transtype, status, totalinv from salesjour where transnum = '" & trans & "'")(0)
+        Assert.Equal({"INVOICE", "BILLED", "206.81"}, {j(0), j(1), CDec(j(2)).ToString()})
+        Assert.Equal(0, Q("select * from salesord").Count)
+        Assert.Equal(8D, Val("select onhand from itemlist where partno = 'P100'"))
+        Assert.Equal({"2240", "2280", "4000", "4010", "4020", "4040"}, Q("select actnum from postsales order by actnum").Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal(-2D, Val("select countchange from partstraffic where partno = 'P100' and transtype = 'SALE'"))
+        Assert.Equal(0D, Val("select arbal from custmast where custnum = 'COD001'"))
+        Assert.Equal(2, Printed())
+    End Sub
+
+    <Fact>
+    Public Sub CreditTermsBillOutChangesOnlyThatCustomersBalance()
+        BillOut("NET001")
+        Assert.Equal({306.81D, 40D}, {Val("select arbal from custmast where custnum = 'NET001'"), Val("select arbal from custmast where custnum = 'NET002'")})
+    End Sub
+
+    <Fact>
+    Public Sub InvoiceIsViewedAndPrintedAgainFromInvoicedSalesOrders()
+        Dim trans = BillOut("NET001")
+        Dim menu As New frmSalesMain
+        menu.Show() : Pump()
+        Click(menu, "btnInvoices_Click")
+        Dim f = CType(GetPrivate(menu, "SalesOrder"), frmSalesOrder)
+        Assert.True(f.Visible)
+        f.FindCust_UserAction("NET001", True)
+        Pump()
+        Assert.Equal({trans, "Fleet Account"}, {f.txtTransnum.Text, f.txtCustName.Text})
+        Click(f, "btnPrint_Click")
+        Assert.Equal(3, Printed())
+    End Sub
+
+    <Fact>
+    Public Sub CreditMemoIsMadeOfBilledInvoice()
+        Dim trans = BillOut("NET001")
+        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
+        f.Show() : Pump()
+        f.FindCust_UserAction("NET001", True)
+        Pump()
+        AnswerBoxes(DialogResult.No)
+        Click(f, "btnSaveAsCM_Click")
+        Dim cm = Q("select totalinv, parts from salesjour where transtype = 'CREDIT MEMO' and transnum = '" & trans & "'")(0)
+        Assert.Equal({-206.81D, -25D}, {CDec(cm(0)), CDec(cm(1))})
+        Assert.Equal(-25D, Val("select actval from postsales where actnum = '400'"))
+        Assert.Equal({100D, 40D}, {Val("select arbal from custmast where custnum = 'NET001'"), Val("select arbal from custmast where custnum = 'NET002'")})
+        Assert.Equal(4, Printed())
+    End Sub
+
+    <Fact>
+    Public Sub OpenOrderIsDeleted()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        Click(f, "btnDeleteSO_Click")
+        Assert.Equal({0, 0}, {Q("select * from salesord").Count, Q("select * from so_items").Count})
+    End Sub
+
+    <Fact>
+    Public Sub ItemsDiscountIsAppliedToTheOrder()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnDiscount_Click")
+        f.NumericUpDown1.Value = 10
+        CallPrivate(f, "NumericUpDown1_KeyDown", f.NumericUpDown1, New KeyEventArgs(Keys.Enter))
+        Click(f, "btnSaveSo_Click")
+        ' 10 % of 25 parts off; tax on the 22.50 left.
+        Assert.Equal({10D, 2.5D, 204.13D}, {Val("select discountperc from salesord"), Val("select discount from salesord"), Val("select totalinv from salesord")})
+    End Sub
+End Class

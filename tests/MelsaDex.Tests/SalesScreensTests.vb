@@ -1,0 +1,407 @@
+Imports MelsaDex
+
+''' <summary>
+''' The sales-side screens, each job driven through the program's own forms on data entered through
+''' them: customers, vendors, the items menu, parts receipts and vendor returns, and "Clean Out".
+''' </summary>
+Public Class SalesScreensTests
+    Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private Shared WithEvents Stepper As Timer
+
+    Public Sub New()
+        NewRunFolder()
+        AnswerBoxes(DialogResult.OK)
+        Steps.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Reads rows through the program's own connection: screens leave connections open, and TestDb.Rows
+    ''' opens without WAL, which needs the file to itself.
+    ''' </summary>
+    Private Shared Function Rows(sql As String) As DataRowCollection
+        Dim dt As New DataTable
+        Using cn = Module1.GetConnection()
+            cn.Open()
+            Module1.GetDataAdapter(sql, cn).Fill(dt)
+        End Using
+        Return dt.Rows
+    End Function
+
+    ''' <summary>Runs act (posted, so it may open dialogs) once a form of type T is the topmost open form.</summary>
+    Private Shared Sub OnTop(Of T As Form)(act As Action(Of T))
+        Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) act(CType(f, T))))
+        If Stepper Is Nothing Then Stepper = New Timer With {.Interval = 100} : Stepper.Start()
+    End Sub
+
+    Private Shared Sub Stepper_Tick(sender As Object, e As EventArgs) Handles Stepper.Tick
+        If Steps.Count = 0 Then Return
+        Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
+        If top IsNot Nothing AndAlso top.GetType() Is Steps.Peek().Key Then
+            Dim s = Steps.Dequeue()
+            top.BeginInvoke(Sub() s.Value.Invoke(top))
+        End If
+    End Sub
+
+    ''' <summary>Types text into the box (focused first, as the user's typing is) and presses Enter.</summary>
+    Private Shared Sub Enter(form As Object, handler As String, box As Control, text As String)
+        box.Focus()
+        box.Text = text
+        CallPrivate(form, handler, box, text)
+    End Sub
+
+    ''' <summary>Clicks the button: it takes the focus (so the box left behind is validated), then its handler runs.</summary>
+    Private Shared Sub Click(form As Object, button As Control, handler As String)
+        button.Focus()
+        CallPrivate(form, handler, button, EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub PickVendor(d As dlgFindVend, name As String)
+        Enter(d, "txtVendSearch_UsrEntry", d.txtVendSearch, name)
+        CallPrivate(d, "MyGridSelect1_UserSelect", 0)
+    End Sub
+
+    ''' <summary>Types the date into a SmartDate box and presses Enter.</summary>
+    Private Shared Sub EnterDate(box As MyCtrlLibrary.SmartDate, text As String)
+        box.Text = text
+        CallPrivate(box, "ProcessCmdKey", New Message(), Keys.Enter)
+    End Sub
+
+    ''' <summary>Vendor screen from the sales menu: NEW in the finder, the name, a liability account, save.</summary>
+    Private Shared Sub AddVendor(name As String)
+        Dim f As New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) d.btnNewVend.PerformClick())
+        f.Show() : Pump()
+        Enter(f, "txtPriAddress_UsrEntry", f.txtVendname, name)
+        Enter(f, "txtPriAddress_UsrEntry", f.txtPriAddress, "12 Mill Rd")
+        f.cmbLiabAct.Focus()
+        f.cmbLiabAct.SelectedIndex = 0
+        Click(f, f.btnSave, "btnSave_Click") : Pump()
+    End Sub
+
+    ''' <summary>Items menu "Add New Part Item": the vendor, then the part's fields, save and exit.</summary>
+    Private Shared Sub AddPart(vendor As String, partno As String, cost As String, margin As String)
+        Dim menu As New frmItemsMenu
+        menu.Show() : Pump()
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, vendor))
+        OnTop(Of dlgNewPart)(
+            Sub(d)
+                Enter(d, "txtPartNum_UsrEntry", d.txtPartNum, partno)
+                Enter(d, "txtPartNum_UsrEntry", d.txtPartName, "Hinge " & partno)
+                Enter(d, "txtPartNum_UsrEntry", d.txtUnitMeas, "EACH")
+                Enter(d, "txtPartNum_UsrEntry", d.txtLastCost, cost)
+                d.cmbPriceType.Text = "PERCENT"
+                Enter(d, "txtPartNum_UsrEntry", d.txtMargin, margin)
+                d.chkStockItem.Checked = True
+                Click(d, d.btnSave, "btnSave_Click")
+                Click(d, d.btnExit, "btnExit_Click")
+            End Sub)
+        Click(menu, menu.btnAddParts, "btnAddParts_Click")
+        menu.Close()
+    End Sub
+
+    ''' <summary>"Receive Items": vendor, invoice, date, PO, one part line, totals, POST &amp; CLOSE.</summary>
+    Private Shared Function Receive(vendor As String, partno As String, cost As String, qty As String, total As String) As frmPartReceipts
+        Dim f As New frmPartReceipts
+        f.Show() : Pump()
+        PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), vendor)
+        Enter(f, "txtTransNum_UsrEntry", f.txtTransNum, "INV-77")
+        EnterDate(f.SmartDate1, "3/15/2024")
+        Enter(f, "txtTransNum_UsrEntry", f.txtPOnum, "PO-5")
+        Enter(f, "txtPartNum_UsrEntry", f.txtPartNum, partno)
+        Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, cost)
+        Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, qty)
+        CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtSublet, "0")
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, total)
+        Click(f, f.btnPostClose, "btnPostClose_Click") : Pump()
+        Return f
+    End Function
+
+    <Fact>
+    Public Sub AddCustomer()
+        Dim f As New frmCustMast("frmSalesMain")
+        OnTop(Of dlgFindCust)(Sub(d) CallPrivate(d, "txtCustSearch_KeyUp", d.txtCustSearch, New KeyEventArgs(Keys.Escape)))
+        f.Show() : Pump()
+        Click(f, f.btnAddCust, "btnAddCust_Click")
+        Enter(f, "txBillName_UsrEntry", f.txBillName, "Smith Hardware")
+        Enter(f, "txtShipName_UsrEntry", f.txBillAddress, "4 Elm St")
+        Enter(f, "txtShipName_UsrEntry", f.txBillCity, "Dayton")
+        Click(f, f.btnSave, "btnSave_Click")
+        Dim r = Rows("select * from custmast")(0)
+        Assert.Equal({"SMI001", "Smith Hardware", "4 Elm St", "4 Elm St", "Dayton", "COD"},
+                     {r("custnum"), r("billname"), r("billaddress"), r("shipaddress"), r("billcity"), r("paymentterms")})
+    End Sub
+
+    <Fact>
+    Public Sub FindAndEditCustomer()
+        AddCustomer()
+        Dim f As New frmCustMast("frmSalesMain")
+        OnTop(Of dlgFindCust)(
+            Sub(d)
+                Enter(d, "txtCustSearch_UsrEntry", d.txtCustSearch, "smith")
+                CallPrivate(d, "MyGridSelect3_UserSelect", 0)
+            End Sub)
+        f.Show() : Pump()
+        Assert.Equal("4 Elm St", f.txBillAddress.Text)
+        Enter(f, "txtShipName_UsrEntry", f.txBillZip, "45402")
+        Enter(f, "txtShipName_UsrEntry", f.txPhones, "937-555-0100")
+        f.cmbTaxCode.Focus()
+        f.cmbTaxCode.SelectedIndex = 0
+        CallPrivate(f, "cbTaxCode_DropDownClosed", f.cmbTaxCode, EventArgs.Empty)
+        Click(f, f.btnSave, "btnSave_Click")
+        Dim r = Rows("select * from custmast")(0)
+        Assert.Equal({"45402", "937-555-0100", "CA"}, {r("billzip"), r("phone"), r("taxcode")})
+    End Sub
+
+    <Fact>
+    Public Sub AddVendorAssignsNumber()
+        AddVendor("Acme Supply")
+        Dim r = Rows("select * from vendmast")(0)
+        Assert.Equal({"ACM001", "Acme Supply", "12 Mill Rd", "12 Mill Rd", "COD"},
+                     {r("vendnum"), r("vendname"), r("priaddress"), r("rmtaddress"), r("vendterms")})
+        Assert.NotEqual("", r("liabacct").ToString())
+    End Sub
+
+    <Fact>
+    Public Sub FindAndEditVendor()
+        AddVendor("Acme Supply")
+        Dim f As New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        f.Show() : Pump()
+        Enter(f, "txtPriAddress_UsrEntry", f.txtContact1, "Pat")
+        Enter(f, "txtPriAddress_UsrEntry", f.txtPh1, "937-555-0123")
+        Click(f, f.btnSave, "btnSave_Click")
+        Dim r = Rows("select contact1, ph1 from vendmast")(0)
+        Assert.Equal({"Pat", "937-555-0123"}, {r(0), r(1)})
+    End Sub
+
+    <Fact>
+    Public Sub VendorTransactionsForAccounting()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Receive("acme", "AB-100", "6.50", "10", "65")
+        Dim f As New frmVendorMast("frmAccountingMain")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        f.Show() : Pump()
+        Assert.True(f.dgTransactions.Visible)
+        Assert.Equal("INV-77", CType(f.dgTransactions.Rows(0).DataBoundItem, DataRowView)("refnum"))
+        Assert.Equal(1, Rows("select * from vendstatement").Count)
+    End Sub
+
+    <Fact>
+    Public Sub VendorColors()
+        AddVendor("Acme Supply")
+        Dim f As New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        f.Show() : Pump()
+        f.chkMultipleColors.Checked = True
+        Click(f, f.btnShowColors, "btnShowColors_Click")
+        f.dgColors.BeginEdit(True)
+        f.dgColors.EditingControl.Text = "RED"
+        f.dgColors.UsrPressEnter()
+        CallPrivate(f, "dgColors_UserEscape", f.dgColors)
+        Assert.Equal("ACM001", Rows("select vendnum from colorchart where colorname = 'RED'")(0)(0))
+    End Sub
+
+    <Fact>
+    Public Sub AddNewPart()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Dim r = Rows("select * from itemlist where vendnum = 'ACM001'")
+        Assert.Equal(1, r.Count)
+        Assert.Equal({"AB-100", "Acme Supply", "EACH", "PERCENT"}, {r(0)("partno"), r(0)("vendname"), r(0)("unitmeas"), r(0)("pricetype")})
+        Assert.Equal(10D, CDec(r(0)("listprice")))
+    End Sub
+
+    ''' <summary>Items menu "View / Edit Parts" (TypeUse Edit) or "Update Inventory Counts" (EditOnhand).</summary>
+    Private Shared Sub EditPart(button As String, partno As String, act As Action(Of dlgEditPart), Optional another As Boolean = False)
+        Dim menu As New frmItemsMenu
+        menu.Show() : Pump()
+        OnTop(Of dlgFindPart3)(Sub(d) Enter(d, "txtPartNum_UsrEntry", d.txtPartNum, partno))
+        OnTop(Of dlgEditPart)(act)
+        If another Then
+            OnTop(Of dlgFindPart3)(Sub(d) CallPrivate(d, "txtPartNum_UsrEscape", d.txtPartNum))
+            OnTop(Of dlgEditPart)(Sub(d) Click(d, d.btnExit, "btnExit_Click"))
+        End If
+        CallPrivate(menu, button, menu, EventArgs.Empty)
+        Assert.True(menu.btnExitIcon.Visible And menu.btnExitIcon.Enabled)
+        menu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub EditExistingPart()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        EditPart("btnEditParts_Click", "AB-100",
+                 Sub(d)
+                     d.txtPartName.Text = "Brass hinge"
+                     Enter(d, "txtPartNum_UsrEntry", d.txtMin, "2")
+                     Click(d, d.btnSave, "btnSave_Click")
+                 End Sub)
+        Dim r = Rows("select * from itemlist where partno = 'AB-100'")(0)
+        Assert.Equal({"Brass hinge", "2"}, {r("partname"), r("minimum").ToString()})
+    End Sub
+
+    <Fact>
+    Public Sub UpdateOnHandCount()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Dim typable As Boolean
+        EditPart("btnUpdateInventory_Click", "AB-100",
+                 Sub(d)
+                     typable = Not d.txtOnHand.ReadOnly
+                     Enter(d, "txtOnHand_UsrEntry", d.txtOnHand, "12")
+                 End Sub, True)
+        Assert.True(typable)
+        Assert.Equal(12, CInt(Rows("select onhand from itemlist where partno = 'AB-100'")(0)(0)))
+    End Sub
+
+    <Fact>
+    Public Sub PartsTraffic()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Receive("acme", "AB-100", "6.50", "10", "65")
+        Dim menu As New frmItemsMenu
+        menu.Show() : Pump()
+        Dim shown As String = ""
+        OnTop(Of dlgFindPart3)(Sub(d) Enter(d, "txtPartNum_UsrEntry", d.txtPartNum, "AB-100"))
+        OnTop(Of dlgPartsTraffic)(
+            Sub(d)
+                shown = d.dgTraffic.Rows.Count & " " & d.dgTraffic.Rows(0).Cells(2).Value & " " & d.txtCurInv.Text
+                Click(d, d.btnExitIcon, "btnExitIcon_Click_1")
+            End Sub)
+        Click(menu, menu.btnPartsTraffic, "btnPartsTraffic_Click")
+        Assert.Equal("1 PURCHASE 10", shown)
+    End Sub
+
+    <Fact>
+    Public Sub ServiceItems()
+        Dim menu As New frmItemsMenu
+        menu.Show() : Pump()
+        OnTop(Of dlgServItems)(
+            Sub(d)
+                d.rdoNew.Checked = True
+                d.txtPartName.Text = "Mow lawn"
+                d.txtListPrice.Text = "45"
+                Click(d, d.btnAnother, "btnAnother_Click")
+                d.txtPartName.Text = "Trim hedge"
+                d.txtListPrice.Text = "30"
+                Click(d, d.btnSave, "btnSave_Click")
+            End Sub)
+        Click(menu, menu.btnServices, "btnServices_Click")
+        Dim r = Rows("select partno, unitmeas, listprice from itemlist where partname in ('Mow lawn', 'Trim hedge') order by partname")
+        Assert.Equal({"SERVICE", "HOURS", "45", "SERVICE", "HOURS", "30"},
+                     {r(0)(0), r(0)(1), r(0)(2).ToString(), r(1)(0), r(1)(1), r(1)(2).ToString()})
+    End Sub
+
+    <Fact>
+    Public Sub ServiceItemsEditDbg()
+        Dim menu As New frmItemsMenu
+        menu.Show() : Pump()
+        OnTop(Of dlgServItems)(
+            Sub(d)
+                d.rdoEdit.Checked = True
+                d.txtSrchBox.Text = "labor"
+                CallPrivate(d, "txtSrchBox_KeyUp", d.txtSrchBox, New KeyEventArgs(Keys.Enter))
+                CallPrivate(d, "dgItems_UserSelect", 0)
+                d.txtListPrice.Text = "120"
+                Dim dds = CType(GetPrivate(d, "DS"), DataSet)
+                Console.WriteLine("DBG tables " & String.Join(",", dds.Tables.Cast(Of DataTable).Select(Function(t) t.TableName & ":" & t.Rows.Count & ":" & If(t.Rows.Count > 0, t.Rows(0).RowState.ToString(), ""))) & " edittype=" & GetPrivate(d, "EditType").ToString() & " sq=" & GetPrivate(d, "SQITEM").ToString())
+                Try
+                    Click(d, d.btnSave, "btnSave_Click")
+                Catch ex As Exception
+                    Console.WriteLine("DBG " & ex.ToString())
+                End Try
+                Console.WriteLine("DBG boxes " & String.Join("|", BoxTexts))
+                Dim b As Object = GetPrivate(d, "CMDBldr")
+                Try
+                    Console.WriteLine("DBG upd " & b.GetUpdateCommand().CommandText)
+                Catch ex As Exception
+                    Console.WriteLine("DBG upd ex " & ex.Message)
+                End Try
+                Dim cn As Object = Module1.CONN
+                Console.WriteLine("DBG conn " & cn.ConnectionString & " state " & cn.State.ToString())
+                Console.WriteLine("DBG after " & String.Join(",", dds.Tables.Cast(Of DataTable).Select(Function(t) t.TableName & ":" & t.Rows.Count & ":" & If(t.Rows.Count > 0, t.Rows(0).RowState.ToString() & t.Rows(0)("listprice").ToString(), ""))))
+            End Sub)
+        Click(menu, menu.btnServices, "btnServices_Click")
+        Console.WriteLine("DBG " & Rows("select listprice from itemlist where partname = 'SHOP LABOR'")(0)(0).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub FreightItems()
+        Dim menu As New frmItemsMenu
+        menu.Show() : Pump()
+        OnTop(Of dlgFreightItems)(
+            Sub(d)
+                d.rdoNew.Checked = True
+                d.txtPartName.Text = "Local delivery"
+                d.chkTaxable.Checked = True
+                Click(d, d.btnSave, "btnSave_Click")
+            End Sub)
+        Click(menu, menu.btnFreight, "btnFreight_Click")
+        Dim r = Rows("select partno, unitmeas, taxable from itemlist where partname = 'Local delivery'")(0)
+        Assert.Equal({"FREIGHT", "UNITS", "True"}, {r(0), r(1), r(2).ToString()})
+    End Sub
+
+    <Fact>
+    Public Sub ReceivePartsPostsInvoice()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Dim f = Receive("acme", "AB-100", "6.50", "10", "65")
+        Assert.False(f.Visible)
+        Dim p = Rows("select onhand, lastcost, lastpurdate from itemlist where partno = 'AB-100'")(0)
+        Assert.Equal({"10", "6.5", #3/15/2024#.ToString()}, {p(0).ToString(), p(1).ToString(), p(2).ToString()})
+        Dim t = Rows("select transtype, countchange, transdate, syspartid from partstraffic")
+        Assert.Equal({"PURCHASE", "10", #3/15/2024#.ToString()}, {t(0)(0), t(0)(1).ToString(), t(0)(2).ToString()})
+        Dim pp = Rows("select actnum, actval from postpayables order by actnum")
+        Assert.Equal({"201", "-65", "500", "65"}, {pp(0)(0), pp(0)(1).ToString(), pp(1)(0), pp(1)(1).ToString()})
+        Dim j = Rows("select actval, transnum, duedate, paycode from purchasejour")(0)
+        Assert.Equal({"65", "INV-77", #3/15/2024#.ToString(), "N"}, {j(0).ToString(), j(1), j(2).ToString(), j(3)})
+        Assert.Equal("65", Rows("select apbal from vendmast")(0)(0).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub ReturnPartsPostsCredit()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Receive("acme", "AB-100", "6.50", "10", "65")
+        Dim f As New frmPartReturns
+        f.Show() : Pump()
+        PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), "acme")
+        Enter(f, "txtTransNum_UsrEntry", f.txtTransNum, "CM-3")
+        EnterDate(f.SmartDate1, "3/20/2024")
+        Enter(f, "txtPartNum_UsrEntry", f.txtPartNum, "AB-100")
+        Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, "6.50")
+        Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, "2")
+        CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, "13")
+        Click(f, f.btnPostClose, "btnPostClose_Click")
+        Assert.Equal("8", Rows("select onhand from itemlist where partno = 'AB-100'")(0)(0).ToString())
+        Dim t = Rows("select countchange, transdate from partstraffic where transtype = 'RETURN'")(0)
+        Assert.Equal({"-2", #3/20/2024#.ToString()}, {t(0).ToString(), t(1).ToString()})
+        Assert.Equal("-13", Rows("select actval from purchasejour where transnum = 'CM-3'")(0)(0).ToString())
+        Assert.Equal("52", Rows("select apbal from vendmast")(0)(0).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub CleanOutEmptiesSalesTables()
+        AddCustomer()
+        Using cn = Module1.GetConnection()
+            cn.Open()
+            For Each sql In {"insert into salesord (transnum, custnum) values ('S1', 'SMI001')", "insert into salesjour (transnum, custnum) values ('S0', 'SMI001')",
+                             "insert into cohjour (jornum, amtrecv) values ('J1', 5)", "insert into postsales (jornum, actval) values ('J1', 5)",
+                             "insert into postdeposit (jornum, actval) values ('J1', 5)", "insert into postroa (jornum, actval) values ('J1', 5)",
+                             "update custmast set arbal = 40"}
+                Module1.GetCommand(sql, cn).ExecuteNonQuery()
+            Next
+        End Using
+        Dim main As New frmSalesMain
+        Click(main, main.Button2, "Button2_Click_1")
+        For Each t In {"salesord", "salesjour", "cohjour", "postsales", "postdeposit", "postroa"}
+            Assert.Equal(0, Rows("select * from " & t).Count)
+        Next
+        Assert.Equal("0", Rows("select arbal from custmast")(0)(0).ToString())
+    End Sub
+End Class
