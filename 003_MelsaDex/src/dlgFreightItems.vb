@@ -175,6 +175,9 @@ Public Class dlgFreightItems
                         ' The local adapter and builder shadow the fields; the builder derives the
                         ' UPDATE from SQITEM, whose syspartid column identifies the row.
                         Dim CMDBldr As New OleDb.OleDbCommandBuilder(DA)
+                        ' Every column is written: under Mono the cleared bindings still copy the
+                        ' typed text into the row before AcceptChanges, so no column looks changed.
+                        CMDBldr.SetAllValues = True
                         DA.Update(DS.Tables("ONEITEM"))
                     End Using
                 End Using

@@ -186,6 +186,9 @@ Public Class dlgServItems
                     .Item("listprice") = CDec(txtListPrice.Text)
                     .Item("partname") = txtPartName.Text
                     .Item("taxable") = chkTaxable.Checked
+                    ' Commits the values: under Mono the row is still in the edit its bindings
+                    ' opened, where RowState stays Unchanged.
+                    .EndEdit()
                 End With
                 If DS.Tables("ONEITEM").Rows(0).RowState = DataRowState.Modified Then
                     CMD.CommandText = SQITEM

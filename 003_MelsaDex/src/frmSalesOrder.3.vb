@@ -268,6 +268,9 @@ Partial Public Class frmSalesOrder
                 getlabor.Top = Me.Top + ItemBorder.Top + 80
                 SOGRIDINSTRUCTIONS.Text = "SELECT USING UP/DOWN ARROW && ENTER.  OR PRESS ESCAPE"
                 If getlabor.Visible = False Then
+                    ' While the list is open the grid does not edit on enter, so committing the
+                    ' picked description (GetLabor_usrSelLabor) does not open the list again.
+                    DgItems.EditMode = DataGridViewEditMode.EditProgrammatically
                     Try
                         getlabor.ShowDialog()
                     Catch ex As Exception
@@ -276,6 +279,7 @@ Partial Public Class frmSalesOrder
                         getlabor.Close()
                         e.Cancel = True
                     End Try
+                    DgItems.EditMode = DataGridViewEditMode.EditOnEnter
                 End If
             End If
         End If
@@ -450,11 +454,13 @@ Partial Public Class frmSalesOrder
         getlabor = Nothing
         FindPart = Nothing
         Dim pp1 As Integer = DS.Tables("SO_ITEMS").Rows.Count
-        ' The grid leaves the line before it is removed, so it never stands on a row that is gone.
+        ' The grid drops the line's edit and leaves the line before it is removed, so it never
+        ' stands on a row that is gone.
+        DgItems.CancelEdit()
         DgItems.CurrentCell = Nothing
         DS.Tables("SO_ITEMS").Rows.RemoveAt(pp1 - 1)
         MYROW = DgItems.RowCount
-        dgItems_UserAddDRow(MYROW - 1)
+        dgItems_UserAddDRow(MYROW)
 
     End Sub
 

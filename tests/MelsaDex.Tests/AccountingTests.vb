@@ -4,30 +4,6 @@
 ''' </summary>
 Public Class AccountingTests
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using cn = MelsaDex.Module1.GetConnection()
-            cn.Open()
-            Using cmd = MelsaDex.Module1.GetCommand(sql, cn)
-                For Each v In values
-                    cmd.Parameters.AddWithValue("?", v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>Reads rows back through the program's own connection.</summary>
-    Private Shared Function Db(sql As String) As DataRowCollection
-        Dim dt As New DataTable
-        Using cn = MelsaDex.Module1.GetConnection()
-            cn.Open()
-            Using da = MelsaDex.Module1.GetDataAdapter(sql, cn)
-                da.Fill(dt)
-            End Using
-        End Using
-        Return dt.Rows
-    End Function
-
     Private Shared Sub AddVendor(num As String, name As String, type As String, liab As String, terms As String)
         Exec("insert into vendmast (vendnum,vendname,vendtype,rmtname,liabacct,vendterms,apbal) values (?,?,?,?,?,?,0)",
              num, name, type, name, liab, terms)
@@ -67,21 +43,21 @@ Public Class AccountingTests
     <Fact>
     Public Sub PostVendorInvoiceWritesJournalDistributionAndBalance()
         PostInvoice("NET30", DialogResult.No)
-        Dim pj = Db("select * from purchasejour")
+        Dim pj = Rows("select * from purchasejour")
         Assert.Equal("INV77", pj(0)("transnum"))
         Assert.Equal(250D, CDec(pj(0)("actval")))
         Assert.Equal("N", pj(0)("paycode"))
         Assert.Equal(#4/1/2026#, pj(0)("duedate"))
-        Assert.Equal(2, Db("select * from postpayables where actval <> 0").Count)
-        Assert.Equal(250D, CDec(Db("select apbal from vendmast")(0)(0)))
+        Assert.Equal(2, Rows("select * from postpayables where actval <> 0").Count)
+        Assert.Equal(250D, CDec(Rows("select apbal from vendmast")(0)(0)))
     End Sub
 
     <Fact>
     Public Sub CodInvoiceGetsAVoucherHoldingIt()
         PostInvoice("COD", DialogResult.Yes)
-        Dim vchr = Db("select vchrnum from vouchermast")(0)(0)
-        Assert.Equal(vchr, Db("select vchrnum from voucherdetail where transnum = 'INV77'")(0)(0))
-        Assert.Equal(vchr, Db("select vchrnum from purchasejour where paycode = 'V'")(0)(0))
+        Dim vchr = Rows("select vchrnum from vouchermast")(0)(0)
+        Assert.Equal(vchr, Rows("select vchrnum from voucherdetail where transnum = 'INV77'")(0)(0))
+        Assert.Equal(vchr, Rows("select vchrnum from purchasejour where paycode = 'V'")(0)(0))
     End Sub
 
     Private Shared Sub AddInvoice(jor As String, num As String, amt As Decimal, due As Date, paycode As String)
@@ -103,8 +79,8 @@ Public Class AccountingTests
         f.Show() : Pump()
         AnswerBoxes(DialogResult.OK)
         CallPrivate(f, "mc1_DateSelected", f.mc1, New DateRangeEventArgs(#3/15/2026#, #3/15/2026#))
-        Assert.Equal("P", Db("select paycode from purchasejour where transnum = 'INV1'")(0)(0))
-        Assert.Equal("N", Db("select paycode from purchasejour where transnum = 'INV2'")(0)(0))
+        Assert.Equal("P", Rows("select paycode from purchasejour where transnum = 'INV1'")(0)(0))
+        Assert.Equal("N", Rows("select paycode from purchasejour where transnum = 'INV2'")(0)(0))
         f.Close()
     End Sub
 
@@ -118,12 +94,12 @@ Public Class AccountingTests
         f.Show() : Pump()
         AnswerBoxes(DialogResult.Yes)
         CallPrivate(f, "btnVoucher_Click", Nothing, Nothing)
-        Dim vm = Db("select * from vouchermast")
+        Dim vm = Rows("select * from vouchermast")
         Assert.Equal(1, vm.Count)
         Assert.Equal(100D, vm(0)("netchk"))
         Assert.Equal("PENDING", vm(0)("status"))
-        Assert.Equal(vm(0)("vchrnum"), Db("select vchrnum from voucherdetail where transnum = 'INV1'")(0)(0))
-        Assert.Equal("V", Db("select paycode from purchasejour where transnum = 'INV1'")(0)(0))
+        Assert.Equal(vm(0)("vchrnum"), Rows("select vchrnum from voucherdetail where transnum = 'INV1'")(0)(0))
+        Assert.Equal("V", Rows("select paycode from purchasejour where transnum = 'INV1'")(0)(0))
         f.Close()
     End Sub
 
@@ -163,11 +139,11 @@ Public Class AccountingTests
         CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
         AnswerBoxes(DialogResult.Yes)
         CallPrivate(f, "btnPostTrans_Click", Nothing, Nothing)
-        Dim np = Db("select * from notespbl")
+        Dim np = Rows("select * from notespbl")
         Assert.Equal("INTEREST", np(0)("transtype"))
         Assert.Equal(45.1D, np(0)("actval"))
-        Assert.Equal(2, Db("select * from postpayables where actval <> 0").Count)
-        Assert.Equal(45.1D, Db("select apbal from vendmast where vendnum = 'BNK001'")(0)(0))
+        Assert.Equal(2, Rows("select * from postpayables where actval <> 0").Count)
+        Assert.Equal(45.1D, Rows("select apbal from vendmast where vendnum = 'BNK001'")(0)(0))
         ' "Post Another" offers the note holders and cards again and loads the one picked.
         Assert.Equal(MelsaDex.dlgFindVend.TypeVends.NOTEHOLDER, CType(GetPrivate(f, "FindVend"), MelsaDex.dlgFindVend).TypeVend)
         CallPrivate(f, "FindVend_UserSelect", "VIS001", "Visa Card", "CREDIT CARD")
@@ -188,11 +164,11 @@ Public Class AccountingTests
         CallPrivate(f, "txtVchrAmt_UsrEntry", f.txtVchrAmt, "500")
         AnswerBoxes(DialogResult.OK)
         CallPrivate(f, "btnPostVchr_Click", Nothing, Nothing)
-        Dim vm = Db("select * from vouchermast")
+        Dim vm = Rows("select * from vouchermast")
         Assert.Equal("NOTEPMT", vm(0)("source"))
         Assert.Equal(500D, vm(0)("netchk"))
         Assert.Equal("PENDING", vm(0)("status"))
-        Assert.Equal(#3/25/2026#, Db("select transdate from voucherdetail where vchrnum = '" & CStr(vm(0)("vchrnum")) & "'")(0)(0))
+        Assert.Equal(#3/25/2026#, Rows("select transdate from voucherdetail where vchrnum = '" & CStr(vm(0)("vchrnum")) & "'")(0)(0))
     End Sub
     ''' <summary>An invoice of 100 on voucher V1001 (journal J1), as the schedule screen leaves it.</summary>
     Private Shared Sub AddVoucher(status As String, checknum As String)
@@ -223,7 +199,7 @@ Public Class AccountingTests
         CallPrivate(f, "btnPrint_Click", Nothing, Nothing)
         CallPrivate(GetPrivate(f, "WriteChecks"), "cmdContnueChkPrint_Click", Nothing, Nothing)
         Assert.Contains("One Hundred", Printed("CheckRpt"))
-        Dim vm = Db("select * from vouchermast")(0)
+        Dim vm = Rows("select * from vouchermast")(0)
         Assert.Equal("PAID", vm("status"))
         Assert.Equal("CK2001", vm("checknum"))
         f.Close()
@@ -240,7 +216,7 @@ Public Class AccountingTests
         Dim pay = GetPrivate(f, "PayBy")
         CallPrivate(pay, "MV1_DateSelected", Nothing, New DateRangeEventArgs(#3/20/2026#, #3/20/2026#))
         CallPrivate(pay, "btnContinue_Click", Nothing, Nothing)
-        Dim vm = Db("select * from vouchermast")(0)
+        Dim vm = Rows("select * from vouchermast")(0)
         Assert.Equal("PAID", vm("status"))
         Assert.Equal("EFT", vm("checknum"))
         f.Close()
@@ -255,9 +231,9 @@ Public Class AccountingTests
         AnswerBoxes(DialogResult.OK)
         CallPrivate(f, "btnBackToPbls_Click", Nothing, Nothing)
         ClickRowHeader(f, f.dgVchrMast, 0)
-        Assert.Equal(0, Db("select * from vouchermast").Count)
-        Assert.Equal(0, Db("select * from voucherdetail").Count)
-        Dim pj = Db("select * from purchasejour")(0)
+        Assert.Equal(0, Rows("select * from vouchermast").Count)
+        Assert.Equal(0, Rows("select * from voucherdetail").Count)
+        Dim pj = Rows("select * from purchasejour")(0)
         Assert.Equal("P", pj("paycode"))
         Assert.True(IsDBNull(pj("vchrnum")))
         f.Close()
@@ -274,16 +250,16 @@ Public Class AccountingTests
         ClickRowHeader(f, f.dgVchrMast, 1)
         AnswerBoxes(DialogResult.OK)
         CallPrivate(f, "btnPost_Click", Nothing, Nothing)
-        Assert.Equal(2, Db("select * from postcheckrun where jornum = 'J8'").Count)
-        Dim cash = Db("select * from cashjour order by jornum desc")
+        Assert.Equal(2, Rows("select * from postcheckrun where jornum = 'J8'").Count)
+        Dim cash = Rows("select * from cashjour order by jornum desc")
         Assert.Equal(-100D, cash(0)("actval"))
         Assert.Equal("CK1001", cash(0)("transnum"))
-        Dim pj = Db("select * from purchasejour")(0)
+        Dim pj = Rows("select * from purchasejour")(0)
         Assert.Equal("Z", pj("paycode"))
         Assert.Equal("CK1001", pj("payref"))
-        Assert.Equal(0D, Db("select apbal from vendmast where vendnum = 'ACM001'")(0)(0))
-        Assert.Equal(0, Db("select * from vouchermast").Count)
-        Assert.Equal(4, Db("select * from postcheckrun").Count)
+        Assert.Equal(0D, Rows("select apbal from vendmast where vendnum = 'ACM001'")(0)(0))
+        Assert.Equal(0, Rows("select * from vouchermast").Count)
+        Assert.Equal(4, Rows("select * from postcheckrun").Count)
         f.Close()
     End Sub
     <Fact>
@@ -313,8 +289,8 @@ Public Class AccountingTests
         CallPrivate(f, "btnEMAIL_Click", Nothing, Nothing)
         TypeInto(f.dgSetup, 0, 1, "smtp.shop.example")
         CallPrivate(f, "btnSave_Click", Nothing, Nothing)
-        Assert.Equal("Main St Motors", Db("select txtstr2 from setuptbl where txtstr = 'CO_NAME'")(0)(0))
-        Assert.Equal("smtp.shop.example", Db("select txtstr2 from setuptbl where txtstr = 'SmtpServer'")(0)(0))
+        Assert.Equal("Main St Motors", Rows("select txtstr2 from setuptbl where txtstr = 'CO_NAME'")(0)(0))
+        Assert.Equal("smtp.shop.example", Rows("select txtstr2 from setuptbl where txtstr = 'SmtpServer'")(0)(0))
         f.Close()
     End Sub
 
@@ -344,13 +320,13 @@ Public Class AccountingTests
         v.rbVendor.PerformClick()
         AnswerBoxes(DialogResult.OK)
         CallPrivate(v, "btnContinue_Click", Nothing, Nothing)
-        Dim cash = Db("select * from cashjour")(0)
+        Dim cash = Rows("select * from cashjour")(0)
         Assert.Equal("VOIDED", cash("transtype"))
         Assert.Equal(0D, cash("actval"))
-        Assert.Equal("N", Db("select paycode from purchasejour")(0)(0))
-        Assert.Equal(100D, Db("select apbal from vendmast")(0)(0))
-        Assert.Equal(0D, Db("select sum(actval) from postpayables")(0)(0))
-        Assert.Equal(2, Db("select * from postpayables").Count)
+        Assert.Equal("N", Rows("select paycode from purchasejour")(0)(0))
+        Assert.Equal(100D, Rows("select apbal from vendmast")(0)(0))
+        Assert.Equal(0D, Rows("select sum(actval) from postpayables")(0)(0))
+        Assert.Equal(2, Rows("select * from postpayables").Count)
         MelsaDex.My.Forms.frmAccountingMain.Close()
     End Sub
 

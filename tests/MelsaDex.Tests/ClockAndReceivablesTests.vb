@@ -11,18 +11,6 @@ Public Class ClockAndReceivablesTests
         AnswerBoxes(DialogResult.Yes)
     End Sub
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using cn = MelsaDex.Module1.GetConnection()
-            cn.Open()
-            Using cmd = MelsaDex.Module1.GetCommand(sql, cn)
-                For Each v In values
-                    cmd.Parameters.AddWithValue("?", v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>An hourly employee shown on the clock; returns the new empno.</summary>
     Private Shared Function AddEmployee(shortName As String, isMech As Boolean) As String
         Exec("insert into emplmast (emplname,shortname,active,paytype,showonclock,ismech) values (?,?,1,'HOURLY',1,?)", shortName & " Smith", shortName, isMech)

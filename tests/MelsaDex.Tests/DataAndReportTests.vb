@@ -10,29 +10,12 @@ Public Class DataAndReportTests
         NewRunFolder()
     End Sub
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using cn = MelsaDex.Module1.GetConnection()
-            cn.Open()
-            Using cmd = MelsaDex.Module1.GetCommand(sql, cn)
-                For Each v In values
-                    cmd.Parameters.AddWithValue("?", v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Shared Function Table(sql As String) As DataTable
         Dim dt As New DataTable
         Using cn = MelsaDex.Module1.GetConnection()
             MelsaDex.Module1.GetDataAdapter(sql, cn).Fill(dt)
         End Using
         Return dt
-    End Function
-
-    ''' <summary>Rows read back through the program's own connection (WAL, as the program opens the file).</summary>
-    Private Shared Function Rows(sql As String) As DataRowCollection
-        Return Table(sql).Rows
     End Function
 
     ''' <summary>Everything the printer stand-in received, in print order.</summary>

@@ -1,4 +1,3 @@
-Imports MelsaDex
 
 ''' <summary>
 ''' E-mail, the UTPM print manager and the WSUTPM config, through the program's own handlers. The
@@ -17,18 +16,6 @@ Public Class MailTests
         Exec("INSERT INTO CUSTMAST (CustNum, BillName, PaymentTerms, taxcode, ArBal) VALUES (?, ?, ?, ?, ?)", "FLT001", "Fleet Account", "NET30", "CA", 0)
         Exec("INSERT INTO SALESJOUR (TransNum, TransType, CustNum, Parts, SalesTax, TotalInv) VALUES (?, ?, ?, ?, ?, ?)", "1042", "INVOICE", "FLT001", 25, 1.81, 26.81)
         Exec("INSERT INTO SO_ITEMS (TransNum, TaskNum, Quan, PartNo, PartName, Price, ExtPrice, UnitMeas) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", "1042", 1, 2, "P100", "WIPER BLADE", 12.5, 25, "EA")
-    End Sub
-
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using cn = Module1.GetConnection()
-            cn.Open()
-            Using cmd = Module1.GetCommand(sql, cn)
-                For Each v In values
-                    cmd.Parameters.AddWithValue("?", v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
     End Sub
 
     Private Shared Function Listening() As Boolean

@@ -1,4 +1,3 @@
-Imports MelsaDex
 
 ''' <summary>
 ''' The sales order screen's jobs, driven through frmSalesOrder's own handlers as a user would, on a
@@ -18,30 +17,8 @@ Public Class SalesOrderTests
         Exec("INSERT INTO ITEMLIST (PartNo, PartName, OnHand, LastCost, ListPrice, UnitMeas, Taxable, VendNum) VALUES (?, ?, ?, ?, ?, ?, ?, ?)", "P100", "WIPER BLADE", 10, 5, 12.5, "EA", True, "V1")
     End Sub
 
-    Private Shared Sub Exec(sql As String, ParamArray values() As Object)
-        Using cn = Module1.GetConnection()
-            cn.Open()
-            Using cmd = Module1.GetCommand(sql, cn)
-                For Each v In values
-                    cmd.Parameters.AddWithValue("?", v)
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
-    ''' <summary>Reads rows back through the program's own connection.</summary>
-    Private Shared Function Q(sql As String) As DataRowCollection
-        Dim t As New DataTable
-        Using cn = Module1.GetConnection()
-            cn.Open()
-            Module1.GetDataAdapter(sql, cn).Fill(t)
-        End Using
-        Return t.Rows
-    End Function
-
     Private Shared Function Val(sql As String) As Decimal
-        Return CDec(Q(sql)(0)(0))
+        Return CDec(Rows(sql)(0)(0))
     End Function
 
     Private Shared Function Printed() As Integer
@@ -146,11 +123,11 @@ Public Class SalesOrderTests
     <Fact>
     Public Sub CreateAndSaveSalesOrder()
         Dim trans = NewOrder("COD001")
-        Dim h = Q("select * from salesord")(0)
+        Dim h = Rows("select * from salesord")(0)
         Assert.Equal({trans, "COD001", "SALESORDER", "COD"}, {h("transnum"), h("custnum"), h("status"), h("soterms")})
         ' 2 x 12.50 parts, 7.25 % tax on them, 1.5 x 110 labor, 15 freight.
         Assert.Equal({25D, 165D, 15D, 1.81D, 206.81D}, {h("parts"), h("labor"), h("freight"), Math.Round(CDec(h("salestax")), 2), h("totalinv")})
-        Dim items = Q("select partno, extprice from so_items where transnum = '" & trans & "' order by tasknum")
+        Dim items = Rows("select partno, extprice from so_items where transnum = '" & trans & "' order by tasknum")
         Assert.Equal({"P100", "SERVICE", "FREIGHT"}, items.Cast(Of DataRow).Select(Function(r) r("partno")))
         Assert.Equal({25D, 165D, 15D}, items.Cast(Of DataRow).Select(Function(r) CDec(r("extprice"))))
     End Sub
@@ -164,18 +141,18 @@ Public Class SalesOrderTests
         Click(f, "btnSaveSo_Click")
         Assert.Equal(3D, Val("select quan from so_items where partno = 'P100'"))
         Assert.Equal({37.5D, 220.22D}, {Val("select parts from salesord"), Val("select totalinv from salesord")})
-        Assert.Equal(3, Q("select * from so_items").Count)
+        Assert.Equal(3, Rows("select * from so_items").Count)
     End Sub
 
     <Fact>
     Public Sub EstimateIsSavedReopenedAndChanged()
         NewOrder("COD001", "btnSaveEST_Click")
-        Assert.Equal("ESTIMATE", Q("select status from salesord")(0)(0))
+        Assert.Equal("ESTIMATE", Rows("select status from salesord")(0)(0))
         Dim f = Reopen("ESTIMATES")
         Cell(f, 2, 1, "2")
         CallPrivate(f, "DgItems_UserEscape", f.DgItems)
         Click(f, "btnSaveEST_Click")
-        Assert.Equal({"ESTIMATE", "220"}, {Q("select status from salesord")(0)(0), Val("select labor from salesord").ToString()})
+        Assert.Equal({"ESTIMATE", "220"}, {Rows("select status from salesord")(0)(0), Val("select labor from salesord").ToString()})
     End Sub
 
     <Fact>
@@ -187,18 +164,18 @@ Public Class SalesOrderTests
         Click(f, "btnDeposit_Click")
         Click(f, "btnSaveSo_Click")
         Assert.Equal({-50D, 156.81D}, {Val("select deposit from salesord"), Val("select baldue from salesord")})
-        Assert.Equal({50D, -50D}, Q("select actval from postroa order by actnum").Cast(Of DataRow).Select(Function(r) CDec(r(0))))
+        Assert.Equal({50D, -50D}, Rows("select actval from postroa order by actnum").Cast(Of DataRow).Select(Function(r) CDec(r(0))))
         Assert.Equal(50D, Val("select amtrecv from cohjour"))
     End Sub
 
     <Fact>
     Public Sub CodOrderIsBilledOut()
         Dim trans = BillOut("COD001")
-        Dim j = Q("select transtype, status, totalinv from salesjour where transnum = '" & trans & "'")(0)
+        Dim j = Rows("select transtype, status, totalinv from salesjour where transnum = '" & trans & "'")(0)
         Assert.Equal({"INVOICE", "BILLED", "206.81"}, {j(0), j(1), CDec(j(2)).ToString()})
-        Assert.Equal(0, Q("select * from salesord").Count)
+        Assert.Equal(0, Rows("select * from salesord").Count)
         Assert.Equal(8D, Val("select onhand from itemlist where partno = 'P100'"))
-        Assert.Equal({"2240", "2280", "4000", "4010", "4020", "4040"}, Q("select actnum from postsales order by actnum").Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal({"2240", "2280", "4000", "4010", "4020", "4040"}, Rows("select actnum from postsales order by actnum").Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.Equal(-2D, Val("select countchange from partstraffic where partno = 'P100' and transtype = 'SALE'"))
         Assert.Equal(0D, Val("select arbal from custmast where custnum = 'COD001'"))
         Assert.Equal(2, Printed())
@@ -234,7 +211,7 @@ Public Class SalesOrderTests
         Pump()
         AnswerBoxes(DialogResult.No)
         Click(f, "btnSaveAsCM_Click")
-        Dim cm = Q("select totalinv, parts from salesjour where transtype = 'CREDIT MEMO' and transnum = '" & trans & "'")(0)
+        Dim cm = Rows("select totalinv, parts from salesjour where transtype = 'CREDIT MEMO' and transnum = '" & trans & "'")(0)
         Assert.Equal({-206.81D, -25D}, {CDec(cm(0)), CDec(cm(1))})
         Assert.Equal(-25D, Val("select actval from postsales where actnum = '400'"))
         Assert.Equal({100D, 40D}, {Val("select arbal from custmast where custnum = 'NET001'"), Val("select arbal from custmast where custnum = 'NET002'")})
@@ -246,7 +223,7 @@ Public Class SalesOrderTests
         NewOrder("COD001")
         Dim f = Reopen("SALESORDERS")
         Click(f, "btnDeleteSO_Click")
-        Assert.Equal({0, 0}, {Q("select * from salesord").Count, Q("select * from so_items").Count})
+        Assert.Equal({0, 0}, {Rows("select * from salesord").Count, Rows("select * from so_items").Count})
     End Sub
 
     <Fact>

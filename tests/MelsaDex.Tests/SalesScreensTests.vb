@@ -1,4 +1,3 @@
-Imports MelsaDex
 
 ''' <summary>
 ''' The sales-side screens, each job driven through the program's own forms on data entered through

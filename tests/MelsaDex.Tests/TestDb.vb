@@ -28,14 +28,24 @@ Public Module TestDb
         Return dir
     End Function
 
-    ''' <summary>Runs a query on the test database and returns its rows.</summary>
+    ''' <summary>Runs a statement with "?" values on the test database through the program's own connection.</summary>
+    Public Sub Exec(sql As String, ParamArray values() As Object)
+        Using cn = MelsaDex.Module1.GetConnection()
+            cn.Open()
+            Using cmd = MelsaDex.Module1.GetCommand(sql, cn)
+                For Each v In values
+                    cmd.Parameters.AddWithValue("?", v)
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Reads rows back through the program's own connection.</summary>
     Public Function Rows(sql As String) As DataRowCollection
         Dim dt As New DataTable
-        Using cn As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & IO.Path.Combine(Environment.CurrentDirectory, "C:/MelsaDexDB/NewMelsaDexDB.accdb") & ";Journal Mode=WAL")
-            cn.Open()
-            Using da As New Mono.Data.Sqlite.SqliteDataAdapter(sql, cn)
-                da.Fill(dt)
-            End Using
+        Using cn = MelsaDex.Module1.GetConnection()
+            MelsaDex.Module1.GetDataAdapter(sql, cn).Fill(dt)
         End Using
         Return dt.Rows
     End Function

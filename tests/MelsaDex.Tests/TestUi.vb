@@ -1,4 +1,3 @@
-Imports System.Reflection
 
 ''' <summary>
 ''' Drives the program's forms from a test as a user would: calls their handlers, reads their
