@@ -4,8 +4,6 @@
 ''' COD customer, two NET30 customers and a stock part that the setup writes into the database.
 ''' </summary>
 Public Class SalesOrderTests
-    Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
-    Private Shared WithEvents Stepper As Timer
 
     Public Sub New()
         NewRunFolder()
@@ -24,21 +22,6 @@ Public Class SalesOrderTests
     Private Shared Function Printed() As Integer
         Return If(IO.Directory.Exists("printer"), IO.Directory.GetFiles("printer").Length, 0)
     End Function
-
-    ''' <summary>Runs act (posted, so it may open dialogs) once a form of type T is the topmost open form.</summary>
-    Private Shared Sub OnTop(Of T As Form)(act As Action(Of T))
-        Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) act(CType(f, T))))
-        If Stepper Is Nothing Then Stepper = New Timer With {.Interval = 100} : Stepper.Start()
-    End Sub
-
-    Private Shared Sub Stepper_Tick(sender As Object, e As EventArgs) Handles Stepper.Tick
-        If Steps.Count = 0 Then Return
-        Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
-        If top IsNot Nothing AndAlso top.GetType() Is Steps.Peek().Key Then
-            Dim s = Steps.Dequeue()
-            top.BeginInvoke(Sub() s.Value.Invoke(top))
-        End If
-    End Sub
 
     Private Shared Sub Click(form As Object, handler As String)
         CallPrivate(form, handler, form, EventArgs.Empty)

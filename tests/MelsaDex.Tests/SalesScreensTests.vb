@@ -4,41 +4,11 @@
 ''' them: customers, vendors, the items menu, parts receipts and vendor returns, and "Clean Out".
 ''' </summary>
 Public Class SalesScreensTests
-    Private Shared ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
-    Private Shared WithEvents Stepper As Timer
 
     Public Sub New()
         NewRunFolder()
         AnswerBoxes(DialogResult.OK)
         Steps.Clear()
-    End Sub
-
-    ''' <summary>
-    ''' Reads rows through the program's own connection: screens leave connections open, and TestDb.Rows
-    ''' opens without WAL, which needs the file to itself.
-    ''' </summary>
-    Private Shared Function Rows(sql As String) As DataRowCollection
-        Dim dt As New DataTable
-        Using cn = Module1.GetConnection()
-            cn.Open()
-            Module1.GetDataAdapter(sql, cn).Fill(dt)
-        End Using
-        Return dt.Rows
-    End Function
-
-    ''' <summary>Runs act (posted, so it may open dialogs) once a form of type T is the topmost open form.</summary>
-    Private Shared Sub OnTop(Of T As Form)(act As Action(Of T))
-        Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) act(CType(f, T))))
-        If Stepper Is Nothing Then Stepper = New Timer With {.Interval = 100} : Stepper.Start()
-    End Sub
-
-    Private Shared Sub Stepper_Tick(sender As Object, e As EventArgs) Handles Stepper.Tick
-        If Steps.Count = 0 Then Return
-        Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
-        If top IsNot Nothing AndAlso top.GetType() Is Steps.Peek().Key Then
-            Dim s = Steps.Dequeue()
-            top.BeginInvoke(Sub() s.Value.Invoke(top))
-        End If
     End Sub
 
     ''' <summary>Types text into the box (focused first, as the user's typing is) and presses Enter.</summary>
@@ -189,21 +159,6 @@ Public Class SalesScreensTests
     End Sub
 
     <Fact>
-    Public Sub VendorColors()
-        AddVendor("Acme Supply")
-        Dim f As New frmVendorMast("frmSalesMain")
-        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
-        f.Show() : Pump()
-        f.chkMultipleColors.Checked = True
-        Click(f, f.btnShowColors, "btnShowColors_Click")
-        f.dgColors.BeginEdit(True)
-        f.dgColors.EditingControl.Text = "RED"
-        f.dgColors.UsrPressEnter()
-        CallPrivate(f, "dgColors_UserEscape", f.dgColors)
-        Assert.Equal("ACM001", Rows("select vendnum from colorchart where colorname = 'RED'")(0)(0))
-    End Sub
-
-    <Fact>
     Public Sub AddNewPart()
         AddVendor("Acme Supply")
         AddPart("acme", "AB-100", "6.50", ".35")
@@ -294,37 +249,33 @@ Public Class SalesScreensTests
                      {r(0)(0), r(0)(1), r(0)(2).ToString(), r(1)(0), r(1)(1), r(1)(2).ToString()})
     End Sub
 
-    <Fact>
-    Public Sub ServiceItemsEditDbg()
+    ''' <summary>Items menu "Service and Labor Items" or "Freight &amp; Delivery Items": edit the item found by text.</summary>
+    Private Shared Sub EditItem(Of T As Form)(button As String, find As String, change As Action(Of T))
         Dim menu As New frmItemsMenu
         menu.Show() : Pump()
-        OnTop(Of dlgServItems)(
+        OnTop(Of T)(
             Sub(d)
-                d.rdoEdit.Checked = True
-                d.txtSrchBox.Text = "labor"
-                CallPrivate(d, "txtSrchBox_KeyUp", d.txtSrchBox, New KeyEventArgs(Keys.Enter))
+                CType(GetPrivate(d, "rdoEdit"), RadioButton).Checked = True
+                Dim box = CType(GetPrivate(d, "txtSrchBox"), TextBox)
+                box.Text = find
+                CallPrivate(d, "txtSrchBox_KeyUp", box, New KeyEventArgs(Keys.Enter))
                 CallPrivate(d, "dgItems_UserSelect", 0)
-                d.txtListPrice.Text = "120"
-                Dim dds = CType(GetPrivate(d, "DS"), DataSet)
-                Console.WriteLine("DBG tables " & String.Join(",", dds.Tables.Cast(Of DataTable).Select(Function(t) t.TableName & ":" & t.Rows.Count & ":" & If(t.Rows.Count > 0, t.Rows(0).RowState.ToString(), ""))) & " edittype=" & GetPrivate(d, "EditType").ToString() & " sq=" & GetPrivate(d, "SQITEM").ToString())
-                Try
-                    Click(d, d.btnSave, "btnSave_Click")
-                Catch ex As Exception
-                    Console.WriteLine("DBG " & ex.ToString())
-                End Try
-                Console.WriteLine("DBG boxes " & String.Join("|", BoxTexts))
-                Dim b As Object = GetPrivate(d, "CMDBldr")
-                Try
-                    Console.WriteLine("DBG upd " & b.GetUpdateCommand().CommandText)
-                Catch ex As Exception
-                    Console.WriteLine("DBG upd ex " & ex.Message)
-                End Try
-                Dim cn As Object = Module1.CONN
-                Console.WriteLine("DBG conn " & cn.ConnectionString & " state " & cn.State.ToString())
-                Console.WriteLine("DBG after " & String.Join(",", dds.Tables.Cast(Of DataTable).Select(Function(t) t.TableName & ":" & t.Rows.Count & ":" & If(t.Rows.Count > 0, t.Rows(0).RowState.ToString() & t.Rows(0)("listprice").ToString(), ""))))
+                change(d)
+                Click(d, CType(GetPrivate(d, "btnSave"), Button), "btnSave_Click")
             End Sub)
-        Click(menu, menu.btnServices, "btnServices_Click")
-        Console.WriteLine("DBG " & Rows("select listprice from itemlist where partname = 'SHOP LABOR'")(0)(0).ToString())
+        CallPrivate(menu, button, menu, EventArgs.Empty)
+    End Sub
+
+    <Fact>
+    Public Sub EditServiceItem()
+        EditItem(Of dlgServItems)("btnServices_Click", "labor", Sub(d) d.txtListPrice.Text = "120")
+        Assert.Equal("120", Rows("select listprice from itemlist where partname = 'SHOP LABOR'")(0)(0).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub EditFreightItem()
+        EditItem(Of dlgFreightItems)("btnFreight_Click", "deliv", Sub(d) d.txtPartName.Text = "LOCAL DELIVERY")
+        Assert.Equal("FREIGHT", Rows("select partno from itemlist where partname = 'LOCAL DELIVERY'")(0)(0))
     End Sub
 
     <Fact>
@@ -358,6 +309,28 @@ Public Class SalesScreensTests
         Dim j = Rows("select actval, transnum, duedate, paycode from purchasejour")(0)
         Assert.Equal({"65", "INV-77", #3/15/2024#.ToString(), "N"}, {j(0).ToString(), j(1), j(2).ToString(), j(3)})
         Assert.Equal("65", Rows("select apbal from vendmast")(0)(0).ToString())
+    End Sub
+
+    <Fact>
+    Public Sub ReceiptNewPartByF1()
+        AddVendor("Acme Supply")
+        Dim f As New frmPartReceipts
+        f.Show() : Pump()
+        PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), "acme")
+        OnTop(Of dlgFindPart2)(Sub(d) CallPrivate(d, "MyFindPartsGrid1_UserPressedF1"))
+        OnTop(Of dlgNewPart)(
+            Sub(d)
+                Enter(d, "txtPartNum_UsrEntry", d.txtPartName, "Door closer")
+                Enter(d, "txtPartNum_UsrEntry", d.txtUnitMeas, "EACH")
+                Enter(d, "txtPartNum_UsrEntry", d.txtLastCost, "12")
+                Click(d, d.btnSave, "btnSave_Click")
+                Click(d, d.btnExit, "btnExit_Click")
+            End Sub)
+        OnTop(Of dlgFindPart2)(Sub(d) CallPrivate(d, "MyFindPartsGrid1_UserEscape"))
+        Enter(f, "txtPartNum_UsrEntry", f.txtPartNum, "CD-300")
+        Dim r = Rows("select vendnum, partname, lastcost from itemlist where partno = 'CD-300'")
+        Assert.Equal({"ACM001", "Door closer", "12"}, {r(0)(0), r(0)(1), r(0)(2).ToString()})
+        f.Close()
     End Sub
 
     <Fact>

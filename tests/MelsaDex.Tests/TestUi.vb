@@ -47,6 +47,24 @@ Public Module TestUi
         Next
     End Sub
 
+    Public ReadOnly Steps As New Queue(Of KeyValuePair(Of Type, Action(Of Form)))
+    Private WithEvents Stepper As Timer
+
+    ''' <summary>Runs act (posted, so it may open dialogs) once a form of type T is the topmost open form.</summary>
+    Public Sub OnTop(Of T As Form)(act As Action(Of T))
+        Steps.Enqueue(New KeyValuePair(Of Type, Action(Of Form))(GetType(T), Sub(f) act(CType(f, T))))
+        If Stepper Is Nothing Then Stepper = New Timer With {.Interval = 100} : Stepper.Start()
+    End Sub
+
+    Private Sub Stepper_Tick(sender As Object, e As EventArgs) Handles Stepper.Tick
+        If Steps.Count = 0 Then Return
+        Dim top = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Visible)
+        If top IsNot Nothing AndAlso top.GetType() Is Steps.Peek().Key Then
+            Dim s = Steps.Dequeue()
+            top.BeginInvoke(Sub() s.Value.Invoke(top))
+        End If
+    End Sub
+
     ''' <summary>Lets the forms handle their pending events (Shown, timers) for a while.</summary>
     Public Sub Pump(Optional ms As Integer = 300)
         Dim until As Date = Now.AddMilliseconds(ms)
