@@ -439,22 +439,8 @@ Partial Public Class frmSalesOrder
     ''' </summary>
     Private Sub CompleteNewSetup()
         Transnum = NextNum("JOURNAL", True)
-        ' SaveAll's command builder writes the header through this select.
-        SQWKOR = "SELECT * FROM SALESORD"
-        Using conn As OleDbConnection = Module1.GetConnection()
-            conn.Open()
-            ' Nothing matches the new number yet; the selects bring the tables' columns.
-            SQ = "SELECT * FROM SALESORD WHERE transnum = ?"
-            Using adapter As OleDbDataAdapter = Module1.GetDataAdapter(SQ, conn)
-                adapter.SelectCommand.Parameters.AddWithValue("?", Transnum)
-                adapter.Fill(DS, "salesord")
-            End Using
-            SQ = "SELECT * FROM SO_ITEMS WHERE transnum = ? order by tasknum"
-            Using adapter As OleDbDataAdapter = Module1.GetDataAdapter(SQ, conn)
-                adapter.SelectCommand.Parameters.AddWithValue("?", Transnum)
-                adapter.Fill(DS, "so_items")
-            End Using
-        End Using
+        ' Nothing matches the new number yet; the fill brings the tables' columns.
+        FillOrder()
         Dim header As DataRow = DS.Tables("salesord").NewRow
         With header
             .Item("transnum") = Transnum
@@ -489,6 +475,27 @@ Partial Public Class frmSalesOrder
         ReferenceBorder.Visible = True
         lblRightCorner.Text = "Enter the date, who wrote it, the terms and any PO, then proceed to the item list."
         txtOrigDate.Focus()
+    End Sub
+
+    ''' <summary>
+    ''' Fills the order Transnum's salesord header and its so_items into DS. SaveAll's command
+    ''' builder writes the header back through SQWKOR.
+    ''' </summary>
+    Private Sub FillOrder()
+        SQWKOR = "SELECT * FROM SALESORD"
+        Using conn As OleDbConnection = Module1.GetConnection()
+            conn.Open()
+            SQ = "SELECT * FROM SALESORD WHERE transnum = ?"
+            Using adapter As OleDbDataAdapter = Module1.GetDataAdapter(SQ, conn)
+                adapter.SelectCommand.Parameters.AddWithValue("?", Transnum)
+                adapter.Fill(DS, "salesord")
+            End Using
+            SQ = "SELECT * FROM SO_ITEMS WHERE transnum = ? order by tasknum"
+            Using adapter As OleDbDataAdapter = Module1.GetDataAdapter(SQ, conn)
+                adapter.SelectCommand.Parameters.AddWithValue("?", Transnum)
+                adapter.Fill(DS, "so_items")
+            End Using
+        End Using
     End Sub
 
     ''' <summary>

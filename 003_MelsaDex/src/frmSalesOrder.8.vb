@@ -96,25 +96,13 @@ Partial Public Class frmSalesOrder
             Exit Sub
         End If
         Transnum = er
-        ' SaveAll's command builder writes the header through this select.
-        SQWKOR = "SELECT * FROM SALESORD"
+        FillOrder()
+        CustNum = DS.Tables("salesord").Rows(0).Item("custnum")
         Using Cn As OleDbConnection = GetConnection()
-            Cn.Open()
-            SQ = "SELECT * FROM SALESORD WHERE transnum = ?"
-            Using Da As OleDbDataAdapter = GetDataAdapter(SQ, Cn)
-                Da.SelectCommand.Parameters.AddWithValue("?", Transnum)
-                Da.Fill(DS, "salesord")
-            End Using
-            CustNum = DS.Tables("salesord").Rows(0).Item("custnum")
             SQ = "SELECT * FROM custmast WHERE custnum = ?"
             Using Da As OleDbDataAdapter = GetDataAdapter(SQ, Cn)
                 Da.SelectCommand.Parameters.AddWithValue("?", CustNum)
                 Da.Fill(DS, "custmast")
-            End Using
-            SQ = "SELECT * FROM so_items WHERE transnum = ? order by tasknum"
-            Using Da As OleDbDataAdapter = GetDataAdapter(SQ, Cn)
-                Da.SelectCommand.Parameters.AddWithValue("?", Transnum)
-                Da.Fill(DS, "so_items")
             End Using
         End Using
         billname = DS.Tables("custmast").Rows(0).Item("billname")
