@@ -28,7 +28,8 @@ Public Class frmAccountingMain
 
     ''' <summary>
     ''' Coming back to the menu after a screen closes enables it again, puts its colours back and
-    ''' measures the screens' bounds anew.
+    ''' measures the screens' bounds anew. A screen opened with ShowDialog calls it when it returns:
+    ''' Mono raises no Activated for this form, disabled under a modal screen, once that closes.
     ''' </summary>
     Private Sub frmAccountingMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
         EnableAllButtons()
@@ -156,6 +157,7 @@ Public Class frmAccountingMain
         vendmast.DesktopBounds = SecFrmBounds
         ' ShowDialog blocks here until the vendor form closes.
         vendmast.ShowDialog()
+        frmAccountingMain_Activated(Me, e)
     End Sub
 
     Private Sub btnCustInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCustInfo.Click

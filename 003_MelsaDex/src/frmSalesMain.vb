@@ -41,7 +41,8 @@ Public Class frmSalesMain
 
     ''' <summary>
     ''' Coming back to the menu after a screen closes enables it again, puts its colours back and
-    ''' measures the screens' bounds anew.
+    ''' measures the screens' bounds anew. A screen opened with ShowDialog calls it when it returns:
+    ''' Mono raises no Activated for this form, disabled under a modal screen, once that closes.
     ''' </summary>
     Private Sub sServiceMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
         EnableAllButtons()
@@ -170,6 +171,7 @@ Public Class frmSalesMain
         DisableBlueButton()
         SalesOrder.StartUpMode = "NEW"
         SalesOrder.ShowDialog()
+        sServiceMain_Activated(Me, e)
 
     End Sub
 
@@ -204,6 +206,7 @@ Public Class frmSalesMain
         CustMast = New frmCustMast("frmSalesMain")
         CustMast.DesktopBounds = HalfSecFrmBounds
         CustMast.ShowDialog()
+        sServiceMain_Activated(Me, e)
     End Sub
 
     Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVendors.Click
@@ -212,6 +215,7 @@ Public Class frmSalesMain
         DisableBlueButton()
         VendMast.DesktopBounds = SecFrmBounds
         VendMast.ShowDialog()
+        sServiceMain_Activated(Me, e)
     End Sub
 
 
@@ -225,6 +229,7 @@ Public Class frmSalesMain
         frmItemsMenu.DesktopBounds = GlobVariables.SecFrmBounds
         DisableBlueButton()
         frmItemsMenu.ShowDialog()
+        sServiceMain_Activated(Me, e)
 
     End Sub
 

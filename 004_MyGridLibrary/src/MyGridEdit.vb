@@ -57,6 +57,7 @@ Public Class MyGridEdit
         Else
             RowIdx = Me.CurrentCell.RowIndex
             CellIdx = Me.CurrentCell.ColumnIndex
+            If keyData = Keys.Enter OrElse keyData = Keys.Tab OrElse keyData = Keys.Down OrElse keyData = Keys.Up Then EndUntouchedEdit()
             'going to control user buttons pressed
             Select Case keyData
 
@@ -145,6 +146,35 @@ Public Class MyGridEdit
 
         End If
     End Function
+    ''' <summary>
+    ''' Mono's DataGridView commits a cell that was not typed into as well, and a formatted value
+    ''' such as "$12.50" does not parse back, so the cell could not be left. Under Mono such an edit
+    ''' is only ended before the keys and clicks that move on, as .NET leaves it uncommitted.
+    ''' </summary>
+    Private Sub EndUntouchedEdit()
+        If MonoRowHeader.OnMono AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text = CStr(Me.CurrentCell.FormattedValue) Then Me.CancelEdit()
+    End Sub
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        EndUntouchedEdit()
+        MyBase.OnMouseDown(e)
+    End Sub
+    ''' <summary>
+    ''' Mono also reads the edited value before CellValidating and writes it after, over what the
+    ''' host put into the edit while validating (a description picked for the typed search); .NET
+    ''' writes the edit as it stands then, and so does this under Mono.
+    ''' </summary>
+    Private Validated As String
+    Protected Overrides Sub OnCellValidating(ByVal e As DataGridViewCellValidatingEventArgs)
+        MyBase.OnCellValidating(e)
+        If MonoRowHeader.OnMono AndAlso Not e.Cancel AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text <> CStr(e.FormattedValue) Then Validated = Me.EditingControl.Text
+    End Sub
+    Protected Overrides Sub OnCellValueChanged(ByVal e As DataGridViewCellEventArgs)
+        MyBase.OnCellValueChanged(e)
+        If Validated Is Nothing Then Exit Sub
+        Dim edit As String = Validated
+        Validated = Nothing
+        Me(e.ColumnIndex, e.RowIndex).Value = edit
+    End Sub
     ''' <summary>
     ''' Commits the edit, then selects the first non-read-only column to the right of the current
     ''' one, wrapping to column 0 of the next row. With 4 columns and column 1 read-only: from

@@ -6,11 +6,10 @@ Public Class MenuTests
         menu.Location = New Point(40, 30)
         ' A screen opened from the menu marks its button red and disables the menu; coming back
         ' to the menu undoes both and measures the screens' bounds where the menu now stands.
-        menu.btnCustInfo.BackColor = Color.Red
-        menu.Enabled = False
-        CallPrivate(menu, "sServiceMain_Activated", menu, EventArgs.Empty)
+        OnTop(Of MelsaDex.frmItemsMenu)(Sub(m) m.Close())
+        CallPrivate(menu, "btnItemsMenu_Click", menu, EventArgs.Empty)
         Assert.True(menu.Enabled)
-        Assert.Equal(SystemColors.GradientInactiveCaption, menu.btnCustInfo.BackColor)
+        Assert.Equal(SystemColors.GradientInactiveCaption, menu.btnItemsMenu.BackColor)
 
         Assert.Equal(menu.RectangleToScreen(New Rectangle(menu.shapeMain.Location, menu.shapeMain.Size)), MelsaDex.GlobVariables.SecFrmBounds)
         For Each pair In {({menu.ThreeQtrSecFrmBounds, New MelsaDex.frmSalesOrder().Bounds}), ({menu.HalfSecFrmBounds, New MelsaDex.frmCustMast("frmSalesMain").Bounds})}

@@ -56,12 +56,7 @@ Public Class SalesOrderTests
     ''' 1.5 hours of SERVICE and a FREIGHT line priced at 15, Esc out of the grid and save.
     ''' </summary>
     Private Shared Function NewOrder(cust As String, Optional save As String = "btnSaveSo_Click") As String
-        Dim f As New frmSalesOrder With {.StartUpMode = "NEW"}
-        f.Show() : Pump()
-        f.FindCust_UserAction(cust, True)
-        f.txtOrigDate.Text = Today.ToString("M/d/yyyy")
-        CallPrivate(f.txtOrigDate, "ProcessCmdKey", New Message(), Keys.Enter)
-        Click(f, "GoToItemList_Click")
+        Dim f = AtItemList(cust)
         TypeIn(f, 0, 0, "P100")
         Cell(f, 2, 0, "2")
         DescribedLine(f, 1, "SERVICE", "LABOR")
@@ -73,6 +68,17 @@ Public Class SalesOrderTests
         Dim trans = f.Transnum
         Click(f, save)
         Return trans
+    End Function
+
+    ''' <summary>The new order's customer and date are in, and the first line is open in the grid.</summary>
+    Private Shared Function AtItemList(cust As String) As frmSalesOrder
+        Dim f As New frmSalesOrder With {.StartUpMode = "NEW"}
+        f.Show() : Pump()
+        f.FindCust_UserAction(cust, True)
+        f.txtOrigDate.Text = Today.ToString("M/d/yyyy")
+        CallPrivate(f.txtOrigDate, "ProcessCmdKey", New Message(), Keys.Enter)
+        Click(f, "GoToItemList_Click")
+        Return f
     End Function
 
     ''' <summary>Opens the screen in a mode that starts with the picker and chooses the first entry.</summary>
@@ -112,7 +118,25 @@ Public Class SalesOrderTests
         Assert.Equal({25D, 165D, 15D, 1.81D, 206.81D}, {h("parts"), h("labor"), h("freight"), Math.Round(CDec(h("salestax")), 2), h("totalinv")})
         Dim items = Rows("select partno, extprice from so_items where transnum = '" & trans & "' order by tasknum")
         Assert.Equal({"P100", "SERVICE", "FREIGHT"}, items.Cast(Of DataRow).Select(Function(r) r("partno")))
+        ' The typed search for a SERVICE or FREIGHT line gives way to the description picked for it.
+        Assert.Equal({"WIPER BLADE", "SHOP LABOR", "DELIVERY"}, Rows("select partname from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) r("partname")))
         Assert.Equal({25D, 165D, 15D}, items.Cast(Of DataRow).Select(Function(r) CDec(r("extprice"))))
+    End Sub
+
+    ''' <summary>
+    ''' Typed as a user keys a line: the part, Enter, the quantity, Enter, and Enter on the price as
+    ''' it stands, which opens the next line.
+    ''' </summary>
+    <Fact>
+    Public Sub EnterKeysALineAndOpensTheNextOne()
+        Dim f = AtItemList("COD001")
+        For Each typed In {"P100", "2", Nothing}
+            If typed IsNot Nothing Then f.DgItems.EditingControl.Text = typed
+            CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Enter)
+            Pump(100)
+        Next
+        Assert.Equal(New Point(0, 1), f.DgItems.CurrentCellAddress)
+        Assert.Equal({2D, 12.5D, 25D}, {CDec(f.DgItems(2, 0).Value), CDec(f.DgItems(6, 0).Value), CDec(f.DgItems(7, 0).Value)})
     End Sub
 
     <Fact>
