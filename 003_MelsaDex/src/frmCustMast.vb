@@ -109,7 +109,9 @@ Public Class frmCustMast
         End Using
         BindCustmast()
         LoadCombos()
-        Me.RemoveOwnedForm(FindCust)
+        ' A "SalesOrder" caller never opens the search dialog; Mono's RemoveOwnedForm throws on
+        ' Nothing, where .NET ignores it.
+        If Not FindCust Is Nothing Then Me.RemoveOwnedForm(FindCust)
         txBillName.Focus()
     End Sub
 

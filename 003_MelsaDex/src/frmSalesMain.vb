@@ -342,7 +342,9 @@ Public Class frmSalesMain
 
         Dim ctrl As Form
         For Each ctrl In OwnedForms
-            RemoveOwnedForm(ctrl)
+            ' Mono's RemoveOwnedForm also takes the form out of its window-manager frame, which
+            ' leaves the old screen on top of the fresh one opened below; under Mono it stays owned.
+            If Type.GetType("Mono.Runtime") Is Nothing Then RemoveOwnedForm(ctrl)
         Next
 
         Select Case Start_UpMode

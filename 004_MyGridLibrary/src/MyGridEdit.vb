@@ -57,7 +57,7 @@ Public Class MyGridEdit
         Else
             RowIdx = Me.CurrentCell.RowIndex
             CellIdx = Me.CurrentCell.ColumnIndex
-            If keyData = Keys.Enter OrElse keyData = Keys.Tab OrElse keyData = Keys.Down OrElse keyData = Keys.Up Then EndUntouchedEdit()
+            If keyData = Keys.Enter OrElse keyData = Keys.Tab OrElse keyData = Keys.Down OrElse keyData = Keys.Up OrElse keyData = Keys.Escape Then EndUntouchedEdit()
             'going to control user buttons pressed
             Select Case keyData
 
@@ -149,7 +149,9 @@ Public Class MyGridEdit
     ''' <summary>
     ''' Mono's DataGridView commits a cell that was not typed into as well, and a formatted value
     ''' such as "$12.50" does not parse back, so the cell could not be left. Under Mono such an edit
-    ''' is only ended before the keys and clicks that move on, as .NET leaves it uncommitted.
+    ''' is only ended before the keys and clicks that move on, as .NET leaves it uncommitted. Escape
+    ''' ends it too: else the blank new line's empty edit is written over the "delete" the host's
+    ''' UserEscape puts into it, once the grid is left, and the blank line is saved.
     ''' </summary>
     Private Sub EndUntouchedEdit()
         If MonoRowHeader.OnMono AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text = CStr(Me.CurrentCell.FormattedValue) Then Me.CancelEdit()

@@ -123,9 +123,26 @@ Public Class SalesOrderTests
         Assert.Equal({25D, 165D, 15D}, items.Cast(Of DataRow).Select(Function(r) CDec(r("extprice"))))
     End Sub
 
+    <Fact>
+    Public Sub NewCustomerIsEnteredAndTheOrderGoesOnForIt()
+        Dim f As New frmSalesOrder With {.StartUpMode = "NEW"}
+        f.Show() : Pump()
+        OnTop(Of frmCustMast)(Sub(c)
+                                  CallPrivate(c, "txBillName_UsrEntry", c.txBillName, "Smith Hardware")
+                                  c.cmbTaxCode.SelectedItem = "CA"
+                                  CallPrivate(c, "cbTaxCode_DropDownClosed", c.cmbTaxCode, EventArgs.Empty)
+                                  CallPrivate(c, "btnSave_Click", c, EventArgs.Empty)
+                              End Sub)
+        Click(f, "btnAddCustomer_Click")
+        Dim c0 = Rows("select billname, paymentterms, taxcode from custmast where custnum = 'SMI001'")(0)
+        Assert.Equal({"Smith Hardware", "COD", "CA"}, {c0(0), c0(1), c0(2)})
+        Assert.Equal({"SMI001", "Smith Hardware"}, {f.txtCustnum.Text, f.txtCustName.Text})
+        Assert.Equal("SMI001", Rows("select custnum from salesord where transnum = '" & f.Transnum & "'")(0)(0))
+    End Sub
+
     ''' <summary>
     ''' Typed as a user keys a line: the part, Enter, the quantity, Enter, and Enter on the price as
-    ''' it stands, which opens the next line.
+    ''' it stands, which opens the next line; Escape leaves that blank line out of the saved order.
     ''' </summary>
     <Fact>
     Public Sub EnterKeysALineAndOpensTheNextOne()
@@ -137,6 +154,9 @@ Public Class SalesOrderTests
         Next
         Assert.Equal(New Point(0, 1), f.DgItems.CurrentCellAddress)
         Assert.Equal({2D, 12.5D, 25D}, {CDec(f.DgItems(2, 0).Value), CDec(f.DgItems(6, 0).Value), CDec(f.DgItems(7, 0).Value)})
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Escape)
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal("P100", Rows("select partno from so_items").Cast(Of DataRow).Single()(0))
     End Sub
 
     <Fact>
