@@ -294,6 +294,15 @@ Partial Public Class frmSalesOrder
     End Sub
 
     ''' <summary>
+    ''' Mono's Close validates every child, and the totals boxes show currency text ("$25.00") that
+    ''' their bindings cannot read back, so the screen never closed; .NET's Close validates only the
+    ''' active control, and so does this.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
+    ''' <summary>
     ''' This exit always asks for confirmation, whatever the SAVED flag says, and answering No
     ''' leaves the form open.
     ''' </summary>

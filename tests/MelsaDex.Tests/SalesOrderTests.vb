@@ -171,6 +171,16 @@ Public Class SalesOrderTests
         Assert.Equal(3, Rows("select * from so_items").Count)
     End Sub
 
+    ''' <summary>The screen closes on EXIT while the picker shows an order, its totals as currency.</summary>
+    <Fact>
+    Public Sub ExitClosesTheScreenOverAShownOrder()
+        NewOrder("COD001")
+        Dim f As New frmSalesOrder With {.StartUpMode = "SALESORDERS"}
+        f.Show() : Pump()
+        Click(f, "btnExit_Click")
+        Assert.True(f.IsDisposed)
+    End Sub
+
     <Fact>
     Public Sub EstimateIsSavedReopenedAndChanged()
         NewOrder("COD001", "btnSaveEST_Click")
