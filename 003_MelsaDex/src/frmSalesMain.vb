@@ -342,8 +342,8 @@ Public Class frmSalesMain
 
         Dim ctrl As Form
         For Each ctrl In OwnedForms
-            ' Mono's RemoveOwnedForm also takes the form out of its window-manager frame, which
-            ' leaves the old screen on top of the fresh one opened below; under Mono it stays owned.
+            ' Mono's RemoveOwnedForm drops the form's transient hint, and the window manager then
+            ' keeps the old screen above the fresh one opened below; under Mono it stays owned.
             If Type.GetType("Mono.Runtime") Is Nothing Then RemoveOwnedForm(ctrl)
         Next
 
