@@ -36,9 +36,11 @@ Public Class TimeClock
 
     ''' <summary>
     ''' ShowTheTree disables the form, and this method is the only shown code that enables it again.
+    ''' It runs the Activated steps too: Mono raises no Activated for this form when the dialog closes.
     ''' </summary>
     Public Sub EnableMe()
         Me.Enabled = True
+        TimeClock_Activated(Me, EventArgs.Empty)
     End Sub
     Private Sub TimeClock_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 

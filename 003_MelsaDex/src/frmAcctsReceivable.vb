@@ -583,7 +583,6 @@ Public Class frmAcctsReceivable
                         .Item("Appliedamt") = Remainder
                         .Item("UnPaid") = .Item("UnPaid") - Remainder
                         Remainder = 0
-                        .Item("UnPaid") = 0
                         .Item("CREDIT") = .Item("CREDIT") + .Item("APPLIEDamt")
                         lblRemainder.Text = Remainder
 
@@ -714,8 +713,8 @@ Public Class frmAcctsReceivable
             End Using
             AR = Format(PostAmt, "C2") * -1
 
-            ' The first deposit line goes to account '120' for the full PostAmt. Its Transnum
-            ' column holds ParentTrans followed by a trailing space.
+            ' The first deposit line takes PostAmt out of AR: account '120' gets it negated. Its
+            ' Transnum column holds ParentTrans followed by a trailing space.
             SQ = "insert into PostDEPOSIT(JorNum,EntityNum,TransDate,TransType,Transnum,Actnum,ActVal,PostStat) values"
             SQ = SQ & "(?,?,?,'ROA',?,'120',"
             SQ = SQ & "?,'" & "PENDING" & "')"
@@ -725,7 +724,7 @@ Public Class frmAcctsReceivable
                 CMD.Parameters.AddWithValue("?", CustNum)
                 CMD.Parameters.AddWithValue("?", SmartDate1.Text)
                 CMD.Parameters.AddWithValue("?", ParentTrans & " ")
-                CMD.Parameters.AddWithValue("?", PostAmt)
+                CMD.Parameters.AddWithValue("?", AR)
                 CMD.ExecuteNonQuery()
             End Using
 
@@ -746,7 +745,7 @@ Public Class frmAcctsReceivable
             End Using
 
             ' Adds the allowance line only when the discount is positive. Example: 90 received
-            ' with a 10 discount gives 100 on '120', 90 on '101' and 10 on '410'.
+            ' with a 10 discount gives -100 on '120', 90 on '101' and 10 on '410'.
             If SalesAllowance > 0 Then
                 AR = CDec(Format(SalesAllowance, "C2"))
                 SQ = "insert into PostDEPOSIT(JorNum,EntityNum,TransDate,TransType,Transnum,Actnum,ActVal,PostStat) values"

@@ -109,6 +109,13 @@ Public Class frmEmplMast
         txtEmplName.DataBindings.Add(New Binding("Text", DS, "EmplData.emplname"))
     End Sub
 
+    ''' <summary>
+    ''' Under Mono a row-header click reaches the handler above only through MonoRowHeader.
+    ''' </summary>
+    Private Sub dgEmployees_MouseClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles dgEmployees.MouseClick
+        MyGridLibrary.MonoRowHeader.Click(dgEmployees, e, Sub(a) dgEmployees_RowHeaderMouseClick(dgEmployees, a))
+    End Sub
+
     Private Sub btnExitIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExitIcon.Click
         Me.Close()
     End Sub

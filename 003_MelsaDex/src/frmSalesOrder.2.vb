@@ -468,6 +468,9 @@ Partial Public Class frmSalesOrder
             .Item("salestax") = 0
             .Item("totalinv") = 0
             .Item("baldue") = 0
+            .Item("amtpaid") = 0
+            .Item("credit") = 0
+            .Item("unpaid") = 0
         End With
         DS.Tables("salesord").Rows.Add(header)
         LastTaskNum = 0

@@ -6,12 +6,13 @@ Imports System.Data.OleDb
 ''' Mono's DataGridView (6.8) neither raises RowHeaderMouseClick nor makes the clicked row current
 ''' when a row header is clicked, so the screens' row-header picks never ran there. The grids below
 ''' call Click from OnMouseClick: under Mono a left click on a row header makes that row current and
-''' goes to the grid's OnRowHeaderMouseClick, as on .NET, which already raises it itself.
+''' goes to the grid's OnRowHeaderMouseClick, as on .NET, which already raises it itself. A form's
+''' plain grid calls it from its MouseClick handler with its RowHeaderMouseClick handler.
 ''' </summary>
-Friend Module MonoRowHeader
+Public Module MonoRowHeader
     Friend ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
-    Friend Sub Click(ByVal grid As DataGridView, ByVal e As MouseEventArgs, ByVal onRowHeaderMouseClick As Action(Of DataGridViewCellMouseEventArgs))
+    Public Sub Click(ByVal grid As DataGridView, ByVal e As MouseEventArgs, ByVal onRowHeaderMouseClick As Action(Of DataGridViewCellMouseEventArgs))
         If Not OnMono OrElse e.Button <> MouseButtons.Left Then Exit Sub
         Dim hit As DataGridView.HitTestInfo = grid.HitTest(e.X, e.Y)
         If hit.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub

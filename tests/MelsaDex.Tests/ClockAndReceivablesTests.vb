@@ -123,7 +123,46 @@ Public Class ClockAndReceivablesTests
         Dim inv = Rows("select transnum, paidinfull, unpaid from salesjour order by transnum")
         Assert.Equal({True, False}, inv.Cast(Of DataRow).Select(Function(r) CBool(r("paidinfull"))))
         Assert.Equal(80D, CDec(Rows("select arbal from custmast")(0)(0)))
-        Assert.Equal({"101 150", "120 150"}, Rows("select actnum, actval from postdeposit order by actnum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
+        Assert.Equal({"101 150", "120 -150"}, Rows("select actnum, actval from postdeposit order by actnum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
+    End Sub
+
+    ''' <summary>Cash of 60 on an invoice of 100, applied by clicking its row header in manual mode.</summary>
+    <Fact>
+    Public Sub ReceivablesPartialPaymentLeavesTheRestUnpaid()
+        AddCustomer("C250", "Gray Farms", 100D)
+        AddInvoice("C250", "25001", #3/2/2026#, 100D)
+        Dim f = Receivables("Gray")
+        f.SmartDate1.Text = "3/10/2026"
+        CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
+        f.cmbPmtType.SelectedItem = "CASH"
+        CallPrivate(f, "cmbPmtType_DropDownClosed", f.cmbPmtType, EventArgs.Empty)
+        CallPrivate(f, "txtAllowance_UsrEntry", f.txtAllowance, "")
+        f.txtFundsRecv.Text = "60"
+        CallPrivate(f, "txtFundsRecv_UsrEntry", f.txtFundsRecv, "60")
+        f.btnManual.PerformClick()
+        CallPrivate(f, "dgAR_RowHeaderMouseClick", f.dgAR, New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        f.btnPost.PerformClick() : Pump()
+        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour")(0)
+        Assert.Equal({40D, 60D, 0D}, {CDec(inv(0)), CDec(inv(1)), CDec(inv(2))})
+        f.Close()
+    End Sub
+
+    ''' <summary>An order started on the sales order screen for a NET30 customer and billed out at once.</summary>
+    <Fact>
+    Public Sub ReceivablesPrintsStatementOfInvoiceBilledOnCreditTerms()
+        AddCustomer("C350", "Hill Ranch", 0D)
+        Exec("update custmast set paymentterms = 'NET30', taxcode = 'CA' where custnum = ?", "C350")
+        Dim so As New MelsaDex.frmSalesOrder With {.StartUpMode = "NEW"}
+        so.Show() : Pump()
+        so.FindCust_UserAction("C350", True)
+        CallPrivate(so, "btnBillOut_Click", so, EventArgs.Empty) : Pump()
+        IO.Directory.Delete("printer", True)
+        Dim f = Receivables("Hill")
+        f.btnPrint.PerformClick() : Pump()
+        Dim text = IO.File.ReadAllText(IO.Directory.GetFiles("printer").Single())
+        Assert.Contains("Hill Ranch", text)
+        Assert.Contains(so.Transnum, text)
+        f.Close()
     End Sub
 
     <Fact>
