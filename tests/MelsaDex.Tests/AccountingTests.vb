@@ -21,8 +21,7 @@ Public Class AccountingTests
     End Sub
 
     ''' <summary>Posts invoice INV77 of 250 dated 3/2/2026 to account 500, answering every box with answer.</summary>
-    Private Shared Sub PostInvoice(terms As String, answer As DialogResult)
-        NewRunFolder()
+    Friend Shared Sub PostInvoice(terms As String, answer As DialogResult)
         AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", terms)
         Dim f As New MelsaDex.frmPostPayables
         f.Show() : Pump()
@@ -42,6 +41,7 @@ Public Class AccountingTests
 
     <Fact>
     Public Sub PostVendorInvoiceWritesJournalDistributionAndBalance()
+        NewRunFolder()
         PostInvoice("NET30", DialogResult.No)
         Dim pj = Rows("select * from purchasejour")
         Assert.Equal("INV77", pj(0)("transnum"))
@@ -54,6 +54,7 @@ Public Class AccountingTests
 
     <Fact>
     Public Sub CodInvoiceGetsAVoucherHoldingIt()
+        NewRunFolder()
         PostInvoice("COD", DialogResult.Yes)
         Dim vchr = Rows("select vchrnum from vouchermast")(0)(0)
         Assert.Equal(vchr, Rows("select vchrnum from voucherdetail where transnum = 'INV77'")(0)(0))
@@ -168,7 +169,7 @@ Public Class AccountingTests
         Assert.Equal("NOTEPMT", vm(0)("source"))
         Assert.Equal(500D, vm(0)("netchk"))
         Assert.Equal("PENDING", vm(0)("status"))
-        Assert.Equal(#3/25/2026#, Rows("select transdate from voucherdetail where vchrnum = '" & CStr(vm(0)("vchrnum")) & "'")(0)(0))
+        Assert.Equal(#3/25/2026#, Rows("select transdate from voucherdetail where vchrnum = ?", vm(0)("vchrnum"))(0)(0))
     End Sub
     ''' <summary>An invoice of 100 on voucher V1001 (journal J1), as the schedule screen leaves it.</summary>
     Private Shared Sub AddVoucher(status As String, checknum As String)

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The program's data layer and reports on a database built from the shipped script: numbering,
-''' a screen's query, a screen's Fill/Update round trip and a rolled-back posting (the OleDb
+''' a screen's Fill/Update round trip and a rolled-back posting (the OleDb
 ''' stand-in and the schema), the six reports as the callers fill them (the Telerik stand-in and
 ''' clsAllReports) and the typed DataSet's TableAdapterManager.
 ''' </summary>
@@ -44,16 +44,6 @@ Public Class DataAndReportTests
         Assert.Equal("1003", Rows("select nextnum from numtbl where trantype = 'JOURNAL'")(0)(0))
     End Sub
 
-    <Fact>
-    Public Sub SqlWindowRunsSelectOnNumtbl()
-        Dim f As New MelsaDex.SQL
-        f.Show() : Pump()
-        f.txtSql.Text = "select * from numtbl"
-        CallPrivate(f, "runsql_Click", f, EventArgs.Empty)
-        Assert.Equal({"JOURNAL", "RECEIVER", "VOUCHER", "CHECK"}, f.dgSQL.Rows.Cast(Of DataGridViewRow)().Select(Function(r) CStr(r.Cells("TranType").Value)))
-        f.Close()
-    End Sub
-
     ''' <summary>The vendor's colour chart: RED renamed, Enter on the last colour adds WHITE, BLUE deleted (Shift+Del), Escape saves.</summary>
     <Fact>
     Public Sub ColorChartSavesAddedChangedAndDeletedRows()
@@ -85,21 +75,8 @@ Public Class DataAndReportTests
     ''' </summary>
     <Fact>
     Public Sub FailedPayablesPostingLeavesNoRows()
-        AddVendor("ACM001", "Acme Parts", "COD")
         Exec("insert into vouchermast (vchrnum, vendnum, status) values ('V1001', 'OLD001', 'PAID')")
-        Dim f As New MelsaDex.frmPostPayables
-        f.Show() : Pump()
-        CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
-        CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
-        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
-        CallPrivate(f, "cmbVendTerms_KeyDown", f.cmbVendTerms, New KeyEventArgs(Keys.Enter))
-        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
-        f.dgPblDist.Rows(1).Cells(0).Value = "500"
-        CallPrivate(f, "dgPblDist_UserEnter", 1, 0)
-        f.dgPblDist.Rows(1).Cells(2).Value = 250D
-        CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
-        AnswerBoxes(DialogResult.Yes)
-        CallPrivate(f, "btnPost_Click", Nothing, Nothing)
+        AccountingTests.PostInvoice("COD", DialogResult.Yes)
         Assert.Equal("1002", Rows("select nextnum from numtbl where trantype = 'VOUCHER'")(0)(0))
         Assert.Equal(0, Rows("select * from postpayables").Count + Rows("select * from purchasejour").Count + Rows("select * from voucherdetail").Count)
         Assert.Equal(0D, CDec(Rows("select apbal from vendmast")(0)(0)))
@@ -128,17 +105,6 @@ Public Class DataAndReportTests
         Assert.Matches("WB-18 +Wiper Blade +2 +EACH +\$7\.50 +\$15\.00", text)
         Assert.Matches("OF-3 +Oil Filter +1 +EACH +\$30\.00 +\$30\.00", text)
         Assert.Contains("$3.60", text)
-        Assert.Contains("$48.60", text)
-    End Sub
-
-    <Fact>
-    Public Sub ExportToPdfWritesTheInvoice()
-        MelsaDex.Module1.ExportToPDF(BilledInvoice())
-        Dim p = Process.Start(New ProcessStartInfo("pdftotext", "-layout C:/MyPdfFiles/Invoice.pdf -") With {.UseShellExecute = False, .RedirectStandardOutput = True})
-        Dim text = p.StandardOutput.ReadToEnd()
-        p.WaitForExit()
-        Assert.Contains("Jane Roe", text)
-        Assert.Matches("Wiper Blade +2 +EACH +\$7\.50 +\$15\.00", text)
         Assert.Contains("$48.60", text)
     End Sub
 

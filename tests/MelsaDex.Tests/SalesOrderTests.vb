@@ -116,7 +116,7 @@ Public Class SalesOrderTests
         Assert.Equal({trans, "COD001", "SALESORDER", "COD"}, {h("transnum"), h("custnum"), h("status"), h("soterms")})
         ' 2 x 12.50 parts, 7.25 % tax on them, 1.5 x 110 labor, 15 freight.
         Assert.Equal({25D, 165D, 15D, 1.81D, 206.81D}, {h("parts"), h("labor"), h("freight"), Math.Round(CDec(h("salestax")), 2), h("totalinv")})
-        Dim items = Rows("select partno, extprice from so_items where transnum = '" & trans & "' order by tasknum")
+        Dim items = Rows("select partno, extprice from so_items where transnum = ? order by tasknum", trans)
         Assert.Equal({"P100", "SERVICE", "FREIGHT"}, items.Cast(Of DataRow).Select(Function(r) r("partno")))
         ' The typed search for a SERVICE or FREIGHT line gives way to the description picked for it.
         Assert.Equal({"WIPER BLADE", "SHOP LABOR", "DELIVERY"}, Rows("select partname from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) r("partname")))
@@ -137,7 +137,7 @@ Public Class SalesOrderTests
         Dim c0 = Rows("select billname, paymentterms, taxcode from custmast where custnum = 'SMI001'")(0)
         Assert.Equal({"Smith Hardware", "COD", "CA"}, {c0(0), c0(1), c0(2)})
         Assert.Equal({"SMI001", "Smith Hardware"}, {f.txtCustnum.Text, f.txtCustName.Text})
-        Assert.Equal("SMI001", Rows("select custnum from salesord where transnum = '" & f.Transnum & "'")(0)(0))
+        Assert.Equal("SMI001", Rows("select custnum from salesord where transnum = ?", f.Transnum)(0)(0))
     End Sub
 
     ''' <summary>
@@ -208,7 +208,7 @@ Public Class SalesOrderTests
     <Fact>
     Public Sub CodOrderIsBilledOut()
         Dim trans = BillOut("COD001")
-        Dim j = Rows("select transtype, status, totalinv from salesjour where transnum = '" & trans & "'")(0)
+        Dim j = Rows("select transtype, status, totalinv from salesjour where transnum = ?", trans)(0)
         Assert.Equal({"INVOICE", "BILLED", "206.81"}, {j(0), j(1), CDec(j(2)).ToString()})
         Assert.Equal(0, Rows("select * from salesord").Count)
         Assert.Equal(8D, Val("select onhand from itemlist where partno = 'P100'"))
@@ -248,7 +248,7 @@ Public Class SalesOrderTests
         Pump()
         AnswerBoxes(DialogResult.No)
         Click(f, "btnSaveAsCM_Click")
-        Dim cm = Rows("select totalinv, parts from salesjour where transtype = 'CREDIT MEMO' and transnum = '" & trans & "'")(0)
+        Dim cm = Rows("select totalinv, parts from salesjour where transtype = 'CREDIT MEMO' and transnum = ?", trans)(0)
         Assert.Equal({-206.81D, -25D}, {CDec(cm(0)), CDec(cm(1))})
         Assert.Equal(-25D, Val("select actval from postsales where actnum = '400'"))
         Assert.Equal({100D, 40D}, {Val("select arbal from custmast where custnum = 'NET001'"), Val("select arbal from custmast where custnum = 'NET002'")})

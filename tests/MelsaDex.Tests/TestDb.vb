@@ -41,11 +41,15 @@ Public Module TestDb
         End Using
     End Sub
 
-    ''' <summary>Reads rows back through the program's own connection.</summary>
-    Public Function Rows(sql As String) As DataRowCollection
+    ''' <summary>Reads rows back, with "?" values, through the program's own connection.</summary>
+    Public Function Rows(sql As String, ParamArray values() As Object) As DataRowCollection
         Dim dt As New DataTable
         Using cn = MelsaDex.Module1.GetConnection()
-            MelsaDex.Module1.GetDataAdapter(sql, cn).Fill(dt)
+            Dim da = MelsaDex.Module1.GetDataAdapter(sql, cn)
+            For Each v In values
+                da.SelectCommand.Parameters.AddWithValue("?", v)
+            Next
+            da.Fill(dt)
         End Using
         Return dt.Rows
     End Function
