@@ -383,14 +383,14 @@ Partial Public Class frmSalesOrder
                                    ByVal e As System.Windows.Forms.KeyEventArgs) Handles NumericUpDown1.KeyDown
 
         ' Escape commits the value just as Enter does, and the totals are worked out again with
-        ' it. Focus goes to btnSaveSo and then to SelOpnWo, so SelOpnWo ends up focused.
+        ' it. Focus goes to btnSaveSo and then to SelOpnWo, where there is one (not in mode NEW).
         If e.KeyCode = Keys.Enter Or e.KeyCode = Keys.Escape Then
 
             btnDiscount.Visible = True
             DS.Tables("salesord").Rows(0).Item("discountperc") = NumericUpDown1.Value
             ReCalc()
             btnSaveSo.Focus()
-            SelOpnWo.Focus()
+            If SelOpnWo IsNot Nothing Then SelOpnWo.Focus()
 
         End If
 

@@ -360,6 +360,9 @@ Public Class dlgPayment
             ' In the payment branch, row one is always written, while rows two and three are
             ' written only when their amounts are positive.
             If IsCM = False Then
+                ' The amount paid is the three amounts summed; it goes to the ledger row and to
+                ' PostInvoice. For example, 40, 10 and 0 give 50.
+                invBal = CDec(txtPmtAmt1.Text) + CDec(txtPmtAmt2.Text) + CDec(txtPmtAmt3.Text)
 
                 SQ = "insert into COHJOUR (jornum,sourceId,sourcename,daterecv,amtrecv,paymeth,transnum, rcl)values"
                 SQ = SQ & "(?,?,?,?,?,?,?,false)"

@@ -162,7 +162,7 @@ Public Class frmSalesMain
 
     ''' <summary>
     ''' Opens a brand-new order form modally, so this handler does not return until that form
-    ''' closes; its ResetForm event with mode "NEW" then closes this main form.
+    ''' closes, and then runs the menu's Activated steps.
     ''' </summary>
     Private Sub btnNewSo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewSo.Click
         btnNewSo.BackColor = Color.Red
@@ -177,7 +177,7 @@ Public Class frmSalesMain
 
     ''' <summary>
     ''' A fresh frmSalesOrder is made each time, and Show(Me) makes this menu its owner so it stays
-    ''' in front of the menu and minimises with it, while the menu stays usable.
+    ''' in front of the menu and minimises with it; the menu is disabled until the screen closes.
     ''' </summary>
     Public Sub btnEstimates_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEstimates.Click
         btnEstimates.BackColor = Color.Red
@@ -332,24 +332,24 @@ Public Class frmSalesMain
     End Sub
 
     ''' <summary>
-    ''' Raised by the sales order form to restart itself. All owned forms are released first, then
-    ''' the mode picks the next step: "NEW" closes this menu, "ESTIMATES" and "SALESORDERS" rerun
-    ''' their button handlers to open a fresh order form, and any other mode, such as "BILLED", does
-    ''' nothing further.
+    ''' Raised by the sales order form to restart itself. All owned forms are released and the form
+    ''' that raised it, frm, closes; then the mode picks the next step: "ESTIMATES" and
+    ''' "SALESORDERS" rerun their button handlers to open a fresh order form, and any other mode,
+    ''' such as "NEW" or "BILLED", leaves the user on this menu.
     ''' </summary>
     Public Sub SalesOrder_ResetForm(ByVal frm As System.Windows.Forms.Form, ByVal Start_UpMode As String) Handles SalesOrder.ResetForm
 
 
         Dim ctrl As Form
         For Each ctrl In OwnedForms
-            ' Mono's RemoveOwnedForm drops the form's transient hint, and the window manager then
-            ' keeps the old screen above the fresh one opened below; under Mono it stays owned.
-            If Type.GetType("Mono.Runtime") Is Nothing Then RemoveOwnedForm(ctrl)
+            RemoveOwnedForm(ctrl)
         Next
+        ' Mono ignores Close on a form that a modal dialog has disabled (the payment dialog is still
+        ' open while a COD Bill Out posts); .NET closes it.
+        frm.Enabled = True
+        frm.Close()
 
         Select Case Start_UpMode
-            Case "NEW"
-                Me.Close()
             Case "ESTIMATES"
                 btnEstimates_Click(Me, Nothing)
             Case "SALESORDERS"
@@ -432,6 +432,15 @@ Public Class frmSalesMain
         End Try
     End Sub
 
+
+    ''' <summary>
+    ''' The menu is disabled while its order screen is open, and not every way out of the screen
+    ''' enables it again before closing (NO ESTIMATES, Escape, a ResetForm that opens no screen), so
+    ''' no Activated follows; the Activated steps run when the screen closes.
+    ''' </summary>
+    Private Sub SalesOrder_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles SalesOrder.FormClosed
+        sServiceMain_Activated(Me, e)
+    End Sub
 
     ''' <summary>
     ''' When the user backs out of a sales order form, every owned form is released so none stays

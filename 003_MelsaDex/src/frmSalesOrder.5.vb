@@ -388,6 +388,10 @@ Partial Public Class frmSalesOrder
 
                 'send mail
                 mySMTP.Send(myMail)
+                ' The sent message lets go of Invoice.pdf, which the next e-mail deletes and exports
+                ' again; Mono's MailMessage.Dispose leaves the attachments open, so they go first.
+                myMail.Attachments.Dispose()
+                myMail.Dispose()
                 ' The message box is shown only after Send returns; a send failure throws out of
                 ' the handler before ResetForm is raised.
                 MsgBox("Mail Sent")

@@ -413,7 +413,7 @@ Partial Public Class frmSalesOrder
         Dim adDet As String
         ' Light gray means the item grid currently has focus (see DgItems_GotFocus).
         If Me.btnDeposit.BackColor = Color.LightGray Then
-            Me.SelOpnWo.Focus()
+            If Me.SelOpnWo IsNot Nothing Then Me.SelOpnWo.Focus()
         End If
 
         Terms = cmbSOTerms.Text
@@ -428,7 +428,7 @@ Partial Public Class frmSalesOrder
             adDet &= " If you wish to continue, the payment dialog box will appear.  On it, you must enter the method "
             adDet &= "and the amount of any NEW the deposit.  Do you wish to continue?"
             If MsgBox(adDet, MsgBoxStyle.YesNo) = MsgBoxResult.No Then
-                Me.SelOpnWo.Focus()
+                If Me.SelOpnWo IsNot Nothing Then Me.SelOpnWo.Focus()
                 Exit Sub 'make changes to current workorder
             End If
 

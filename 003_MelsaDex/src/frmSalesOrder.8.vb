@@ -238,7 +238,7 @@ Partial Public Class frmSalesOrder
             Exit Sub
         End If
 
-        SelOpnWo.Focus()
+        If SelOpnWo IsNot Nothing Then SelOpnWo.Focus()
         Timer4.Stop()
     End Sub
 

@@ -69,6 +69,19 @@ Public Class MailTests
         Assert.Contains("Fleet Account", text)
     End Sub
 
+    ''' <summary>Email pressed twice on the same screen: the first message lets go of Invoice.pdf.</summary>
+    <Fact>
+    Public Sub SalesOrderEmailPressedTwiceSendsTwoMessages()
+        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
+        f.Show() : Pump()
+        f.txtBillNo.Text = "1042"
+        CallPrivate(f, "txtBillNo_KeyUp", f.txtBillNo, New KeyEventArgs(Keys.Enter))
+        SentMail(Sub() CallPrivate(f, "btnEmail_Click", f, EventArgs.Empty))
+        Dim eml = SentMail(Sub() CallPrivate(f, "btnEmail_Click", f, EventArgs.Empty))
+        f.Close()
+        Assert.Contains("1042", InvoiceText(eml))
+    End Sub
+
     <Fact>
     Public Sub MultiMailKeepsTheAddressListAndSendsToTheHighlightedAddresses()
         Dim f As New MultiMail

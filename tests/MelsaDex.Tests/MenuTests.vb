@@ -19,4 +19,18 @@ Public Class MenuTests
         Next
         menu.Close()
     End Sub
+
+    ''' <summary>"View, Edit or Activate Estimates" with none saved: NO ESTIMATES, and the menu is back.</summary>
+    <Fact>
+    Public Sub MenuComesBackWhenThereIsNoEstimate()
+        NewRunFolder()
+        AnswerBoxes(DialogResult.OK)
+        Dim menu As New MelsaDex.frmSalesMain
+        menu.Show() : Pump()
+        CallPrivate(menu, "btnEstimates_Click", menu, EventArgs.Empty)
+        Pump()
+        Assert.True(menu.Enabled)
+        Assert.Equal(SystemColors.GradientInactiveCaption, menu.btnEstimates.BackColor)
+        menu.Close()
+    End Sub
 End Class

@@ -275,4 +275,51 @@ Public Class SalesOrderTests
         ' 10 % of 25 parts off; tax on the 22.50 left.
         Assert.Equal({10D, 2.5D, 204.13D}, {Val("select discountperc from salesord"), Val("select discount from salesord"), Val("select totalinv from salesord")})
     End Sub
+
+    ''' <summary>On an order made with "Create New Estimate / Sales Order", which has no picker.</summary>
+    <Fact>
+    Public Sub ItemsDiscountAndDepositQuestionFinishOnANewOrder()
+        Dim f = AtItemList("COD001")
+        TypeIn(f, 0, 0, "P100")
+        Cell(f, 2, 0, "2")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnDiscount_Click")
+        f.NumericUpDown1.Value = 10
+        CallPrivate(f, "NumericUpDown1_KeyDown", f.NumericUpDown1, New KeyEventArgs(Keys.Enter))
+        AnswerBoxes(DialogResult.No)
+        Click(f, "btnDeposit_Click")
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal({10D, 2.5D, 0D}, {Val("select discountperc from salesord"), Val("select discount from salesord"), Val("select deposit from salesord")})
+    End Sub
+
+    ''' <summary>
+    ''' Bill Out from "View, Edit or Invoice Sales Orders": the billed screen and its picker close,
+    ''' and the menu, still open, opens a fresh screen on the order left.
+    ''' </summary>
+    <Fact>
+    Public Sub BilledScreenClosesAndTheMenuOpensAFreshOne()
+        NewOrder("COD001")
+        Dim left = NewOrder("NET001")
+        Dim menu As New frmSalesMain
+        menu.Show() : Pump()
+        Click(menu, "btnSalesOrders_Click")
+        Dim f = CType(GetPrivate(menu, "SalesOrder"), frmSalesOrder)
+        Dim picker = CType(GetPrivate(f, "SelOpnWo"), Form)
+        CallPrivate(picker, "MyGridSelect2_UserSelect", 0)
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        OnTop(Of dlgPayment)(Sub(d) Pay(d, d.txtPmtAmt1.Text))
+        Click(f, "btnBillOut_Click")
+        Pump()
+        Dim fresh = CType(GetPrivate(menu, "SalesOrder"), frmSalesOrder)
+        Assert.Equal({True, True, False, True}, {f.IsDisposed, picker.IsDisposed, menu.IsDisposed, fresh.Visible})
+        CallPrivate(GetPrivate(fresh, "SelOpnWo"), "MyGridSelect2_UserSelect", 0)
+        Assert.Equal(left, fresh.Transnum)
+        menu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CodBillOutPostsTheAmountPaidToAccount101()
+        BillOut("COD001")
+        Assert.Equal(206.81D, Val("select actval from postroa where actnum = '101'"))
+    End Sub
 End Class
