@@ -19,4 +19,30 @@ Public Class MenuTests
         Next
         menu.Close()
     End Sub
+
+    <Fact>
+    Public Sub ExceptionFromAKeyInAModalScreenShowsTheDialogAndTheScreenGoesOn()
+        NewRunFolder()
+        Dim app As New MelsaDex.My.MyApplication()
+        CallPrivate(app, "MyApplication_Startup", app, Nothing)
+        ' Enter in the finder's empty list throws in its UserSelect, which the grid raises from ProcessCmdKey.
+        ' The key goes to the grid through the message queue, as from the display (SendKeys needs a window manager).
+        Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(BindingFlags.Static Or BindingFlags.NonPublic).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
+        OnTop(Of dlgFindVend)(Sub(d) post.Invoke(Nothing, {d.MyGridSelect1.Handle, [Enum].ToObject(post.GetParameters()(1).ParameterType, &H100), New IntPtr(Keys.Enter), IntPtr.Zero}))
+        Dim shown As String = Nothing
+        OnTop(Of ThreadExceptionDialog)(
+            Sub(t)
+                shown = String.Join(" ", t.Controls.Cast(Of Control)().Select(Function(c) c.Text))
+                t.DialogResult = DialogResult.Ignore
+            End Sub)
+        OnTop(Of dlgFindVend)(Sub(d) d.Close())
+        Try
+            Assert.Equal(DialogResult.Cancel, New dlgFindVend("ALL").ShowDialog())
+        Finally
+            ' The start's handlers stay in the process; the other tests run without them.
+            GetType(Application).GetField("ThreadException", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, Nothing)
+            CType(GetType(Application).GetField("message_filters", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), ArrayList).Clear()
+        End Try
+        Assert.Contains("Object reference not set", shown)
+    End Sub
 End Class
