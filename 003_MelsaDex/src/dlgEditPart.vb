@@ -49,7 +49,10 @@ Public Class dlgEditPart
    
     Private Sub FindPart_usrBuggedOut(ByVal Bypass As Boolean) Handles FindPart.usrBuggedOut
         FindPart.Close()
-        frmItemsMenu.Close() ' so estimate Menu becomes active; so the 1-line won't trigger a delegate: dlgFindPart3.usrSelectedPart
+        ' Ends this dialog and the menu under it as .NET's Close of a modal form does: Mono's Close
+        ' does nothing to the menu, disabled under this dialog, and validates this dialog's blank boxes.
+        Me.DialogResult = DialogResult.Cancel
+        frmItemsMenu.DialogResult = DialogResult.Cancel ' so estimate Menu becomes active; so the 1-line won't trigger a delegate: dlgFindPart3.usrSelectedPart
     End Sub
 
     Private Sub FindPart_usrSelectedPart(ByVal er As String) Handles FindPart.usrSelectedPart

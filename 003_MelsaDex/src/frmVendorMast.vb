@@ -988,10 +988,14 @@ Public Class frmVendorMast
 
     ''' <summary>
     ''' er is the table row index; Delete marks the row so the next Update sends a DELETE for it, or
-    ''' simply drops it if it was never saved.
+    ''' simply drops it if it was never saved. The edit is ended first and begun afresh after, on
+    ''' the row that takes the deleted one's place, as .NET does; Mono would leave an empty edit
+    ''' there that Escape writes into that row.
     ''' </summary>
     Private Sub dgColors_UserDel(ByVal er As Integer) Handles dgColors.UserDel
+        dgColors.EndEdit()
         DS.Tables("COLORCHART").Rows(er).Delete()
+        dgColors.CancelEdit() : dgColors.BeginEdit(True)
     End Sub
 
     ''' <summary>

@@ -156,6 +156,14 @@ Public Class MyGridEdit
     Private Sub EndUntouchedEdit()
         If MonoRowHeader.OnMono AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text = CStr(Me.CurrentCell.FormattedValue) Then Me.CancelEdit()
     End Sub
+    ''' <summary>
+    ''' Mono paints no text in a cell whose font is taller than the row's height less 3 pixels,
+    ''' where .NET draws it clipped; under Mono the rows are kept tall enough for the rows' font.
+    ''' </summary>
+    Protected Overrides Sub OnRowsDefaultCellStyleChanged(ByVal e As EventArgs)
+        MyBase.OnRowsDefaultCellStyleChanged(e)
+        If MonoRowHeader.OnMono AndAlso Me.RowsDefaultCellStyle.Font IsNot Nothing Then Me.RowTemplate.MinimumHeight = Me.RowsDefaultCellStyle.Font.Height + 3
+    End Sub
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         EndUntouchedEdit()
         MyBase.OnMouseDown(e)

@@ -52,6 +52,23 @@ Public Class AccountingTests
         Assert.Equal(250D, CDec(Rows("select apbal from vendmast")(0)(0)))
     End Sub
 
+    ''' <summary>While the distribution is entered, the grid paints its lines' values (the liability line's $250.00).</summary>
+    <Fact>
+    Public Sub DistributionGridShowsItsValues()
+        NewRunFolder()
+        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
+        Dim f As New MelsaDex.frmPostPayables
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
+        CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Dim g = f.dgPblDist, cell = g.GetCellDisplayRectangle(3, 0, False), shot As New Bitmap(g.Width, g.Height)
+        g.DrawToBitmap(shot, New Rectangle(Point.Empty, g.Size))
+        Assert.Contains(Enumerable.Range(0, cell.Width * cell.Height), Function(i) shot.GetPixel(cell.X + i Mod cell.Width, cell.Y + i \ cell.Width).GetBrightness() < 0.5)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub CodInvoiceGetsAVoucherHoldingIt()
         PostInvoice("COD", DialogResult.Yes)

@@ -145,6 +145,22 @@ Public Class SalesScreensTests
         Assert.Equal({"Pat", "937-555-0123"}, {r(0), r(1)})
     End Sub
 
+    ''' <summary>"Show Colors": BLUE's cell clicked, Shift+Delete, Escape: only BLUE is deleted.</summary>
+    <Fact>
+    Public Sub DeleteOneColor()
+        AddVendor("Acme Supply")
+        Exec("insert into colorchart (vendnum, colorname) values ('ACM001', 'RED'), ('ACM001', 'BLUE'), ('ACM001', 'GREEN')")
+        Dim f As New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        f.Show() : Pump()
+        Click(f, f.btnShowColors, "btnShowColors_Click") : Pump()
+        f.dgColors.CurrentCell = f.dgColors(0, 1)
+        CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
+        CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Escape)
+        Assert.Equal({"RED", "GREEN"}, Rows("select colorname from colorchart order by colorid").Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub VendorTransactionsForAccounting()
         AddVendor("Acme Supply")
@@ -174,11 +190,15 @@ Public Class SalesScreensTests
         menu.Show() : Pump()
         OnTop(Of dlgFindPart3)(Sub(d) Enter(d, "txtPartNum_UsrEntry", d.txtPartNum, partno))
         OnTop(Of dlgEditPart)(act)
-        If another Then
-            OnTop(Of dlgFindPart3)(Sub(d) CallPrivate(d, "txtPartNum_UsrEscape", d.txtPartNum))
-            OnTop(Of dlgEditPart)(Sub(d) Click(d, d.btnExit, "btnExit_Click"))
-        End If
+        Dim stayed As dlgEditPart = Nothing
+        ' Escape in the finder that comes back for another part closes the dialog (one left open is exited).
+        If another Then OnTop(Of dlgFindPart3)(Sub(d)
+                                                  CallPrivate(d, "txtPartNum_UsrEscape", d.txtPartNum)
+                                                  stayed = Application.OpenForms.OfType(Of dlgEditPart)().FirstOrDefault(Function(f) f.Visible)
+                                                  If stayed IsNot Nothing Then Click(stayed, stayed.btnExit, "btnExit_Click")
+                                              End Sub)
         CallPrivate(menu, button, menu, EventArgs.Empty)
+        Assert.Null(stayed)
         Assert.True(menu.btnExitIcon.Visible And menu.btnExitIcon.Enabled)
         menu.Close()
     End Sub
