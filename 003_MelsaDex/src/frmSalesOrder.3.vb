@@ -301,14 +301,15 @@ Partial Public Class frmSalesOrder
     ''' <summary>
     ''' Pressing F2 in column 0 types SERVICE and Enter through SendKeys, which sends the cell down
     ''' the same CellValueChanged keyword path as typing it by hand. F2 in any other column does
-    ''' nothing.
+    ''' nothing. The last letter is sent with SendWait, so the letters are typed before the Enter
+    ''' is sent (Mono queues a key's character behind every key already sent).
     ''' </summary>
     Private Sub DgItems_UserPressedF2(ByVal er As Integer) Handles DgItems.UserPressedF2
         If er = 0 Then
             SendKeys.Send("S") : SendKeys.Send("E")
             SendKeys.Send("R") : SendKeys.Send("V")
             SendKeys.Send("I") : SendKeys.Send("C")
-            SendKeys.Send("E") : SendKeys.Send("{ENTER}")
+            SendKeys.SendWait("E") : SendKeys.Send("{ENTER}")
         End If
     End Sub
 
@@ -320,7 +321,7 @@ Partial Public Class frmSalesOrder
             SendKeys.Send("F") : SendKeys.Send("R")
             SendKeys.Send("E") : SendKeys.Send("I")
             SendKeys.Send("G") : SendKeys.Send("H")
-            SendKeys.Send("T") : SendKeys.Send("{ENTER}")
+            SendKeys.SendWait("T") : SendKeys.Send("{ENTER}")
         End If
     End Sub
 
@@ -331,7 +332,7 @@ Partial Public Class frmSalesOrder
         If er = 0 Then
             SendKeys.Send("S") : SendKeys.Send("E")
             SendKeys.Send("A") : SendKeys.Send("R")
-            SendKeys.Send("C") : SendKeys.Send("H")
+            SendKeys.Send("C") : SendKeys.SendWait("H")
             SendKeys.Send("{ENTER}")
         End If
     End Sub

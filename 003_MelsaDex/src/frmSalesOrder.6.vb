@@ -275,13 +275,13 @@ Partial Public Class frmSalesOrder
     End Sub
 
     ''' <summary>
-    ''' Runs when the user enters a grid cell. When the cell is column 5, columns 1 and 4 become
-    ''' read-only. If the user is on the last grid row, dgItems_UserAddDRow is called before the
-    ''' totals are recalculated.
+    ''' Runs when the user presses Enter in a grid cell. When the cell left is column 6, the price
+    ''' that ends a line, columns 1 and 4 become read-only. If the user is on the last grid row,
+    ''' dgItems_UserAddDRow is called before the totals are recalculated.
     ''' </summary>
     Private Sub DgItems_UserEnter(ByVal row As Integer, ByVal cell As Integer) Handles DgItems.UserEnter
 
-        If cell = 5 Then
+        If cell = 6 Then
             DgItems.Columns.Item(1).ReadOnly = True
             DgItems.Columns.Item(4).ReadOnly = True
             If row = DgItems.RowCount - 1 Then

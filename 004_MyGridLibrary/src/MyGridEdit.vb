@@ -57,7 +57,7 @@ Public Class MyGridEdit
         Else
             RowIdx = Me.CurrentCell.RowIndex
             CellIdx = Me.CurrentCell.ColumnIndex
-            If keyData = Keys.Enter OrElse keyData = Keys.Tab OrElse keyData = Keys.Down OrElse keyData = Keys.Up OrElse keyData = Keys.Escape Then EndUntouchedEdit()
+            If keyData = Keys.Enter OrElse keyData = Keys.Tab OrElse keyData = Keys.Down OrElse keyData = Keys.Up OrElse keyData = Keys.Escape Then EndUntouchedEdit(keyData = Keys.Escape)
             'going to control user buttons pressed
             Select Case keyData
 
@@ -151,10 +151,14 @@ Public Class MyGridEdit
     ''' such as "$12.50" does not parse back, so the cell could not be left. Under Mono such an edit
     ''' is only ended before the keys and clicks that move on, as .NET leaves it uncommitted. Escape
     ''' ends it too: else the blank new line's empty edit is written over the "delete" the host's
-    ''' UserEscape puts into it, once the grid is left, and the blank line is saved.
+    ''' UserEscape puts into it, once the grid is left, and the blank line is saved. Before the
+    ''' other keys and clicks the cell is first validated, as .NET's EndEdit validates an untouched
+    ''' edit too (an empty description lists all the items).
     ''' </summary>
-    Private Sub EndUntouchedEdit()
-        If MonoRowHeader.OnMono AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text = CStr(Me.CurrentCell.FormattedValue) Then Me.CancelEdit()
+    Private Sub EndUntouchedEdit(Optional ByVal escape As Boolean = False)
+        If Not (MonoRowHeader.OnMono AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text = CStr(Me.CurrentCell.FormattedValue)) Then Exit Sub
+        If Not escape Then MyBase.OnCellValidating(CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Object() {Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex, Me.EditingControl.Text}, Nothing), DataGridViewCellValidatingEventArgs))
+        Me.CancelEdit()
     End Sub
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         EndUntouchedEdit()

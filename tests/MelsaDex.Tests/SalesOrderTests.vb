@@ -159,6 +159,46 @@ Public Class SalesOrderTests
         Assert.Equal("P100", Rows("select partno from so_items").Cast(Of DataRow).Single()(0))
     End Sub
 
+    ''' <summary>F2 in the part cell types SERVICE before the Enter it sends: the line is a SERVICE line.</summary>
+    <Fact>
+    Public Sub F2TypesServiceIntoThePartCell()
+        Dim f = AtItemList("COD001")
+        GiveFocus(f)
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.F2)
+        ' The Enter that F2 sends comes next; Pump does not take keys through ProcessCmdKey.
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Enter)
+        Pump()
+        Assert.Equal("SERVICE", CStr(f.DgItems(0, 0).Value))
+    End Sub
+
+    ''' <summary>Enter on a SERVICE line's empty description lists all the labor items to pick from.</summary>
+    <Fact>
+    Public Sub EmptyDescriptionListsTheServiceItems()
+        Dim f = AtItemList("COD001")
+        TypeIn(f, 0, 0, "SERVICE")
+        f.DgItems.CurrentCell = f.DgItems(1, 0)
+        OnTop(Of dlgLaborDescription)(Sub(d) CallPrivate(d, "MyGridSelect2_UserSelect", 0))
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Enter)
+        Pump()
+        Assert.Equal("SHOP LABOR", CStr(f.DgItems(1, 0).Value))
+    End Sub
+
+    ''' <summary>After a SERVICE line, Enter on the next line's part number goes on to its quantity.</summary>
+    <Fact>
+    Public Sub PartLineAfterAServiceLineGoesOnToTheQuantity()
+        Dim f = AtItemList("COD001")
+        TypeIn(f, 0, 0, "SERVICE")
+        OnTop(Of dlgLaborDescription)(Sub(d) CallPrivate(d, "MyGridSelect2_UserSelect", 0))
+        TypeIn(f, 1, 0, "LABOR")
+        f.DgItems.CurrentCell = f.DgItems(6, 0)
+        For Each typed In {Nothing, "P100"}
+            If typed IsNot Nothing Then f.DgItems.EditingControl.Text = typed
+            CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Enter)
+            Pump(100)
+        Next
+        Assert.Equal(New Point(2, 1), f.DgItems.CurrentCellAddress)
+    End Sub
+
     <Fact>
     Public Sub ReopenSalesOrderChangeQuantityAndSave()
         NewOrder("COD001")

@@ -65,6 +65,22 @@ Public Module TestUi
         End If
     End Sub
 
+    Private Declare Function XOpenDisplay Lib "libX11" (name As IntPtr) As IntPtr
+    Private Declare Function XSetInputFocus Lib "libX11" (display As IntPtr, window As IntPtr, revertTo As Integer, time As IntPtr) As Integer
+    Private Declare Function XSync Lib "libX11" (display As IntPtr, discard As Boolean) As Integer
+    Private Display As IntPtr
+
+    ''' <summary>
+    ''' Gives the form's window the display's input focus, as the start command's window manager
+    ''' does when the user works in it: Mono's SendKeys types into the window that has it.
+    ''' </summary>
+    Public Sub GiveFocus(f As Form)
+        If Display = IntPtr.Zero Then Display = XOpenDisplay(IntPtr.Zero)
+        XSetInputFocus(Display, f.Handle, 1, IntPtr.Zero)
+        XSync(Display, False)
+        Pump(100)
+    End Sub
+
     ''' <summary>Lets the forms handle their pending events (Shown, timers) for a while.</summary>
     Public Sub Pump(Optional ms As Integer = 300)
         Dim until As Date = Now.AddMilliseconds(ms)
