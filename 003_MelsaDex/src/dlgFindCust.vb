@@ -13,6 +13,15 @@ Public Class dlgFindCust
         txtCustSearch.Focus()
     End Sub
 
+    ''' <summary>
+    ''' Mono's Close leaves this finder open while its owner is a modal screen that has the
+    ''' activation (under Mono the new order screen keeps it); .NET closes it, and so does this.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        MyBase.WndProc(m)
+        If m.Msg = &H10 AndAlso Not IsDisposed AndAlso Not Modal AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then Dispose()
+    End Sub
+
 
     ''' <summary>
     ''' Escape closes the form before UsrEscCustSearch is raised, so handlers run after the close.

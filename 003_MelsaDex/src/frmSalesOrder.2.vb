@@ -189,6 +189,16 @@ Partial Public Class frmSalesOrder
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono hands the activation that .NET gives the open customer finder (on its Show, after its
+    ''' "No Match" message, on a click into it) back to this modal screen, where it raises no
+    ''' Activated after a message; so on each activation the finder's active control gets the keys.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        MyBase.WndProc(m)
+        If m.Msg = &H6 AndAlso m.WParam <> IntPtr.Zero AndAlso Modal AndAlso FindCust IsNot Nothing AndAlso FindCust.Created AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then FindCust.ActiveControl.Focus()
+    End Sub
+
     Private Sub frmSalesOrder_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
         Using conn As OleDbConnection = Module1.GetConnection()
             conn.Open()
@@ -202,8 +212,11 @@ Partial Public Class frmSalesOrder
         End Using
         lblStatus.Text = Status
         lblRightCorner.Enabled = True
-        ' An unrecognised StartUpMode skips all panel and dialog setup, but FillCombos below still
-        ' runs.
+        ' The terms and writer lists are rebuilt from the database each time the form is shown, in
+        ' every mode, before the mode's picker can load an order: Mono raises the picker's Shown
+        ' inside its Show, where .NET raises it once this handler is done.
+        FillCombos()
+        ' An unrecognised StartUpMode skips all panel and dialog setup.
         Select Case StartUpMode
             ' In new-order mode the customer panel is the only active area, and CtrlPanel stays
             ' disabled until a customer is picked. The finder is placed inside CustomerBorder with
@@ -288,9 +301,6 @@ Partial Public Class frmSalesOrder
                 SelOpnWoBorder.Visible = True
                 pnlReference.Enabled = False
         End Select
-        ' Combos are filled after the mode setup in every mode, so each time the form is shown the
-        ' terms and writer lists are rebuilt from the database.
-        FillCombos()
     End Sub
 
     ''' <summary>

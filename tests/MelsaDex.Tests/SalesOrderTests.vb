@@ -163,8 +163,7 @@ Public Class SalesOrderTests
     <Fact>
     Public Sub F2TypesServiceIntoThePartCell()
         Dim f = AtItemList("COD001")
-        GiveFocus(f)
-        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.F2)
+        WithFocus(f, Sub() CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.F2))
         ' The Enter that F2 sends comes next; Pump does not take keys through ProcessCmdKey.
         CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Enter)
         Pump()

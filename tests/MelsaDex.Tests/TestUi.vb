@@ -71,14 +71,18 @@ Public Module TestUi
     Private Display As IntPtr
 
     ''' <summary>
-    ''' Gives the form's window the display's input focus, as the start command's window manager
-    ''' does when the user works in it: Mono's SendKeys types into the window that has it.
+    ''' Runs act while the form's window has the display's input focus, as the start command's
+    ''' window manager gives it when the user works in it (Mono's SendKeys types into the window that
+    ''' has it), and gives the focus back to the pointer's window after.
     ''' </summary>
-    Public Sub GiveFocus(f As Form)
+    Public Sub WithFocus(f As Form, act As Action)
         If Display = IntPtr.Zero Then Display = XOpenDisplay(IntPtr.Zero)
         XSetInputFocus(Display, f.Handle, 1, IntPtr.Zero)
         XSync(Display, False)
         Pump(100)
+        act()
+        XSetInputFocus(Display, New IntPtr(1), 1, IntPtr.Zero)
+        XSync(Display, False)
     End Sub
 
     ''' <summary>Lets the forms handle their pending events (Shown, timers) for a while.</summary>
