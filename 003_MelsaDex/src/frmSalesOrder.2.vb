@@ -392,9 +392,7 @@ Partial Public Class frmSalesOrder
     ''' </summary>
     Public Sub FindCust_UserAction(ByVal er As String, ByVal selected As Boolean) Handles FindCust.UserAction
         If FindCust IsNot Nothing Then
-            ' Mono's Close leaves the finder up while another form is modal (this screen after NEW
-            ' CUSTOMER); Dispose, all that Close does to the finder on .NET, takes it down.
-            FindCust.Dispose()
+            FindCust.Close()
         End If
         If er = "" Then
             FindCust = New dlgFindCust

@@ -173,6 +173,13 @@ Public Class MyGridEdit
         MyBase.OnMouseDown(e)
     End Sub
     ''' <summary>
+    ''' Under Mono a row-header click reaches OnRowHeaderMouseClick only through MonoRowHeader.
+    ''' </summary>
+    Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
+        MyBase.OnMouseClick(e)
+        MonoRowHeader.Click(Me, e, AddressOf OnRowHeaderMouseClick)
+    End Sub
+    ''' <summary>
     ''' Mono also reads the edited value before CellValidating and writes it after, over what the
     ''' host put into the edit while validating (a description picked for the typed search); .NET
     ''' writes the edit as it stands then, and so does this under Mono.
