@@ -336,6 +336,14 @@ Public Class dlgNewPart
         btnSave.Visible = False
     End Sub
     ''' <summary>
+    ''' Mono's Close validates every child, and the unit and number boxes cancel validation while
+    ''' empty, so Exit before a part was filled in left the dialog open; .NET's Close validates only
+    ''' the active control, and so does this.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+    ''' <summary>
     ''' Deletes the itemlist rows whose syspartid equals SysPartId, then closes according to the
     ''' caller. For frmSalesOrder, FindPart and frmItemsMenu it first raises UserEnterdNewPart with
     ''' the part number the box holds.

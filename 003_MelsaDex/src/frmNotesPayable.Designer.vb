@@ -6,6 +6,8 @@ Partial Class frmNotesPayable
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         Try
+            ' .NET disposes the owned vendor finder with the form; Mono leaves it on screen.
+            If disposing Then Array.ForEach(OwnedForms, Sub(owned) owned.Dispose())
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If

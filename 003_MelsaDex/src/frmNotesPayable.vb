@@ -717,6 +717,15 @@ Partial Public Class frmNotesPayable
         SmartDate2.Focus()
 
     End Sub
+
+    ''' <summary>
+    ''' Mono's Close validates every child, and the AP balance box shows currency text ("$0.00")
+    ''' that its binding cannot read back, so the screen never closed; .NET's Close validates only
+    ''' the active control, and so does this.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
     Private Sub btnExitIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExitIcon.Click
         Me.Close()
     End Sub

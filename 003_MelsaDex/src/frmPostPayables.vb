@@ -773,6 +773,15 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
     End Function
 
     ''' <summary>
+    ''' Mono's Close validates every child, and the AP balance box shows currency text ("$0.00")
+    ''' that its binding cannot read back, so the screen never closed; .NET's Close validates only
+    ''' the active control, and so does this.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
+    ''' <summary>
     ''' Shared by the X and Cancel buttons; nothing is written until posting, so closing drops the
     ''' pending rows held in memory.
     ''' </summary>

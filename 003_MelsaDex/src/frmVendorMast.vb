@@ -347,6 +347,16 @@ Public Class frmVendorMast
     End Sub
 
     ''' <summary>
+    ''' Mono's Close validates every child, and the AP balance box shows currency text ("$0.00",
+    ''' or nothing for the sales menu) that its binding cannot read back, so the screen did not
+    ''' close unless a save had just rewritten it; .NET's Close validates only the active control,
+    ''' and so does this.
+    ''' </summary>
+    Public Overrides Function ValidateChildren() As Boolean
+        Return Validate()
+    End Function
+
+    ''' <summary>
     ''' Escape in the name box asks before closing; nothing is saved on that path.
     ''' </summary>
     Private Sub txtVendname_UsrEscape(ByVal Ctrl As Object) Handles txtVendname.UsrEscape

@@ -61,6 +61,19 @@ Public Class AccountingTests
         Assert.Equal(vchr, Rows("select vchrnum from purchasejour where paycode = 'V'")(0)(0))
     End Sub
 
+    ''' <summary>Post Vendor Invoices with a vendor shown ($0.00 AP balance): X and Yes close it.</summary>
+    <Fact>
+    Public Sub PostVendorInvoicesClosesOnItsX()
+        NewRunFolder()
+        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
+        Dim f As New MelsaDex.frmPostPayables
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
+        AnswerBoxes(DialogResult.Yes)
+        CallPrivate(f, "btnExitIcon_Click", f.btnExitIcon, EventArgs.Empty)
+        Assert.True(f.IsDisposed)
+    End Sub
+
     Private Shared Sub AddInvoice(jor As String, num As String, amt As Decimal, due As Date, paycode As String)
         Exec("insert into purchasejour (jornum,vendnum,vendname,transdate,transnum,actval,vendterms,duedate,discdate,discount,paycode) values (?,'ACM001','Acme Parts',?,?,?,'NET30',?,?,0,?)",
              jor, due.AddDays(-30), num, amt, due, due.AddDays(-30), paycode)
