@@ -344,13 +344,14 @@ Partial Public Class frmSalesOrder
             getlabor.Close()
             Me.RemoveOwnedForm(getlabor)
             Me.DgItems.CurrentRow.Cells(1).Value = er  'plugs the partnumber or part name from partslookuptable into grid edit box
-            ' TypePart is cleared just before the test, so the lookup always matches on partname.
-            TypePart = Nothing
+            ' A SEARCH line gets the picked part number, the others a description; TypePart is
+            ' cleared once the lookup is chosen.
             If TypePart = "SEARCH" Then
                 SQ = "Select * from ITEMLIST where PARTNO = ?"
             Else
                 SQ = "Select * from ITEMLIST where partname = ?"
             End If
+            TypePart = Nothing
 
             Using cn As OleDb.OleDbConnection = GetConnection()  'gets the contect information from the datagrid row corresponing to
                 'the selected part from the lookup datatable

@@ -182,6 +182,14 @@ Public Class SalesOrderTests
         Assert.Equal("SHOP LABOR", CStr(f.DgItems(1, 0).Value))
     End Sub
 
+    ''' <summary>A SEARCH line: the part picked by its description gives the line its part number and price.</summary>
+    <Fact>
+    Public Sub SearchLineTakesThePickedPart()
+        Dim f = AtItemList("COD001")
+        DescribedLine(f, 0, "SEARCH", "WIP")
+        Assert.Equal({"P100", "12.5"}, {CStr(f.DgItems(0, 0).Value), CStr(CDec(f.DgItems(6, 0).Value))})
+    End Sub
+
     ''' <summary>After a SERVICE line, Enter on the next line's part number goes on to its quantity.</summary>
     <Fact>
     Public Sub PartLineAfterAServiceLineGoesOnToTheQuantity()
