@@ -20,12 +20,18 @@ Public Class AccountingTests
         grid.Rows(row).Cells(col).Value = value
     End Sub
 
-    ''' <summary>Posts invoice INV77 of 250 dated 3/2/2026 to account 500, answering every box with answer.</summary>
-    Friend Shared Sub PostInvoice(terms As String, answer As DialogResult)
+    ''' <summary>Post Vendor Invoices, shown with vendor ACM001 picked in its finder.</summary>
+    Private Shared Function ShownWithVendor(terms As String) As MelsaDex.frmPostPayables
         AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", terms)
         Dim f As New MelsaDex.frmPostPayables
         f.Show() : Pump()
         CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
+        Return f
+    End Function
+
+    ''' <summary>Posts invoice INV77 of 250 dated 3/2/2026 to account 500, answering every box with answer.</summary>
+    Friend Shared Sub PostInvoice(terms As String, answer As DialogResult)
+        Dim f = ShownWithVendor(terms)
         CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
         CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
         CallPrivate(f, "cmbVendTerms_KeyDown", f.cmbVendTerms, New KeyEventArgs(Keys.Enter))
@@ -56,10 +62,7 @@ Public Class AccountingTests
     <Fact>
     Public Sub DistributionGridShowsItsValues()
         NewRunFolder()
-        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
-        Dim f As New MelsaDex.frmPostPayables
-        f.Show() : Pump()
-        CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
+        Dim f = ShownWithVendor("NET30")
         CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
         CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
         CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
@@ -82,10 +85,7 @@ Public Class AccountingTests
     <Fact>
     Public Sub PostVendorInvoicesClosesOnItsX()
         NewRunFolder()
-        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
-        Dim f As New MelsaDex.frmPostPayables
-        f.Show() : Pump()
-        CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
+        Dim f = ShownWithVendor("NET30")
         AnswerBoxes(DialogResult.Yes)
         CallPrivate(f, "btnExitIcon_Click", f.btnExitIcon, EventArgs.Empty)
         Assert.True(f.IsDisposed)

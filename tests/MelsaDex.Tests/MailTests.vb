@@ -54,24 +54,9 @@ Public Class MailTests
         Return eml.Split({vbCrLf}, StringSplitOptions.None).First(Function(l) l.StartsWith(name & ": "))
     End Function
 
+    ''' <summary>Email pressed twice on the same screen: the first message lets go of Invoice.pdf, and the second arrives too.</summary>
     <Fact>
     Public Sub SalesOrderEmailSendsTheInvoicePdfToTheFixedRecipient()
-        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
-        f.Show() : Pump()
-        f.txtBillNo.Text = "1042"
-        CallPrivate(f, "txtBillNo_KeyUp", f.txtBillNo, New KeyEventArgs(Keys.Enter))
-        Dim eml = SentMail(Sub() CallPrivate(f, "btnEmail_Click", f, EventArgs.Empty))
-        f.Close()
-        Assert.Equal("To: recipient@customer.example", Header(eml, "To"))
-        Dim text = InvoiceText(eml)
-        Assert.Contains("1042", text)
-        Assert.Contains("WIPER BLADE", text)
-        Assert.Contains("Fleet Account", text)
-    End Sub
-
-    ''' <summary>Email pressed twice on the same screen: the first message lets go of Invoice.pdf.</summary>
-    <Fact>
-    Public Sub SalesOrderEmailPressedTwiceSendsTwoMessages()
         Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
         f.Show() : Pump()
         f.txtBillNo.Text = "1042"
@@ -79,7 +64,11 @@ Public Class MailTests
         SentMail(Sub() CallPrivate(f, "btnEmail_Click", f, EventArgs.Empty))
         Dim eml = SentMail(Sub() CallPrivate(f, "btnEmail_Click", f, EventArgs.Empty))
         f.Close()
-        Assert.Contains("1042", InvoiceText(eml))
+        Assert.Equal("To: recipient@customer.example", Header(eml, "To"))
+        Dim text = InvoiceText(eml)
+        Assert.Contains("1042", text)
+        Assert.Contains("WIPER BLADE", text)
+        Assert.Contains("Fleet Account", text)
     End Sub
 
     <Fact>
