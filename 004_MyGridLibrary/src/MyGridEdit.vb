@@ -173,6 +173,14 @@ Public Class MyGridEdit
         MyBase.OnMouseDown(e)
     End Sub
     ''' <summary>
+    ''' The host moving the current cell to another one ends an untouched edit too (the account cell
+    ''' a payables screen goes back to after a search), which Mono would refuse to commit.
+    ''' </summary>
+    Protected Overrides Function SetCurrentCellAddressCore(ByVal columnIndex As Integer, ByVal rowIndex As Integer, ByVal setAnchorCellAddress As Boolean, ByVal validateCurrentCell As Boolean, ByVal throughMouseClick As Boolean) As Boolean
+        If Me.CurrentCell IsNot Nothing AndAlso (columnIndex <> Me.CurrentCell.ColumnIndex OrElse rowIndex <> Me.CurrentCell.RowIndex) Then EndUntouchedEdit(True)
+        Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
+    End Function
+    ''' <summary>
     ''' Under Mono a row-header click reaches OnRowHeaderMouseClick only through MonoRowHeader.
     ''' </summary>
     Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)

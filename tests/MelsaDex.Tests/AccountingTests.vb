@@ -72,6 +72,21 @@ Public Class AccountingTests
         f.Close()
     End Sub
 
+    ''' <summary>With an untouched amount open in the grid, the screen takes the cursor back to the account cell, as after an account search.</summary>
+    <Fact>
+    Public Sub AccountCellTakesTheCursorFromAnUntouchedAmount()
+        NewRunFolder()
+        Dim f = ShownWithVendor("NET30")
+        CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Dim g = f.dgPblDist
+        g.CurrentCell = g(2, 1) : g.BeginEdit(True)
+        g.CurrentCell = g(0, 1)
+        Assert.Equal(0, g.CurrentCell.ColumnIndex)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub CodInvoiceGetsAVoucherHoldingIt()
         NewRunFolder()
