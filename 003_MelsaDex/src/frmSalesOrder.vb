@@ -186,11 +186,7 @@ Partial Public Class frmSalesOrder
         Try
             ' .NET disposes the owned dialogs (picker, finder) with the form; Mono only lets them
             ' go and leaves them on screen, so they are disposed here.
-            If disposing Then
-                For Each owned As Form In OwnedForms
-                    owned.Dispose()
-                Next
-            End If
+            If disposing Then Array.ForEach(OwnedForms, Sub(owned) owned.Dispose())
             ' Components are touched only on an explicit Dispose, not when called from a
             ' finalizer, and the container is Nothing if the designer never created one.
             If disposing AndAlso components IsNot Nothing Then
