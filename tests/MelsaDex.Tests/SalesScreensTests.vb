@@ -123,6 +123,26 @@ Public Class SalesScreensTests
         Assert.Equal({"45402", "937-555-0100", "CA"}, {r("billzip"), r("phone"), r("taxcode")})
     End Sub
 
+    ''' <summary>"Add New Customer" (22 high in 9.75pt bold, less than a whole line under Mono) shows its text.</summary>
+    <Fact>
+    Public Sub CustomerScreenButtonShowsItsText()
+        Dim app As New MelsaDex.My.MyApplication()
+        CallPrivate(app, "MyApplication_Startup", app, Nothing)
+        Dim f As New frmCustMast("frmSalesMain")
+        OnTop(Of dlgFindCust)(Sub(d) CallPrivate(d, "txtCustSearch_KeyUp", d.txtCustSearch, New KeyEventArgs(Keys.Escape)))
+        Try
+            f.Show() : Pump()
+        Finally
+            ' The start's handlers stay in the process; the other tests run without them.
+            GetType(Application).GetField("ThreadException", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, Nothing)
+            CType(GetType(Application).GetField("message_filters", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), ArrayList).Clear()
+        End Try
+        Dim b = f.btnAddCust, shot As New Bitmap(b.Width, b.Height)
+        b.DrawToBitmap(shot, New Rectangle(Point.Empty, b.Size))
+        Assert.Contains(Enumerable.Range(0, (b.Width - 8) * (b.Height - 8)), Function(i) shot.GetPixel(4 + i Mod (b.Width - 8), 4 + i \ (b.Width - 8)).GetBrightness() < 0.5)
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub AddVendorAssignsNumber()
         AddVendor("Acme Supply")
