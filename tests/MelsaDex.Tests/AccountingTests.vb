@@ -29,6 +29,15 @@ Public Class AccountingTests
         Return f
     End Function
 
+    ''' <summary>Post Vendor Invoices for a NET30 vendor with invoice INV77 of 250 dated 3/2/2026 entered, its distribution open.</summary>
+    Private Shared Function WithInvoiceEntered() As MelsaDex.frmPostPayables
+        Dim f = ShownWithVendor("NET30")
+        CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Return f
+    End Function
+
     ''' <summary>Posts invoice INV77 of 250 dated 3/2/2026 to account 500, answering every box with answer.</summary>
     Friend Shared Sub PostInvoice(terms As String, answer As DialogResult)
         Dim f = ShownWithVendor(terms)
@@ -62,10 +71,7 @@ Public Class AccountingTests
     <Fact>
     Public Sub DistributionGridShowsItsValues()
         NewRunFolder()
-        Dim f = ShownWithVendor("NET30")
-        CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
-        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
-        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Dim f = WithInvoiceEntered()
         Dim g = f.dgPblDist, cell = g.GetCellDisplayRectangle(3, 0, False), shot As New Bitmap(g.Width, g.Height)
         g.DrawToBitmap(shot, New Rectangle(Point.Empty, g.Size))
         Assert.Contains(Enumerable.Range(0, cell.Width * cell.Height), Function(i) shot.GetPixel(cell.X + i Mod cell.Width, cell.Y + i \ cell.Width).GetBrightness() < 0.5)
@@ -76,10 +82,7 @@ Public Class AccountingTests
     <Fact>
     Public Sub AccountCellTakesTheCursorFromAnUntouchedAmount()
         NewRunFolder()
-        Dim f = ShownWithVendor("NET30")
-        CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
-        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
-        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Dim f = WithInvoiceEntered()
         Dim g = f.dgPblDist
         g.CurrentCell = g(2, 1) : g.BeginEdit(True)
         g.CurrentCell = g(0, 1)
