@@ -367,7 +367,8 @@ Partial Public Class frmSalesOrder
 
 
     ''' <summary>
-    ''' The button hides itself and hands focus to NumericUpDown1. NumericUpDown1_KeyDown shows it
+    ''' The button hides itself and hands focus to NumericUpDown1, its value selected so that what is
+    ''' typed replaces it (as a first focus does on .NET). NumericUpDown1_KeyDown shows it
     ''' again on Enter or Escape.
     ''' </summary>
     Private Sub btnDiscount_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDiscount.Click
@@ -375,6 +376,7 @@ Partial Public Class frmSalesOrder
         If btnDiscount.Visible = True Then
             btnDiscount.Visible = False
             NumericUpDown1.Focus()
+            NumericUpDown1.Select(0, NumericUpDown1.Text.Length)
         End If
 
     End Sub

@@ -315,8 +315,10 @@ Public Class SalesOrderTests
         NewOrder("COD001")
         Dim f = Reopen("SALESORDERS")
         CallPrivate(f, "DgItems_UserEscape", f.DgItems)
-        Click(f, "btnDiscount_Click")
-        f.NumericUpDown1.Value = 10
+        WithFocus(f, Sub()
+                         Click(f, "btnDiscount_Click")
+                         SendKeys.SendWait("10")
+                     End Sub)
         CallPrivate(f, "NumericUpDown1_KeyDown", f.NumericUpDown1, New KeyEventArgs(Keys.Enter))
         Click(f, "btnSaveSo_Click")
         ' 10 % of 25 parts off; tax on the 22.50 left.
