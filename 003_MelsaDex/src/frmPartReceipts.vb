@@ -257,6 +257,7 @@ Public Class frmPartReceipts
         End If
         DA.Fill(DS, "ITEMLIST")
         ' Rows(0) assumes the chosen part number exists in ITEMLIST; an empty result throws here.
+        syspartid = DS.Tables("ITEMLIST").Rows(0).Item("syspartid")
         PartNo = DS.Tables("ITEMLIST").Rows(0).Item("partno")
         Me.txtPartNum.Text = DS.Tables("ITEMLIST").Rows(0).Item("partno")
         Me.txtPartName.Text = DS.Tables("ITEMLIST").Rows(0).Item("partname")

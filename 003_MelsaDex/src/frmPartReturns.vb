@@ -253,6 +253,7 @@ Public Class frmPartReturns
         DA.SelectCommand = CMD
         If CONN.State = ConnectionState.Closed Then CONN.Open()
         DA.Fill(DS, "ITEMLIST")
+        syspartid = DS.Tables("ITEMLIST").Rows(0).Item("syspartid")
         PartNo = DS.Tables("ITEMLIST").Rows(0).Item("partno")
         txtPartNum.Text = DS.Tables("ITEMLIST").Rows(0).Item("partno")
         txtPartName.Text = DS.Tables("ITEMLIST").Rows(0).Item("partname")

@@ -397,6 +397,39 @@ Public Class SalesScreensTests
         Assert.Equal("52", Rows("select apbal from vendmast")(0)(0).ToString())
     End Sub
 
+    ''' <summary>A part picked in the receipt's finder is logged under its own syspartid.</summary>
+    <Fact>
+    Public Sub ReceivePartPickedFromFinder()
+        AddVendor("Acme Supply")
+        AddPart("acme", "CD-200", "4", ".50")
+        OnTop(Of dlgFindPart2)(Sub(d) CallPrivate(d, "MyFindPartsGrid1_UserSelect", "CD-200"))
+        Receive("acme", "CD", "4", "5", "20")
+        Assert.Equal(Rows("select syspartid from itemlist where partno = 'CD-200'")(0)(0).ToString(),
+                     Rows("select syspartid from partstraffic")(0)(0).ToString())
+    End Sub
+
+    ''' <summary>A part picked in the return's finder is the one whose count goes down.</summary>
+    <Fact>
+    Public Sub ReturnPartPickedFromFinder()
+        AddVendor("Acme Supply")
+        AddPart("acme", "CD-200", "4", ".50")
+        Receive("acme", "CD-200", "4", "5", "20")
+        Dim f As New frmPartReturns
+        f.Show() : Pump()
+        PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), "acme")
+        Enter(f, "txtTransNum_UsrEntry", f.txtTransNum, "CM-4")
+        EnterDate(f.SmartDate1, "3/20/2024")
+        OnTop(Of dlgFindPart2)(Sub(d) CallPrivate(d, "MyFindPartsGrid1_UserSelect", "CD-200"))
+        Enter(f, "txtPartNum_UsrEntry", f.txtPartNum, "CD")
+        Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, "4")
+        Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, "1")
+        CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, "4")
+        Click(f, f.btnPostClose, "btnPostClose_Click")
+        Assert.Equal("4", Rows("select onhand from itemlist where partno = 'CD-200'")(0)(0).ToString())
+    End Sub
+
     <Fact>
     Public Sub CleanOutEmptiesSalesTables()
         AddCustomer()
