@@ -38,6 +38,7 @@ Public Class SQL
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         dgSQL.EndEdit()
+        CMD.Connection = CONN
         CMD.CommandText = SQ
         DA.SelectCommand = CMD
         CMDBldr.DataAdapter = DA

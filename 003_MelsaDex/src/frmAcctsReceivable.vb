@@ -176,14 +176,15 @@ Public Class frmAcctsReceivable
             CN01.Open()
             Using Cmd As OleDb.OleDbCommand = GetCommand(SQ, CN01)
                 Cmd.Parameters.AddWithValue("?", CustNum)
-                ' Each journal row is copied with unpaid written as Debit - Credit. Credit is not
-                ' assigned in this method, so a 150.00 invoice is inserted with unpaid 150.00.
+                ' Each journal row is copied with unpaid written as Debit - Credit, the credit being
+                ' what payments have applied to it, so a 150.00 invoice paid 60.00 shows 90.00 unpaid.
                 Using Rdr As OleDb.OleDbDataReader = Cmd.ExecuteReader
                     While Rdr.Read
                         With Rdr
                             If !totalinv > 0 Then
                                 Debit = !totalinv
                             End If
+                            Credit = !credit
                             Dim SQ2 As String = "insert into CUSTSTATEMENT (transtype,transnum,CustNum,TRANSDATE,DEBIT,CREDIT,unpaid,paidinfull) values (?,?,?,?,?,?,?,?)"
                             Using CMD2 As New OleDb.OleDbCommand(SQ2, CN01)
                                 CMD2.Parameters.AddWithValue("?", !transtype)

@@ -147,6 +147,27 @@ Public Class ClockAndReceivablesTests
         f.Close()
     End Sub
 
+    ''' <summary>An invoice of 100 paid 40 before: the screen shows 60 unpaid, and 60 in cash settles it.</summary>
+    <Fact>
+    Public Sub ReceivablesSecondPaymentSettlesPartlyPaidInvoice()
+        AddCustomer("C260", "Lane Farms", 60D)
+        AddInvoice("C260", "26001", #3/2/2026#, 100D)
+        Exec("update salesjour set credit = 40, unpaid = 60")
+        Dim f = Receivables("Lane")
+        Assert.Equal(60D, CDec(f.dgAR.Rows(0).Cells("unpaid").Value))
+        f.SmartDate1.Text = "3/12/2026"
+        CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
+        f.cmbPmtType.SelectedItem = "CASH"
+        CallPrivate(f, "cmbPmtType_DropDownClosed", f.cmbPmtType, EventArgs.Empty)
+        CallPrivate(f, "txtAllowance_UsrEntry", f.txtAllowance, "")
+        f.txtFundsRecv.Text = "60"
+        CallPrivate(f, "txtFundsRecv_UsrEntry", f.txtFundsRecv, "60")
+        f.btnPost.PerformClick() : Pump()
+        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour")(0)
+        Assert.Equal({0D, 100D}, {CDec(inv(0)), CDec(inv(1))})
+        Assert.True(CBool(inv(2)))
+    End Sub
+
     ''' <summary>An order started on the sales order screen for a NET30 customer and billed out at once.</summary>
     <Fact>
     Public Sub ReceivablesPrintsStatementOfInvoiceBilledOnCreditTerms()
@@ -215,6 +236,21 @@ Public Class ClockAndReceivablesTests
         f.txtSql.Text = "select trantype, nextnum from numtbl order by trantype"
         f.runsql.PerformClick() : Pump()
         Assert.Equal("CHECK", f.dgSQL.Rows(0).Cells(0).Value)
+        f.Close()
+    End Sub
+
+    ''' <summary>A cell of the queried rows is changed in the grid and SaveChanges writes it.</summary>
+    <Fact>
+    Public Sub SqlWindowSavesChangedCell()
+        AddCustomer("C700", "Gale Farms", 0D)
+        Dim f As New MelsaDex.SQL
+        f.Show() : Pump()
+        f.txtSql.Text = "select id, custnum, contact from custmast"
+        f.runsql.PerformClick() : Pump()
+        f.dgSQL.Rows(0).Cells(2).Value = "Dana"
+        f.BindingContext(f.dgSQL.DataSource).EndCurrentEdit()
+        f.Button4.PerformClick()
+        Assert.Equal("Dana", Rows("select contact from custmast")(0)(0))
         f.Close()
     End Sub
 
