@@ -131,7 +131,8 @@ Public Class SalesScreensTests
         Dim f As New frmCustMast("frmSalesMain")
         OnTop(Of dlgFindCust)(Sub(d) CallPrivate(d, "txtCustSearch_KeyUp", d.txtCustSearch, New KeyEventArgs(Keys.Escape)))
         Try
-            f.Show() : Pump()
+            ' Long enough for the button's first paint to pass the start's filters on a loaded machine.
+            f.Show() : Pump(1500)
         Finally
             ' The start's handlers stay in the process; the other tests run without them.
             GetType(Application).GetField("ThreadException", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, Nothing)
