@@ -40,6 +40,15 @@ Public Class dlgSelOpnWo
         StartUpMode = STARTUP_MODE
 
     End Sub
+
+    ''' <summary>
+    ''' Mono's Close leaves this picker open while another form is modal (the payment dialog of a
+    ''' credit memo with refund); .NET closes it, and so does this.
+    ''' </summary>
+    Protected Overrides Sub WndProc(ByRef m As Message)
+        MyBase.WndProc(m)
+        If m.Msg = &H10 AndAlso Not IsDisposed AndAlso Not Modal AndAlso Type.GetType("Mono.Runtime") IsNot Nothing Then Dispose()
+    End Sub
     ''' <summary>
     ''' The query is built on Shown rather than in the constructor, so the labels and date binding
     ''' change before any rows load.

@@ -302,6 +302,21 @@ Public Class SalesOrderTests
         Assert.Equal(4, Printed())
     End Sub
 
+    ''' <summary>A credit memo with a cash refund closes the screen and its invoice picker.</summary>
+    <Fact>
+    Public Sub CreditMemoWithRefundLeavesNoPicker()
+        BillOut("COD001")
+        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
+        f.Show() : Pump()
+        f.FindCust_UserAction("COD001", True)
+        Pump()
+        Dim picker = CType(GetPrivate(f, "SelOpnWo"), Form)
+        OnTop(Of dlgPayment)(Sub(d) Pay(d, d.txtPmtAmt1.Text))
+        Click(f, "btnSaveAsCM_Click")
+        Assert.Equal(-206.81D, Val("select amtrecv from cohjour where typerecv = 'COD BAL DUE'"))
+        Assert.False(picker.Visible)
+    End Sub
+
     <Fact>
     Public Sub OpenOrderIsDeleted()
         NewOrder("COD001")
