@@ -99,6 +99,17 @@ Public Class ClockAndReceivablesTests
         Return f
     End Function
 
+    ''' <summary>Enters cash of amount received on day, with no allowance.</summary>
+    Private Shared Sub CashIn(f As MelsaDex.frmAcctsReceivable, day As String, amount As String)
+        f.SmartDate1.Text = day
+        CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
+        f.cmbPmtType.SelectedItem = "CASH"
+        CallPrivate(f, "cmbPmtType_DropDownClosed", f.cmbPmtType, EventArgs.Empty)
+        CallPrivate(f, "txtAllowance_UsrEntry", f.txtAllowance, "")
+        f.txtFundsRecv.Text = amount
+        CallPrivate(f, "txtFundsRecv_UsrEntry", f.txtFundsRecv, amount)
+    End Sub
+
     <Fact>
     Public Sub ReceivablesPostsCheckAgainstInvoice()
         AddCustomer("C200", "Baker Farms", 230D)
@@ -132,13 +143,7 @@ Public Class ClockAndReceivablesTests
         AddCustomer("C250", "Gray Farms", 100D)
         AddInvoice("C250", "25001", #3/2/2026#, 100D)
         Dim f = Receivables("Gray")
-        f.SmartDate1.Text = "3/10/2026"
-        CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
-        f.cmbPmtType.SelectedItem = "CASH"
-        CallPrivate(f, "cmbPmtType_DropDownClosed", f.cmbPmtType, EventArgs.Empty)
-        CallPrivate(f, "txtAllowance_UsrEntry", f.txtAllowance, "")
-        f.txtFundsRecv.Text = "60"
-        CallPrivate(f, "txtFundsRecv_UsrEntry", f.txtFundsRecv, "60")
+        CashIn(f, "3/10/2026", "60")
         f.btnManual.PerformClick()
         CallPrivate(f, "dgAR_RowHeaderMouseClick", f.dgAR, New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
         f.btnPost.PerformClick() : Pump()
@@ -155,13 +160,7 @@ Public Class ClockAndReceivablesTests
         Exec("update salesjour set credit = 40, unpaid = 60")
         Dim f = Receivables("Lane")
         Assert.Equal(60D, CDec(f.dgAR.Rows(0).Cells("unpaid").Value))
-        f.SmartDate1.Text = "3/12/2026"
-        CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
-        f.cmbPmtType.SelectedItem = "CASH"
-        CallPrivate(f, "cmbPmtType_DropDownClosed", f.cmbPmtType, EventArgs.Empty)
-        CallPrivate(f, "txtAllowance_UsrEntry", f.txtAllowance, "")
-        f.txtFundsRecv.Text = "60"
-        CallPrivate(f, "txtFundsRecv_UsrEntry", f.txtFundsRecv, "60")
+        CashIn(f, "3/12/2026", "60")
         f.btnPost.PerformClick() : Pump()
         Dim inv = Rows("select unpaid, credit, paidinfull from salesjour")(0)
         Assert.Equal({0D, 100D}, {CDec(inv(0)), CDec(inv(1))})

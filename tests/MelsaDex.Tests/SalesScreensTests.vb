@@ -87,6 +87,22 @@ Public Class SalesScreensTests
         Return f
     End Function
 
+    ''' <summary>Vendor Returns to vendor "acme": credit memo number memo, dated 3/20/2024, one part line, total, POST &amp; CLOSE.</summary>
+    Private Shared Sub ReturnItems(memo As String, partno As String, cost As String, qty As String, total As String)
+        Dim f As New frmPartReturns
+        f.Show() : Pump()
+        PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), "acme")
+        Enter(f, "txtTransNum_UsrEntry", f.txtTransNum, memo)
+        EnterDate(f.SmartDate1, "3/20/2024")
+        Enter(f, "txtPartNum_UsrEntry", f.txtPartNum, partno)
+        Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, cost)
+        Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, qty)
+        CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
+        Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, total)
+        Click(f, f.btnPostClose, "btnPostClose_Click")
+    End Sub
+
     <Fact>
     Public Sub AddCustomer()
         Dim f As New frmCustMast("frmSalesMain")
@@ -379,18 +395,7 @@ Public Class SalesScreensTests
         AddVendor("Acme Supply")
         AddPart("acme", "AB-100", "6.50", ".35")
         Receive("acme", "AB-100", "6.50", "10", "65")
-        Dim f As New frmPartReturns
-        f.Show() : Pump()
-        PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), "acme")
-        Enter(f, "txtTransNum_UsrEntry", f.txtTransNum, "CM-3")
-        EnterDate(f.SmartDate1, "3/20/2024")
-        Enter(f, "txtPartNum_UsrEntry", f.txtPartNum, "AB-100")
-        Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, "6.50")
-        Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, "2")
-        CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
-        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
-        Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, "13")
-        Click(f, f.btnPostClose, "btnPostClose_Click")
+        ReturnItems("CM-3", "AB-100", "6.50", "2", "13")
         Assert.Equal("8", Rows("select onhand from itemlist where partno = 'AB-100'")(0)(0).ToString())
         Dim t = Rows("select countchange, transdate from partstraffic where transtype = 'RETURN'")(0)
         Assert.Equal({"-2", #3/20/2024#.ToString()}, {t(0).ToString(), t(1).ToString()})
@@ -415,19 +420,8 @@ Public Class SalesScreensTests
         AddVendor("Acme Supply")
         AddPart("acme", "CD-200", "4", ".50")
         Receive("acme", "CD-200", "4", "5", "20")
-        Dim f As New frmPartReturns
-        f.Show() : Pump()
-        PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), "acme")
-        Enter(f, "txtTransNum_UsrEntry", f.txtTransNum, "CM-4")
-        EnterDate(f.SmartDate1, "3/20/2024")
         OnTop(Of dlgFindPart2)(Sub(d) CallPrivate(d, "MyFindPartsGrid1_UserSelect", "CD-200"))
-        Enter(f, "txtPartNum_UsrEntry", f.txtPartNum, "CD")
-        Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, "4")
-        Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, "1")
-        CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
-        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
-        Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, "4")
-        Click(f, f.btnPostClose, "btnPostClose_Click")
+        ReturnItems("CM-4", "CD", "4", "1", "4")
         Assert.Equal("4", Rows("select onhand from itemlist where partno = 'CD-200'")(0)(0).ToString())
     End Sub
 
