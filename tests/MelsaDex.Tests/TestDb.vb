@@ -7,6 +7,10 @@
 ''' </summary>
 Public Module TestDb
     Public Function NewRunFolder() As String
+        ' Screens that the test before left open would go on with their timers in this one.
+        For Each f In Application.OpenForms.Cast(Of Form)().ToArray()
+            f.Dispose()
+        Next
         ' The program builds US dates and amounts with CStr and Format, as under the start command's LANG.
         Globalization.CultureInfo.DefaultThreadCurrentCulture = New Globalization.CultureInfo("en-US")
         Threading.Thread.CurrentThread.CurrentCulture = Globalization.CultureInfo.DefaultThreadCurrentCulture
