@@ -147,8 +147,9 @@ Public Class SalesScreensTests
         Dim f As New frmCustMast("frmSalesMain")
         OnTop(Of dlgFindCust)(Sub(d) CallPrivate(d, "txtCustSearch_KeyUp", d.txtCustSearch, New KeyEventArgs(Keys.Escape)))
         Try
-            ' Long enough for the button's first paint to pass the start's filters on a loaded machine.
-            f.Show() : Pump(1500)
+            ' The button paints again through the message loop, where the start's filters see it.
+            f.Show() : Pump()
+            f.btnAddCust.Invalidate() : Pump()
         Finally
             ' The start's handlers stay in the process; the other tests run without them.
             GetType(Application).GetField("ThreadException", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, Nothing)
