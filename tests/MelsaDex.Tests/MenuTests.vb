@@ -37,8 +37,6 @@ Public Class MenuTests
     <Fact>
     Public Sub ExceptionFromAKeyInAModalScreenShowsTheDialogAndTheScreenGoesOn()
         NewRunFolder()
-        Dim app As New MelsaDex.My.MyApplication()
-        CallPrivate(app, "MyApplication_Startup", app, Nothing)
         ' Enter in the finder's empty list throws in its UserSelect, which the grid raises from ProcessCmdKey.
         ' The key goes to the grid through the message queue, as from the display (SendKeys needs a window manager).
         Dim post = GetType(Control).Assembly.GetType("System.Windows.Forms.XplatUI").GetMethods(BindingFlags.Static Or BindingFlags.NonPublic).First(Function(m) m.Name = "PostMessage" AndAlso m.GetParameters().Length = 4)
@@ -50,13 +48,9 @@ Public Class MenuTests
                 t.DialogResult = DialogResult.Ignore
             End Sub)
         OnTop(Of dlgFindVend)(Sub(d) d.Close())
-        Try
-            Assert.Equal(DialogResult.Cancel, New dlgFindVend("ALL").ShowDialog())
-        Finally
-            ' The start's handlers stay in the process; the other tests run without them.
-            GetType(Application).GetField("ThreadException", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, Nothing)
-            CType(GetType(Application).GetField("message_filters", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), ArrayList).Clear()
-        End Try
+        Dim result As DialogResult
+        AfterStart(Sub() result = New dlgFindVend("ALL").ShowDialog())
+        Assert.Equal(DialogResult.Cancel, result)
         Assert.Contains("Object reference not set", shown)
     End Sub
 End Class

@@ -142,19 +142,13 @@ Public Class SalesScreensTests
     ''' <summary>"Add New Customer" (22 high in 9.75pt bold, less than a whole line under Mono) shows its text.</summary>
     <Fact>
     Public Sub CustomerScreenButtonShowsItsText()
-        Dim app As New MelsaDex.My.MyApplication()
-        CallPrivate(app, "MyApplication_Startup", app, Nothing)
         Dim f As New frmCustMast("frmSalesMain")
         OnTop(Of dlgFindCust)(Sub(d) CallPrivate(d, "txtCustSearch_KeyUp", d.txtCustSearch, New KeyEventArgs(Keys.Escape)))
-        Try
-            ' The button paints again through the message loop, where the start's filters see it.
-            f.Show() : Pump()
-            f.btnAddCust.Invalidate() : Pump()
-        Finally
-            ' The start's handlers stay in the process; the other tests run without them.
-            GetType(Application).GetField("ThreadException", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, Nothing)
-            CType(GetType(Application).GetField("message_filters", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), ArrayList).Clear()
-        End Try
+        ' The button paints again through the message loop, where the start's filters see it.
+        AfterStart(Sub()
+                       f.Show() : Pump()
+                       f.btnAddCust.Invalidate() : Pump()
+                   End Sub)
         Dim b = f.btnAddCust, shot As New Bitmap(b.Width, b.Height)
         b.DrawToBitmap(shot, New Rectangle(Point.Empty, b.Size))
         Assert.Contains(Enumerable.Range(0, (b.Width - 8) * (b.Height - 8)), Function(i) shot.GetPixel(4 + i Mod (b.Width - 8), 4 + i \ (b.Width - 8)).GetBrightness() < 0.5)

@@ -9,6 +9,21 @@ Public Module TestUi
     Private Answer As DialogResult = DialogResult.OK
     Public BoxTexts As New List(Of String)
 
+    ''' <summary>
+    ''' Runs act after the program's own start-up steps (MyApplication_Startup), then takes away the
+    ''' handlers and message filters they leave in the process, so the other tests run without them.
+    ''' </summary>
+    Public Sub AfterStart(act As Action)
+        Dim app As New MelsaDex.My.MyApplication()
+        CallPrivate(app, "MyApplication_Startup", app, Nothing)
+        Try
+            act()
+        Finally
+            GetType(Application).GetField("ThreadException", BindingFlags.Static Or BindingFlags.NonPublic).SetValue(Nothing, Nothing)
+            CType(GetType(Application).GetField("message_filters", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing), ArrayList).Clear()
+        End Try
+    End Sub
+
     Public Function CallPrivate(target As Object, name As String, ParamArray args() As Object) As Object
         Dim t As Type = target.GetType()
         Do
