@@ -183,6 +183,7 @@ Public Class frmAcctsReceivable
                         With Rdr
                             If !totalinv > 0 Then
                                 Debit = !totalinv
+                            Else : Debit = 0
                             End If
                             Credit = !credit
                             Dim SQ2 As String = "insert into CUSTSTATEMENT (transtype,transnum,CustNum,TRANSDATE,DEBIT,CREDIT,unpaid,paidinfull) values (?,?,?,?,?,?,?,?)"

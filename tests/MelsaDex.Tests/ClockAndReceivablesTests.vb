@@ -167,6 +167,16 @@ Public Class ClockAndReceivablesTests
         Assert.True(CBool(inv(2)))
     End Sub
 
+    ''' <summary>A credit of 20 left by an overpayment, after an invoice of 100: its row shows no debit.</summary>
+    <Fact>
+    Public Sub ReceivablesCreditRowShowsNoDebit()
+        AddCustomer("C270", "Reed Farms", 80D)
+        AddInvoice("C270", "27001", #3/2/2026#, 100D)
+        Exec("insert into salesjour (jornum,transtype,transnum,custnum,paidinfull,credit,unpaid,originaldate,transdate) values ('J9','CREDIT','J9',?,0,20,-20,?,?)", "C270", #3/3/2026#, #3/3/2026#)
+        Dim f = Receivables("Reed")
+        Assert.Equal({0D, -20D}, {CDec(f.dgAR.Rows(1).Cells("debit").Value), CDec(f.dgAR.Rows(1).Cells("unpaid").Value)})
+    End Sub
+
     ''' <summary>An order started on the sales order screen for a NET30 customer and billed out at once.</summary>
     <Fact>
     Public Sub ReceivablesPrintsStatementOfInvoiceBilledOnCreditTerms()

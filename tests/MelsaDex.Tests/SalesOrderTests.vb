@@ -262,6 +262,7 @@ Public Class SalesOrderTests
         Assert.Equal({"2240", "2280", "4000", "4010", "4020", "4040"}, Rows("select actnum from postsales order by actnum").Cast(Of DataRow).Select(Function(r) r(0)))
         Assert.Equal(-2D, Val("select countchange from partstraffic where partno = 'P100' and transtype = 'SALE'"))
         Assert.Equal(0D, Val("select arbal from custmast where custnum = 'COD001'"))
+        Assert.Equal(206.81D, Val("select actval from postroa where actnum = '101'"))
         Assert.Equal(2, Printed())
     End Sub
 
@@ -379,11 +380,5 @@ Public Class SalesOrderTests
         CallPrivate(GetPrivate(fresh, "SelOpnWo"), "MyGridSelect2_UserSelect", 0)
         Assert.Equal(left, fresh.Transnum)
         menu.Close()
-    End Sub
-
-    <Fact>
-    Public Sub CodBillOutPostsTheAmountPaidToAccount101()
-        BillOut("COD001")
-        Assert.Equal(206.81D, Val("select actval from postroa where actnum = '101'"))
     End Sub
 End Class
