@@ -7,16 +7,17 @@ Imports System.Data.OleDb
 ''' when a row header is clicked, so the screens' row-header picks never ran there. The grids below
 ''' call Click from OnMouseClick: under Mono a left click on a row header makes that row current and
 ''' goes to the grid's OnRowHeaderMouseClick, as on .NET, which already raises it itself. A form's
-''' plain grid calls it from its MouseClick handler with its RowHeaderMouseClick handler.
+''' plain grid calls it from its MouseClick handler with its RowHeaderMouseClick handler. A grid
+''' whose OnCellMouseDown does not make the row current on .NET passes makeCurrent False.
 ''' </summary>
 Public Module MonoRowHeader
     Friend ReadOnly OnMono As Boolean = Type.GetType("Mono.Runtime") IsNot Nothing
 
-    Public Sub Click(ByVal grid As DataGridView, ByVal e As MouseEventArgs, ByVal onRowHeaderMouseClick As Action(Of DataGridViewCellMouseEventArgs))
+    Public Sub Click(ByVal grid As DataGridView, ByVal e As MouseEventArgs, ByVal onRowHeaderMouseClick As Action(Of DataGridViewCellMouseEventArgs), Optional ByVal makeCurrent As Boolean = True)
         If Not OnMono OrElse e.Button <> MouseButtons.Left Then Exit Sub
         Dim hit As DataGridView.HitTestInfo = grid.HitTest(e.X, e.Y)
         If hit.Type <> DataGridViewHitTestType.RowHeader Then Exit Sub
-        grid.CurrentCell = grid(If(grid.CurrentCell Is Nothing, grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index, grid.CurrentCell.ColumnIndex), hit.RowIndex)
+        If makeCurrent Then grid.CurrentCell = grid(If(grid.CurrentCell Is Nothing, grid.Columns.GetFirstColumn(DataGridViewElementStates.Visible).Index, grid.CurrentCell.ColumnIndex), hit.RowIndex)
         Dim r As Rectangle = grid.GetRowDisplayRectangle(hit.RowIndex, False)
         onRowHeaderMouseClick(New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X - r.X, e.Y - r.Y, e))
     End Sub
@@ -192,6 +193,18 @@ Public Class ReceiversGrid
         RaiseEvent UserClicked(e.RowIndex)
     End Sub
     ''' <summary>
+    ''' Mono's base mouse-down on a row header selects that row alone and never calls OnCellMouseDown,
+    ''' so under Mono a row-header press goes to the toggle above instead, as on .NET.
+    ''' </summary>
+    Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
+        Dim hit As HitTestInfo = HitTest(e.X, e.Y)
+        If MonoRowHeader.OnMono AndAlso hit.Type = DataGridViewHitTestType.RowHeader Then
+            OnCellMouseDown(New DataGridViewCellMouseEventArgs(-1, hit.RowIndex, e.X, e.Y, e))
+        Else
+            MyBase.OnMouseDown(e)
+        End If
+    End Sub
+    ''' <summary>
     ''' Overridden with an empty body, so base mouse-up handling never runs for this grid.
     ''' </summary>
     Protected Overrides Sub OnCellMouseUp(ByVal e As DataGridViewCellMouseEventArgs)
@@ -202,7 +215,7 @@ Public Class ReceiversGrid
     ''' </summary>
     Protected Overrides Sub OnMouseClick(ByVal e As MouseEventArgs)
         MyBase.OnMouseClick(e)
-        MonoRowHeader.Click(Me, e, AddressOf OnRowHeaderMouseClick)
+        MonoRowHeader.Click(Me, e, AddressOf OnRowHeaderMouseClick, False)
     End Sub
 
 End Class

@@ -152,6 +152,27 @@ Public Class ClockAndReceivablesTests
         f.Close()
     End Sub
 
+    ''' <summary>Cash of 300 on invoices of 250 and 110, applied by a mouse press and release on each row header.</summary>
+    <Fact>
+    Public Sub ReceivablesManualPaymentPostsEveryClickedInvoice()
+        AddCustomer("C255", "Reed Farms", 360D)
+        AddInvoice("C255", "25501", #3/2/2026#, 250D)
+        AddInvoice("C255", "25502", #3/5/2026#, 110D)
+        Dim f = Receivables("Reed")
+        CashIn(f, "3/10/2026", "300")
+        f.btnManual.PerformClick()
+        For Each row In {0, 1}
+            Dim r As Rectangle = f.dgAR.GetRowDisplayRectangle(row, False)
+            Dim at As New IntPtr((r.Y + r.Height \ 2) << 16 Or f.dgAR.RowHeadersWidth \ 2)
+            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H201, New IntPtr(1), at))
+            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H202, IntPtr.Zero, at))
+        Next
+        f.btnPost.PerformClick() : Pump()
+        Assert.Equal({0D, 60D}, Rows("select unpaid from salesjour order by transnum").Cast(Of DataRow).Select(Function(r) CDec(r(0))))
+        Assert.Equal(60D, CDec(Rows("select arbal from custmast")(0)(0)))
+        f.Close()
+    End Sub
+
     ''' <summary>An invoice of 100 paid 40 before: the screen shows 60 unpaid, and 60 in cash settles it.</summary>
     <Fact>
     Public Sub ReceivablesSecondPaymentSettlesPartlyPaidInvoice()
