@@ -91,6 +91,8 @@ Public Class dlgPayment
         ' The currency-formatted text is what the KeyUp handler later converts back to a number.
         txtPmtAmt1.Text = FormatCurrency(BalDue)
         cmbPmtMeth1.Focus()
+        ' Mono lays the form out wider than the width its callers give it; the window is made to hold its border.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then ClientSize = New Size(PaymentBorder.Left * 2 + PaymentBorder.Size.Width, ClientSize.Height)
 
         ' Deposits take one method and amount, so rows two and three are hidden, and their amount
         ' boxes keep the designer's "0".
@@ -251,6 +253,8 @@ Public Class dlgPayment
     ''' caller receives no payment notification.
     ''' </summary>
     Public Sub PmtError()
+        ' Mono may show the message box behind this always-on-top window, so the window stops being on top (it closes next).
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then TopMost = False
         MsgBox("The total of payments is off by " & FormatCurrency(BalDue) & ".  Will close out and suggest you start over.")
         Me.Close()
     End Sub

@@ -302,6 +302,40 @@ Public Class SalesOrderTests
         Assert.Equal(4, Printed())
     End Sub
 
+    ''' <summary>Bill Out's payment window holds its Amount column whole, so the balance reads in full.</summary>
+    <Fact>
+    Public Sub PaymentWindowHoldsTheAmountColumn()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Dim inside As Boolean
+        OnTop(Of dlgPayment)(Sub(d)
+                                 inside = d.ClientRectangle.Contains(d.txtPmtAmt1.Bounds)
+                                 Pay(d, d.txtPmtAmt1.Text)
+                             End Sub)
+        Click(f, "btnBillOut_Click")
+        Assert.True(inside)
+    End Sub
+
+    ''' <summary>Payments that do not add up: the message that says so is not kept behind the payment window.</summary>
+    <Fact>
+    Public Sub PaymentsOffMessageIsInFrontOfThePaymentWindow()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Dim pmt As dlgPayment = Nothing
+        OnTop(Of dlgPayment)(Sub(d)
+                                 pmt = d
+                                 d.txtPmtAmt3.Text = "30"
+                                 d.ActiveControl = d.txtPmtAmt3
+                                 CallPrivate(d, "txtPmtAmt1_KeyUp", d.txtPmtAmt3, New KeyEventArgs(Keys.Enter))
+                             End Sub)
+        Dim boxes = BoxTexts.Count
+        Click(f, "btnBillOut_Click")
+        Assert.Equal(boxes + 1, BoxTexts.Count)
+        Assert.False(pmt.TopMost)
+    End Sub
+
     ''' <summary>A credit memo with a cash refund closes the screen and its invoice picker.</summary>
     <Fact>
     Public Sub CreditMemoWithRefundLeavesNoPicker()
