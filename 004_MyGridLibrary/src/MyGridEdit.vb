@@ -89,7 +89,14 @@ Public Class MyGridEdit
 
                 ' The grid does not remove the row; that is left to the UserDel handler.
                 Case Keys.Shift Or Keys.Delete ' shift+Del
+                    ' Removing the current row, Mono writes its edit into the row below and begins an
+                    ' edit there, filled from the data row after it (empty under the last line), which
+                    ' leaving the grid writes. As .NET, under Mono the edit is ended before the delete,
+                    ' the one begun by it ended unwritten, and the edit begun afresh on the row in place.
+                    EndUntouchedEdit(True)
                     RaiseEvent UserDel(RowIdx)
+                    If MonoRowHeader.OnMono AndAlso Me.CurrentCellAddress.Y <> RowIdx Then Me.CancelEdit()
+                    If MonoRowHeader.OnMono Then Me.BeginEdit(True)
                     If keyData = Keys.None Then
                         Return False
                     Else

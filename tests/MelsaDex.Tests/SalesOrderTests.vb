@@ -159,6 +159,27 @@ Public Class SalesOrderTests
         Assert.Equal("P100", Rows("select partno from so_items").Cast(Of DataRow).Single()(0))
     End Sub
 
+    ''' <summary>
+    ''' Three part lines keyed, the last one's part cell clicked, Shift+Del, Yes to the question,
+    ''' Escape out of the grid and save: only the other two lines are saved, no blank line with them.
+    ''' </summary>
+    <Fact>
+    Public Sub DeletedLineIsNotSavedAsABlankLine()
+        Dim f = AtItemList("COD001")
+        For Each typed In {"P100", "1", Nothing, "P100", "2", Nothing, "P100", "3", Nothing}
+            If typed IsNot Nothing Then f.DgItems.EditingControl.Text = typed
+            CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Enter)
+            Pump(100)
+        Next
+        f.DgItems.CurrentCell = f.DgItems(0, 2)
+        For Each key In {Keys.Shift Or Keys.Delete, Keys.Escape}
+            CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), key)
+            Pump(100)
+        Next
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal({"P100 1", "P100 2"}, Rows("select partno, quan from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
+    End Sub
+
     ''' <summary>F2 in the part cell types SERVICE before the Enter it sends: the line is a SERVICE line.</summary>
     <Fact>
     Public Sub F2TypesServiceIntoThePartCell()
