@@ -260,13 +260,19 @@ Public Class SalesOrderTests
         Assert.Equal({"ESTIMATE", "220"}, {Rows("select status from salesord")(0)(0), Val("select labor from salesord").ToString()})
     End Sub
 
+    ''' <summary>The payment window holds its Amount column whole, so the amount reads in full.</summary>
     <Fact>
     Public Sub DepositIsTakenOnCodOrder()
         NewOrder("COD001")
         Dim f = Reopen("SALESORDERS")
         CallPrivate(f, "DgItems_UserEscape", f.DgItems)
-        OnTop(Of dlgPayment)(Sub(d) Pay(d, "50"))
+        Dim inside As Boolean
+        OnTop(Of dlgPayment)(Sub(d)
+                                 inside = d.ClientRectangle.Contains(d.txtPmtAmt1.Bounds)
+                                 Pay(d, "50")
+                             End Sub)
         Click(f, "btnDeposit_Click")
+        Assert.True(inside)
         Click(f, "btnSaveSo_Click")
         Assert.Equal({-50D, 156.81D}, {Val("select deposit from salesord"), Val("select baldue from salesord")})
         Assert.Equal({50D, -50D}, Rows("select actval from postroa order by actnum").Cast(Of DataRow).Select(Function(r) CDec(r(0))))
@@ -322,21 +328,6 @@ Public Class SalesOrderTests
         Assert.Equal(-25D, Val("select actval from postsales where actnum = '400'"))
         Assert.Equal({100D, 40D}, {Val("select arbal from custmast where custnum = 'NET001'"), Val("select arbal from custmast where custnum = 'NET002'")})
         Assert.Equal(4, Printed())
-    End Sub
-
-    ''' <summary>Bill Out's payment window holds its Amount column whole, so the balance reads in full.</summary>
-    <Fact>
-    Public Sub PaymentWindowHoldsTheAmountColumn()
-        NewOrder("COD001")
-        Dim f = Reopen("SALESORDERS")
-        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
-        Dim inside As Boolean
-        OnTop(Of dlgPayment)(Sub(d)
-                                 inside = d.ClientRectangle.Contains(d.txtPmtAmt1.Bounds)
-                                 Pay(d, d.txtPmtAmt1.Text)
-                             End Sub)
-        Click(f, "btnBillOut_Click")
-        Assert.True(inside)
     End Sub
 
     ''' <summary>Payments that do not add up: the message that says so is not kept behind the payment window.</summary>
