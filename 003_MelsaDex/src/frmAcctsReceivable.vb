@@ -278,6 +278,8 @@ Public Class frmAcctsReceivable
     ''' type.
     ''' </summary>
     Private Sub cmbPmtType_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPmtType.GotFocus
+        '-- Mono: a click on the open list's text focuses its text box, which closes the list, and the focus comes back here before Mono has put that list away
+        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso GetType(ComboBox).GetField("listbox_ctrl", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(cmbPmtType) IsNot Nothing Then Exit Sub
         cmbPmtType.DroppedDown = True
     End Sub
 

@@ -173,6 +173,23 @@ Public Class ClockAndReceivablesTests
         f.Close()
     End Sub
 
+    ''' <summary>A click on the text of the payment type list that the date's Enter opened, then CASH chosen.</summary>
+    <Fact>
+    Public Sub ReceivablesClickOnOpenPaymentTypeKeepsTheList()
+        AddCustomer("C256", "Hale Farms", 100D)
+        AddInvoice("C256", "25601", #3/2/2026#, 100D)
+        Dim f = Receivables("Hale")
+        f.SmartDate1.Text = "3/10/2026"
+        CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
+        Dim box As Control = GetPrivate(f.cmbPmtType, "textbox_ctrl"), at As New IntPtr(8 << 16 Or 20)
+        CallPrivate(box, "WndProc", Message.Create(box.Handle, &H201, New IntPtr(1), at))
+        CallPrivate(f.cmbPmtType, "WndProc", Message.Create(f.cmbPmtType.Handle, &H202, IntPtr.Zero, at))
+        f.cmbPmtType.SelectedItem = "CASH"
+        f.cmbPmtType.DroppedDown = False
+        Assert.Same(f.txtAllowance, f.ActiveControl)
+        f.Close()
+    End Sub
+
     ''' <summary>An invoice of 100 paid 40 before: the screen shows 60 unpaid, and 60 in cash settles it.</summary>
     <Fact>
     Public Sub ReceivablesSecondPaymentSettlesPartlyPaidInvoice()
