@@ -78,6 +78,9 @@ Partial Public Class frmSalesOrder
     End Sub
 
     Private Sub frmSalesOrder_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        ' The totals column reaches past the client area (by a digit in Mono's wider layout); under Mono
+        ' the window is made as wide as the control panel above the column.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then ClientSize = New Size(CtrlPanel.Right, ClientSize.Height)
         ' The items query is built once, from the Transnum in effect at load, and changing
         ' Transnum later does not change SQITEMS. Single quotes are doubled so that a transnum
         ' containing an apostrophe stays inside the SQL literal.

@@ -315,6 +315,15 @@ Public Class SalesOrderTests
     End Sub
 
     <Fact>
+    Public Sub TotalsColumnIsInsideTheOrderScreen()
+        Dim menu As New frmSalesMain
+        menu.Show() : Pump()
+        Click(menu, "btnSalesOrders_Click")
+        Dim f = CType(GetPrivate(menu, "SalesOrder"), frmSalesOrder)
+        Assert.True(f.ClientRectangle.Contains(f.txtBalDue.Bounds))
+    End Sub
+
+    <Fact>
     Public Sub CreditMemoIsMadeOfBilledInvoice()
         Dim trans = BillOut("NET001")
         Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
