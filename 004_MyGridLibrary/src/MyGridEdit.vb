@@ -91,12 +91,16 @@ Public Class MyGridEdit
                 Case Keys.Shift Or Keys.Delete ' shift+Del
                     ' Removing the current row, Mono writes its edit into the row below and begins an
                     ' edit there, filled from the data row after it (empty under the last line), which
-                    ' leaving the grid writes. As .NET, under Mono the edit is ended before the delete,
-                    ' the one begun by it ended unwritten, and the edit begun afresh on the row in place.
-                    EndUntouchedEdit(True)
+                    ' leaving the grid writes. As .NET, under Mono the text edit is ended unwritten before
+                    ' the delete, the one begun by it ended unwritten, and the edit begun afresh on the row
+                    ' in place; if the handler kept the row, with the text and caret it had.
+                    Dim Box As TextBox = If(MonoRowHeader.OnMono, TryCast(Me.EditingControl, TextBox), Nothing), Count As Integer = Me.RowCount
+                    Dim Kept As String = If(Box Is Nothing, Nothing, Box.Text), At As Integer = If(Box Is Nothing, 0, Box.SelectionStart)
+                    If Box IsNot Nothing Then Me.CancelEdit()
                     RaiseEvent UserDel(RowIdx)
                     If MonoRowHeader.OnMono AndAlso Me.CurrentCellAddress.Y <> RowIdx Then Me.CancelEdit()
                     If MonoRowHeader.OnMono Then Me.BeginEdit(True)
+                    If Box IsNot Nothing AndAlso Me.RowCount = Count AndAlso Kept <> Me.EditingControl.Text Then Me.EditingControl.Text = Kept : CType(Me.EditingControl, TextBox).SelectionStart = At
                     If keyData = Keys.None Then
                         Return False
                     Else

@@ -160,24 +160,33 @@ Public Class SalesOrderTests
     End Sub
 
     ''' <summary>
-    ''' Three part lines keyed, the last one's part cell clicked, Shift+Del, Yes to the question,
-    ''' Escape out of the grid and save: only the other two lines are saved, no blank line with them.
+    ''' Four part lines keyed; 7 typed into the second one's quantity (no Enter), Shift+Del: No to
+    ''' the question keeps the 7 in the edit, Yes deletes the line; the last one's part cell clicked,
+    ''' Shift+Del, Yes; Escape out of the grid and save: only the first and third lines are saved as
+    ''' keyed, no blank line with them.
     ''' </summary>
     <Fact>
     Public Sub DeletedLineIsNotSavedAsABlankLine()
         Dim f = AtItemList("COD001")
-        For Each typed In {"P100", "1", Nothing, "P100", "2", Nothing, "P100", "3", Nothing}
+        For Each typed In {"P100", "1", Nothing, "P100", "2", Nothing, "P100", "3", Nothing, "P100", "4", Nothing}
             If typed IsNot Nothing Then f.DgItems.EditingControl.Text = typed
             CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Enter)
             Pump(100)
         Next
+        f.DgItems.CurrentCell = f.DgItems(2, 1)
+        f.DgItems.EditingControl.Text = "7"
+        AnswerBoxes(DialogResult.No)
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
+        Assert.Equal("7", f.DgItems.EditingControl.Text)
+        AnswerBoxes(DialogResult.Yes)
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
         f.DgItems.CurrentCell = f.DgItems(0, 2)
         For Each key In {Keys.Shift Or Keys.Delete, Keys.Escape}
             CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), key)
             Pump(100)
         Next
         Click(f, "btnSaveSo_Click")
-        Assert.Equal({"P100 1", "P100 2"}, Rows("select partno, quan from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
+        Assert.Equal({"P100 1", "P100 3"}, Rows("select partno, quan from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
     End Sub
 
     ''' <summary>F2 in the part cell types SERVICE before the Enter it sends: the line is a SERVICE line.</summary>
