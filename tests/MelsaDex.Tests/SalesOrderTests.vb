@@ -163,7 +163,8 @@ Public Class SalesOrderTests
     ''' Four part lines keyed; 7 typed into the second one's quantity (no Enter), Shift+Del: No to
     ''' the question keeps the 7 in the edit, Yes deletes the line; the last one's part cell clicked,
     ''' Shift+Del, Yes; Escape out of the grid and save: only the first and third lines are saved as
-    ''' keyed, no blank line with them.
+    ''' keyed, no blank line with them. Reopened, 7 typed into the first saved line, deleted: the
+    ''' third alone stays.
     ''' </summary>
     <Fact>
     Public Sub DeletedLineIsNotSavedAsABlankLine()
@@ -187,6 +188,15 @@ Public Class SalesOrderTests
         Next
         Click(f, "btnSaveSo_Click")
         Assert.Equal({"P100 1", "P100 3"}, Rows("select partno, quan from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
+        f = Reopen("SALESORDERS")
+        f.DgItems.CurrentCell = f.DgItems(2, 0)
+        f.DgItems.EditingControl.Text = "7"
+        For Each key In {Keys.Shift Or Keys.Delete, Keys.Escape}
+            CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), key)
+            Pump(100)
+        Next
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal({"P100 3"}, Rows("select partno, quan from so_items").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
     End Sub
 
     ''' <summary>F2 in the part cell types SERVICE before the Enter it sends: the line is a SERVICE line.</summary>
