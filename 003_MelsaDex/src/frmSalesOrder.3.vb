@@ -111,9 +111,9 @@ Partial Public Class frmSalesOrder
     ''' </summary>
     Private Sub DgItems_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellLeave
         If Not (e.ColumnIndex = 2 Or e.ColumnIndex = 6) Then Exit Sub
-        ' Mono leaves the cell of a deleted line before the grid drops it, its data row already deleted.
-        If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso (DS.Tables("so_items").Rows(e.RowIndex).RowState And (DataRowState.Detached Or DataRowState.Deleted)) <> 0 Then Exit Sub
         With DS.Tables("so_items").Rows(e.RowIndex)
+            ' Mono leaves the cell of a deleted line before the grid drops it, its data row already deleted.
+            If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso (.RowState And (DataRowState.Detached Or DataRowState.Deleted)) <> 0 Then Exit Sub
             If IsDBNull(.Item("quan")) Or IsDBNull(.Item("price")) Then Exit Sub
             .Item("extprice") = .Item("quan") * .Item("price")
             If Not IsDBNull(.Item("cost")) Then .Item("partscost") = .Item("quan") * .Item("cost")
