@@ -69,7 +69,7 @@ Public Class SalesScreensTests
     End Sub
 
     ''' <summary>"Receive Items": vendor, invoice, date, PO, one part line, totals, POST &amp; CLOSE.</summary>
-    Private Shared Function Receive(vendor As String, partno As String, cost As String, qty As String, total As String) As frmPartReceipts
+    Private Shared Function Receive(vendor As String, partno As String, cost As String, qty As String, total As String, Optional edit As Action(Of frmPartReceipts) = Nothing) As frmPartReceipts
         Dim f As New frmPartReceipts
         f.Show() : Pump()
         PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), vendor)
@@ -80,6 +80,7 @@ Public Class SalesScreensTests
         Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, cost)
         Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, qty)
         CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
+        If edit IsNot Nothing Then edit(f)
         Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
         Enter(f, "txtFrt_adj_UsrEntry", f.txtSublet, "0")
         Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, total)
@@ -361,6 +362,24 @@ Public Class SalesScreensTests
         Dim j = Rows("select actval, transnum, duedate, paycode from purchasejour")(0)
         Assert.Equal({"65", "INV-77", #3/15/2024#.ToString(), "N"}, {j(0).ToString(), j(1), j(2).ToString(), j(3)})
         Assert.Equal("65", Rows("select apbal from vendmast")(0)(0).ToString())
+    End Sub
+
+    ''' <summary>EDIT LIST: a cost typed over on the last line and left with Enter is multiplied out and posted.</summary>
+    <Fact>
+    Public Sub ReceiptEditedCostOnLastLine()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "25", ".35")
+        Receive("acme", "AB-100", "25", "1", "28",
+                Sub(f)
+                    Click(f, f.btnEdit, "btnEdit_Click")
+                    f.dgTraffic.CurrentCell = f.dgTraffic(2, 0)
+                    f.dgTraffic.BeginEdit(True)
+                    f.dgTraffic.EditingControl.Text = "28"
+                    CallPrivate(f.dgTraffic, "ProcessCmdKey", New Message(), Keys.Enter)
+                    Assert.Equal({28D, 28D}, {CDec(f.dgTraffic(3, 0).Value), CDec(f.lblExtCost.Text)})
+                End Sub)
+        Dim t = Rows("select countchange, costea, extcost from partstraffic")(0)
+        Assert.Equal({1D, 28D, 28D, 28D}, {CDec(t(0)), CDec(t(1)), CDec(t(2)), CDec(Rows("select actval from purchasejour")(0)(0))})
     End Sub
 
     <Fact>
