@@ -997,14 +997,15 @@ Public Class frmVendorMast
     End Sub
 
     ''' <summary>
-    ''' er is the table row index; Delete marks the row so the next Update sends a DELETE for it, or
+    ''' er is the grid row index, whose bound row is deleted (a saved row deleted before stays in the
+    ''' table but leaves the grid); Delete marks the row so the next Update sends a DELETE for it, or
     ''' simply drops it if it was never saved. The edit is ended first and begun afresh after, on
     ''' the row that takes the deleted one's place, as .NET does; Mono would leave an empty edit
     ''' there that Escape writes into that row.
     ''' </summary>
     Private Sub dgColors_UserDel(ByVal er As Integer) Handles dgColors.UserDel
         dgColors.EndEdit()
-        DS.Tables("COLORCHART").Rows(er).Delete()
+        CType(BScolors(er), DataRowView).Row.Delete()
         dgColors.CancelEdit() : dgColors.BeginEdit(True)
     End Sub
 
@@ -1046,9 +1047,12 @@ Public Class frmVendorMast
             End If
         Next
 
+        ' A deleted first row cannot be edited; Update sends its DELETE as it is.
         dr = DS.Tables("COLORCHART").Rows(0)
-        dr.BeginEdit()
-        dr.EndEdit()
+        If dr.RowState <> DataRowState.Deleted Then
+            dr.BeginEdit()
+            dr.EndEdit()
+        End If
 
         Using CONN As OleDbConnection = GetConnection()
             CONN.Open()
@@ -1078,8 +1082,8 @@ Public Class frmVendorMast
 
     ''' <summary>
     ''' Appends an empty row and stamps it with the current vendnum, so its insert belongs to this
-    ''' vendor. RowNum must be the index of that new row, as when LoadColors passes 0 for an empty
-    ''' table; the grid's current cell then moves to it.
+    ''' vendor. RowNum must be the grid index of that new row, as when LoadColors passes 0 for an
+    ''' empty table; the grid's current cell then moves to it.
     ''' </summary>
     Private Sub dgColors_UserAddRow(ByVal RowNum As Integer) Handles dgColors.UserAddRow
             
@@ -1088,7 +1092,7 @@ Public Class frmVendorMast
         DS.Tables("COLORCHART").Rows.Add(dr) 'insert record to data table.
 
         'Assign the vendor number to this color record
-        DS.Tables("COLORCHART").Rows(RowNum).Item("Vendnum") = vendnum
+        dr.Item("Vendnum") = vendnum
 
         dgColors.CurrentCell = dgColors.Item(0, RowNum)
 

@@ -181,15 +181,29 @@ Public Class SalesScreensTests
     <Fact>
     Public Sub DeleteOneColor()
         AddVendor("Acme Supply")
-        Exec("insert into colorchart (vendnum, colorname) values ('ACM001', 'RED'), ('ACM001', 'BLUE'), ('ACM001', 'GREEN')")
+        Exec("insert into colorchart (vendnum, colorname) values ('ACM001', 'RED'), ('ACM001', 'BLUE'), ('ACM001', 'GREEN'), ('ACM001', 'GOLD')")
         Dim f As New frmVendorMast("frmSalesMain")
         OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
         f.Show() : Pump()
-        Click(f, f.btnShowColors, "btnShowColors_Click") : Pump()
-        f.dgColors.CurrentCell = f.dgColors(0, 1)
-        CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
-        CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Escape)
+        Dim Visit = Sub(rowNums As Integer(), added As String)
+                        Click(f, f.btnShowColors, "btnShowColors_Click") : Pump()
+                        For Each rowNum In rowNums
+                            f.dgColors.CurrentCell = f.dgColors(0, rowNum)
+                            CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
+                        Next
+                        ' Down on the last row adds one, in which the color is typed.
+                        If added IsNot Nothing Then
+                            f.dgColors.CurrentCell = f.dgColors(0, f.dgColors.RowCount - 1)
+                            CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Down)
+                            f.dgColors.BeginEdit(True) : f.dgColors.EditingControl.Text = added
+                            CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Up)
+                        End If
+                        CallPrivate(f.dgColors, "ProcessCmdKey", New Message(), Keys.Escape)
+                    End Sub
+        Visit({1, 2}, Nothing) ' BLUE, then GOLD: the grid's row 2 once BLUE is gone
         Assert.Equal({"RED", "GREEN"}, Rows("select colorname from colorchart order by colorid").Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Visit({0}, "PINK") ' the first color, then a new one
+        Assert.Equal({"GREEN", "PINK"}, Rows("select colorname from colorchart where vendnum = 'ACM001' order by colorid").Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
         f.Close()
     End Sub
 
