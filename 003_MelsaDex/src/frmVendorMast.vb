@@ -1030,8 +1030,9 @@ Public Class frmVendorMast
         btnSave.Enabled = True
         btnSave.Focus()
 
-        ' Ends the edit on the first row so typed values are committed before Update; this needs
-        ' at least one row, which LoadColors provides for an empty chart.
+        ' Ends the edit on the first row so typed values are committed before Update; with no row
+        ' left (the one LoadColors gives an empty chart deleted too) there is nothing to save.
+        If DS.Tables("COLORCHART").Rows.Count = 0 Then Exit Sub
         DS.Tables("COLORCHART").Rows(0).EndEdit()
 
         dgColors.DataSource = Nothing

@@ -205,6 +205,9 @@ Public Class SalesScreensTests
         Assert.Equal({"RED", "GREEN"}, Rows("select colorname from colorchart order by colorid").Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
         Visit({0}, "PINK") ' the first color, then a new one
         Assert.Equal({"GREEN", "PINK"}, Rows("select colorname from colorchart where vendnum = 'ACM001' order by colorid").Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
+        Visit({0, 0}, Nothing) ' every color, then the blank row an empty chart is given
+        Visit({0}, Nothing)
+        Assert.Empty(Rows("select colorname from colorchart"))
         f.Close()
     End Sub
 
