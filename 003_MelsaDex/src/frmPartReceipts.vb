@@ -648,8 +648,6 @@ Public Class frmPartReceipts
     ''' The invoice total is cleared and focused, so it must be entered again.
     ''' </summary>
     Private Sub dgTraffic_UserAddRow(ByVal RowNum As Integer) Handles dgTraffic.UserAddRow
-        ' Mono's grid raises no CellLeave for its current cell as the focus leaves it, where .NET's does; the line is worked out here.
-        If Type.GetType("Mono.Runtime") IsNot Nothing Then dgTraffic_CellLeave(dgTraffic, New DataGridViewCellEventArgs(dgTraffic.CurrentCell.ColumnIndex, dgTraffic.CurrentCell.RowIndex))
         Me.dgTraffic.ClearSelection()
         txtTotalInvoice.Text = ""
         txtTotalInvoice.Focus()

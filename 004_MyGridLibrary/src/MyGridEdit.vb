@@ -179,6 +179,14 @@ Public Class MyGridEdit
         MyBase.OnRowsDefaultCellStyleChanged(e)
         If MonoRowHeader.OnMono AndAlso Me.RowsDefaultCellStyle.Font IsNot Nothing Then Me.RowTemplate.MinimumHeight = Me.RowsDefaultCellStyle.Font.Height + 3
     End Sub
+    ''' <summary>
+    ''' .NET's grid leaves its current cell (CellLeave) as the focus leaves the grid, as when Enter on
+    ''' the last line sends the host on to another box; Mono's does not, so under Mono it is left here.
+    ''' </summary>
+    Protected Overrides Sub OnLeave(ByVal e As EventArgs)
+        If MonoRowHeader.OnMono AndAlso Me.CurrentCell IsNot Nothing Then MyBase.OnCellLeave(New DataGridViewCellEventArgs(Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex))
+        MyBase.OnLeave(e)
+    End Sub
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         EndUntouchedEdit()
         MyBase.OnMouseDown(e)
