@@ -164,12 +164,15 @@ Public Class MyGridEdit
     ''' ends it too: else the blank new line's empty edit is written over the "delete" the host's
     ''' UserEscape puts into it, once the grid is left, and the blank line is saved. Before the
     ''' other keys and clicks the cell is first validated, as .NET's EndEdit validates an untouched
-    ''' edit too (an empty description lists all the items).
+    ''' edit too (an empty description lists all the items). Mono's CancelEdit drops the focus with
+    ''' the edit box, where .NET's grid keeps it, so the grid takes it back.
     ''' </summary>
     Private Sub EndUntouchedEdit(Optional ByVal escape As Boolean = False)
         If Not (MonoRowHeader.OnMono AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text = CStr(Me.CurrentCell.FormattedValue)) Then Exit Sub
         If Not escape Then MyBase.OnCellValidating(CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Object() {Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex, Me.EditingControl.Text}, Nothing), DataGridViewCellValidatingEventArgs))
+        Dim Focused As Boolean = Me.EditingControl.ContainsFocus
         Me.CancelEdit()
+        If Focused Then Me.Focus()
     End Sub
     ''' <summary>
     ''' Mono paints no text in a cell whose font is taller than the row's height less 3 pixels,
@@ -186,6 +189,15 @@ Public Class MyGridEdit
     Protected Overrides Sub OnLeave(ByVal e As EventArgs)
         If MonoRowHeader.OnMono AndAlso Me.CurrentCell IsNot Nothing Then MyBase.OnCellLeave(New DataGridViewCellEventArgs(Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex))
         MyBase.OnLeave(e)
+    End Sub
+    ''' <summary>
+    ''' .NET's control, disabled while the focus is in it or its edit box, passes the focus on to the
+    ''' next control of its container, so the grid is left before the host's next line; Mono's keeps
+    ''' it, so under Mono it is passed on here.
+    ''' </summary>
+    Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
+        If MonoRowHeader.OnMono AndAlso Not Me.Enabled AndAlso Me.ContainsFocus AndAlso Me.Parent IsNot Nothing Then CType(Me.Parent.GetContainerControl(), Control).SelectNextControl(Me, True, True, True, True)
+        MyBase.OnEnabledChanged(e)
     End Sub
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
         EndUntouchedEdit()

@@ -258,6 +258,22 @@ Public Class SalesOrderTests
         Assert.Equal(3, Rows("select * from so_items").Count)
     End Sub
 
+    ''' <summary>A quantity typed over, the grid left by a click and Esc back in it: the line and the totals agree.</summary>
+    <Fact>
+    Public Sub QuantityLeftByAClickIsTotalledOnEscape()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        f.DgItems.Focus()
+        f.DgItems.CurrentCell = f.DgItems(2, 0)
+        f.DgItems.BeginEdit(True)
+        f.DgItems.EditingControl.Text = "4"
+        f.NumericUpDown1.Focus() : Pump(100)
+        f.DgItems.Focus() : f.DgItems.BeginEdit(True) : Pump(100)
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Escape)
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal({50D, 50D}, {Val("select extprice from so_items where partno = 'P100'"), Val("select parts from salesord")})
+    End Sub
+
     ''' <summary>The screen closes on EXIT while the picker shows an order, its totals as currency.</summary>
     <Fact>
     Public Sub ExitClosesTheScreenOverAShownOrder()
