@@ -196,7 +196,7 @@ Public Class MyGridEdit
     ''' it, so under Mono it is passed on here.
     ''' </summary>
     Protected Overrides Sub OnEnabledChanged(ByVal e As EventArgs)
-        If MonoRowHeader.OnMono AndAlso Not Me.Enabled AndAlso Me.ContainsFocus AndAlso Me.Parent IsNot Nothing Then CType(Me.Parent.GetContainerControl(), Control).SelectNextControl(Me, True, True, True, True)
+        If MonoRowHeader.OnMono AndAlso Not Me.Enabled AndAlso Me.ContainsFocus Then CType(Me.GetContainerControl(), Control).SelectNextControl(Me, True, True, True, True)
         MyBase.OnEnabledChanged(e)
     End Sub
     Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
