@@ -1,3 +1,5 @@
+Imports System.Globalization
+
 ''' <summary>
 ''' On Enter or Tab, ProcessDate turns the text, held in DatIn, into a date reported through
 ''' ReturnDate; Escape raises UsrEscaped, and both keys are consumed. Text containing a slash is
@@ -94,11 +96,16 @@ Public Class SmartDate
                         mon = _Left(DatIn, 2)
                         da = Mid(DatIn, 3, 2)
                         yer = Mid(DatIn, 5, 2)
+                    Case Else
+                        mon = ""
+                        da = ""
+                        yer = ""
                 End Select
-                If Not IsDate(mon & "/" & da & "/" & yer) Then
+                Dim parsed As Date
+                If Not Date.TryParse(mon & "/" & da & "/" & yer, CultureInfo.InvariantCulture, DateTimeStyles.None, parsed) Then
                     RaiseEvent ReturnDate(#1/1/1900#, False, False, False)
                 Else
-                    DatOut = Format(mon & "/" & da & "/" & yer, "Short Date")
+                    DatOut = parsed
                     If Len(da) = 1 Then da = "0" & da
                     yer = _Right(yer, 2)
                     If DatOut > Now() Then
