@@ -329,7 +329,7 @@ Partial Class CheckRegister
         Me.Style.BackgroundColor = System.Drawing.Color.White
         Me.Style.Font.Name = "arial"
         Me.Style.Font.Size = New Telerik.Reporting.Drawing.Unit(8.0R, Telerik.Reporting.Drawing.UnitType.Point)
-        Me.Width = New Telerik.Reporting.Drawing.Unit(8.499960899353027R, Telerik.Reporting.Drawing.UnitType.Inch)
+        Me.Width = New Telerik.Reporting.Drawing.Unit(8.375R, Telerik.Reporting.Drawing.UnitType.Inch)
         Me.Name = "CheckRegister"
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
     End Sub
