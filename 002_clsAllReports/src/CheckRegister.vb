@@ -33,8 +33,11 @@ Partial Public Class CheckRegister
 
         DA.SelectCommand = CMD
         CONN.Open()
-        DA.Fill(DS, "checkregister")
-        CONN.Close()
+        Try
+            DA.Fill(DS, "checkregister")
+        Finally
+            CONN.Close()
+        End Try
 
         ' The detail text boxes read the columns transdate, transtype, vendname, transnum,
         ' debitval, creditval, balance and RCL by name, so CASHJOUR must provide them.
