@@ -75,11 +75,14 @@ Public Class RdyToPayDetail
 
         ' Only rows whose PAYCODE is exactly 'P' reach the report.
         DV.RowFilter = "PAYCODE = 'P'"
-        Me.DataSource = DV
-        reportprocessor.PrintReport(Me, printersettings)
-        ' DefaultView belongs to the table itself, so clearing the filter here keeps it off every
-        ' other user of that view.
-        DV.RowFilter = Nothing
+        Try
+            Me.DataSource = DV
+            reportprocessor.PrintReport(Me, printersettings)
+        Finally
+            ' DefaultView belongs to the table itself, so clearing the filter here keeps it off every
+            ' other user of that view.
+            DV.RowFilter = Nothing
+        End Try
     End Sub
 
     Private Sub InitializeComponent()
