@@ -37,6 +37,7 @@ Public Class ButtonEx
 
     End Sub
     Protected Overrides Sub OnEnabledChanged(ByVal e As System.EventArgs)
+        MyBase.OnEnabledChanged(e)
 
         If IgnoreOnEvents = True Then
             Return
@@ -47,11 +48,13 @@ Public Class ButtonEx
         Refresh()
     End Sub
     Protected Overrides Sub OnGotFocus(e As EventArgs)
+        MyBase.OnGotFocus(e)
         If IgnoreOnEvents = True Then
             Return
         End If
     End Sub
     Protected Overrides Sub OnLostFocus(e As EventArgs)
+        MyBase.OnLostFocus(e)
 
         If IgnoreOnEvents = True Then
             Return
