@@ -108,7 +108,7 @@ Module Module1
                         End If
                     End If
                     ' A null PREFIX yields a number with no prefix.
-                    If IsDBNull(READER.Item("PREFIX")) Then
+                    If Not READER.HasRows OrElse IsDBNull(READER.Item("PREFIX")) Then
                         RetVal = ""
                     Else
                         RetVal = READER.Item("PREFIX")
