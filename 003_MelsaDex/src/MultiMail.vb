@@ -49,32 +49,37 @@ Public Class MultiMail
         CMD.Parameters.Clear()
         CMD.Parameters.AddWithValue("@transnum", txtTransnum.Text)
         DA.SelectCommand = CMD
+        custnum = Nothing
         CONN.Open()
-        DA.Fill(DS, "salesjour")
-        ' The salesord query reuses the transnum parameter added above and fills the same
-        ' "salesjour" table, so the later code reads both sources the same way.
-        If DS.Tables("salesjour").Rows.Count = 0 Then
-            SQ = "select custnum from salesord where transnum = ?"
-            CMD.CommandText = SQ
-            DA.SelectCommand = CMD
+        Try
             DA.Fill(DS, "salesjour")
-        End If
-        If DS.Tables("salesjour").Rows.Count = 0 Then
-            ' The connection is closed before the message because the method exits here, and
-            ' custnum keeps its earlier value.
+            ' The salesord query reuses the transnum parameter added above and fills the same
+            ' "salesjour" table, so the later code reads both sources the same way.
+            If DS.Tables("salesjour").Rows.Count = 0 Then
+                SQ = "select custnum from salesord where transnum = ?"
+                CMD.CommandText = SQ
+                DA.SelectCommand = CMD
+                DA.Fill(DS, "salesjour")
+            End If
+            If DS.Tables("salesjour").Rows.Count = 0 Then
+                ' The connection is closed before the message because the method exits here, and
+                ' custnum stays cleared.
+                CONN.Close()
+                MsgBox("Invalid Transnum")
+                Exit Sub
+            End If
+            ' If several rows match, the first row's customer is used.
+            custnum = DS.Tables("salesjour").Rows(0).Item("custnum")
+            SQ = "select * from multimail where custnum = ?"
+            CMD.CommandText = SQ
+            CMD.Parameters.Clear()
+            CMD.Parameters.AddWithValue("@custnum", custnum)
+            DA.SelectCommand = CMD
+            DA.Fill(DS, "emailaddr")
             CONN.Close()
-            MsgBox("Invalid Transnum")
-            Exit Sub
-        End If
-        ' If several rows match, the first row's customer is used.
-        custnum = DS.Tables("salesjour").Rows(0).Item("custnum")
-        SQ = "select * from multimail where custnum = ?"
-        CMD.CommandText = SQ
-        CMD.Parameters.Clear()
-        CMD.Parameters.AddWithValue("@custnum", custnum)
-        DA.SelectCommand = CMD
-        DA.Fill(DS, "emailaddr")
-        CONN.Close()
+        Finally
+            CONN.Close()
+        End Try
         For Each row As DataRow In DS.Tables("emailaddr").Rows
             ListBox1.Items.Add(row("emailadr"))
         Next
@@ -112,16 +117,16 @@ Public Class MultiMail
             My.Computer.FileSystem.DeleteFile("C:\MyPdfFiles\Invoice.pdf")
         End If
         ExportToPDF(Rpt)
-        e_mail.Attachments.Add(New Attachment("C:\MyPdfFiles\Invoice.pdf"))
-        For Each o As Object In ListBox2.Items
-            e_mail.Attachments.Add(New Attachment(o.ToString))
-        Next
-        ' Only the highlighted addresses become recipients, and any error from Send is shown in a
-        ' message box.
-        For Each itm As Object In ListBox1.SelectedItems
-            e_mail.To.Add(itm.ToString)
-        Next
         Try
+            e_mail.Attachments.Add(New Attachment("C:\MyPdfFiles\Invoice.pdf"))
+            For Each o As Object In ListBox2.Items
+                e_mail.Attachments.Add(New Attachment(o.ToString))
+            Next
+            ' Only the highlighted addresses become recipients, and any error from Send is shown in a
+            ' message box.
+            For Each itm As Object In ListBox1.SelectedItems
+                e_mail.To.Add(itm.ToString)
+            Next
             Smtp_Server.UseDefaultCredentials = False
             Smtp_Server.Credentials = New System.Net.NetworkCredential("sender@mail.example", "YOUR_SMTP_PASSWORD")
             Smtp_Server.Port = 587
@@ -135,6 +140,7 @@ Public Class MultiMail
             pnlPleaseWait.Visible = False
             MsgBox("Mail Sent", MsgBoxStyle.OkOnly)
         Catch ex As Exception
+            pnlPleaseWait.Visible = False
             MsgBox(ex.ToString)
         End Try
 
@@ -149,6 +155,7 @@ Public Class MultiMail
             Exit Sub
         End If
         SQ = "insert into multimail (custnum,emailadr) values (?,?)"
+        CMD.Connection = CONN
         CONN.Open()
         CMD.CommandText = SQ
         CMD.Parameters.Clear()
@@ -168,10 +175,12 @@ Public Class MultiMail
             MsgBox("Invalid number of selections")
             Exit Sub
         End If
-        SQ = "delete from multimail where emailadr = ?"
+        SQ = "delete from multimail where custnum = ? and emailadr = ?"
+        CMD.Connection = CONN
         CONN.Open()
         CMD.CommandText = SQ
         CMD.Parameters.Clear()
+        CMD.Parameters.AddWithValue("@custnum", If(custnum, ""))
         CMD.Parameters.AddWithValue("@emailadr", ListBox1.SelectedItems(0).ToString)
         CMD.ExecuteNonQuery()
         CONN.Close()
