@@ -122,7 +122,7 @@ Public Class TimeClock
         DA.Fill(DS, "emplmast")
         CONN.Close()
 
-        For i = 0 To DS.Tables("emplmast").Rows.Count - 1
+        For i = 0 To Math.Min(DS.Tables("emplmast").Rows.Count, dg1.Rows.Count) - 1
             ' Searches child controls too (True), because the buttons sit inside pnlEmplButtons.
             ' If no button has that name, Find returns an empty array and the button update is
             ' skipped.
@@ -143,71 +143,74 @@ Public Class TimeClock
             ' matching.
             CMD.Parameters.AddWithValue("@empno", DS.Tables("emplmast").Rows(i).Item("empno"))
             CONN.Open()
-            drX = CMD.ExecuteReader
-            ' An employee with no timesheet rows keeps a blank grid row.
-            If drX.Read() Then
+            Try
+                drX = CMD.ExecuteReader
+                ' An employee with no timesheet rows keeps a blank grid row.
+                If drX.Read() Then
 
-                ' Each known code gets a status label plus the punch's date, weekday and time. A
-                ' code not listed here leaves the whole row blank. For "OL", the row reads "Out
-                ' For Lunch" with that punch's date, weekday and short time.
-                Select Case drX.Item("DurationCode")
-                    Case "MR", "BL"
-                        dg1.Rows(i).Cells(0).Value = "Logged In"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "OL"
-                        dg1.Rows(i).Cells(0).Value = "Out For Lunch"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "ED"
-                        dg1.Rows(i).Cells(0).Value = "End Of Day"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "CM"
-                        dg1.Rows(i).Cells(0).Value = "ClnShp/EquMaint"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "PH"
-                        dg1.Rows(i).Cells(0).Value = "Calib Smog Machine"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "VD"
-                        dg1.Rows(i).Cells(0).Value = "Veh Del/Mov Cars"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "AD"
-                        dg1.Rows(i).Cells(0).Value = "Admin Services"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "WO"
-                        dg1.Rows(i).Cells(0).Value = "Clean Bathroom"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "SL"
-                        dg1.Rows(i).Cells(0).Value = "Sales"
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
-                    Case "TK"
-                        ' Only "TK" builds its status from the row itself: the work order, then "
-                        ' Tsks ", then the task string.
-                        dg1.Rows(i).Cells(0).Value = drX.Item("WORKORDER") & "  Tsks " & drX.Item("TaskString")
-                        dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
-                        dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
-                        dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                    ' Each known code gets a status label plus the punch's date, weekday and time. A
+                    ' code not listed here leaves the whole row blank. For "OL", the row reads "Out
+                    ' For Lunch" with that punch's date, weekday and short time.
+                    Select Case drX.Item("DurationCode")
+                        Case "MR", "BL"
+                            dg1.Rows(i).Cells(0).Value = "Logged In"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "OL"
+                            dg1.Rows(i).Cells(0).Value = "Out For Lunch"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "ED"
+                            dg1.Rows(i).Cells(0).Value = "End Of Day"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "CM"
+                            dg1.Rows(i).Cells(0).Value = "ClnShp/EquMaint"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "PH"
+                            dg1.Rows(i).Cells(0).Value = "Calib Smog Machine"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "VD"
+                            dg1.Rows(i).Cells(0).Value = "Veh Del/Mov Cars"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "AD"
+                            dg1.Rows(i).Cells(0).Value = "Admin Services"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "WO"
+                            dg1.Rows(i).Cells(0).Value = "Clean Bathroom"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "SL"
+                            dg1.Rows(i).Cells(0).Value = "Sales"
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
+                        Case "TK"
+                            ' Only "TK" builds its status from the row itself: the work order, then "
+                            ' Tsks ", then the task string.
+                            dg1.Rows(i).Cells(0).Value = drX.Item("WORKORDER") & "  Tsks " & drX.Item("TaskString")
+                            dg1.Rows(i).Cells(1).Value = FormatDateTime(drX.Item("punchdate"), DateFormat.ShortDate)
+                            dg1.Rows(i).Cells(2).Value = WeekdayName(Weekday(drX.Item("PunchDate")))
+                            dg1.Rows(i).Cells(3).Value = FormatDateTime(drX.Item("Time1"), DateFormat.ShortTime)
 
-                End Select
-            End If
-            CONN.Close()
-            drX.Close()
+                    End Select
+                End If
+            Finally
+                If drX IsNot Nothing Then drX.Close()
+                CONN.Close()
+            End Try
         Next
         CONN.Close()
         ' Keeps the first row from showing as highlighted after the rebuild.
