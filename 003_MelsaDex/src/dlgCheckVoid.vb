@@ -108,6 +108,7 @@ Public Class dlgCheckVoid
         ' it is.
         Dim TRANS As OleDbTransaction = CONN.BeginTransaction
         Try
+            CMD.Transaction = TRANS
             For i = 0 To BSGENLED.Count - 1
                 Dim DRC = BSGENLED(i)
                 SQ = "insert into Postpayables (jornum,transdate,actnum,actval,poststat) values"
