@@ -82,6 +82,7 @@ Public Class dlgFindPart
         newpart.Left = Me.Left
         newpart.Top = Me.Top - 155
         newpart.ShowDialog()
+        newpart.Dispose()
     End Sub
 
     ''' <summary>
@@ -108,6 +109,7 @@ Public Class dlgFindPart
         newpart.Left = Me.Left
         newpart.Top = Me.Top - 155
         newpart.ShowDialog()
+        newpart.Dispose()
     End Sub
 
     Private Sub MyFindPartsGrid1_UserEscape() Handles MyFindPartsGrid1.UserEscape
