@@ -69,6 +69,7 @@ Public Class dlgFindPart2
         NewPart.Left = Me.Left
         NewPart.Top = Me.Top
         NewPart.ShowDialog()
+        NewPart.Dispose()
     End Sub
     Private Sub NewPart_UserEnterdNewPart(ByVal er As String) Handles NewPart.UserEnterdNewPart
         RaiseEvent usrSelectedPart(er)
