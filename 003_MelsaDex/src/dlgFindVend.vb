@@ -67,10 +67,11 @@ Public Class dlgFindVend
                 ' OleDb binds "?" placeholders by position, so the parameter name is not used for
                 ' matching.
                 adp.SelectCommand.Parameters.AddWithValue("@vendname", "%" & txtVendSearch.Text & "%")
+                If DS.Tables.Contains("vendmast") Then DS.Tables("vendmast").Rows.Clear()
                 adp.Fill(DS, "vendmast")
             End Using
         End Using
-        ' With no rows, the search box is cleared and refocused, and the grid is left as it was.
+        ' With no rows, the search box is cleared and refocused, and the grid shows no rows.
         If DS.Tables("vendmast").Rows.Count = 0 Then
             MsgBox("No Match. Try Again OR Click NEW Vendor.")
             txtVendSearch.Text = ""
@@ -93,7 +94,7 @@ Public Class dlgFindVend
     ''' </summary>
     Private Sub MyGridSelect1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyGridSelect1.KeyUp
         If e.KeyData = Keys.Escape Then
-            DS.Tables("vendmast").Rows.Clear()
+            If DS.Tables.Contains("vendmast") Then DS.Tables("vendmast").Rows.Clear()
             MyGridSelect1.DataSource = Nothing
             MyGridSelect1.Rows.Clear()
             txtVendSearch.Text = ""
