@@ -89,6 +89,7 @@ Public Class dlgFreightItems
                             ' only a label.
                             da.SelectCommand.Parameters.AddWithValue("@partname", "%" & txtSrchBox.Text & "%")
                         End If
+                        If DS.Tables.Contains("ITEMLIST") Then DS.Tables("ITEMLIST").Clear()
                         da.Fill(DS, "ITEMLIST")
                     End Using
                 End Using
@@ -121,6 +122,7 @@ Public Class dlgFreightItems
 
         Using cn As OleDb.OleDbConnection = GetConnection()
             cn.Open()
+            If DS.Tables.Contains("ONEITEM") Then DS.Tables("ONEITEM").Clear()
             ' SysPartId is numeric, so it is joined into the SQL text unquoted.
             SQITEM = "select syspartid,partno,partname,unitmeas,taxable from itemlist where syspartid = " & SysPartId
             Using da As OleDb.OleDbDataAdapter = GetDataAdapter(SQITEM, cn)
@@ -156,6 +158,10 @@ Public Class dlgFreightItems
                     da.Fill(DS, "ONEITEM")
                 End Using
             End Using
+            If DS.Tables("ONEITEM").Rows.Count = 0 Then
+                MsgBox("Must select an item first.")
+                Exit Sub
+            End If
             txtPartName.DataBindings.Clear()
             ' AcceptChanges marks the loaded row Unchanged, so the assignments below leave it
             ' Modified and Update issues an UPDATE, not an INSERT.
