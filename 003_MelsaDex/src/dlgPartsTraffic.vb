@@ -97,11 +97,15 @@ Public Class dlgPartsTraffic
         CMD.Parameters.Clear()
         CMD.Parameters.AddWithValue("@partno", PartNo)
         Reader = CMD.ExecuteReader
-        ' If no row is found, the previous part's count stays in the box.
-        If Reader.Read Then
-            txtCurInv.Text = Reader("onhand")
-        End If
-        CONN.Close()
+        Try
+            ' If no row is found, the previous part's count stays in the box.
+            If Reader.Read Then
+                txtCurInv.Text = Reader("onhand")
+            End If
+        Finally
+            Reader.Close()
+            CONN.Close()
+        End Try
 
 
     End Sub
