@@ -111,6 +111,11 @@ Public Class dlgSelOpnWo
             File.WriteAllText("db_error.log", messgall)
         End Try
 
+        If DS.Tables("Composit") Is Nothing Then
+            RaiseEvent NoTransactions()
+            Me.Close()
+            Exit Sub
+        End If
         MyGridSelect2.DataSource = DS.Tables("composit")
         ' With an empty list the owner is told through NoTransactions and the dialog closes before
         ' the user can act.
