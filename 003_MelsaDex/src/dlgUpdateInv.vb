@@ -26,7 +26,7 @@ Public Class dlgUpdateInv
 
     Private Sub dlgUpdateInv_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
 
-        FindPart = New dlgFindPart3("dlgUpdateInv", vendname, vendname, "na")
+        FindPart = New dlgFindPart3("dlgUpdateInv", vendnum, vendname, "na")
         FindPart.Left = Me.Left
         FindPart.Top = Me.Top
         FindPart.Width = 390
@@ -80,13 +80,15 @@ Public Class dlgUpdateInv
         CMD.Connection = CONN
         CONN.Open()
 
-        CMD.CommandText = SQ
+        Try
+            CMD.CommandText = SQ
 
-        DA.SelectCommand = CMD
+            DA.SelectCommand = CMD
 
-        DA.Fill(DS, "inventory")
-
-        CONN.Close()
+            DA.Fill(DS, "inventory")
+        Finally
+            CONN.Close()
+        End Try
 
         ' Fill must have returned a row, since Rows(0) throws when the table is empty.
         With DS.Tables("inventory").Rows(0)
@@ -117,11 +119,12 @@ Public Class dlgUpdateInv
         ' query that filled the table.
         CmdBldr.DataAdapter = DA
         CmdBldr.RefreshSchema()
-        ' Any error from the update is caught and ignored, and the search still reopens.
+        ' Any error from the update is caught and shown to the user, and the search still reopens.
         Try
             DA.Update(DS.Tables("inventory"))
             DS.Tables("inventory").AcceptChanges()
-        Catch
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
 
         CONN.Close()
