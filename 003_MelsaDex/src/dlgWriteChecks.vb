@@ -228,132 +228,140 @@ Public Class dlgWriteChecks
 
         'We need to pull the record from vendmast for the entity to find liability account and name in REMITTO field
         CONN.Open()
+        Try
 
-        ' The connection must be closed when PrintIt starts, because it was opened just above
-        ' without a state check. OleDb binds parameters by position, so the ? takes the first
-        ' parameter and the @vendnum name is only a label.
-        SQ = "select * from vendmast where vendnum = ?"
+            ' The connection must be closed when PrintIt starts, because it was opened just above
+            ' without a state check. OleDb binds parameters by position, so the ? takes the first
+            ' parameter and the @vendnum name is only a label.
+            SQ = "select * from vendmast where vendnum = ?"
 
-        ReadCmd.CommandText = SQ
-        ReadCmd.Parameters.Clear()
-        ReadCmd.Parameters.AddWithValue("@vendnum", CStr(VchrRow("vendnum")))
-        QuickRead = ReadCmd.ExecuteReader()
-        ' The code assumes vendnum matches a vendmast row and that RmtName and liabacct are not
-        ' null; only the four address fields below map DBNull to an empty string.
-        QuickRead.Read()
+            ReadCmd.CommandText = SQ
+            ReadCmd.Parameters.Clear()
+            ReadCmd.Parameters.AddWithValue("@vendnum", CStr(VchrRow("vendnum")))
+            QuickRead = ReadCmd.ExecuteReader()
+            ' The code assumes vendnum matches a vendmast row and that RmtName and liabacct are not
+            ' null; only the four address fields below map DBNull to an empty string.
+            QuickRead.Read()
 
-        PrintCheckRpt.CheckAmount = FormatCurrency(ChkAmount)
-        PrintCheckRpt.EntityName = QuickRead("RmtName")
+            PrintCheckRpt.CheckAmount = FormatCurrency(ChkAmount)
+            PrintCheckRpt.EntityName = QuickRead("RmtName")
 
-        EntityName = QuickRead("RmtName")
+            EntityName = QuickRead("RmtName")
 
-        Expacct = QuickRead("liabacct")
-        ' The voucher's GL account is set to the vendor's liability account.
-        BSvchr.Current("GLACCOUNT") = Expacct
+            Expacct = QuickRead("liabacct")
+            ' The voucher's GL account is set to the vendor's liability account.
+            BSvchr.Current("GLACCOUNT") = Expacct
 
-        If IsDBNull(QuickRead("RmtAddress")) Then
-            PrintCheckRpt.VendAddress = ""
-        Else
-            PrintCheckRpt.VendAddress = QuickRead("RmtAddress")
-        End If
-        If IsDBNull(QuickRead("RmtCity")) Then
-            PrintCheckRpt.VendCity = ""
-        Else
-            PrintCheckRpt.VendCity = QuickRead("RmtCity")
-        End If
-        If IsDBNull(QuickRead("RmtState")) Then
-            PrintCheckRpt.VendState = ""
-        Else
-            PrintCheckRpt.VendState = QuickRead("RmtState")
-        End If
-        If IsDBNull(QuickRead("Rmtzip")) Then
-            PrintCheckRpt.VendZip = ""
-        Else
-            PrintCheckRpt.VendZip = QuickRead("Rmtzip")
-        End If
-        ' The reader must be closed before the adapter below runs a second command on the same
-        ' connection, since an OleDb connection serves one open reader at a time.
-        QuickRead.Close()
+            If IsDBNull(QuickRead("RmtAddress")) Then
+                PrintCheckRpt.VendAddress = ""
+            Else
+                PrintCheckRpt.VendAddress = QuickRead("RmtAddress")
+            End If
+            If IsDBNull(QuickRead("RmtCity")) Then
+                PrintCheckRpt.VendCity = ""
+            Else
+                PrintCheckRpt.VendCity = QuickRead("RmtCity")
+            End If
+            If IsDBNull(QuickRead("RmtState")) Then
+                PrintCheckRpt.VendState = ""
+            Else
+                PrintCheckRpt.VendState = QuickRead("RmtState")
+            End If
+            If IsDBNull(QuickRead("Rmtzip")) Then
+                PrintCheckRpt.VendZip = ""
+            Else
+                PrintCheckRpt.VendZip = QuickRead("Rmtzip")
+            End If
+            ' The reader must be closed before the adapter below runs a second command on the same
+            ' connection, since an OleDb connection serves one open reader at a time.
+            QuickRead.Close()
 
-        ' ChkAmount is passed as text, and ConvToString parses it back into a Decimal.
-        PrintCheckRpt.AmountString = ConvToString(ChkAmount)
+            ' ChkAmount is passed as text, and ConvToString parses it back into a Decimal.
+            PrintCheckRpt.AmountString = ConvToString(ChkAmount)
 
-        PrintCheckRpt.CheckDate = FormatDateTime(CheckDate, DateFormat.ShortDate)
+            PrintCheckRpt.CheckDate = FormatDateTime(CheckDate, DateFormat.ShortDate)
 
-        ' Clearing first keeps only this voucher's lines; Fill by itself would append them to the
-        ' rows of the previous check.
-        If Not DS.Tables("vchrdetail") Is Nothing Then
-            DS.Tables("vchrdetail").Rows.Clear()
-        End If
+            ' Clearing first keeps only this voucher's lines; Fill by itself would append them to the
+            ' rows of the previous check.
+            If Not DS.Tables("vchrdetail") Is Nothing Then
+                DS.Tables("vchrdetail").Rows.Clear()
+            End If
 
-        SQ = "select * from voucherdetail where vchrnum = ?"
-        CMD.Connection = CONN
-        CMD.CommandText = SQ
-        CMD.Parameters.Clear()
-        CMD.Parameters.AddWithValue("@vchrnum", VchrNum)
-        DA.SelectCommand = CMD
+            SQ = "select * from voucherdetail where vchrnum = ?"
+            CMD.Connection = CONN
+            CMD.CommandText = SQ
+            CMD.Parameters.Clear()
+            CMD.Parameters.AddWithValue("@vchrnum", VchrNum)
+            DA.SelectCommand = CMD
 
-        If CONN.State = ConnectionState.Closed Then
-            CONN.Open()
-        End If
+            If CONN.State = ConnectionState.Closed Then
+                CONN.Open()
+            End If
 
-        DA.Fill(DS, "vchrdetail")
+            DA.Fill(DS, "vchrdetail")
 
 
-        ' Closing here restores the closed state that the next PrintIt call needs before its
-        ' unchecked Open.
-        CONN.Close()
-        'Whether there is a stub portion or not we make a stub table and then check it for rowcount = 0
+            ' Closing here restores the closed state that the next PrintIt call needs before its
+            ' unchecked Open.
+            CONN.Close()
+            'Whether there is a stub portion or not we make a stub table and then check it for rowcount = 0
 
-        'We need to make a stub table to run stub report sub reports with
-        StubTbl = New DataTable
+            'We need to make a stub table to run stub report sub reports with
+            StubTbl = New DataTable
 
-        ' Each stub row copies one detail line, renames Transnum to RefNum and adds this check's
-        ' journal number.
-        StubTbl.Columns.Add("RefNum", GetType(String))
-        StubTbl.Columns.Add("Transdate", GetType(Date))
-        StubTbl.Columns.Add("ActVal", GetType(Decimal))
-        StubTbl.Columns.Add("Discount", GetType(Decimal))
-        StubTbl.Columns.Add("NetPmt", GetType(Decimal))
-        StubTbl.Columns.Add("PayJor", GetType(String))
+            ' Each stub row copies one detail line, renames Transnum to RefNum and adds this check's
+            ' journal number.
+            StubTbl.Columns.Add("RefNum", GetType(String))
+            StubTbl.Columns.Add("Transdate", GetType(Date))
+            StubTbl.Columns.Add("ActVal", GetType(Decimal))
+            StubTbl.Columns.Add("Discount", GetType(Decimal))
+            StubTbl.Columns.Add("NetPmt", GetType(Decimal))
+            StubTbl.Columns.Add("PayJor", GetType(String))
 
-        For Each r As DataRow In DS.Tables("vchrdetail").Rows
-            p = StubTbl.NewRow
-            p("RefNum") = r("Transnum")
-            p("Transdate") = r("Transdate")
-            p("Actval") = r("ActVal")
-            p("Discount") = r("Discount")
-            p("NetPmt") = r("NetPmt")
-            p("PayJor") = PayJor
-            StubTbl.Rows.Add(p)
-        Next
-        'Here we know whether there is a stub portion or not so we choose which report to use
-        'We also set the detail portion table with the stub portion table
-        Stub1.ReportSource.DataSource = StubTbl
-        ' Both stub subreports get the same table and the same four parameters; indexes 0 to 3
-        ' must match the subreport's parameter order: payee, formatted amount, short date and
-        ' check number.
-        Stub2.ReportSource.DataSource = StubTbl
+            For Each r As DataRow In DS.Tables("vchrdetail").Rows
+                p = StubTbl.NewRow
+                p("RefNum") = r("Transnum")
+                p("Transdate") = r("Transdate")
+                p("Actval") = r("ActVal")
+                p("Discount") = r("Discount")
+                p("NetPmt") = r("NetPmt")
+                p("PayJor") = PayJor
+                StubTbl.Rows.Add(p)
+            Next
+            'Here we know whether there is a stub portion or not so we choose which report to use
+            'We also set the detail portion table with the stub portion table
+            Stub1.ReportSource.DataSource = StubTbl
+            ' Both stub subreports get the same table and the same four parameters; indexes 0 to 3
+            ' must match the subreport's parameter order: payee, formatted amount, short date and
+            ' check number.
+            Stub2.ReportSource.DataSource = StubTbl
 
-        Stub1.Parameters(0).Value = EntityName
-        Stub1.Parameters(1).Value = FormatCurrency(ChkAmount)
-        Stub1.Parameters(2).Value = FormatDateTime(CheckDate, DateFormat.ShortDate)
-        Stub1.Parameters(3).Value = CheckNum
+            Stub1.Parameters(0).Value = EntityName
+            Stub1.Parameters(1).Value = FormatCurrency(ChkAmount)
+            Stub1.Parameters(2).Value = FormatDateTime(CheckDate, DateFormat.ShortDate)
+            Stub1.Parameters(3).Value = CheckNum
 
-        Stub2.Parameters(0).Value = EntityName
-        Stub2.Parameters(1).Value = FormatCurrency(ChkAmount)
-        Stub2.Parameters(2).Value = FormatDateTime(CheckDate, DateFormat.ShortDate)
-        Stub2.Parameters(3).Value = CheckNum
+            Stub2.Parameters(0).Value = EntityName
+            Stub2.Parameters(1).Value = FormatCurrency(ChkAmount)
+            Stub2.Parameters(2).Value = FormatDateTime(CheckDate, DateFormat.ShortDate)
+            Stub2.Parameters(3).Value = CheckNum
 
-        'REPORTS PRINT TOP DOWN . LOAD PRINTER UP SIDE DOWN WITH SMALL NUM ON TOP
-        Dim StdPrtCtrlr As New Printing.StandardPrintController
-        Dim rptProcessor As New Telerik.Reporting.Processing.ReportProcessor()
+            'REPORTS PRINT TOP DOWN . LOAD PRINTER UP SIDE DOWN WITH SMALL NUM ON TOP
+            Dim StdPrtCtrlr As New Printing.StandardPrintController
+            Dim rptProcessor As New Telerik.Reporting.Processing.ReportProcessor()
 
-        ' StandardPrintController sends pages straight to the printer without a status dialog.
-        rptProcessor.PrintController = StdPrtCtrlr
+            ' StandardPrintController sends pages straight to the printer without a status dialog.
+            rptProcessor.PrintController = StdPrtCtrlr
 
-        ' One print job per voucher, sent to the printer named in PS.
-        rptProcessor.PrintReport(PrintCheckRpt, PS)
+            ' One print job per voucher, sent to the printer named in PS.
+            rptProcessor.PrintReport(PrintCheckRpt, PS)
+
+        Finally
+            If QuickRead IsNot Nothing AndAlso Not QuickRead.IsClosed Then
+                QuickRead.Close()
+            End If
+            CONN.Close()
+        End Try
 
     End Sub
 
@@ -368,7 +376,7 @@ Public Class dlgWriteChecks
         BSvchr.MoveFirst()
 
         ' Count is read once, when the loop starts.
-        For i = 0 To BSvchr.Count - 1
+        For i = BSvchr.Count - 1 To 0 Step -1
             BSvchr.Position = i
             If BSvchr.Current("status") = "PAYNOW" Then
                 BSvchr.Current("status") = "PAID"
