@@ -156,11 +156,11 @@ Public Class frmCustMast
 
     ''' <summary>
     ''' Ship name always follows bill name. In "NEW" mode no row exists yet, so AsignNum creates and
-    ''' loads one. The handler does not touch DS before that call.
+    ''' loads one. Once a row is loaded, a later bill-name entry does not create another.
     ''' </summary>
     Private Sub txBillName_UsrEntry(ByVal Ctrl As Object, ByVal er As String) Handles txBillName.UsrEntry
         txtShipName.Text = er
-        If Mode = "NEW" Then
+        If Mode = "NEW" AndAlso (DS.Tables("custmast") Is Nothing OrElse DS.Tables("custmast").Rows.Count = 0) Then
             txtShipName.Text = er
             billname = txBillName.Text
             AsignNum(er)
@@ -428,13 +428,16 @@ Public Class frmCustMast
         SQ = SQ & "(?,?,?,'COD',0,'CONSUMER','',0,0)"
         CMD.Connection = CONN
         CONN.Open()
-        CMD.CommandText = SQ
-        CMD.Parameters.Clear()
-        CMD.Parameters.AddWithValue("@CustNum", CustNum)
-        CMD.Parameters.AddWithValue("@BillName", billname)
-        CMD.Parameters.AddWithValue("@ShipName", billname)
-        CMD.ExecuteNonQuery()
-        CONN.Close()
+        Try
+            CMD.CommandText = SQ
+            CMD.Parameters.Clear()
+            CMD.Parameters.AddWithValue("@CustNum", CustNum)
+            CMD.Parameters.AddWithValue("@BillName", billname)
+            CMD.Parameters.AddWithValue("@ShipName", billname)
+            CMD.ExecuteNonQuery()
+        Finally
+            CONN.Close()
+        End Try
         result = "**The CUSTOMER name and number have been permanently "
         result = result & "recorded. You may now enter all other "
         result = result & "applicable information for this CUSTOMER."
