@@ -135,13 +135,12 @@ Public Class frmDisbursments
                 Exit Sub
             End If
             If dgVchrMast.Rows(e.RowIndex).Cells(0).Value = "PENDING" Then
-                ' Writes to the DataTable row with the same index as the grid row, which assumes
-                ' the grid shows the table unsorted and unfiltered. The change stays in the
-                ' DataSet until a later DA.Update.
-                ds.Tables("vchrmast").Rows(e.RowIndex).Item("status") = "PAYNOW"
+                ' Writes to the DataTable row bound to the clicked grid row. The change stays in
+                ' the DataSet until a later DA.Update.
+                CType(dgVchrMast.Rows(e.RowIndex).DataBoundItem, DataRowView).Row.Item("status") = "PAYNOW"
                 dgVchrMast.EndEdit()
             ElseIf dgVchrMast.Rows(e.RowIndex).Cells(0).Value = "PAYNOW" Then
-                ds.Tables("vchrmast").Rows(e.RowIndex).Item("status") = "PENDING"
+                CType(dgVchrMast.Rows(e.RowIndex).DataBoundItem, DataRowView).Row.Item("status") = "PENDING"
                 dgVchrMast.EndEdit()
             End If
             ' Recomputes the PayNow total after every toggle.
@@ -289,12 +288,13 @@ Public Class frmDisbursments
         DA.SelectCommand = CMD
         CmdBldr.DataAdapter = DA
         CmdBldr.RefreshSchema()
-        ' If Update throws, AcceptChanges is skipped and the exception is discarded, so the rows
+        ' If Update throws, AcceptChanges is skipped and the error is shown, so the rows
         ' stay marked as changed in the DataSet.
         Try
             DA.Update(ds.Tables("vchrmast"))
             ds.Tables("vchrmast").AcceptChanges()
-        Catch
+        Catch ex As Exception
+            MsgBox("Voucher changes were not saved. " & ex.Message)
         End Try
 
     End Sub
@@ -426,7 +426,7 @@ Public Class frmDisbursments
         dgVchrMast.EndEdit()
         dgVchrMast.Refresh()
 
-        ' Saves through DA in the same way as WriteChecks_CheckWriteDone, including discarding any
+        ' Saves through DA in the same way as WriteChecks_CheckWriteDone, including reporting any
         ' Update failure.
         BSvchrs.EndEdit()
         CMD.CommandText = SQvchrmast
@@ -436,7 +436,8 @@ Public Class frmDisbursments
         Try
             DA.Update(ds.Tables("vchrmast"))
             ds.Tables("vchrmast").AcceptChanges()
-        Catch
+        Catch ex As Exception
+            MsgBox("Voucher changes were not saved. " & ex.Message)
         End Try
     End Sub
 
@@ -486,7 +487,7 @@ Public Class frmDisbursments
                 ' Classifies the payment from checknum. For example, CK1045 gives "1045", which is
                 ' numeric, so CHECK; EFT gives "T", so EFT; any other value is treated as a card
                 ' payment.
-                If IsNumeric((Mid(BSvchrs.Current("checknum"), 3))) Then
+                If Mid(BSvchrs.Current("checknum"), 1, 2) = "CK" AndAlso IsNumeric((Mid(BSvchrs.Current("checknum"), 3))) Then
                     JorNum = "CHECK"
                 Else
                     If BSvchrs.Current("checknum") = "EFT" Then
@@ -561,7 +562,7 @@ Public Class frmDisbursments
             PB1.Maximum = BSvchrs.Count
             For ed = 0 To BSvchrs.Count - 1
 
-                If IsNumeric((Mid(BSvchrs.Current("checknum"), 3))) Then
+                If Mid(BSvchrs.Current("checknum"), 1, 2) = "CK" AndAlso IsNumeric((Mid(BSvchrs.Current("checknum"), 3))) Then
                     JorNum = "CHECK"
                 Else
                     If BSvchrs.Current("checknum") = "EFT" Then
