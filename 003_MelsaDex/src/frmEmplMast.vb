@@ -103,10 +103,10 @@ Public Class frmEmplMast
 
         CONN.Close()
 
-        ' The name box is bound only once; later clicks reuse that binding.
-        If txtEmplName.DataBindings.Count > 0 Then Exit Sub
+        ' The name box is rebound on each click, so it follows the new EmplData table.
+        txtEmplName.DataBindings.Clear()
 
-        txtEmplName.DataBindings.Add(New Binding("Text", DS, "EmplData.emplname"))
+        txtEmplName.DataBindings.Add(New Binding("Text", DS.Tables("EmplData"), "emplname"))
     End Sub
 
     ''' <summary>
