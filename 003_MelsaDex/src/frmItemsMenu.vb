@@ -78,6 +78,7 @@ Public Class frmItemsMenu
         NewPart.Top = Me.Top + pnlLocator.Top
 
         NewPart.ShowDialog()
+        NewPart.Dispose()
         sPartsMenu_Activated(Me, e)
 
     End Sub
@@ -93,6 +94,7 @@ Public Class frmItemsMenu
         ServItems.Top = Me.Top + pnlLocator.Top
 
         ServItems.ShowDialog()
+        ServItems.Dispose()
         sPartsMenu_Activated(Me, e)
     End Sub
 
@@ -107,6 +109,7 @@ Public Class frmItemsMenu
         FreightItems.Top = Me.Top + pnlLocator.Top
 
         FreightItems.ShowDialog()
+        FreightItems.Dispose()
         sPartsMenu_Activated(Me, e)
     End Sub
 
