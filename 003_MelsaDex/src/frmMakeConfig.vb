@@ -110,7 +110,7 @@ Public Class frmMakeConfig
                 newSetting.Attributes.Append(xmlDoc.CreateAttribute("value")).Value = kvp.Value
                 appSettings.AppendChild(newSetting)
 
-                MsgBox("Set " & kvp.Key & " to " & kvp.Value)
+                MsgBox("Set " & kvp.Key & " to " & If(kvp.Key = "SmtpPassword", "********", kvp.Value))
             Next
 
             xmlDoc.Save(configPath)
