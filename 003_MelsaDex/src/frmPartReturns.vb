@@ -228,11 +228,11 @@ Public Class frmPartReturns
         End Select
     End Sub
     ''' <summary>
-    ''' Every change to the cost text is pushed through the currency format, including the values
-    ''' set by the part lookups.
+    ''' Changes to the cost text made while the box does not have focus, such as the values set by
+    ''' the part lookups, are pushed through the currency format.
     ''' </summary>
     Private Sub txtUnitCost_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtUnitCost.TextChanged
-        txtUnitCost.Text = Format(txtUnitCost.Text, "currency")
+        If Not txtUnitCost.Focused Then txtUnitCost.Text = Format(txtUnitCost.Text, "currency")
 
     End Sub
 
@@ -464,7 +464,7 @@ Public Class frmPartReturns
         '''POST PAYABLES: RETURN of Merchandise & Skip End-to-End processing
         'Debit 500 Merchandise Purchases
         ' or Credit if negative invoice
-        Amount = (TotalInvoice - txtFrt_adj.Text) * -1
+        Amount = (TotalInvoice - Frt_adj) * -1
         ' Account 500 gets −(total − adjustment) with TransType 'Purchase'. For a total of 95 and
         ' an adjustment of 5, that posts −90.
         SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
@@ -505,8 +505,8 @@ Public Class frmPartReturns
         CMD.Parameters.AddWithValue("@compname", My.Computer.Name)
         CMD.ExecuteNonQuery()
         'POST TO PAYABLES : CORRECT FREIGHT
-        If txtFrt_adj.Text <> 0 Then
-            Amount = txtFrt_adj.Text
+        If Frt_adj <> 0 Then
+            Amount = Frt_adj
             ' Written only when the adjustment box is non-zero, and it posts the adjustment
             ' itself, 5 in the example, to account 509.
             SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
