@@ -295,18 +295,17 @@ Public Class frmPostPayables
                                 InsSQ = "insert into VENDSTATEMENT (JorNum,vendNum,TRANSTYPE,TRANSDATE,"
                                 InsSQ &= "REFNUM,DEBIT,CREDIT,TBLREF) values"
                                 InsSQ &= " (?,?,?,?,?,?,?,?)"
-                                cashCmd.Connection = cn
-                                cashCmd.CommandText = InsSQ
-                                cashCmd.Parameters.Clear()
-                                cashCmd.Parameters.AddWithValue("JorNum", .Item("Jornum"))
-                                cashCmd.Parameters.AddWithValue("vendNum", .Item("vendnum"))
-                                cashCmd.Parameters.AddWithValue("TRANSTYPE", TransType)
-                                cashCmd.Parameters.AddWithValue("TRANSDATE", .Item("transdate"))
-                                cashCmd.Parameters.AddWithValue("REFNUM", RefNum)
-                                cashCmd.Parameters.AddWithValue("DEBIT", Debit)
-                                cashCmd.Parameters.AddWithValue("CREDIT", Credit)
-                                cashCmd.Parameters.AddWithValue("TBLREF", TblRef)
-                                cashCmd.ExecuteNonQuery()
+                                Using insCmd As OleDb.OleDbCommand = GetCommand(InsSQ, cn)
+                                    insCmd.Parameters.AddWithValue("JorNum", .Item("Jornum"))
+                                    insCmd.Parameters.AddWithValue("vendNum", .Item("vendnum"))
+                                    insCmd.Parameters.AddWithValue("TRANSTYPE", TransType)
+                                    insCmd.Parameters.AddWithValue("TRANSDATE", .Item("transdate"))
+                                    insCmd.Parameters.AddWithValue("REFNUM", RefNum)
+                                    insCmd.Parameters.AddWithValue("DEBIT", Debit)
+                                    insCmd.Parameters.AddWithValue("CREDIT", Credit)
+                                    insCmd.Parameters.AddWithValue("TBLREF", TblRef)
+                                    insCmd.ExecuteNonQuery()
+                                End Using
                             End With
                         Loop
                     End Using
@@ -347,6 +346,7 @@ Public Class frmPostPayables
             ' Walks from newest to oldest. Example with apbal 500 and rows purchase 200, credit
             ' 50, purchase 300: the last row shows 500, the credit row 200, and the first purchase
             ' 250, each being the balance after that row.
+            runningbal = DS.Tables("vendmast").Rows(0).Item("apbal")
             BSap.Current("balance") = runningbal
             Do While BSap.Position >= 0
                 runningbal = runningbal - BSap.Current("Debit") + BSap.Current("Credit")
@@ -405,7 +405,9 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
             Case "txtTransnum" : txtTransnum.Text = er : Me.Transnum = er
                 cmbVendTerms.Focus() : Exit Sub
             ' CDec throws on text that is not numeric.
-            Case "txtTotAmt" : txtTotAmt.Text = Format(CDec(er), "C2") : TotAmt = CDec(er)
+            Case "txtTotAmt"
+                If Not IsNumeric(er) Then MsgBox("Invalid Amount") : txtTotAmt.Text = "" : txtTotAmt.Focus() : Exit Sub
+                txtTotAmt.Text = Format(CDec(er), "C2") : TotAmt = CDec(er)
                 PostType = PostTypes.PURCHASE
                 If TotAmt < 0 Then 'Check for negative number (credit memo)
                     If MsgBox("Are you posting a credit?", MsgBoxStyle.YesNo) = MsgBoxResult.No Then
@@ -442,13 +444,17 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
 
     ''' <summary>
     ''' Any key moves focus to the amount; Enter or Tab also copies the row's current terms into
-    ''' VendTerms, which is assigned only here and in DropDownClosed.
+    ''' VendTerms, which is also assigned in DropDownClosed and when the box loses focus.
     ''' </summary>
     Private Sub cmbVendTerms_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbVendTerms.KeyDown
         If e.KeyData = Keys.Enter Or e.KeyData = Keys.Tab Then
             VendTerms = DS.Tables("vendmast").Rows(0)("Vendterms")
         End If
         txtTotAmt.Focus()
+    End Sub
+
+    Private Sub cmbVendTerms_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbVendTerms.Leave
+        VendTerms = cmbVendTerms.Text
     End Sub
 #End Region
 
@@ -651,6 +657,7 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
                         ' select, so PostPayables rows still in Added state are inserted by
                         ' Update.
                         Dim cb As New OleDb.OleDbCommandBuilder(pblDA)
+                        pblDA.AcceptChangesDuringUpdate = False
                         pblDA.Update(DS.Tables("PostPayables"))
                     End Using
                 End Using
@@ -708,9 +715,9 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
                 Trans.Commit()
             Catch ex As Exception
                 MsgBox("Transaction error in Sales Posting: " & ex.Message & ". Rolled back.")
-                ' The code goes on to the "Post Another" prompt after a rollback as well as after
-                ' a commit.
+                ' After a rollback the form is left as it is, so the posting can be tried again.
                 Trans.Rollback()
+                Exit Sub
             End Try
         End Using
         btnPostAr.BackColor = SystemColors.GradientInactiveCaption
