@@ -182,7 +182,7 @@ Partial Public Class frmSalesOrder
 
     Private Sub frmSalesOrder_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
         If BypassActivation = True Then
-            BypassActivation = True
+            BypassActivation = False
             Return
         End If
         ' When the form was opened from the customer master, CustNum is shown in a message box on
