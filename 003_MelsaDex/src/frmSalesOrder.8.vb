@@ -177,7 +177,7 @@ Partial Public Class frmSalesOrder
     End Function
 
     Private Sub DgItems_CellMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles DgItems.CellMouseDoubleClick
-        If e.ColumnIndex = 0 Then
+        If e.ColumnIndex = 0 AndAlso e.RowIndex >= 0 Then
             Dim N As Integer
             Dim I As Integer
             Dim Task As Integer
