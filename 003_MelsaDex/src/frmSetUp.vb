@@ -86,17 +86,18 @@ Public Class frmSetUp
             ' a message.
             If ViewType = "EMAIL" Then
                 Try
-                    Dim mailService As New ServiceController("WSUTPM")
-                    If mailService.Status = ServiceControllerStatus.Running Then
-                        mailService.Stop()
-                        ' WaitForStatus throws a timeout exception after 10 seconds, which the
-                        ' Catch below reports instead of starting the service.
-                        mailService.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(10))
-                    End If
+                    Using mailService As New ServiceController("WSUTPM")
+                        If mailService.Status = ServiceControllerStatus.Running Then
+                            mailService.Stop()
+                            ' WaitForStatus throws a timeout exception after 10 seconds, which the
+                            ' Catch below reports instead of starting the service.
+                            mailService.WaitForStatus(ServiceControllerStatus.Stopped, TimeSpan.FromSeconds(10))
+                        End If
 
-                    mailService.Start()
-                    mailService.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(10))
-                    MsgBox("Service restarted with new email settings")
+                        mailService.Start()
+                        mailService.WaitForStatus(ServiceControllerStatus.Running, TimeSpan.FromSeconds(10))
+                        MsgBox("Service restarted with new email settings")
+                    End Using
                 Catch ex As Exception
                     MsgBox("Error restarting service: " & ex.Message)
                 End Try
