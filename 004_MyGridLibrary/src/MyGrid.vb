@@ -407,9 +407,12 @@ Public Class MyFindPartsGrid
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, ByVal keyData As Keys) As Boolean
         Select Case keyData
             Case Keys.Enter
-                ' RowId is used as an index into the ITEMLIST table, so grid row order must match
-                ' table row order.
-                RaiseEvent UserSelect(DS.Tables("ITEMLIST").Rows(RowId)("partno"))
+                ' RowId is a grid row index, so the part number is read from that grid row's bound
+                ' item, which stays correct when the grid is sorted.
+                If RowId >= 0 AndAlso RowId < Me.Rows.Count Then
+                    RaiseEvent UserSelect(CType(Me.Rows(RowId).DataBoundItem, DataRowView)("partno"))
+                End If
+                Return True
             Case Keys.Escape
                 ' The grid is unbound before its rows are cleared, and the table rows are emptied
                 ' as well.
@@ -417,8 +420,10 @@ Public Class MyFindPartsGrid
                 DS.Tables("ITEMLIST").Rows.Clear()
                 Me.Rows.Clear()
                 RaiseEvent UserEscape()
+                Return True
             Case Keys.F1
                 RaiseEvent UserPressedF1()
+                Return True
             Case Else
                 Return MyBase.ProcessCmdKey(msg, keyData)
         End Select
@@ -434,7 +439,7 @@ Public Class MyFindPartsGrid
     ''' Uses the stored RowId rather than the clicked row's index.
     ''' </summary>
     Protected Overrides Sub OnRowHeaderMouseClick(ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs)
-        RaiseEvent UserSelect(DS.Tables("ITEMLIST").Rows(RowId)("partno"))
+        RaiseEvent UserSelect(CType(Me.Rows(RowId).DataBoundItem, DataRowView)("partno"))
     End Sub
 
     ''' <summary>
