@@ -251,7 +251,7 @@ Public Class MyGridEdit
 
             
                 ' step through remaining tab order of current row
-            For idx = idx To 20
+            For idx = idx To Math.Max(20, Me.Columns.Count)
                 If idx = Me.Columns.Count Then
                     RowNum = RowNum + 1
                     ' After the wrap, Continue For moves idx to 1, so a read-only column 0 is
