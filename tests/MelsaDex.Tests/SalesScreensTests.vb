@@ -119,6 +119,20 @@ Public Class SalesScreensTests
                      {r("custnum"), r("billname"), r("billaddress"), r("shipaddress"), r("billcity"), r("paymentterms")})
     End Sub
 
+    ''' <summary>The bill name entered again on the new customer's screen: still one customer.</summary>
+    <Fact>
+    Public Sub CustomerNameEnteredAgainKeepsOneCustomer()
+        Dim f As New frmCustMast("frmSalesMain")
+        OnTop(Of dlgFindCust)(Sub(d) CallPrivate(d, "txtCustSearch_KeyUp", d.txtCustSearch, New KeyEventArgs(Keys.Escape)))
+        f.Show() : Pump()
+        Click(f, f.btnAddCust, "btnAddCust_Click")
+        Enter(f, "txBillName_UsrEntry", f.txBillName, "Smith Hardware")
+        Enter(f, "txtShipName_UsrEntry", f.txBillAddress, "4 Elm St")
+        Enter(f, "txBillName_UsrEntry", f.txBillName, "Smith Hardware Co")
+        Click(f, f.btnSave, "btnSave_Click")
+        Assert.Equal({"SMI001 Smith Hardware Co 4 Elm St"}, Rows("select * from custmast").Cast(Of DataRow)().Select(Function(r) r("custnum") & " " & r("billname") & " " & r("billaddress")))
+    End Sub
+
     <Fact>
     Public Sub FindAndEditCustomer()
         AddCustomer()
