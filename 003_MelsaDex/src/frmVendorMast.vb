@@ -650,7 +650,7 @@ Public Class frmVendorMast
                 vendname = er
                 ' For a new vendor, the typed name immediately gets a number and a database row
                 ' via AsignNum, which reloads the form through FindVend_UserSelect.
-                If Mode = Modes.ISNEW Then
+                If Mode = Modes.ISNEW AndAlso Len(txtVendNum.Text) <= 3 Then
                     AsignNum(er)
                 End If
                 cmbVendType.Focus()
