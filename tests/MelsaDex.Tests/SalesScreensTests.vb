@@ -179,6 +179,18 @@ Public Class SalesScreensTests
         Assert.NotEqual("", r("liabacct").ToString())
     End Sub
 
+    ''' <summary>The name entered again on the new vendor's screen: still one vendor.</summary>
+    <Fact>
+    Public Sub VendorNameEnteredAgainKeepsOneVendor()
+        Dim f As New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) d.btnNewVend.PerformClick())
+        f.Show() : Pump()
+        Enter(f, "txtPriAddress_UsrEntry", f.txtVendname, "Acme Supply")
+        Enter(f, "txtPriAddress_UsrEntry", f.txtVendname, "Acme Supply Co")
+        Assert.Equal({"ACM001 Acme Supply", "ACM001"}, {String.Join(",", Rows("select * from vendmast").Cast(Of DataRow)().Select(Function(r) r("vendnum") & " " & r("vendname"))), f.txtVendNum.Text})
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub FindAndEditVendor()
         AddVendor("Acme Supply")
