@@ -88,8 +88,8 @@ Public Class SalesScreensTests
         Return f
     End Function
 
-    ''' <summary>Vendor Returns to vendor "acme": credit memo number memo, dated 3/20/2024, one part line, total, POST &amp; CLOSE.</summary>
-    Private Shared Sub ReturnItems(memo As String, partno As String, cost As String, qty As String, total As String)
+    ''' <summary>Vendor Returns to vendor "acme": credit memo number memo, dated 3/20/2024, one part line, adjustment (box emptied if ""), total, POST &amp; CLOSE.</summary>
+    Private Shared Sub ReturnItems(memo As String, partno As String, cost As String, qty As String, total As String, Optional adj As String = "0")
         Dim f As New frmPartReturns
         f.Show() : Pump()
         PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), "acme")
@@ -99,7 +99,7 @@ Public Class SalesScreensTests
         Enter(f, "txtPartNum_UsrEntry", f.txtUnitCost, cost)
         Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, qty)
         CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
-        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
+        If adj = "" Then f.txtFrt_adj.Text = adj Else Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, adj)
         Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, total)
         Click(f, f.btnPostClose, "btnPostClose_Click")
     End Sub
@@ -458,6 +458,17 @@ Public Class SalesScreensTests
         Assert.Equal({"-2", #3/20/2024#.ToString()}, {t(0).ToString(), t(1).ToString()})
         Assert.Equal("-13", Rows("select actval from purchasejour where transnum = 'CM-3'")(0)(0).ToString())
         Assert.Equal("52", Rows("select apbal from vendmast")(0)(0).ToString())
+    End Sub
+
+    ''' <summary>The adjustment box emptied (its 0 deleted) and not entered: the credit still posts.</summary>
+    <Fact>
+    Public Sub ReturnWithEmptyAdjustmentPosts()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Receive("acme", "AB-100", "6.50", "10", "65")
+        ReturnItems("CM-3", "AB-100", "6.50", "2", "13", "")
+        Assert.Equal({"8", "-13", "52"}, {Rows("select onhand from itemlist where partno = 'AB-100'")(0)(0).ToString(),
+                     Rows("select actval from purchasejour where transnum = 'CM-3'")(0)(0).ToString(), Rows("select apbal from vendmast")(0)(0).ToString()})
     End Sub
 
     ''' <summary>A part picked in the receipt's finder is logged under its own syspartid.</summary>
