@@ -234,7 +234,7 @@ Public Class frmPartReceipts
     ''' leaves the text unchanged.
     ''' </summary>
     Private Sub txtUnitCost_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtUnitCost.TextChanged
-        Me.txtUnitCost.Text = Format(Me.txtUnitCost.Text, "currency")
+        If Not Me.txtUnitCost.Focused Then Me.txtUnitCost.Text = Format(Me.txtUnitCost.Text, "currency")
     End Sub
 
     ''' <summary>
@@ -485,7 +485,7 @@ Public Class frmPartReceipts
             CONN.Open()
         End If
         ' First add a credit for the sum of the lineitems
-        acval = TotalInvoice - txtSublet.Text + txtFrt_adj.Text
+        acval = TotalInvoice - Sublet + Frt_adj
         SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
         SQ += "(?,"
         SQ += "?,'Purchase',"
@@ -520,8 +520,8 @@ Public Class frmPartReceipts
         AddParam(My.Computer.Name)
         CMD.ExecuteNonQuery()
         ' If necessary, add an additional credit for frt/adj
-        If CType(txtFrt_adj.Text, Double) > 0 Then
-            acval = CType(txtFrt_adj.Text, Decimal)
+        If Frt_adj > 0 Then
+            acval = Frt_adj
             SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
             SQ += "(?,"
             SQ += "?,'Purchase',"
@@ -540,8 +540,8 @@ Public Class frmPartReceipts
         End If
         ' If necessary, add an additional credit for sublet
 
-        If CType(Me.txtSublet.Text, Double) > 0 Then
-            acval = CType(txtSublet.Text, Decimal)
+        If Sublet > 0 Then
+            acval = Sublet
             SQ = "insert into PostPayables(jornum, EntityNum,TransType,Transnum,Transdate,Actnum,Actname,Actval,Poststat,compname) values"
             SQ += "(?,"
             SQ += "?,'Purchase',"
