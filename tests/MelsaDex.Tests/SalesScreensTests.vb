@@ -68,8 +68,8 @@ Public Class SalesScreensTests
         menu.Close()
     End Sub
 
-    ''' <summary>"Receive Items": vendor, invoice, date, PO, one part line, totals, POST &amp; CLOSE.</summary>
-    Private Shared Function Receive(vendor As String, partno As String, cost As String, qty As String, total As String, Optional edit As Action(Of frmPartReceipts) = Nothing) As frmPartReceipts
+    ''' <summary>"Receive Items": vendor, invoice, date, PO, one part line, totals (adjustment box emptied if adj is ""), POST &amp; CLOSE.</summary>
+    Private Shared Function Receive(vendor As String, partno As String, cost As String, qty As String, total As String, Optional edit As Action(Of frmPartReceipts) = Nothing, Optional adj As String = "0") As frmPartReceipts
         Dim f As New frmPartReceipts
         f.Show() : Pump()
         PickVendor(Application.OpenForms.OfType(Of dlgFindVend)().Last(), vendor)
@@ -81,7 +81,7 @@ Public Class SalesScreensTests
         Enter(f, "txtPartNum_UsrEntry", f.txtQuantity, qty)
         CallPrivate(f, "txtPartNum_UsrEscape", f.txtPartNum)
         If edit IsNot Nothing Then edit(f)
-        Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, "0")
+        If adj = "" Then f.txtFrt_adj.Text = adj Else Enter(f, "txtFrt_adj_UsrEntry", f.txtFrt_adj, adj)
         Enter(f, "txtFrt_adj_UsrEntry", f.txtSublet, "0")
         Enter(f, "txtFrt_adj_UsrEntry", f.txtTotalInvoice, total)
         Click(f, f.btnPostClose, "btnPostClose_Click") : Pump()
@@ -405,6 +405,16 @@ Public Class SalesScreensTests
         Dim j = Rows("select actval, transnum, duedate, paycode from purchasejour")(0)
         Assert.Equal({"65", "INV-77", #3/15/2024#.ToString(), "N"}, {j(0).ToString(), j(1), j(2).ToString(), j(3)})
         Assert.Equal("65", Rows("select apbal from vendmast")(0)(0).ToString())
+    End Sub
+
+    ''' <summary>The adjustment box emptied (its 0 deleted) and not entered: the invoice still posts.</summary>
+    <Fact>
+    Public Sub ReceiptWithEmptyAdjustmentPosts()
+        AddVendor("Acme Supply")
+        AddPart("acme", "AB-100", "6.50", ".35")
+        Receive("acme", "AB-100", "6.50", "10", "65", adj:="")
+        Assert.Equal({"10", "65", "65"}, {Rows("select onhand from itemlist where partno = 'AB-100'")(0)(0).ToString(),
+                     Rows("select actval from purchasejour")(0)(0).ToString(), Rows("select apbal from vendmast")(0)(0).ToString()})
     End Sub
 
     ''' <summary>EDIT LIST: a cost typed over on the last line and left with Enter is multiplied out and posted.</summary>
