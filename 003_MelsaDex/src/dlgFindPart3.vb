@@ -93,6 +93,7 @@ Public Class dlgFindPart3
         newpart.Left = Me.Left
         newpart.Top = Me.Top - 155
         newpart.ShowDialog()
+        newpart.Dispose()
 
 
     End Sub
