@@ -81,6 +81,7 @@ Public Class MailTests
             f.txtNewAddress.Text = adr
             CallPrivate(f, "btnAdd_Click", f, EventArgs.Empty)
         Next
+        Exec("INSERT INTO MULTIMAIL (CustNum, EmailAdr) VALUES (?, ?)", "OTH001", "old@fleet.example")
         f.ListBox1.SetSelected(2, True)
         CallPrivate(f, "btnDelete_Click", f, EventArgs.Empty)
         Dim kept As New DataTable
@@ -91,6 +92,7 @@ Public Class MailTests
             Module1.GetDataAdapter("select emailadr from multimail where custnum = 'FLT001'", cn).Fill(kept)
         End Using
         Assert.Equal({"buyer@fleet.example", "office@fleet.example"}, kept.Rows.Cast(Of DataRow).Select(Function(r) r(0)))
+        Assert.Equal("OTH001", Assert.Single(Rows("select custnum from multimail where emailadr = 'old@fleet.example'"))(0))
         f.ListBox1.SetSelected(0, True)
         f.ListBox1.SetSelected(1, True)
         Dim eml = SentMail(Sub() CallPrivate(f, "btnSendMail_Click", f, EventArgs.Empty))
