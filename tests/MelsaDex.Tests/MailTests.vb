@@ -101,6 +101,17 @@ Public Class MailTests
         Assert.Contains("WIPER BLADE", InvoiceText(eml))
     End Sub
 
+    ''' <summary>An address added before any lookup is stored, under an empty customer number.</summary>
+    <Fact>
+    Public Sub MultiMailAddsAnAddressBeforeAnyLookup()
+        Dim f As New MultiMail
+        f.Show() : Pump()
+        f.txtNewAddress.Text = "buyer@fleet.example"
+        CallPrivate(f, "btnAdd_Click", f, EventArgs.Empty)
+        f.Close()
+        Assert.Equal("", Assert.Single(Rows("select custnum from multimail"))(0))
+    End Sub
+
     <Fact>
     Public Sub RunUtpmPressedTwiceLeavesOneUtpmRunning()
         Dim menu As New frmSalesMain
