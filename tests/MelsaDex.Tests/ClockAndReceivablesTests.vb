@@ -137,6 +137,19 @@ Public Class ClockAndReceivablesTests
         Assert.Equal({"101 150", "120 -150"}, Rows("select actnum, actval from postdeposit order by actnum").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
     End Sub
 
+    ''' <summary>A valid date, then seven digits: the seven digits are refused, not taken as the date before.</summary>
+    <Fact>
+    Public Sub ReceivablesRefusesSevenDigitDateAfterValidOne()
+        AddCustomer("C210", "Cape Farms", 0D)
+        Dim f = Receivables("Cape")
+        For Each day In {"1225", "1234567"}
+            f.SmartDate1.Text = day
+            CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
+        Next
+        Assert.Equal("1234567", f.SmartDate1.Text)
+        f.Close()
+    End Sub
+
     ''' <summary>Cash of 60 on an invoice of 100, applied by clicking its row header in manual mode.</summary>
     <Fact>
     Public Sub ReceivablesPartialPaymentLeavesTheRestUnpaid()
