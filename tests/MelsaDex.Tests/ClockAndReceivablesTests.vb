@@ -59,6 +59,16 @@ Public Class ClockAndReceivablesTests
         Assert.Equal(empno, ts(1)("empno"))
         f.Close()
     End Sub
+    ''' <summary>Fourteen employees on the clock, more than its rows, the last one punched in: the clock opens.</summary>
+    <Fact>
+    Public Sub TimeClockOpensWithMoreEmployeesThanRows()
+        Dim empno As String = Nothing
+        For n = 1 To 14
+            empno = AddEmployee("E" & n.ToString("00"), False)
+        Next
+        Exec("insert into timesheet (empno,punchdate,time1,durationcode) values (?,?,?,'MR')", empno, Today, Now)
+        Clock().Close()
+    End Sub
     <Fact>
     Public Sub TimeClockLogsOnToScheduledTask()
         Dim empno = AddEmployee("Al", True)
