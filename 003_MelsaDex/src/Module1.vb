@@ -179,8 +179,8 @@ Module Module1
                         YY = DatePart("yyyy", InvDate)
 
                     End If
-                    ' The month/day/year string is converted to Date on return.
-                    Return MM & "/" & DD & "/" & YY
+                    ' The month, day and year are made into a Date on return.
+                    Return DateSerial(YY, MM, DD)
                 End If
 
             Case "NET15"
