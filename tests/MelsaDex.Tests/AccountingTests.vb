@@ -311,6 +311,24 @@ Public Class AccountingTests
         Assert.Equal(4, Rows("select * from postcheckrun").Count)
         f.Close()
     End Sub
+
+    ''' <summary>A voucher paid by the card of vendor BP 001 (a number that reads as numeric after its first two letters) is booked to the card, not to cash.</summary>
+    <Fact>
+    Public Sub PostingACardPaidVoucherBooksItToTheCard()
+        NewRunFolder()
+        AddVoucher("PAID", "BP 001")
+        AddVendor("BP 001", "BP Fuel Card", "CREDIT CARD", "264 Credit Cards Payable", "COD")
+        Dim f As New MelsaDex.frmDisbursments
+        f.Show() : Pump()
+        AnswerBoxes(DialogResult.OK)
+        CallPrivate(f, "btnPost_Click", Nothing, Nothing)
+        Assert.Equal(0, Rows("select * from cashjour").Count)
+        Dim np = Rows("select * from notespbl")(0)
+        Assert.Equal("BP 001", np("vendnum"))
+        Assert.Equal(100D, np("actval"))
+        Assert.Equal(100D, Rows("select apbal from vendmast where vendnum = 'BP 001'")(0)(0))
+        f.Close()
+    End Sub
     <Fact>
     Public Sub EmployeeListShowsActiveEmployeesAndTheirNames()
         NewRunFolder()
