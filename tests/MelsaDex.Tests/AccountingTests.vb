@@ -254,6 +254,21 @@ Public Class AccountingTests
         f.Close()
     End Sub
 
+    ''' <summary>With the grid sorted by voucher number, newest first (as a click on its Voucher header sorts it), a click on the first row approves that voucher.</summary>
+    <Fact>
+    Public Sub SortedGridApprovesTheClickedVoucher()
+        NewRunFolder()
+        AddVoucher("PENDING", " ")
+        Exec("insert into vouchermast (vchrnum,source,vendnum,vendname,totinv,totdisc,netchk,checknum,pmtjor,status) values ('V1002','PURCHASEJOUR','ACM001','Acme Parts',40,0,40,' ','J8','PENDING')")
+        Dim f As New MelsaDex.frmDisbursments
+        f.Show() : Pump()
+        CType(GetPrivate(f, "BSvchrs"), BindingSource).Sort = "VchrNum DESC"
+        ClickRowHeader(f, f.dgVchrMast, 0)
+        Assert.Equal("PAYNOW", f.DS.Tables("vchrmast").Select("vchrnum = 'V1002'")(0)("status"))
+        Assert.Equal("PENDING", f.DS.Tables("vchrmast").Select("vchrnum = 'V1001'")(0)("status"))
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub EftPaymentMarksVoucherPaid()
         NewRunFolder()
