@@ -67,6 +67,27 @@ Public Class AccountingTests
         Assert.Equal(250D, CDec(Rows("select apbal from vendmast")(0)(0)))
     End Sub
 
+    ''' <summary>Terms left with Tab, not picked from the drop-down, are the terms posted.</summary>
+    <Fact>
+    Public Sub TermsLeftWithTabArePosted()
+        NewRunFolder()
+        Dim f = ShownWithVendor("NET30")
+        CallPrivate(f, "txtDocDate_ReturnDate", #3/2/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV77")
+        f.txtTotAmt.Focus()
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Key(f.dgPblDist, 1, 0, "500")
+        CallPrivate(f, "dgPblDist_UserEnter", 1, 0)
+        Key(f.dgPblDist, 1, 2, 250D)
+        CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
+        AnswerBoxes(DialogResult.No)
+        CallPrivate(f, "btnPost_Click", Nothing, Nothing)
+        f.Close()
+        Dim pj = Rows("select * from purchasejour")(0)
+        Assert.Equal("NET30", pj("vendterms"))
+        Assert.Equal(#4/1/2026#, pj("duedate"))
+    End Sub
+
     ''' <summary>While the distribution is entered, the grid paints its lines' values (the liability line's $250.00).</summary>
     <Fact>
     Public Sub DistributionGridShowsItsValues()
