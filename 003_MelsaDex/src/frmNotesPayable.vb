@@ -405,6 +405,7 @@ Partial Public Class frmNotesPayable
                 Transnum = er
                 cmbTypeTrans.Focus()
             Case "txtTotAmt"
+                If Not IsNumeric(er) Then MsgBox("Invalid Amount") : txtTotAmt.Text = "" : txtTotAmt.Focus() : Exit Sub
                 txtTotAmt.Text = Format(CDec(er), "C2")
                 TotAmt = CDec(er)
                 ' Compares the formatted text with 1. Amounts under 1, such as zero, negatives or
@@ -796,10 +797,10 @@ Partial Public Class frmNotesPayable
 
 
         Try
-            ' Sends the Added rows as inserts. AcceptChanges then marks them as saved, so a repeat
-            ' call would not insert them again.
+            ' Sends the Added rows as inserts and leaves them Added, so a retry after a rollback
+            ' inserts them again.
+            DA.AcceptChangesDuringUpdate = False
             DA.Update(DS.Tables("POSTPBLS"))
-            DS.Tables("POSTPBLS").AcceptChanges()
 
             ' TotAmt is the positive amount as entered, and it is added the same way for all three
             ' transaction types.
@@ -830,10 +831,11 @@ Partial Public Class frmNotesPayable
             TRAN.Commit()
             CONN.Close()
         Catch myerror As Exception
-            ' After the rollback, control still falls through to the Post Another prompt below.
+            ' After a rollback the form is left as it is, so the posting can be tried again.
             MsgBox("Advise Fensabex a transaction error occured btnPostTrans of frmNotesPayable. the transaction has been rolled back.  Try again.  The error is " & myerror.Message)
             TRAN.Rollback()
             CONN.Close()
+            Exit Sub
         End Try
         btnPostTrans.BackColor = SystemColors.GradientInactiveCaption
         ' No closes the form. Yes clears the screen and reopens the note-holder picker.
