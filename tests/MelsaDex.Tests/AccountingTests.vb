@@ -370,12 +370,15 @@ Public Class AccountingTests
         NewRunFolder()
         Exec("insert into emplmast (emplname,timecardname,active) values ('Ann Smith','ANN',1)")
         Exec("insert into emplmast (emplname,timecardname,active) values ('Bob Gone','BOB',0)")
+        Exec("insert into emplmast (emplname,timecardname,active) values ('Cy Jones','CY',1)")
         Dim f As New MelsaDex.frmEmplMast
         f.Show() : Pump()
         CallPrivate(f, "frmEmplMast_Activated", f, EventArgs.Empty)
-        Assert.Equal(1, f.dgEmployees.Rows.Count)
+        Assert.Equal(2, f.dgEmployees.Rows.Count)
         CallPrivate(f, "dgEmployees_RowHeaderMouseClick", f.dgEmployees, New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
         Assert.Equal("Ann Smith", f.txtEmplName.Text)
+        CallPrivate(f, "dgEmployees_RowHeaderMouseClick", f.dgEmployees, New DataGridViewCellMouseEventArgs(-1, 1, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        Assert.Equal("Cy Jones", f.txtEmplName.Text)
         f.Close()
     End Sub
 
