@@ -82,6 +82,7 @@ Public Class dlgServItems
                     CMD.Connection = CONN
                     CMD.CommandText = SQ
                     DA.SelectCommand = CMD
+                    If DS.Tables.Contains("ITEMLIST") Then DS.Tables("ITEMLIST").Clear()
                     ' Fill creates the ITEMLIST table in DS the first time, and loads rows into it
                     ' if it already exists.
                     DA.Fill(DS, "ITEMLIST")
@@ -126,6 +127,7 @@ Public Class dlgServItems
         CMD.Connection = CONN
         CMD.CommandText = SQITEM
         DA.SelectCommand = CMD
+        If DS.Tables.Contains("ONEITEM") Then DS.Tables("ONEITEM").Clear()
         DA.Fill(DS, "ONEITEM")
         CONN.Close()
         BindService()
@@ -166,6 +168,10 @@ Public Class dlgServItems
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         'save item
+        If EditType = "EDIT" AndAlso (Not DS.Tables.Contains("ONEITEM") OrElse DS.Tables("ONEITEM").Rows.Count = 0) Then
+            MsgBox("Must select an item first.")
+            Return
+        End If
         If IsNumeric(txtListPrice.Text) = False Then
             MsgBox("PRICE REQUIRED")
             txtListPrice.Focus()
