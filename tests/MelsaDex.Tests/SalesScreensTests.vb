@@ -345,17 +345,23 @@ Public Class SalesScreensTests
                      {r(0)(0), r(0)(1), r(0)(2).ToString(), r(1)(0), r(1)(1), r(1)(2).ToString()})
     End Sub
 
-    ''' <summary>Items menu "Service and Labor Items" or "Freight &amp; Delivery Items": edit the item found by text.</summary>
-    Private Shared Sub EditItem(Of T As Form)(button As String, find As String, change As Action(Of T))
+    ''' <summary>
+    ''' Items menu "Service and Labor Items" or "Freight &amp; Delivery Items": edit the item found by
+    ''' text, once the items found by the earlier texts were picked (New, then Edit, shows the grid again).
+    ''' </summary>
+    Private Shared Sub EditItem(Of T As Form)(button As String, find As String, change As Action(Of T), ParamArray earlier() As String)
         Dim menu As New frmItemsMenu
         menu.Show() : Pump()
         OnTop(Of T)(
             Sub(d)
-                CType(GetPrivate(d, "rdoEdit"), RadioButton).Checked = True
-                Dim box = CType(GetPrivate(d, "txtSrchBox"), TextBox)
-                box.Text = find
-                CallPrivate(d, "txtSrchBox_KeyUp", box, New KeyEventArgs(Keys.Enter))
-                CallPrivate(d, "dgItems_UserSelect", 0)
+                For Each search In earlier.Concat({find})
+                    CType(GetPrivate(d, "rdoNew"), RadioButton).Checked = True
+                    CType(GetPrivate(d, "rdoEdit"), RadioButton).Checked = True
+                    Dim box = CType(GetPrivate(d, "txtSrchBox"), TextBox)
+                    box.Text = search
+                    CallPrivate(d, "txtSrchBox_KeyUp", box, New KeyEventArgs(Keys.Enter))
+                    CallPrivate(d, "dgItems_UserSelect", 0)
+                Next
                 change(d)
                 Click(d, CType(GetPrivate(d, "btnSave"), Button), "btnSave_Click")
             End Sub)
@@ -366,6 +372,14 @@ Public Class SalesScreensTests
     Public Sub EditServiceItem()
         EditItem(Of dlgServItems)("btnServices_Click", "labor", Sub(d) d.txtListPrice.Text = "120")
         Assert.Equal("120", Rows("select listprice from itemlist where partname = 'SHOP LABOR'")(0)(0).ToString())
+    End Sub
+
+    ''' <summary>Of two items picked in turn, the second is the one saved; the first stays as it was.</summary>
+    <Fact>
+    Public Sub EditServiceItemPickedSecond()
+        Exec("insert into itemlist (partno, partname, lastcost, listprice, unitmeas, taxable) values ('SERVICE', 'FIELD LABOR', 0, 90, 'HOURS', 0)")
+        EditItem(Of dlgServItems)("btnServices_Click", "field", Sub(d) d.txtPartName.Text = "FIELD WORK", "shop")
+        Assert.Equal({"SHOP LABOR", "FIELD WORK"}, Rows("select partname from itemlist where partno = 'SERVICE' order by syspartid").Cast(Of DataRow)().Select(Function(r) CStr(r(0))))
     End Sub
 
     <Fact>
