@@ -7,7 +7,7 @@ Public Class dlgSelOpnWo
 
     ''' <summary>
     ''' Holds the single table "Composit", filled once when the dialog is shown; the row handlers
-    ''' below read from it by row index, so grid row numbers line up with table rows.
+    ''' below read the row bound to the grid row, which stays right when the grid is sorted.
     ''' </summary>
     Private DS As New DataSet
     Private SQ As String
@@ -134,10 +134,10 @@ Public Class dlgSelOpnWo
 
     Private Sub MyGridSelect2_UserChangedRows(ByVal er As Integer) Handles MyGridSelect2.UserChangedRows
         ' The moved-to row's transnum becomes the string argument of UserAction.
-        RaiseEvent UserAction(DS.Tables("Composit").Rows(er)("transnum"), False)
+        RaiseEvent UserAction(CType(MyGridSelect2.Rows(er).DataBoundItem, DataRowView)("transnum"), False)
     End Sub
     Private Sub MyGridSelect2_UserSelect(ByVal er As Integer) Handles MyGridSelect2.UserSelect
-        RaiseEvent UserAction(DS.Tables("Composit").Rows(er)("transnum"), True)
+        RaiseEvent UserAction(CType(MyGridSelect2.Rows(er).DataBoundItem, DataRowView)("transnum"), True)
     End Sub
 
     Private Sub MyGridSelect2_UserEscape() Handles MyGridSelect2.UserEscape
