@@ -71,10 +71,11 @@ Public Class dlgFindCust
     End Sub
 
     ''' <summary>
-    ''' er is used as a row index into CustMast, so it has to line up with the grid's row order.
+    ''' er is a grid row index, so the customer is read from the row bound to it, which stays right
+    ''' when the grid is sorted.
     ''' </summary>
     Private Sub MyGridSelect3_UserSelect(er As Integer) Handles MyGridSelect5.UserSelect
-        RaiseEvent UserAction(DS.Tables("custmast").Rows(er).Item("custnum"), True)
+        RaiseEvent UserAction(CType(MyGridSelect5.Rows(er).DataBoundItem, DataRowView).Row.Item("custnum"), True)
     End Sub
 
     Private Sub MyGridSelect5_KeyUp(sender As Object, e As KeyEventArgs) Handles MyGridSelect5.KeyUp
