@@ -102,16 +102,16 @@ Public Class dlgFindVend
         End If
     End Sub
     ''' <summary>
-    ''' er is used as an index into the DataSet table, so grid rows must stay in the same order as
-    ''' the table rows.
+    ''' er is a grid row index, so the vendor is read from the table's default view, which the grid
+    ''' is bound to and which a click on a column header sorts.
     ''' </summary>
     Private Sub MyGridSelect1_UserSelect(ByVal er As Integer) Handles MyGridSelect1.UserSelect
         Dim vendnum As String
         Dim vendname As String
         Dim vendtype As String
-        vendnum = DS.Tables("vendmast").Rows(er)("vendnum")
-        vendname = DS.Tables("vendmast").Rows(er)("vendname")
-        vendtype = DS.Tables("vendmast").Rows(er)("vendtype")
+        vendnum = DS.Tables("vendmast").DefaultView(er)("vendnum")
+        vendname = DS.Tables("vendmast").DefaultView(er)("vendname")
+        vendtype = DS.Tables("vendmast").DefaultView(er)("vendtype")
 
 
         RaiseEvent UserSelect(vendnum, vendname, vendtype)
