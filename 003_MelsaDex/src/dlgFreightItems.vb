@@ -109,8 +109,9 @@ Public Class dlgFreightItems
     End Sub
 
     Private Sub dgItems_UserSelect(ByVal er As Integer) Handles dgItems.UserSelect
-        ' The row index from the grid is read straight from the ITEMLIST table rows.
-        SysPartId = DS.Tables("ITEMLIST").Rows(er).Item("syspartid")
+        ' The key is read from the row bound to the grid row, which stays right when the grid is
+        ' sorted.
+        SysPartId = CType(dgItems.Rows(er).DataBoundItem, DataRowView).Row.Item("syspartid")
         ' Dropping ITEMLIST means the next search fills a fresh table instead of adding to the old
         ' rows.
         DS.Tables.Remove("itemlist")
