@@ -104,13 +104,13 @@ Public Class dlgServItems
         End If
     End Sub
     ''' <summary>
-    ''' er is used as a row index into the ITEMLIST table, and that row's syspartid chooses the
-    ''' record to load.
+    ''' er is a grid row index, and the syspartid of the row bound to it (right also when the grid
+    ''' is sorted) chooses the record to load.
     ''' </summary>
     Private Sub dgItems_UserSelect(ByVal er As Integer) Handles dgItems.UserSelect
         'get selection from dgitems
         ' add to ds.oneitem
-        SysPartId = DS.Tables("ITEMLIST").Rows(er).Item("syspartid")
+        SysPartId = CType(dgItems.Rows(er).DataBoundItem, DataRowView).Row.Item("syspartid")
         ' Removing the search results here means the next search fills an empty ITEMLIST table
         ' again.
         DS.Tables.Remove("itemlist")
