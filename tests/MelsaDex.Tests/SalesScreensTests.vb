@@ -191,16 +191,22 @@ Public Class SalesScreensTests
         f.Close()
     End Sub
 
+    ''' <summary>The vendor picked is one the last search found, not one an earlier search found.</summary>
     <Fact>
     Public Sub FindAndEditVendor()
         AddVendor("Acme Supply")
+        AddVendor("Best Tools")
         Dim f As New frmVendorMast("frmSalesMain")
-        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        OnTop(Of dlgFindVend)(
+            Sub(d)
+                Enter(d, "txtVendSearch_UsrEntry", d.txtVendSearch, "best")
+                PickVendor(d, "acme")
+            End Sub)
         f.Show() : Pump()
         Enter(f, "txtPriAddress_UsrEntry", f.txtContact1, "Pat")
         Enter(f, "txtPriAddress_UsrEntry", f.txtPh1, "937-555-0123")
         Click(f, f.btnSave, "btnSave_Click")
-        Dim r = Rows("select contact1, ph1 from vendmast")(0)
+        Dim r = Rows("select contact1, ph1 from vendmast where vendname = 'Acme Supply'")(0)
         Assert.Equal({"Pat", "937-555-0123"}, {r(0), r(1)})
     End Sub
 
