@@ -22,4 +22,22 @@ Public Class GridTests
         Assert.Equal("P", TestDb.Rows("select paycode from purchasejour where transnum = 'INV1'")(0)(0))
         f.Close()
     End Sub
+
+    ''' <summary>
+    ''' The part finder's list sorted (as .NET's header click sorts its view; Mono's click does not find
+    ''' the lower-case column name) picks with Enter the part shown on the current row.
+    ''' </summary>
+    <Fact>
+    Public Sub SortedPartFinderPicksThePartShown()
+        NewRunFolder()
+        Exec("insert into itemlist (partno, partname, vendnum) values ('CD-100', 'Hinge', 'ACM001'), ('CD-200', 'Hasp', 'ACM001')")
+        Dim d As New MelsaDex.dlgFindPart2("ACM001", "Acme", "CD")
+        Dim picked As String = Nothing
+        AddHandler d.usrSelectedPart, Sub(er) picked = er
+        d.Show() : Pump()
+        CType(d.MyFindPartsGrid1.DataSource, DataTable).DefaultView.Sort = "partno desc"
+        CallPrivate(d.MyFindPartsGrid1, "ProcessCmdKey", New Message(), Keys.Enter)
+        Assert.Equal("CD-200", picked)
+        d.Close()
+    End Sub
 End Class
