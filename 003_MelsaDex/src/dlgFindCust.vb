@@ -74,7 +74,7 @@ Public Class dlgFindCust
     ''' er is a grid row index, so the customer is read from the row bound to it, which stays right
     ''' when the grid is sorted.
     ''' </summary>
-    Private Sub MyGridSelect3_UserSelect(er As Integer) Handles MyGridSelect5.UserSelect
+    Private Sub MyGridSelect5_UserSelect(er As Integer) Handles MyGridSelect5.UserSelect
         RaiseEvent UserAction(CType(MyGridSelect5.Rows(er).DataBoundItem, DataRowView).Row.Item("custnum"), True)
     End Sub
 

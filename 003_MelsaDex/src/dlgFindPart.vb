@@ -54,7 +54,7 @@ Public Class dlgFindPart
     ''' Puts focus back in the part box every time the dialog is activated, including after the
     ''' modal new-part dialog closes, so typing resumes there.
     ''' </summary>
-    Private Sub dlgFindPart3_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub dlgFindPart_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         txtPartNum.Focus()
     End Sub
 

@@ -149,7 +149,7 @@ Public Class frmAccountingMain
 
     Private WithEvents vendmast As frmVendorMast
 
-    Private Sub btnVendors_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVendors.Click
+    Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVendors.Click
         btnVendors.BackColor = Color.Red
         ' A fresh vendor form is made on each click, and the caller's name is passed as a string.
         vendmast = New frmVendorMast("frmAccountingMain")
@@ -163,10 +163,10 @@ Public Class frmAccountingMain
     Private Sub btnCustInfo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCustInfo.Click
     End Sub
 
-    Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRESERVED2.Click
+    Private Sub btnRESERVED2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRESERVED2.Click
     End Sub
 
-    Private Sub btnBalCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReports.Click
+    Private Sub btnReports_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReports.Click
 
     End Sub
 

@@ -69,7 +69,7 @@ Partial Public Class frmNotesPayable
     ''' Opens the note-holder picker as a modeless owned form, offset from this form's corner. Show
     ''' returns at once, and the real loading happens later in FindVend_UserSelect.
     ''' </summary>
-    Private Sub frmPostPayables_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub frmNotesPayable_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ReturnFromFindVend = True
         FindVend = New dlgFindVend("NOTEHOLDER")
         Me.AddOwnedForm(FindVend)

@@ -586,7 +586,7 @@ Handles dg1.RowHeaderMouseClick
         End If
     End Sub
 
-    Private Sub PrintRpt_RptFinished() Handles RTPS.RptFinished
+    Private Sub RTPS_RptFinished() Handles RTPS.RptFinished
         lblWait.Visible = False
     End Sub
 

@@ -104,7 +104,7 @@ Public Class ClockAndReceivablesTests
         Dim fc = CType(GetPrivate(f, "FindCust"), MelsaDex.dlgFindCust)
         fc.txtCustSearch.Text = name
         CallPrivate(fc, "txtCustSearch_UsrEntry", fc.txtCustSearch, name)
-        CallPrivate(fc, "MyGridSelect3_UserSelect", 0)
+        CallPrivate(fc, "MyGridSelect5_UserSelect", 0)
         Pump()
         Return f
     End Function

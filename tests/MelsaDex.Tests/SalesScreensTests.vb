@@ -140,7 +140,7 @@ Public Class SalesScreensTests
         OnTop(Of dlgFindCust)(
             Sub(d)
                 Enter(d, "txtCustSearch_UsrEntry", d.txtCustSearch, "smith")
-                CallPrivate(d, "MyGridSelect3_UserSelect", 0)
+                CallPrivate(d, "MyGridSelect5_UserSelect", 0)
             End Sub)
         f.Show() : Pump()
         Assert.Equal("4 Elm St", f.txBillAddress.Text)
