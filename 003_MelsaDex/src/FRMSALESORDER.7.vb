@@ -447,7 +447,7 @@ Partial Public Class frmSalesOrder
     ''' from that cell's value. RowNum is stored so nUpDown_ValueChanged knows which row to reprice.
     ''' A cell value outside 1 to 100 makes setting nUpDown.Value throw.
     ''' </summary>
-    Private Sub DataGridView1_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellClick
+    Private Sub DgItems_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellClick
 
         Dim CellRect As Rectangle
         Dim colIndex As Integer
@@ -502,7 +502,7 @@ Partial Public Class frmSalesOrder
     ''' values are cut back to their leading number by Val. For example, "150" and "0" revert, while
     ''' "25abc" becomes 25.
     ''' </summary>
-    Private Sub DataGridView1_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellEndEdit
+    Private Sub DgItems_CellEndEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellEndEdit
 
         Dim colIndex As Integer = e.ColumnIndex
 
@@ -547,7 +547,7 @@ Partial Public Class frmSalesOrder
     ''' Entering a column below 10 hides nUpDown, and columns above 10 leave it as it is. Entering
     ''' column 10 runs the CellClick handler directly and then sends a synthetic double click.
     ''' </summary>
-    Private Sub DataGridView1_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellEnter
+    Private Sub DgItems_CellEnter(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellEnter
 
         'When a percentage is being entered this option allows the entered changes in the dataGridView are submitted to the dataGridView
         'this prevents the possibility of the user having entered a figure into the NUD whiel the cell editing has passed onto the next cell
@@ -557,7 +557,7 @@ Partial Public Class frmSalesOrder
         End If
 
         If e.ColumnIndex = 10 Then
-            DataGridView1_CellClick(Me, e)
+            DgItems_CellClick(Me, e)
             PerformMouseClick("DClick")
         End If
 

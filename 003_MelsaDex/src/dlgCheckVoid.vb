@@ -179,7 +179,7 @@ Public Class dlgCheckVoid
         Me.Close()
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNotePayable.CheckedChanged
+    Private Sub rbNotePayable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbNotePayable.CheckedChanged
 
     End Sub
 

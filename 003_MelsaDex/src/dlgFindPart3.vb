@@ -132,7 +132,7 @@ Public Class dlgFindPart3
     ''' <summary>
     ''' Entry in the description box runs the same search on the "partname" field.
     ''' </summary>
-    Private Sub txtFindDescription_UsrEntry(ByVal Ctrl As Object, ByVal er As String) Handles txtDescription.UsrEntry
+    Private Sub txtDescription_UsrEntry(ByVal Ctrl As Object, ByVal er As String) Handles txtDescription.UsrEntry
         CONN.ConnectionString = ConnString
         MyFindPartsGrid1.AutoGenerateColumns = False
         MyFindPartsGrid1.setuppg("partname", txtDescription.Text)

@@ -113,7 +113,7 @@ Public Class dlgPartsTraffic
     ''' <summary>
     ''' Escape resets the window like Another.
     ''' </summary>
-    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgTraffic.KeyDown
+    Private Sub dgTraffic_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgTraffic.KeyDown
         If e.KeyData = Keys.Escape Then
             ' The grid's data source is detached before its rows are cleared.
             dgTraffic.DataSource = Nothing

@@ -311,7 +311,7 @@ Public Class dlgTimeClockTree
     ''' One handler serves all nine status buttons. The designer gives them Tags "1" to "9", which
     ''' map to the two-letter codes stored in DURATIONCODE.
     ''' </summary>
-    Private Sub Button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn9.Click, btn8.Click, btn7.Click, btn6.Click, btn5.Click, btn4.Click, btn3.Click, btn2.Click, btn1.Click
+    Private Sub StatusButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btn9.Click, btn8.Click, btn7.Click, btn6.Click, btn5.Click, btn4.Click, btn3.Click, btn2.Click, btn1.Click
 
         Dim b As Control = sender 'Either Button handles this click event
         Dim Tag As Object = b.Tag

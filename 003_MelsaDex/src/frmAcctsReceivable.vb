@@ -327,7 +327,7 @@ Public Class frmAcctsReceivable
     ''' event and the mode switch works both ways. AutoPost reloads the unpaid rows and then
     ''' reapplies the funds. History mode only reloads.
     ''' </summary>
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbHist.CheckedChanged
+    Private Sub rbHist_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbHist.CheckedChanged
         lblUnable.Visible = False
         For Each row As DataGridViewRow In dgAR.SelectedRows
             row.Selected = False

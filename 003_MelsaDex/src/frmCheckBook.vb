@@ -381,7 +381,7 @@ Public Class frmCheckBook
     End Sub
    
   
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRegen.Click
+    Private Sub btnRegen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRegen.Click
         cmdGenerate_Click()
     End Sub
 

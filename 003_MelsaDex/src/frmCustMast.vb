@@ -234,7 +234,7 @@ Public Class frmCustMast
     ''' The row column is written here, as well as through the Text binding, so the choice is in the
     ''' row before the save.
     ''' </summary>
-    Private Sub cbTypeCust_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTypeCust.DropDownClosed
+    Private Sub cmbTypeCust_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTypeCust.DropDownClosed
         cmbTypeCust.Text = cmbTypeCust.SelectedItem
         DS.Tables("custmast").Rows(0).Item("typecust") = cmbTypeCust.Text
         cmbPaymentTerms.Focus()
@@ -243,19 +243,19 @@ Public Class frmCustMast
     ''' <summary>
     ''' Enter only moves focus; the typed text reaches the row through the binding.
     ''' </summary>
-    Private Sub cbTypeCust_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbTypeCust.KeyDown
+    Private Sub cmbTypeCust_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbTypeCust.KeyDown
         If e.KeyData = Keys.Enter Then
             cmbPaymentTerms.Focus()
         End If
     End Sub
 
-    Private Sub cbTerms_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPaymentTerms.DropDownClosed
+    Private Sub cmbPaymentTerms_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbPaymentTerms.DropDownClosed
         cmbPaymentTerms.Text = cmbPaymentTerms.SelectedItem
         DS.Tables("custmast").Rows(0).Item("paymentterms") = cmbPaymentTerms.Text
         txPhones.Focus()
     End Sub
 
-    Private Sub cbTerms_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPaymentTerms.KeyDown
+    Private Sub cmbPaymentTerms_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbPaymentTerms.KeyDown
         If e.KeyData = Keys.Enter Then
             txPhones.Focus()
         End If
@@ -264,13 +264,13 @@ Public Class frmCustMast
     ''' <summary>
     ''' Last list in the Enter chain; focus moves on to the memo.
     ''' </summary>
-    Private Sub cbTaxCode_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTaxCode.DropDownClosed
+    Private Sub cmbTaxCode_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTaxCode.DropDownClosed
         cmbTaxCode.Text = cmbTaxCode.SelectedItem
         DS.Tables("custmast").Rows(0).Item("taxcode") = cmbTaxCode.Text
         txCustMemo.Focus()
     End Sub
 
-    Private Sub cbTaxCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbTaxCode.KeyDown
+    Private Sub cmbTaxCode_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles cmbTaxCode.KeyDown
         If e.KeyData = Keys.Enter Then
         End If
     End Sub

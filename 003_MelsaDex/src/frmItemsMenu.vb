@@ -123,7 +123,7 @@ Public Class frmItemsMenu
     ''' Only highlights the button and disables exit; the next Activated or RecolorButtons call
     ''' turns exit back on.
     ''' </summary>
-    Private Sub btnPring_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         RecolorButtons()
         btnPrint.BackColor = Color.Red
         btnExitIcon.Enabled = False

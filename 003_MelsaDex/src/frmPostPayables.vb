@@ -27,7 +27,7 @@ Public Class frmPostPayables
     Private DS As New DataSet
     Private SQ As String
     ''' <summary>
-    ''' Set in DistGridSetup and reused by btnPost_Click to build the saving adapter, so posting
+    ''' Set in DistGridSetup and reused by btnPostAr_Click to build the saving adapter, so posting
     ''' only works after the distribution grid has been set up.
     ''' </summary>
     Private SQPBLS As String
@@ -383,7 +383,7 @@ Public Class frmPostPayables
     End Sub
 
     ''' <summary>
-    ''' Handles the optional fixed payment date used when terms are FIXED; btnPost_Click keeps this
+    ''' Handles the optional fixed payment date used when terms are FIXED; btnPostAr_Click keeps this
     ''' DueDate instead of recomputing it.
     ''' </summary>
     Private Sub SmartDate2_ReturnDate(ByVal DateOut As Date, ByVal ValidDate As Boolean, ByVal Future As Boolean, _
@@ -618,10 +618,10 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
         dgPblDist.ClearSelection()
     End Sub
 
-    Private Sub btnPost_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btnPostAr.KeyDown
+    Private Sub btnPostAr_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles btnPostAr.KeyDown
         ' Enter on the focused button runs the same posting as a click; the click handler ignores
         ' its arguments.
-        If e.KeyData = Keys.Enter Then btnPost_Click(Nothing, Nothing)
+        If e.KeyData = Keys.Enter Then btnPostAr_Click(Nothing, Nothing)
     End Sub
 
     Private AutoVoucher As Boolean = False
@@ -630,7 +630,7 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
     ''' balance, the purchase journal row and, for COD terms when the user agrees, a payment
     ''' voucher. If any step fails, everything is rolled back.
     ''' </summary>
-    Private Sub btnPost_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPostAr.Click
+    Private Sub btnPostAr_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnPostAr.Click
         Dim PayCode As String = "N"
         Dim vchrnum As String = ""
         AutoVoucher = False
@@ -825,7 +825,7 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
             ' time-of-day part.
             Transdate = Format(DateOut.ToShortDateString, "")
             txtDocDate.Text = Format(DateOut.ToShortDateString, "")
-            ' Provisional due date from the vendor's default terms; btnPost_Click recomputes it
+            ' Provisional due date from the vendor's default terms; btnPostAr_Click recomputes it
             ' from the terms chosen for the document.
             DueDate = GetDueDate(Terms, Transdate, CutOff)
             txtTransnum.Focus()
@@ -835,7 +835,7 @@ ByVal BackDate As Boolean) Handles SmartDate2.ReturnDate
 
     End Sub
 
-    Private Sub SmartDate1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDocDate.TextChanged
+    Private Sub txtDocDate_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDocDate.TextChanged
 
     End Sub
 #End Region

@@ -50,7 +50,7 @@ Public Class AccountingTests
         Key(f.dgPblDist, 1, 2, 250D)
         CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
         AnswerBoxes(answer)
-        CallPrivate(f, "btnPost_Click", Nothing, Nothing)
+        CallPrivate(f, "btnPostAr_Click", Nothing, Nothing)
         f.Close()
     End Sub
 
@@ -81,7 +81,7 @@ Public Class AccountingTests
         Key(f.dgPblDist, 1, 2, 250D)
         CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
         AnswerBoxes(DialogResult.No)
-        CallPrivate(f, "btnPost_Click", Nothing, Nothing)
+        CallPrivate(f, "btnPostAr_Click", Nothing, Nothing)
         f.Close()
         Dim pj = Rows("select * from purchasejour")(0)
         Assert.Equal("NET30", pj("vendterms"))

@@ -130,7 +130,7 @@ Public Class SalesOrderTests
         OnTop(Of frmCustMast)(Sub(c)
                                   CallPrivate(c, "txBillName_UsrEntry", c.txBillName, "Smith Hardware")
                                   c.cmbTaxCode.SelectedItem = "CA"
-                                  CallPrivate(c, "cbTaxCode_DropDownClosed", c.cmbTaxCode, EventArgs.Empty)
+                                  CallPrivate(c, "cmbTaxCode_DropDownClosed", c.cmbTaxCode, EventArgs.Empty)
                                   CallPrivate(c, "btnSave_Click", c, EventArgs.Empty)
                               End Sub)
         Click(f, "btnAddCustomer_Click")

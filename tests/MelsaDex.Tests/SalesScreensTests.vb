@@ -148,7 +148,7 @@ Public Class SalesScreensTests
         Enter(f, "txtShipName_UsrEntry", f.txPhones, "937-555-0100")
         f.cmbTaxCode.Focus()
         f.cmbTaxCode.SelectedIndex = 0
-        CallPrivate(f, "cbTaxCode_DropDownClosed", f.cmbTaxCode, EventArgs.Empty)
+        CallPrivate(f, "cmbTaxCode_DropDownClosed", f.cmbTaxCode, EventArgs.Empty)
         Click(f, f.btnSave, "btnSave_Click")
         Dim r = Rows("select * from custmast")(0)
         Assert.Equal({"45402", "937-555-0100", "CA"}, {r("billzip"), r("phone"), r("taxcode")})
