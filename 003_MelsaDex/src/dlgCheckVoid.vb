@@ -33,7 +33,7 @@ Public Class dlgCheckVoid
     Public CheckJornal, VendNum, Vendname, CheckAmt As String
     Public CheckDate As Date
 
-    Private Sub frmCheckVoid_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub dlgCheckVoid_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         dgGENLED.AutoGenerateColumns = False
         lblVendName.Text = Vendname
         lblCheckAmt.Text = CheckAmt

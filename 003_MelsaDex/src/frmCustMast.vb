@@ -67,7 +67,7 @@ Public Class frmCustMast
     ''' Other callers get the search dialog, owned and modal (Mono gives no keys to a modeless form
     ''' opened from a modal one), over the panel; the customer is loaded before it returns.
     ''' </summary>
-    Private Sub CustFrm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub frmCustMast_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         If CalledBy = "SalesOrder" Then
             ' The sender is "" and e is Nothing, so btnAddCust_Click must not rely on either.
             btnAddCust_Click("", Nothing)

@@ -11,7 +11,7 @@ Public Class frmItemsMenu
     ''' Runs each time the menu regains focus, such as after a window opened from it closes. This
     ''' clears the red highlight and, through RecolorButtons, turns exit back on.
     ''' </summary>
-    Private Sub sPartsMenu_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub frmItemsMenu_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         btnExitIcon.Visible = True
         RecolorButtons()
@@ -32,7 +32,7 @@ Public Class frmItemsMenu
         EditPart.Left = Me.Left + pnlLocator.Left
         EditPart.Top = Me.Top + pnlLocator.Top
         EditPart.ShowDialog()
-        sPartsMenu_Activated(Me, e)
+        frmItemsMenu_Activated(Me, e)
 
     End Sub
 
@@ -47,7 +47,7 @@ Public Class frmItemsMenu
         ' so the dialog already has it when it opens.
         EditPart.TypeUse = "EditOnhand"
         EditPart.ShowDialog()
-        sPartsMenu_Activated(Me, e)
+        frmItemsMenu_Activated(Me, e)
 
     End Sub
 
@@ -59,7 +59,7 @@ Public Class frmItemsMenu
         PartsTraffic.Left = Me.Left + pnlLocator.Left
         PartsTraffic.Top = Me.Top + pnlLocator.Top
         PartsTraffic.ShowDialog()
-        sPartsMenu_Activated(Me, e)
+        frmItemsMenu_Activated(Me, e)
 
     End Sub
 
@@ -79,7 +79,7 @@ Public Class frmItemsMenu
 
         NewPart.ShowDialog()
         NewPart.Dispose()
-        sPartsMenu_Activated(Me, e)
+        frmItemsMenu_Activated(Me, e)
 
     End Sub
 
@@ -95,7 +95,7 @@ Public Class frmItemsMenu
 
         ServItems.ShowDialog()
         ServItems.Dispose()
-        sPartsMenu_Activated(Me, e)
+        frmItemsMenu_Activated(Me, e)
     End Sub
 
     Private Sub btnFreight_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFreight.Click
@@ -110,7 +110,7 @@ Public Class frmItemsMenu
 
         FreightItems.ShowDialog()
         FreightItems.Dispose()
-        sPartsMenu_Activated(Me, e)
+        frmItemsMenu_Activated(Me, e)
     End Sub
 
     Private Sub btnExitIcon_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExitIcon.Click

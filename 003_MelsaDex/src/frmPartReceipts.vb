@@ -63,7 +63,7 @@ Public Class frmPartReceipts
     ''' </summary>
     Dim Variance As Decimal
 
-    Private Sub PartReceipts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmPartReceipts_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SV = "If you expect to find the part in the system, you may enter any number "
         SV += "of sequential characters into the part number (or description) "
         SV += "field, in attempt to locate the part.  A drop-down will give you "
@@ -81,7 +81,7 @@ Public Class frmPartReceipts
     ''' The vendor search dialog opens as soon as the form appears, because every later step needs
     ''' VendNum and VendName.
     ''' </summary>
-    Private Sub PartReceipts_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub frmPartReceipts_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         FindVend = New dlgFindVend("VENDOR")
         FindVend.Left = Me.Left + 50
         FindVend.Top = Me.Top + 33

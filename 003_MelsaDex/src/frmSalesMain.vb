@@ -35,8 +35,8 @@ Public Class frmSalesMain
         InitializeComponent()
         ' InitializeComponent must run first so every control exists before the form's Activated
         ' and Move events are wired by hand here rather than through Handles clauses.
-        AddHandler Me.Activated, AddressOf sServiceMain_Activated
-        AddHandler Me.Move, AddressOf sServiceMain_Move
+        AddHandler Me.Activated, AddressOf frmSalesMain_Activated
+        AddHandler Me.Move, AddressOf frmSalesMain_Move
     End Sub
 
     ''' <summary>
@@ -44,24 +44,24 @@ Public Class frmSalesMain
     ''' measures the screens' bounds anew. A screen opened with ShowDialog calls it when it returns:
     ''' Mono raises no Activated for this form, disabled under a modal screen, once that closes.
     ''' </summary>
-    Private Sub sServiceMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmSalesMain_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
         EnableAllButtons()
         ResetColorOnMainButtons()
-        sServiceMain_Move(sender, e)
+        frmSalesMain_Move(sender, e)
     End Sub
 
     ''' <summary>
     ''' The full-size screens open over the menu's white main area (shapeMain); the three-quarter
     ''' sales order screen and the half-size customer screen keep their own size, centred over the menu.
     ''' </summary>
-    Private Sub sServiceMain_Move(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmSalesMain_Move(ByVal sender As Object, ByVal e As System.EventArgs)
         SecFrmBounds = RectangleToScreen(New Rectangle(shapeMain.Location, shapeMain.Size))
         ThreeQtrSecFrmBounds = PlaceWindow(Me, SalesOrder)
         If CustMast Is Nothing Then CustMast = New frmCustMast("frmSalesMain")
         HalfSecFrmBounds = PlaceWindow(Me, CustMast)
     End Sub
 
-    Private Sub sServiceMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmSalesMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' The database setup runs before anything else on the form, and test mode starts off on
         ' every load.
@@ -171,7 +171,7 @@ Public Class frmSalesMain
         DisableBlueButton()
         SalesOrder.StartUpMode = "NEW"
         SalesOrder.ShowDialog()
-        sServiceMain_Activated(Me, e)
+        frmSalesMain_Activated(Me, e)
 
     End Sub
 
@@ -206,7 +206,7 @@ Public Class frmSalesMain
         CustMast = New frmCustMast("frmSalesMain")
         CustMast.DesktopBounds = HalfSecFrmBounds
         CustMast.ShowDialog()
-        sServiceMain_Activated(Me, e)
+        frmSalesMain_Activated(Me, e)
     End Sub
 
     Private Sub btnVendors_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVendors.Click
@@ -215,7 +215,7 @@ Public Class frmSalesMain
         DisableBlueButton()
         VendMast.DesktopBounds = SecFrmBounds
         VendMast.ShowDialog()
-        sServiceMain_Activated(Me, e)
+        frmSalesMain_Activated(Me, e)
     End Sub
 
 
@@ -229,7 +229,7 @@ Public Class frmSalesMain
         frmItemsMenu.DesktopBounds = GlobVariables.SecFrmBounds
         DisableBlueButton()
         frmItemsMenu.ShowDialog()
-        sServiceMain_Activated(Me, e)
+        frmSalesMain_Activated(Me, e)
 
     End Sub
 
@@ -439,7 +439,7 @@ Public Class frmSalesMain
     ''' no Activated follows; the Activated steps run when the screen closes.
     ''' </summary>
     Private Sub SalesOrder_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles SalesOrder.FormClosed
-        sServiceMain_Activated(Me, e)
+        frmSalesMain_Activated(Me, e)
     End Sub
 
     ''' <summary>

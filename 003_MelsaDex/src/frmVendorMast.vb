@@ -115,14 +115,14 @@ Public Class frmVendorMast
 
     End Sub
 
-    Private Sub Vendors_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+    Private Sub frmVendorMast_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
     End Sub
 
     ''' <summary>
     ''' The vendor picker opens only after this form is on screen, so it can be placed relative to
     ''' this form's Left and Top.
     ''' </summary>
-    Private Sub Vendors_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
+    Private Sub frmVendorMast_Shown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Shown
         ' When the form has been shown go directly to find a vendor or add a vendor
         ReturnFromFindVend = True
         ' Owning the dialog keeps it above this form; the UserSelect and UserEscape handlers
