@@ -126,7 +126,7 @@ Public Class frmCustMast
             con.Open()
             cmbTypeCust.Items.Clear()
             SQ = "SELECT * FROM SETUPTBL WHERE GroupName = 'TYPECUST'"
-            Using CMD As OleDbCommand = CType(GetCommand(SQ, con), OleDbCommand)
+            Using CMD As OleDbCommand = GetCommand(SQ, con)
                 Using Reader As OleDbDataReader = CMD.ExecuteReader()
                     While Reader.Read()
                         cmbTypeCust.Items.Add(Reader("txtstr").ToString)
@@ -135,7 +135,7 @@ Public Class frmCustMast
             End Using
             cmbPaymentTerms.Items.Clear()
             SQ = "SELECT * FROM SETUPTBL WHERE GroupName = 'TERMS'"
-            Using CMD As OleDbCommand = CType(GetCommand(SQ, con), OleDbCommand)
+            Using CMD As OleDbCommand = GetCommand(SQ, con)
                 Using Reader As OleDbDataReader = CMD.ExecuteReader()
                     While Reader.Read()
                         cmbPaymentTerms.Items.Add(Reader("txtstr"))
@@ -144,7 +144,7 @@ Public Class frmCustMast
             End Using
             cmbTaxCode.Items.Clear()
             SQ = "SELECT TXTSTR,NUMVALUE FROM SETUPTBL where GroupName = 'SALES TAX'"
-            Using CMD As OleDbCommand = CType(GetCommand(SQ, con), OleDbCommand)
+            Using CMD As OleDbCommand = GetCommand(SQ, con)
                 Using Reader As OleDbDataReader = CMD.ExecuteReader()
                     While Reader.Read()
                         cmbTaxCode.Items.Add(Reader("TXTSTR"))
@@ -461,7 +461,7 @@ Public Class frmCustMast
         End With
         Using con As OleDbConnection = GetConnection()
             con.Open()
-            Using CMD As OleDbCommand = CType(GetCommand(SQCUST, con), OleDbCommand)
+            Using CMD As OleDbCommand = GetCommand(SQCUST, con)
                 CMD.Parameters.AddWithValue("@custnum", CustNum)
                 Using DA As New OleDbDataAdapter(CMD)
                     Dim CmdBldr As New OleDbCommandBuilder(DA)
