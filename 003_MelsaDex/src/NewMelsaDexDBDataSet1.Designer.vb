@@ -1,652 +1,565 @@
-Partial Public Class NewMelsaDexDBDataSet
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("NewMelsaDexDBDataSet1"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet"),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0")>  _
+Partial Public Class NewMelsaDexDBDataSet1
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class CASHJOURDataTable
-        Inherits Global.System.Data.TypedTableBase(Of CASHJOURRow)
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemoveCASHJOURRow(ByVal row As CASHJOURRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
-            Dim ds As NewMelsaDexDBDataSet = New NewMelsaDexDBDataSet
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "CASHJOURDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
-                Try
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
-            End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
-    End Class
+    Private tableACCUMULATOR As ACCUMULATORDataTable
     
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class ChartOfAcctsDataTable
-        Inherits Global.System.Data.TypedTableBase(Of ChartOfAcctsRow)
-        
-        Private columnID As Global.System.Data.DataColumn
-        
-        Private columnActNum As Global.System.Data.DataColumn
-        
-        Private columnActName As Global.System.Data.DataColumn
-        
-        Private columnCurrBal As Global.System.Data.DataColumn
-        
-        Private columnStartBal As Global.System.Data.DataColumn
-        
-        Private columnEndBal As Global.System.Data.DataColumn
-        
-        Private columnVariance As Global.System.Data.DataColumn
-        
-        Private columnYeAdjust As Global.System.Data.DataColumn
-        
-        Private columnReports As Global.System.Data.DataColumn
-        
-        Private columnFinancial_Statement As Global.System.Data.DataColumn
-        
-        Private columnGroup As Global.System.Data.DataColumn
-        
-        Private columnNormally As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "ChartOfAccts"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
+    Private tableAGEING As AGEINGDataTable
+
+    Private tableAllPayables As AllPayablesDataTable
+
+    Private tableAPADJUST As APADJUSTDataTable
+
+    Private tableApAging As ApAgingDataTable
+
+    Private tableapbalance As apbalanceDataTable
+
+    Private tableApUpdate As ApUpdateDataTable
+
+    Private tableARSPLIT As ARSPLITDataTable
+
+    Private tableArUpdate As ArUpdateDataTable
+
+    Private tableAssetList As AssetListDataTable
+
+    Private tableAvgPblAging As AvgPblAgingDataTable
+
+    Private tableCASHJOUR As CASHJOURDataTable
+
+    Private tableChartOfAccts As ChartOfAcctsDataTable
+
+    Private tableCHECKS As CHECKSDataTable
+
+    Private tableCOHjour As COHjourDataTable
+
+    Private tableColorChart As ColorChartDataTable
+
+    Private tableCOMPUTERNAMES As COMPUTERNAMESDataTable
+
+    Private tableCUSTMAST As CUSTMASTDataTable
+
+    Private tableCUSTSTATEMENT As CUSTSTATEMENTDataTable
+
+    Private tableDATETABLE As DATETABLEDataTable
+
+    Private tableEMPLMAST As EMPLMASTDataTable
+
+    Private tableEOP As EOPDataTable
+
+    Private tableFICRPT As FICRPTDataTable
+
+    Private tableGENJOR As GENJORDataTable
+
+    Private tableGENLED As GENLEDDataTable
+
+    Private tableGLACTRPT As GLACTRPTDataTable
+
+    Private tableGLDETAIL As GLDETAILDataTable
+
+    Private tableGLLIST As GLLISTDataTable
+
+    Private tableGLTEST As GLTESTDataTable
+
+    Private tableITEMLIST As ITEMLISTDataTable
+
+    Private tableMailList As MailListDataTable
+
+    Private tableMULTIMAIL As MULTIMAILDataTable
+
+    Private tableMyErrorLog As MyErrorLogDataTable
+
+    Private tableNOTESPBL As NOTESPBLDataTable
+
+    Private tableNUMTBL As NUMTBLDataTable
+
+    Private tablePARTSTRAFFIC As PARTSTRAFFICDataTable
+
+    Private tablePAYROLLJOUR As PAYROLLJOURDataTable
+
+    Private tablePAYROLLLIAB As PAYROLLLIABDataTable
+
+    Private tablePMTTYPE As PMTTYPEDataTable
+
+    Private tablePostCHECKRUN As PostCHECKRUNDataTable
+
+    Private tablePostDEPOSIT As PostDEPOSITDataTable
+
+    Private tablepostGENJOR As postGENJORDataTable
+
+    Private tablePostPAYABLES As PostPAYABLESDataTable
+
+    Private tablePostPAYROLL As PostPAYROLLDataTable
+
+    Private tablePostROA As PostROADataTable
+
+    Private tablePostSALES As PostSALESDataTable
+
+    Private tablePURCHASEJOUR As PURCHASEJOURDataTable
+
+    Private tableRECONCILE As RECONCILEDataTable
+
+    Private tableRECONCILENO As RECONCILENODataTable
+
+    Private tableRECVCTRL As RECVCTRLDataTable
+
+    Private tableREMINDER As REMINDERDataTable
+
+    Private tableSalesHistory As SalesHistoryDataTable
+
+    Private tableSALESJOUR As SALESJOURDataTable
+
+    Private tableSALESORD As SALESORDDataTable
+
+    Private tableSETUPTBL As SETUPTBLDataTable
+
+    Private tableSheet1 As Sheet1DataTable
+
+    Private tableSO_ITEMS As SO_ITEMSDataTable
+
+    Private tableSUMMARYTBL As SUMMARYTBLDataTable
+
+    Private tableTAX As TAXDataTable
+
+    Private tableTAXCODES As TAXCODESDataTable
+
+    Private tableTBLLIST As TBLLISTDataTable
+
+    Private tableTIMECLOCK As TIMECLOCKDataTable
+
+    Private tableTIMEPUNCH As TIMEPUNCHDataTable
+
+    Private tableTIMESHEET As TIMESHEETDataTable
+
+    Private tableTRIBAL24 As TRIBAL24DataTable
+
+    Private tableUTPM As UTPMDataTable
+
+    Private tableVENDMAST As VENDMASTDataTable
+
+    Private tableVENDMEMO As VENDMEMODataTable
+
+    Private tableVENDSTATEMENT As VENDSTATEMENTDataTable
+
+    Private tableVoucherDetail As VoucherDetailDataTable
+
+    Private tableVoucherMast As VoucherMastDataTable
+
+    Private tableYRADJUST As YRADJUSTDataTable
+
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Public Sub New()
+        MyBase.New()
+        Me.BeginInit()
+        Me.InitClass()
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit()
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, False)
+        If (Me.IsBinarySerialized(info, context) = True) Then
+            Me.InitVars(False)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)), String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("ACCUMULATOR")) Is Nothing) Then
+                MyBase.Tables.Add(New ACCUMULATORDataTable(ds.Tables("ACCUMULATOR")))
             End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
+            If (Not (ds.Tables("AGEING")) Is Nothing) Then
+                MyBase.Tables.Add(New AGEINGDataTable(ds.Tables("AGEING")))
             End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
+            If (Not (ds.Tables("AllPayables")) Is Nothing) Then
+                MyBase.Tables.Add(New AllPayablesDataTable(ds.Tables("AllPayables")))
             End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnID
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property ActNumColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActNum
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property ActNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property CurrBalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCurrBal
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property StartBalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnStartBal
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property EndBalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEndBal
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property VarianceColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVariance
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property YeAdjustColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnYeAdjust
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property ReportsColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnReports
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property Financial_StatementColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFinancial_Statement
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property GroupColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnGroup
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property NormallyColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNormally
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As ChartOfAcctsRow
-            Get
-                Return CType(Me.Rows(index),ChartOfAcctsRow)
-            End Get
-        End Property
-        
-        Public Event ChartOfAcctsRowChanging As ChartOfAcctsRowChangeEventHandler
-        
-        Public Event ChartOfAcctsRowChanged As ChartOfAcctsRowChangeEventHandler
-        
-        Public Event ChartOfAcctsRowDeleting As ChartOfAcctsRowChangeEventHandler
-        
-        Public Event ChartOfAcctsRowDeleted As ChartOfAcctsRowChangeEventHandler
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Sub AddChartOfAcctsRow(ByVal row As ChartOfAcctsRow)
-            Me.Rows.Add(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddChartOfAcctsRow(ByVal ActNum As String, ByVal ActName As String, ByVal CurrBal As Decimal, ByVal StartBal As Decimal, ByVal EndBal As Decimal, ByVal Variance As Decimal, ByVal YeAdjust As Decimal, ByVal Reports As Decimal, ByVal Financial_Statement As String, ByVal Group As String, ByVal Normally As String) As ChartOfAcctsRow
-            Dim rowChartOfAcctsRow As ChartOfAcctsRow = CType(Me.NewRow,ChartOfAcctsRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, ActNum, ActName, CurrBal, StartBal, EndBal, Variance, YeAdjust, Reports, Financial_Statement, Group, Normally}
-            rowChartOfAcctsRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowChartOfAcctsRow)
-            Return rowChartOfAcctsRow
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function FindByID(ByVal ID As Integer) As ChartOfAcctsRow
-            Return CType(Me.Rows.Find(New Object() {ID}),ChartOfAcctsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As ChartOfAcctsDataTable = CType(MyBase.Clone,ChartOfAcctsDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New ChartOfAcctsDataTable
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
-            Me.columnID = MyBase.Columns("ID")
-            Me.columnActNum = MyBase.Columns("ActNum")
-            Me.columnActName = MyBase.Columns("ActName")
-            Me.columnCurrBal = MyBase.Columns("CurrBal")
-            Me.columnStartBal = MyBase.Columns("StartBal")
-            Me.columnEndBal = MyBase.Columns("EndBal")
-            Me.columnVariance = MyBase.Columns("Variance")
-            Me.columnYeAdjust = MyBase.Columns("YeAdjust")
-            Me.columnReports = MyBase.Columns("Reports")
-            Me.columnFinancial_Statement = MyBase.Columns("Financial Statement")
-            Me.columnGroup = MyBase.Columns("Group")
-            Me.columnNormally = MyBase.Columns("Normally")
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitClass()
-            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnID)
-            Me.columnActNum = New Global.System.Data.DataColumn("ActNum", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActNum)
-            Me.columnActName = New Global.System.Data.DataColumn("ActName", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActName)
-            Me.columnCurrBal = New Global.System.Data.DataColumn("CurrBal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCurrBal)
-            Me.columnStartBal = New Global.System.Data.DataColumn("StartBal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnStartBal)
-            Me.columnEndBal = New Global.System.Data.DataColumn("EndBal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEndBal)
-            Me.columnVariance = New Global.System.Data.DataColumn("Variance", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnVariance)
-            Me.columnYeAdjust = New Global.System.Data.DataColumn("YeAdjust", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnYeAdjust)
-            Me.columnReports = New Global.System.Data.DataColumn("Reports", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnReports)
-            Me.columnFinancial_Statement = New Global.System.Data.DataColumn("Financial Statement", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnFinancial_Statement)
-            Me.columnGroup = New Global.System.Data.DataColumn("Group", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnGroup)
-            Me.columnNormally = New Global.System.Data.DataColumn("Normally", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNormally)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
-            Me.columnID.AutoIncrement = true
-            Me.columnID.AutoIncrementSeed = -1
-            Me.columnID.AutoIncrementStep = -1
-            Me.columnID.AllowDBNull = false
-            Me.columnID.Unique = true
-            Me.columnActNum.MaxLength = 50
-            Me.columnActName.MaxLength = 255
-            Me.columnFinancial_Statement.MaxLength = 50
-            Me.columnGroup.MaxLength = 50
-            Me.columnNormally.MaxLength = 50
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewChartOfAcctsRow() As ChartOfAcctsRow
-            Return CType(Me.NewRow,ChartOfAcctsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New ChartOfAcctsRow(builder)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(ChartOfAcctsRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ChartOfAcctsRowChanged(Me, New ChartOfAcctsRowChangeEvent(CType(e.Row,ChartOfAcctsRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ChartOfAcctsRowChanging(Me, New ChartOfAcctsRowChangeEvent(CType(e.Row,ChartOfAcctsRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ChartOfAcctsRowDeleted(Me, New ChartOfAcctsRowChangeEvent(CType(e.Row,ChartOfAcctsRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ChartOfAcctsRowDeleting(Me, New ChartOfAcctsRowChangeEvent(CType(e.Row,ChartOfAcctsRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemoveChartOfAcctsRow(ByVal row As ChartOfAcctsRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
-            Dim ds As NewMelsaDexDBDataSet = New NewMelsaDexDBDataSet
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "ChartOfAcctsDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
-                Try
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
+            If (Not (ds.Tables("APADJUST")) Is Nothing) Then
+                MyBase.Tables.Add(New APADJUSTDataTable(ds.Tables("APADJUST")))
             End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
-    End Class
-    
-    '''<summary>
-    '''Represents the strongly named DataTable class.
-    '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     Global.System.Serializable(),  _
-     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class CHECKSDataTable
-        Inherits Global.System.Data.TypedTableBase(Of CHECKSRow)
-        
-        Private columnJorNum As Global.System.Data.DataColumn
-        
-        Private columnTransType As Global.System.Data.DataColumn
-        
-        Private columnTransNum As Global.System.Data.DataColumn
-        
-        Private columnTransDate As Global.System.Data.DataColumn
-        
-        Private columnActNum As Global.System.Data.DataColumn
-        
-        Private columnActVal As Global.System.Data.DataColumn
-        
-        Private columnDebitVal As Global.System.Data.DataColumn
-        
-        Private columnCreditVal As Global.System.Data.DataColumn
-        
-        Private columnVendNum As Global.System.Data.DataColumn
-        
-        Private columnVendName As Global.System.Data.DataColumn
-        
-        Private columnBalance As Global.System.Data.DataColumn
-        
-        Private columnRCL As Global.System.Data.DataColumn
-        
-        Private columnPostStat As Global.System.Data.DataColumn
-        
-        Private columnFlag As Global.System.Data.DataColumn
-        
-        Private columnNumTrans As Global.System.Data.DataColumn
-        
-        Private columnDepTime As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub New()
-            MyBase.New
-            Me.TableName = "CHECKS"
-            Me.BeginInit
-            Me.InitClass
-            Me.EndInit
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
+            If (Not (ds.Tables("ApAging")) Is Nothing) Then
+                MyBase.Tables.Add(New ApAgingDataTable(ds.Tables("ApAging")))
             End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
+            If (Not (ds.Tables("apbalance")) Is Nothing) Then
+                MyBase.Tables.Add(New apbalanceDataTable(ds.Tables("apbalance")))
             End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
+            If (Not (ds.Tables("ApUpdate")) Is Nothing) Then
+                MyBase.Tables.Add(New ApUpdateDataTable(ds.Tables("ApUpdate")))
             End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property JorNumColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnJorNum
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property TransTypeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTransType
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property TransNumColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTransNum
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property TransDateColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTransDate
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property ActNumColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActNum
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property ActValColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActVal
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property DebitValColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDebitVal
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property CreditValColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCreditVal
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property VendNumColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVendNum
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property VendNameColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnVendName
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property BalanceColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBalance
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property RCLColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRCL
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property PostStatColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPostStat
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property FlagColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFlag
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property NumTransColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumTrans
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property DepTimeColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDepTime
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.ComponentModel.Browsable(false)>  _
-        Public ReadOnly Property Count() As Integer
-            Get
-                Return Me.Rows.Count
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As CHECKSRow
-            Get
-                Return CType(Me.Rows(index),CHECKSRow)
-            End Get
-        End Property
-        
-        Public Event CHECKSRowChanging As CHECKSRowChangeEventHandler
-        
-        Public Event CHECKSRowChanged As CHECKSRowChangeEventHandler
-        
-    End Class
-    
+            If (Not (ds.Tables("ARSPLIT")) Is Nothing) Then
+                MyBase.Tables.Add(New ARSPLITDataTable(ds.Tables("ARSPLIT")))
+            End If
+            If (Not (ds.Tables("ArUpdate")) Is Nothing) Then
+                MyBase.Tables.Add(New ArUpdateDataTable(ds.Tables("ArUpdate")))
+            End If
+            If (Not (ds.Tables("AssetList")) Is Nothing) Then
+                MyBase.Tables.Add(New AssetListDataTable(ds.Tables("AssetList")))
+            End If
+            If (Not (ds.Tables("AvgPblAging")) Is Nothing) Then
+                MyBase.Tables.Add(New AvgPblAgingDataTable(ds.Tables("AvgPblAging")))
+            End If
+            If (Not (ds.Tables("CASHJOUR")) Is Nothing) Then
+                MyBase.Tables.Add(New CASHJOURDataTable(ds.Tables("CASHJOUR")))
+            End If
+            If (Not (ds.Tables("ChartOfAccts")) Is Nothing) Then
+                MyBase.Tables.Add(New ChartOfAcctsDataTable(ds.Tables("ChartOfAccts")))
+            End If
+            If (Not (ds.Tables("CHECKS")) Is Nothing) Then
+                MyBase.Tables.Add(New CHECKSDataTable(ds.Tables("CHECKS")))
+            End If
+            If (Not (ds.Tables("COHjour")) Is Nothing) Then
+                MyBase.Tables.Add(New COHjourDataTable(ds.Tables("COHjour")))
+            End If
+            If (Not (ds.Tables("ColorChart")) Is Nothing) Then
+                MyBase.Tables.Add(New ColorChartDataTable(ds.Tables("ColorChart")))
+            End If
+            If (Not (ds.Tables("COMPUTERNAMES")) Is Nothing) Then
+                MyBase.Tables.Add(New COMPUTERNAMESDataTable(ds.Tables("COMPUTERNAMES")))
+            End If
+            If (Not (ds.Tables("CUSTMAST")) Is Nothing) Then
+                MyBase.Tables.Add(New CUSTMASTDataTable(ds.Tables("CUSTMAST")))
+            End If
+            If (Not (ds.Tables("CUSTSTATEMENT")) Is Nothing) Then
+                MyBase.Tables.Add(New CUSTSTATEMENTDataTable(ds.Tables("CUSTSTATEMENT")))
+            End If
+            If (Not (ds.Tables("DATETABLE")) Is Nothing) Then
+                MyBase.Tables.Add(New DATETABLEDataTable(ds.Tables("DATETABLE")))
+            End If
+            If (Not (ds.Tables("EMPLMAST")) Is Nothing) Then
+                MyBase.Tables.Add(New EMPLMASTDataTable(ds.Tables("EMPLMAST")))
+            End If
+            If (Not (ds.Tables("EOP")) Is Nothing) Then
+                MyBase.Tables.Add(New EOPDataTable(ds.Tables("EOP")))
+            End If
+            If (Not (ds.Tables("FICRPT")) Is Nothing) Then
+                MyBase.Tables.Add(New FICRPTDataTable(ds.Tables("FICRPT")))
+            End If
+            If (Not (ds.Tables("GENJOR")) Is Nothing) Then
+                MyBase.Tables.Add(New GENJORDataTable(ds.Tables("GENJOR")))
+            End If
+            If (Not (ds.Tables("GENLED")) Is Nothing) Then
+                MyBase.Tables.Add(New GENLEDDataTable(ds.Tables("GENLED")))
+            End If
+            If (Not (ds.Tables("GLACTRPT")) Is Nothing) Then
+                MyBase.Tables.Add(New GLACTRPTDataTable(ds.Tables("GLACTRPT")))
+            End If
+            If (Not (ds.Tables("GLDETAIL")) Is Nothing) Then
+                MyBase.Tables.Add(New GLDETAILDataTable(ds.Tables("GLDETAIL")))
+            End If
+            If (Not (ds.Tables("GLLIST")) Is Nothing) Then
+                MyBase.Tables.Add(New GLLISTDataTable(ds.Tables("GLLIST")))
+            End If
+            If (Not (ds.Tables("GLTEST")) Is Nothing) Then
+                MyBase.Tables.Add(New GLTESTDataTable(ds.Tables("GLTEST")))
+            End If
+            If (Not (ds.Tables("ITEMLIST")) Is Nothing) Then
+                MyBase.Tables.Add(New ITEMLISTDataTable(ds.Tables("ITEMLIST")))
+            End If
+            If (Not (ds.Tables("MailList")) Is Nothing) Then
+                MyBase.Tables.Add(New MailListDataTable(ds.Tables("MailList")))
+            End If
+            If (Not (ds.Tables("MULTIMAIL")) Is Nothing) Then
+                MyBase.Tables.Add(New MULTIMAILDataTable(ds.Tables("MULTIMAIL")))
+            End If
+            If (Not (ds.Tables("MyErrorLog")) Is Nothing) Then
+                MyBase.Tables.Add(New MyErrorLogDataTable(ds.Tables("MyErrorLog")))
+            End If
+            If (Not (ds.Tables("NOTESPBL")) Is Nothing) Then
+                MyBase.Tables.Add(New NOTESPBLDataTable(ds.Tables("NOTESPBL")))
+            End If
+            If (Not (ds.Tables("NUMTBL")) Is Nothing) Then
+                MyBase.Tables.Add(New NUMTBLDataTable(ds.Tables("NUMTBL")))
+            End If
+            If (Not (ds.Tables("PARTSTRAFFIC")) Is Nothing) Then
+                MyBase.Tables.Add(New PARTSTRAFFICDataTable(ds.Tables("PARTSTRAFFIC")))
+            End If
+            If (Not (ds.Tables("PAYROLLJOUR")) Is Nothing) Then
+                MyBase.Tables.Add(New PAYROLLJOURDataTable(ds.Tables("PAYROLLJOUR")))
+            End If
+            If (Not (ds.Tables("PAYROLLLIAB")) Is Nothing) Then
+                MyBase.Tables.Add(New PAYROLLLIABDataTable(ds.Tables("PAYROLLLIAB")))
+            End If
+            If (Not (ds.Tables("PMTTYPE")) Is Nothing) Then
+                MyBase.Tables.Add(New PMTTYPEDataTable(ds.Tables("PMTTYPE")))
+            End If
+            If (Not (ds.Tables("PostCHECKRUN")) Is Nothing) Then
+                MyBase.Tables.Add(New PostCHECKRUNDataTable(ds.Tables("PostCHECKRUN")))
+            End If
+            If (Not (ds.Tables("PostDEPOSIT")) Is Nothing) Then
+                MyBase.Tables.Add(New PostDEPOSITDataTable(ds.Tables("PostDEPOSIT")))
+            End If
+            If (Not (ds.Tables("postGENJOR")) Is Nothing) Then
+                MyBase.Tables.Add(New postGENJORDataTable(ds.Tables("postGENJOR")))
+            End If
+            If (Not (ds.Tables("PostPAYABLES")) Is Nothing) Then
+                MyBase.Tables.Add(New PostPAYABLESDataTable(ds.Tables("PostPAYABLES")))
+            End If
+            If (Not (ds.Tables("PostPAYROLL")) Is Nothing) Then
+                MyBase.Tables.Add(New PostPAYROLLDataTable(ds.Tables("PostPAYROLL")))
+            End If
+            If (Not (ds.Tables("PostROA")) Is Nothing) Then
+                MyBase.Tables.Add(New PostROADataTable(ds.Tables("PostROA")))
+            End If
+            If (Not (ds.Tables("PostSALES")) Is Nothing) Then
+                MyBase.Tables.Add(New PostSALESDataTable(ds.Tables("PostSALES")))
+            End If
+            If (Not (ds.Tables("PURCHASEJOUR")) Is Nothing) Then
+                MyBase.Tables.Add(New PURCHASEJOURDataTable(ds.Tables("PURCHASEJOUR")))
+            End If
+            If (Not (ds.Tables("RECONCILE")) Is Nothing) Then
+                MyBase.Tables.Add(New RECONCILEDataTable(ds.Tables("RECONCILE")))
+            End If
+            If (Not (ds.Tables("RECONCILENO")) Is Nothing) Then
+                MyBase.Tables.Add(New RECONCILENODataTable(ds.Tables("RECONCILENO")))
+            End If
+            If (Not (ds.Tables("RECVCTRL")) Is Nothing) Then
+                MyBase.Tables.Add(New RECVCTRLDataTable(ds.Tables("RECVCTRL")))
+            End If
+            If (Not (ds.Tables("REMINDER")) Is Nothing) Then
+                MyBase.Tables.Add(New REMINDERDataTable(ds.Tables("REMINDER")))
+            End If
+            If (Not (ds.Tables("SalesHistory")) Is Nothing) Then
+                MyBase.Tables.Add(New SalesHistoryDataTable(ds.Tables("SalesHistory")))
+            End If
+            If (Not (ds.Tables("SALESJOUR")) Is Nothing) Then
+                MyBase.Tables.Add(New SALESJOURDataTable(ds.Tables("SALESJOUR")))
+            End If
+            If (Not (ds.Tables("SALESORD")) Is Nothing) Then
+                MyBase.Tables.Add(New SALESORDDataTable(ds.Tables("SALESORD")))
+            End If
+            If (Not (ds.Tables("SETUPTBL")) Is Nothing) Then
+                MyBase.Tables.Add(New SETUPTBLDataTable(ds.Tables("SETUPTBL")))
+            End If
+            If (Not (ds.Tables("Sheet1")) Is Nothing) Then
+                MyBase.Tables.Add(New Sheet1DataTable(ds.Tables("Sheet1")))
+            End If
+            If (Not (ds.Tables("SO_ITEMS")) Is Nothing) Then
+                MyBase.Tables.Add(New SO_ITEMSDataTable(ds.Tables("SO_ITEMS")))
+            End If
+            If (Not (ds.Tables("SUMMARYTBL")) Is Nothing) Then
+                MyBase.Tables.Add(New SUMMARYTBLDataTable(ds.Tables("SUMMARYTBL")))
+            End If
+            If (Not (ds.Tables("TAX")) Is Nothing) Then
+                MyBase.Tables.Add(New TAXDataTable(ds.Tables("TAX")))
+            End If
+            If (Not (ds.Tables("TAXCODES")) Is Nothing) Then
+                MyBase.Tables.Add(New TAXCODESDataTable(ds.Tables("TAXCODES")))
+            End If
+            If (Not (ds.Tables("TBLLIST")) Is Nothing) Then
+                MyBase.Tables.Add(New TBLLISTDataTable(ds.Tables("TBLLIST")))
+            End If
+            If (Not (ds.Tables("TIMECLOCK")) Is Nothing) Then
+                MyBase.Tables.Add(New TIMECLOCKDataTable(ds.Tables("TIMECLOCK")))
+            End If
+            If (Not (ds.Tables("TIMEPUNCH")) Is Nothing) Then
+                MyBase.Tables.Add(New TIMEPUNCHDataTable(ds.Tables("TIMEPUNCH")))
+            End If
+            If (Not (ds.Tables("TIMESHEET")) Is Nothing) Then
+                MyBase.Tables.Add(New TIMESHEETDataTable(ds.Tables("TIMESHEET")))
+            End If
+            If (Not (ds.Tables("TRIBAL24")) Is Nothing) Then
+                MyBase.Tables.Add(New TRIBAL24DataTable(ds.Tables("TRIBAL24")))
+            End If
+            If (Not (ds.Tables("UTPM")) Is Nothing) Then
+                MyBase.Tables.Add(New UTPMDataTable(ds.Tables("UTPM")))
+            End If
+            If (Not (ds.Tables("VENDMAST")) Is Nothing) Then
+                MyBase.Tables.Add(New VENDMASTDataTable(ds.Tables("VENDMAST")))
+            End If
+            If (Not (ds.Tables("VENDMEMO")) Is Nothing) Then
+                MyBase.Tables.Add(New VENDMEMODataTable(ds.Tables("VENDMEMO")))
+            End If
+            If (Not (ds.Tables("VENDSTATEMENT")) Is Nothing) Then
+                MyBase.Tables.Add(New VENDSTATEMENTDataTable(ds.Tables("VENDSTATEMENT")))
+            End If
+            If (Not (ds.Tables("VoucherDetail")) Is Nothing) Then
+                MyBase.Tables.Add(New VoucherDetailDataTable(ds.Tables("VoucherDetail")))
+            End If
+            If (Not (ds.Tables("VoucherMast")) Is Nothing) Then
+                MyBase.Tables.Add(New VoucherMastDataTable(ds.Tables("VoucherMast")))
+            End If
+            If (Not (ds.Tables("YRADJUST")) Is Nothing) Then
+                MyBase.Tables.Add(New YRADJUSTDataTable(ds.Tables("YRADJUST")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, False, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars()
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property ACCUMULATOR() As ACCUMULATORDataTable
+        Get
+            Return Me.tableACCUMULATOR
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property AGEING() As AGEINGDataTable
+        Get
+            Return Me.tableAGEING
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property AllPayables() As AllPayablesDataTable
+        Get
+            Return Me.tableAllPayables
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+      Global.System.ComponentModel.Browsable(False), _
+      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property APADJUST() As APADJUSTDataTable
+        Get
+            Return Me.tableAPADJUST
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property ApAging() As ApAgingDataTable
+        Get
+            Return Me.tableApAging
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property apbalance() As apbalanceDataTable
+        Get
+            Return Me.tableapbalance
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property ApUpdate() As ApUpdateDataTable
+        Get
+            Return Me.tableApUpdate
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property ARSPLIT() As ARSPLITDataTable
+        Get
+            Return Me.tableARSPLIT
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property ArUpdate() As ArUpdateDataTable
+        Get
+            Return Me.tableArUpdate
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property AssetList() As AssetListDataTable
+        Get
+            Return Me.tableAssetList
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property AvgPblAging() As AvgPblAgingDataTable
+        Get
+            Return Me.tableAvgPblAging
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property CASHJOUR() As CASHJOURDataTable
+        Get
+            Return Me.tableCASHJOUR
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property ChartOfAccts() As ChartOfAcctsDataTable
+        Get
+            Return Me.tableChartOfAccts
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property CHECKS() As CHECKSDataTable
+        Get
+            Return Me.tableCHECKS
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property COHjour() As COHjourDataTable
+        Get
+            Return Me.tableCOHjour
+        End Get
+    End Property
+
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+     Global.System.ComponentModel.Browsable(False), _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)> _
+    Public ReadOnly Property ColorChart() As ColorChartDataTable
+        Get
+            Return Me.tableColorChart
+        End Get
+    End Property
+
 End Class
