@@ -24,7 +24,7 @@ Public Class frmBindings
     ''' Must run before any dg1 button is used, because CBCust stays Nothing until this handler
     ''' creates it.
     ''' </summary>
-    Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnloadcust.Click
+    Private Sub btnloadcust_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnloadcust.Click
         dg1.AutoGenerateColumns = True
         SQ = "select * from custmast"
         CMD.Connection = CONN
@@ -65,7 +65,7 @@ Public Class frmBindings
         CBVend.Position = 3
     End Sub
 
-    Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg1dwn.Click
+    Private Sub dg1dwn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg1dwn.Click
         ' The new position is clamped, so stepping below 0 or past the last row leaves the grid at
         ' the first or last row.
         Index1 = Index1 + 1
@@ -73,18 +73,18 @@ Public Class frmBindings
         BindCust()
     End Sub
 
-    Private Sub Button3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg2dwn.Click
+    Private Sub dg2dwn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg2dwn.Click
         index2 = index2 + 1
         CBVend.Position = index2
         BindCust()
     End Sub
 
-    Private Sub Button6_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg1up.Click
+    Private Sub dg1up_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg1up.Click
         Index1 = Index1 - 1
         CBCust.Position = Index1
     End Sub
 
-    Private Sub Button4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg2up.Click
+    Private Sub dg2up_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg2up.Click
         index2 = index2 - 1
         CBVend.Position = index2
     End Sub
@@ -107,12 +107,12 @@ Public Class frmBindings
         txtdg2index.Text = e.RowIndex
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSet1.Click
+    Private Sub btnSet1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSet1.Click
         ' The text is converted implicitly to an Integer, so non-numeric input throws.
         CBCust.Position = txtDG1setindex.Text
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet2.Click
+    Private Sub btnSet2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet2.Click
         CBVend.Position = dg2setindex.Text
     End Sub
 
