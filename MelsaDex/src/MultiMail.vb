@@ -76,7 +76,6 @@ Public Class MultiMail
             CMD.Parameters.AddWithValue("@custnum", custnum)
             DA.SelectCommand = CMD
             DA.Fill(DS, "emailaddr")
-            CONN.Close()
         Finally
             CONN.Close()
         End Try
