@@ -170,9 +170,9 @@ Public Class MyGridEdit
     Private Sub EndUntouchedEdit(Optional ByVal escape As Boolean = False)
         If Not (MonoRowHeader.OnMono AndAlso TypeOf Me.EditingControl Is TextBox AndAlso Me.EditingControl.Text = CStr(Me.CurrentCell.FormattedValue)) Then Exit Sub
         If Not escape Then MyBase.OnCellValidating(CType(Activator.CreateInstance(GetType(DataGridViewCellValidatingEventArgs), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, New Object() {Me.CurrentCell.ColumnIndex, Me.CurrentCell.RowIndex, Me.EditingControl.Text}, Nothing), DataGridViewCellValidatingEventArgs))
-        Dim Focused As Boolean = Me.EditingControl.ContainsFocus
+        Dim HadFocus As Boolean = Me.EditingControl.ContainsFocus
         Me.CancelEdit()
-        If Focused Then Me.Focus()
+        If HadFocus Then Me.Focus()
     End Sub
     ''' <summary>
     ''' Mono paints no text in a cell whose font is taller than the row's height less 3 pixels,
