@@ -127,7 +127,7 @@ Public Class MultiMail
                 e_mail.To.Add(itm.ToString)
             Next
             Smtp_Server.UseDefaultCredentials = False
-            Smtp_Server.Credentials = New System.Net.NetworkCredential("sender@mail.example", "YOUR_SMTP_PASSWORD")
+            Smtp_Server.Credentials = New System.Net.NetworkCredential("sender@mail.example", System.Configuration.ConfigurationManager.AppSettings("SmtpPassword"))
             Smtp_Server.Port = 587
             Smtp_Server.EnableSsl = True
             Smtp_Server.Host = "smtp.gmail.com"

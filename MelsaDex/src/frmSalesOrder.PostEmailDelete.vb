@@ -367,7 +367,7 @@ Partial Public Class frmSalesOrder
                 'Settings for counter email account
 
                 mySMTP.UseDefaultCredentials = False
-                mySMTP.Credentials = New System.Net.NetworkCredential("counter@store.example", "YOUR_SMTP_PASSWORD")
+                mySMTP.Credentials = New System.Net.NetworkCredential("counter@store.example", System.Configuration.ConfigurationManager.AppSettings("CounterSmtpPassword"))
                 ' With EnableSsl on port 587, SmtpClient upgrades the connection to TLS before it
                 ' sends the credentials.
                 mySMTP.Port = 587
