@@ -64,10 +64,10 @@ Partial Public Class NewMelsaDexDBDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property CREDIT() As Single
+        Public Property CREDIT() As Double
             Get
                 Try 
-                    Return CType(Me(Me.tableGLACTRPT.CREDITColumn),Single)
+                    Return CType(Me(Me.tableGLACTRPT.CREDITColumn),Double)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CREDIT' in table 'GLACTRPT' is DBNull.", e)
                 End Try

@@ -992,7 +992,7 @@ Partial Public Class NewMelsaDexDBDataSet1
             MyBase.Columns.Add(Me.columnCHECK)
             Me.columnDEBIT = New Global.System.Data.DataColumn("DEBIT", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDEBIT)
-            Me.columnCREDIT = New Global.System.Data.DataColumn("CREDIT", GetType(Single), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCREDIT = New Global.System.Data.DataColumn("CREDIT", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCREDIT)
             Me.columnBALANCE = New Global.System.Data.DataColumn("BALANCE", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBALANCE)
