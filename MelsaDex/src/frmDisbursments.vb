@@ -519,8 +519,8 @@ Public Class frmDisbursments
                 End If
 
                 ' These three sources get one line at the voucher's GLACCOUNT for TotInv. Any
-                ' other source gets one line per voucherdetail row, and each of those lines takes
-                ' its account and amount from the master row.
+                ' other source gets one line per voucherdetail row, each at the row's own GLACCT
+                ' for its ActVal, so the lines total TotInv and balance the 102 and 502 lines.
                 Select Case BSvchrs.Current("Source")
                     Case "PURCHASEJOUR", "NOTEPMT", "REFUND"
 
@@ -544,7 +544,7 @@ Public Class frmDisbursments
                             SQ = "insert into PostCHECKRUN (JorNum,EntityNum,TransType,Transnum,TransDate,ActNum,ActVal,PostStat) values"
                             SQ = SQ & "(?,?,?,?,?,?,?,'PENDING')"
                             RunCmd(SQ, BSvchrs.Current("PmtJor"), BSvchrs.Current("VENDNUM"), JorNum,
-                                BSvchrs.Current("CHECKNUM"), ChkDat & " ", BSvchrs.Current("GLACCOUNT"), BSvchrs.Current("NetChk"))
+                                BSvchrs.Current("CHECKNUM"), ChkDat & " ", rdr("GLACCT"), rdr("ActVal"))
                         End While
                         rdr.Close()
                 End Select

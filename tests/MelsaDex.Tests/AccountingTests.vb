@@ -365,6 +365,24 @@ Public Class AccountingTests
         Assert.Equal(100D, Rows("select apbal from vendmast where vendnum = 'BP 001'")(0)(0))
         f.Close()
     End Sub
+    ''' <summary>A paid voucher of another source, with lines of 60 (less a 2 discount) on 500 and 40 on 510, posts each line's own account and amount, so the check run balances.</summary>
+    <Fact>
+    Public Sub PostingAVoucherOfAnotherSourcePostsEachDetailLine()
+        NewRunFolder()
+        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
+        Exec("insert into voucherdetail (vchrnum,jornum,vendnum,transnum,actval,discount,netpmt,glacct) values ('V1003','J1','ACM001','INV1',60,2,58,'500')")
+        Exec("insert into voucherdetail (vchrnum,jornum,vendnum,transnum,actval,discount,netpmt,glacct) values ('V1003','J2','ACM001','INV2',40,0,40,'510')")
+        Exec("insert into vouchermast (vchrnum,source,vendnum,vendname,totinv,totdisc,netchk,checknum,pmtjor,status,glaccount) values ('V1003','MANUAL','ACM001','Acme Parts',100,2,98,'CK1001','J9','PAID','201')")
+        Dim f As New MelsaDex.frmDisbursments
+        f.Show() : Pump()
+        AnswerBoxes(DialogResult.OK)
+        CallPrivate(f, "btnPost_Click", Nothing, Nothing)
+        Assert.Equal(0D, Rows("select sum(actval) from postcheckrun")(0)(0))
+        Assert.Equal(60D, Rows("select actval from postcheckrun where actnum = '500'")(0)(0))
+        Assert.Equal(40D, Rows("select actval from postcheckrun where actnum = '510'")(0)(0))
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub EmployeeListShowsActiveEmployeesAndTheirNames()
         NewRunFolder()
