@@ -151,8 +151,8 @@ Module Module1
     Public Sub SETUPITEMS()
     End Sub
     ''' <summary>
-    ''' COD is due on the invoice date. NET15 and NET30 add 15 or 30 days. Any other Terms value
-    ''' returns an unset Date.
+    ''' COD is due on the invoice date. NET15 and NET30 add 15 or 30 days. NET 10TH is due on a
+    ''' 10th of a later month, by CutOff. Any other Terms value returns an unset Date.
     ''' </summary>
     Public Function GetDueDate(ByVal Terms As String, ByVal InvDate As Date, CutOff As String) As Date
         Dim DueDate As Date
@@ -167,7 +167,8 @@ Module Module1
             ' When the invoice day is on or before CutOff, the invoice is due on the 10th of the
             ' next month. December rolls over to January of the next year. Example: day 5 of month
             ' 12 with CutOff "25" gives MM "1", DD "10" and the year plus one. When the day is
-            ' after CutOff, the code falls through and returns the unset DueDate.
+            ' after CutOff, the invoice counts as next month's and is due on the 10th of the month
+            ' after that; DateSerial rolls month 13 or 14 into the next year.
             Case "NET 10TH"
                 DD = "10"
                 If Val(cDay) <= Val(CutOff) Then
@@ -182,6 +183,7 @@ Module Module1
                     ' The month, day and year are made into a Date on return.
                     Return DateSerial(YY, MM, DD)
                 End If
+                Return DateSerial(DatePart("yyyy", InvDate), DatePart("m", InvDate) + 2, DD)
 
             Case "NET15"
                 Dim DD15 As Date

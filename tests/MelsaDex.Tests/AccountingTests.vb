@@ -111,6 +111,29 @@ Public Class AccountingTests
         f.Close()
     End Sub
 
+    ''' <summary>NET 10TH with the vendor's cut-off on the 25th: an invoice dated 3/28/2026 counts as April's and is due 5/10/2026.</summary>
+    <Fact>
+    Public Sub Net10thInvoiceAfterTheCutOffIsDueTheMonthAfterNext()
+        NewRunFolder()
+        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET 10TH")
+        Exec("update vendmast set invcutoff = '25'")
+        Dim f As New MelsaDex.frmPostPayables
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
+        CallPrivate(f, "txtDocDate_ReturnDate", #3/28/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV78")
+        CallPrivate(f, "cmbVendTerms_KeyDown", f.cmbVendTerms, New KeyEventArgs(Keys.Enter))
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Key(f.dgPblDist, 1, 0, "500")
+        CallPrivate(f, "dgPblDist_UserEnter", 1, 0)
+        Key(f.dgPblDist, 1, 2, 250D)
+        CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
+        AnswerBoxes(DialogResult.No)
+        CallPrivate(f, "btnPostAr_Click", Nothing, Nothing)
+        f.Close()
+        Assert.Equal(#5/10/2026#, Rows("select duedate from purchasejour")(0)(0))
+    End Sub
+
     <Fact>
     Public Sub CodInvoiceGetsAVoucherHoldingIt()
         NewRunFolder()
