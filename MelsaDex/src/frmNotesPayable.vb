@@ -771,8 +771,8 @@ Partial Public Class frmNotesPayable
 
     ''' <summary>
     ''' Posts the balanced journal in one OLE DB transaction: it writes the POSTPBLS rows, adds
-    ''' TotAmt to the vendor's apbal, and inserts the notespbl history row. On any error, all three
-    ''' are rolled back together.
+    ''' TotAmt (less it for a credit) to the vendor's apbal, and inserts the notespbl history row.
+    ''' On any error, all three are rolled back together.
     ''' </summary>
     Private Sub btnPostTrans_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPostTrans.Click
 
@@ -802,17 +802,17 @@ Partial Public Class frmNotesPayable
             DA.AcceptChangesDuringUpdate = False
             DA.Update(DS.Tables("POSTPBLS"))
 
-            ' TotAmt is the positive amount as entered, and it is added the same way for all three
-            ' transaction types.
+            ' TotAmt is the positive amount as entered. Charges and interest add it, while a
+            ' credit subtracts it.
             SQ = "update vendmast set apbal = apbal + ? where vendnum = ?"
             CMD.CommandText = SQ
             CMD.Parameters.Clear()
-            CMD.Parameters.AddWithValue("apbal", TotAmt)
+            CMD.Parameters.AddWithValue("apbal", If(TransType = "CREDIT", -TotAmt, TotAmt))
             CMD.Parameters.AddWithValue("vendnum", vendnum & "")
             CMD.ExecuteNonQuery()
 
-            ' Stores the positive TotAmt as actval, which GetTransactions later shows in the
-            ' statement's DEBIT column.
+            ' Stores the same signed amount as actval, so GetTransactions later shows a charge in
+            ' the statement's DEBIT column and a credit in its CREDIT column.
             SQ = "insert into notespbl (jornum,vendnum,vendname,transdate,transnum,actval,transtype) values "
             SQ = SQ & "(?,?,?,?,?,"
             SQ = SQ & "?,?)"
@@ -824,7 +824,7 @@ Partial Public Class frmNotesPayable
             CMD.Parameters.AddWithValue("vendname", vendname & "")
             CMD.Parameters.AddWithValue("transdate", CStr(Transdate))
             CMD.Parameters.AddWithValue("transnum", Transnum & "")
-            CMD.Parameters.AddWithValue("actval", TotAmt)
+            CMD.Parameters.AddWithValue("actval", If(TransType = "CREDIT", -TotAmt, TotAmt))
             CMD.Parameters.AddWithValue("transtype", TransType & "")
             CMD.ExecuteNonQuery()
 

@@ -263,6 +263,30 @@ Public Class AccountingTests
         Assert.Equal("PENDING", vm(0)("status"))
         Assert.Equal(#3/25/2026#, Rows("select transdate from voucherdetail where vchrnum = ?", vm(0)("vchrnum"))(0)(0))
     End Sub
+    ''' <summary>A credit of 30 posted to a note holder owing 100 lowers what is owed and is kept as a credit (negative) in its history.</summary>
+    <Fact>
+    Public Sub NoteCreditLowersTheBalance()
+        NewRunFolder()
+        AddVendor("BNK001", "First Bank", "NOTE HOLDER", "265 Notes Payable", "NET30")
+        Exec("update vendmast set apbal = 100")
+        Dim f As New MelsaDex.frmNotesPayable
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "BNK001", "First Bank", "NOTE HOLDER")
+        CallPrivate(f, "btnPostChgs_Click", Nothing, Nothing)
+        CallPrivate(f, "SmartDate1_ReturnDate", #3/20/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "MAR-CR")
+        f.cmbTypeTrans.SelectedItem = "Post Credit"
+        CallPrivate(f, "cmbTypeTrans_DropDownClosed", Nothing, Nothing)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "30")
+        Key(f.dgPblDist, 1, 0, "500")
+        CallPrivate(f, "dgPblDist_UserEnter", 1, 0)
+        Key(f.dgPblDist, 1, 3, 30D)
+        CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
+        AnswerBoxes(DialogResult.No)
+        CallPrivate(f, "btnPostTrans_Click", Nothing, Nothing)
+        Assert.Equal(70D, Rows("select apbal from vendmast")(0)(0))
+        Assert.Equal(-30D, Rows("select actval from notespbl")(0)(0))
+    End Sub
     ''' <summary>An invoice of 100 on voucher V1001 (journal J1), as the schedule screen leaves it.</summary>
     Private Shared Sub AddVoucher(status As String, checknum As String)
         AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
