@@ -111,6 +111,29 @@ Public Class AccountingTests
         f.Close()
     End Sub
 
+    ''' <summary>NET 10TH with the vendor's cut-off on the 25th: an invoice dated 3/28/2026 counts as April's and is due 5/10/2026.</summary>
+    <Fact>
+    Public Sub Net10thInvoiceAfterTheCutOffIsDueTheMonthAfterNext()
+        NewRunFolder()
+        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET 10TH")
+        Exec("update vendmast set invcutoff = '25'")
+        Dim f As New MelsaDex.frmPostPayables
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "ACM001", "Acme Parts", "JOBBER")
+        CallPrivate(f, "txtDocDate_ReturnDate", #3/28/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "INV78")
+        CallPrivate(f, "cmbVendTerms_KeyDown", f.cmbVendTerms, New KeyEventArgs(Keys.Enter))
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "250")
+        Key(f.dgPblDist, 1, 0, "500")
+        CallPrivate(f, "dgPblDist_UserEnter", 1, 0)
+        Key(f.dgPblDist, 1, 2, 250D)
+        CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
+        AnswerBoxes(DialogResult.No)
+        CallPrivate(f, "btnPostAr_Click", Nothing, Nothing)
+        f.Close()
+        Assert.Equal(#5/10/2026#, Rows("select duedate from purchasejour")(0)(0))
+    End Sub
+
     <Fact>
     Public Sub CodInvoiceGetsAVoucherHoldingIt()
         NewRunFolder()
@@ -240,6 +263,30 @@ Public Class AccountingTests
         Assert.Equal("PENDING", vm(0)("status"))
         Assert.Equal(#3/25/2026#, Rows("select transdate from voucherdetail where vchrnum = ?", vm(0)("vchrnum"))(0)(0))
     End Sub
+    ''' <summary>A credit of 30 posted to a note holder owing 100 lowers what is owed and is kept as a credit (negative) in its history.</summary>
+    <Fact>
+    Public Sub NoteCreditLowersTheBalance()
+        NewRunFolder()
+        AddVendor("BNK001", "First Bank", "NOTE HOLDER", "265 Notes Payable", "NET30")
+        Exec("update vendmast set apbal = 100")
+        Dim f As New MelsaDex.frmNotesPayable
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "BNK001", "First Bank", "NOTE HOLDER")
+        CallPrivate(f, "btnPostChgs_Click", Nothing, Nothing)
+        CallPrivate(f, "SmartDate1_ReturnDate", #3/20/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "MAR-CR")
+        f.cmbTypeTrans.SelectedItem = "Post Credit"
+        CallPrivate(f, "cmbTypeTrans_DropDownClosed", Nothing, Nothing)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "30")
+        Key(f.dgPblDist, 1, 0, "500")
+        CallPrivate(f, "dgPblDist_UserEnter", 1, 0)
+        Key(f.dgPblDist, 1, 3, 30D)
+        CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
+        AnswerBoxes(DialogResult.No)
+        CallPrivate(f, "btnPostTrans_Click", Nothing, Nothing)
+        Assert.Equal(70D, Rows("select apbal from vendmast")(0)(0))
+        Assert.Equal(-30D, Rows("select actval from notespbl")(0)(0))
+    End Sub
     ''' <summary>An invoice of 100 on voucher V1001 (journal J1), as the schedule screen leaves it.</summary>
     Private Shared Sub AddVoucher(status As String, checknum As String)
         AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
@@ -365,6 +412,24 @@ Public Class AccountingTests
         Assert.Equal(100D, Rows("select apbal from vendmast where vendnum = 'BP 001'")(0)(0))
         f.Close()
     End Sub
+    ''' <summary>A paid voucher of another source, with lines of 60 (less a 2 discount) on 500 and 40 on 510, posts each line's own account and amount, so the check run balances.</summary>
+    <Fact>
+    Public Sub PostingAVoucherOfAnotherSourcePostsEachDetailLine()
+        NewRunFolder()
+        AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
+        Exec("insert into voucherdetail (vchrnum,jornum,vendnum,transnum,actval,discount,netpmt,glacct) values ('V1003','J1','ACM001','INV1',60,2,58,'500')")
+        Exec("insert into voucherdetail (vchrnum,jornum,vendnum,transnum,actval,discount,netpmt,glacct) values ('V1003','J2','ACM001','INV2',40,0,40,'510')")
+        Exec("insert into vouchermast (vchrnum,source,vendnum,vendname,totinv,totdisc,netchk,checknum,pmtjor,status,glaccount) values ('V1003','MANUAL','ACM001','Acme Parts',100,2,98,'CK1001','J9','PAID','201')")
+        Dim f As New MelsaDex.frmDisbursments
+        f.Show() : Pump()
+        AnswerBoxes(DialogResult.OK)
+        CallPrivate(f, "btnPost_Click", Nothing, Nothing)
+        Assert.Equal(0D, Rows("select sum(actval) from postcheckrun")(0)(0))
+        Assert.Equal(60D, Rows("select actval from postcheckrun where actnum = '500'")(0)(0))
+        Assert.Equal(40D, Rows("select actval from postcheckrun where actnum = '510'")(0)(0))
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub EmployeeListShowsActiveEmployeesAndTheirNames()
         NewRunFolder()
