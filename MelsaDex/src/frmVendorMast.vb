@@ -64,9 +64,9 @@ Public Class frmVendorMast
     Private SQCLRCHT As String = "select * from colorchart where vendnum = vendnum"
 
     ''' <summary>
-    ''' Mode starts as NORM, the first member with value 0, because the shown code assigns it only
-    ''' in btnNewVend_Click; ISNEW makes name entry assign a number and copy primary address lines
-    ''' to the remit fields.
+    ''' Mode starts as NORM, the first member with value 0; btnNewVend_Click sets ISNEW and
+    ''' btnDifVendor_Click sets NORM again. ISNEW makes name entry assign a number and copy primary
+    ''' address lines to the remit fields.
     ''' </summary>
     Enum Modes
         NORM
@@ -302,6 +302,8 @@ Public Class frmVendorMast
         End If
 
         Me.Activate()
+        ' The vendor picked next is an existing one; the finder's NEW sets ISNEW again.
+        Mode = Modes.NORM
         FindVend = New dlgFindVend("ALL")
 
         ReturnFromFindVend = True

@@ -210,6 +210,22 @@ Public Class SalesScreensTests
         Assert.Equal({"Pat", "937-555-0123"}, {r(0), r(1)})
     End Sub
 
+    ''' <summary>A new vendor added, then "Different Vendor" picks an existing one: its primary address does not overwrite its remit address.</summary>
+    <Fact>
+    Public Sub DifferentVendorAfterNewKeepsRemitAddress()
+        AddVendor("Acme Supply")
+        Dim f As New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) d.btnNewVend.PerformClick())
+        f.Show() : Pump()
+        Enter(f, "txtPriAddress_UsrEntry", f.txtVendname, "Best Tools")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        Click(f, f.btnDifVendor, "btnDifVendor_Click")
+        Enter(f, "txtPriAddress_UsrEntry", f.txtPriAddress, "99 Oak Ave")
+        Click(f, f.btnSave, "btnSave_Click")
+        Dim r = Rows("select priaddress, rmtaddress from vendmast where vendnum = 'ACM001'")(0)
+        Assert.Equal({"99 Oak Ave", "12 Mill Rd"}, {r(0), r(1)})
+    End Sub
+
     ''' <summary>"Show Colors": BLUE's cell clicked, Shift+Delete, Escape: only BLUE is deleted.</summary>
     <Fact>
     Public Sub DeleteOneColor()
