@@ -68,24 +68,24 @@ Public Class frmBindings
     Private Sub dg1dwn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg1dwn.Click
         ' The new position is clamped, so stepping below 0 or past the last row leaves the grid at
         ' the first or last row.
-        Index1 = Index1 + 1
+        Index1 = CBCust.Position + 1
         CBCust.Position = Index1
         BindCust()
     End Sub
 
     Private Sub dg2dwn_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg2dwn.Click
-        index2 = index2 + 1
+        index2 = CBVend.Position + 1
         CBVend.Position = index2
         BindCust()
     End Sub
 
     Private Sub dg1up_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg1up.Click
-        Index1 = Index1 - 1
+        Index1 = CBCust.Position - 1
         CBCust.Position = Index1
     End Sub
 
     Private Sub dg2up_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles dg2up.Click
-        index2 = index2 - 1
+        index2 = CBVend.Position - 1
         CBVend.Position = index2
     End Sub
 

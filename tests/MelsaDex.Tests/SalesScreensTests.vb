@@ -539,6 +539,25 @@ Public Class SalesScreensTests
         Assert.Equal("4", Rows("select onhand from itemlist where partno = 'CD-200'")(0)(0).ToString())
     End Sub
 
+    ''' <summary>Bindings screen (sales menu Button1): each up or down button steps from the row the grid is on, also after loading and past the end.</summary>
+    <Fact>
+    Public Sub BindingsButtonsStepFromCurrentRow()
+        For Each n In {"A", "B", "C", "D", "E"}
+            Exec("insert into custmast (custnum, billname) values (?, ?)", n & "01", n)
+        Next
+        Exec("insert into vendmast (vendnum, vendname) values ('ACM001', 'Acme'), ('BES001', 'Best')")
+        Dim f As New frmBindings
+        f.Show() : Pump()
+        Click(f, f.btnloadcust, "btnloadcust_Click")
+        Click(f, f.dg1dwn, "dg1dwn_Click")
+        Click(f, f.btnloadvend, "btnloadvend_Click")
+        Click(f, f.dg2dwn, "dg2dwn_Click")
+        Click(f, f.dg2dwn, "dg2dwn_Click")
+        Click(f, f.dg2up, "dg2up_Click")
+        Assert.Equal({4, 0}, {CType(GetPrivate(f, "CBCust"), BindingSource).Position, CType(GetPrivate(f, "CBVend"), BindingSource).Position})
+        f.Close()
+    End Sub
+
     <Fact>
     Public Sub CleanOutEmptiesSalesTables()
         AddCustomer()
