@@ -210,6 +210,22 @@ Public Class SalesScreensTests
         Assert.Equal({"Pat", "937-555-0123"}, {r(0), r(1)})
     End Sub
 
+    ''' <summary>A new vendor added, then "Different Vendor" picks an existing one: its primary address does not overwrite its remit address.</summary>
+    <Fact>
+    Public Sub DifferentVendorAfterNewKeepsRemitAddress()
+        AddVendor("Acme Supply")
+        Dim f As New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) d.btnNewVend.PerformClick())
+        f.Show() : Pump()
+        Enter(f, "txtPriAddress_UsrEntry", f.txtVendname, "Best Tools")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        Click(f, f.btnDifVendor, "btnDifVendor_Click")
+        Enter(f, "txtPriAddress_UsrEntry", f.txtPriAddress, "99 Oak Ave")
+        Click(f, f.btnSave, "btnSave_Click")
+        Dim r = Rows("select priaddress, rmtaddress from vendmast where vendnum = 'ACM001'")(0)
+        Assert.Equal({"99 Oak Ave", "12 Mill Rd"}, {r(0), r(1)})
+    End Sub
+
     ''' <summary>"Show Colors": BLUE's cell clicked, Shift+Delete, Escape: only BLUE is deleted.</summary>
     <Fact>
     Public Sub DeleteOneColor()
@@ -521,6 +537,25 @@ Public Class SalesScreensTests
         OnTop(Of dlgFindPart2)(Sub(d) CallPrivate(d, "MyFindPartsGrid1_UserSelect", "CD-200"))
         ReturnItems("CM-4", "CD", "4", "1", "4")
         Assert.Equal("4", Rows("select onhand from itemlist where partno = 'CD-200'")(0)(0).ToString())
+    End Sub
+
+    ''' <summary>Bindings screen (sales menu Button1): each up or down button steps from the row the grid is on, also after loading and past the end.</summary>
+    <Fact>
+    Public Sub BindingsButtonsStepFromCurrentRow()
+        For Each n In {"A", "B", "C", "D", "E"}
+            Exec("insert into custmast (custnum, billname) values (?, ?)", n & "01", n)
+        Next
+        Exec("insert into vendmast (vendnum, vendname) values ('ACM001', 'Acme'), ('BES001', 'Best')")
+        Dim f As New frmBindings
+        f.Show() : Pump()
+        Click(f, f.btnloadcust, "btnloadcust_Click")
+        Click(f, f.dg1dwn, "dg1dwn_Click")
+        Click(f, f.btnloadvend, "btnloadvend_Click")
+        Click(f, f.dg2dwn, "dg2dwn_Click")
+        Click(f, f.dg2dwn, "dg2dwn_Click")
+        Click(f, f.dg2up, "dg2up_Click")
+        Assert.Equal({4, 0}, {CType(GetPrivate(f, "CBCust"), BindingSource).Position, CType(GetPrivate(f, "CBVend"), BindingSource).Position})
+        f.Close()
     End Sub
 
     <Fact>
