@@ -368,14 +368,15 @@ Public Class dlgPayment
                 ' PostInvoice. For example, 40, 10 and 0 give 50.
                 invBal = CDec(txtPmtAmt1.Text) + CDec(txtPmtAmt2.Text) + CDec(txtPmtAmt3.Text)
 
-                SQ = "insert into COHJOUR (jornum,sourceId,sourcename,daterecv,amtrecv,paymeth,transnum, rcl)values"
-                SQ = SQ & "(?,?,?,?,?,?,?,false)"
+                SQ = "insert into COHJOUR (jornum,sourceId,sourcename,transnum,daterecv,amtrecv,paymeth,refnum, rcl)values"
+                SQ = SQ & "(?,?,?,?,?,?,?,?,false)"
                 Using pmtCmd As OleDbCommand = GetCommand(SQ, DBConn)
                     With pmtCmd
                         .CommandText = SQ
                         AddParam(pmtCmd, jornum)
                         AddParam(pmtCmd, Custnum)
                         AddParam(pmtCmd, billname)
+                        AddParam(pmtCmd, Transnum)
                         AddParam(pmtCmd, Now)
                         AddParam(pmtCmd, CDec(txtPmtAmt1.Text))
                         AddParam(pmtCmd, cmbPmtMeth1.Text)
@@ -387,14 +388,15 @@ Public Class dlgPayment
                 ' The amount text is compared to 0 by implicit conversion, so a row left at "0" or
                 ' holding a non-positive value is not written.
                 If txtPmtAmt2.Text > 0 Then
-                    SQ = "insert into COHJOUR (jornum,sourceId,sourcename,daterecv,amtrecv,paymeth,transnum, rcl)values"
-                    SQ = SQ & "(?,?,?,?,?,?,?,false)"
+                    SQ = "insert into COHJOUR (jornum,sourceId,sourcename,transnum,daterecv,amtrecv,paymeth,refnum, rcl)values"
+                    SQ = SQ & "(?,?,?,?,?,?,?,?,false)"
                     Using pmtCmd As OleDbCommand = GetCommand(SQ, DBConn)
                         With pmtCmd
                             .CommandText = SQ
                             AddParam(pmtCmd, jornum)
                             AddParam(pmtCmd, Custnum)
                             AddParam(pmtCmd, billname)
+                            AddParam(pmtCmd, Transnum)
                             AddParam(pmtCmd, Now)
                             AddParam(pmtCmd, CDec(txtPmtAmt2.Text))
                             AddParam(pmtCmd, cmbPmtMeth2.Text)
@@ -405,14 +407,15 @@ Public Class dlgPayment
                 End If
 
                 If txtPmtAmt3.Text > 0 Then
-                    SQ = "insert into COHJOUR (jornum,sourceId,sourcename,daterecv,amtrecv,paymeth,transnum, rcl)values"
-                    SQ = SQ & "(?,?,?,?,?,?,?,false)"
+                    SQ = "insert into COHJOUR (jornum,sourceId,sourcename,transnum,daterecv,amtrecv,paymeth,refnum, rcl)values"
+                    SQ = SQ & "(?,?,?,?,?,?,?,?,false)"
                     Using pmtCmd As OleDbCommand = GetCommand(SQ, DBConn)
                         With pmtCmd
                             .CommandText = SQ
                             AddParam(pmtCmd, jornum)
                             AddParam(pmtCmd, Custnum)
                             AddParam(pmtCmd, billname)
+                            AddParam(pmtCmd, Transnum)
                             AddParam(pmtCmd, Now)
                             AddParam(pmtCmd, CDec(txtPmtAmt3.Text))
                             AddParam(pmtCmd, cmbPmtMeth3.Text)

@@ -238,6 +238,23 @@ Public Class ClockAndReceivablesTests
         Assert.Equal({0D, -20D}, {CDec(f.dgAR.Rows(1).Cells("debit").Value), CDec(f.dgAR.Rows(1).Cells("unpaid").Value)})
     End Sub
 
+    ''' <summary>A COD balance of 100 paid by check 1234 in the payment window Bill Out opens.</summary>
+    <Fact>
+    Public Sub CodPaymentJournalsItsOrderAndCheckNumber()
+        AddCustomer("C280", "Pine Farms", 0D)
+        Dim d As New MelsaDex.dlgPayment("J28", "28001", "C280", "Pine Farms", 100D, False, False)
+        OnTop(Of MelsaDex.dlgPayment)(Sub(p)
+                                          p.cmbPmtMeth1.Text = "CHECK"
+                                          p.txtPmtRef1.Text = "1234"
+                                          p.txtPmtAmt1.Text = "100"
+                                          p.ActiveControl = p.txtPmtAmt1
+                                          CallPrivate(p, "txtPmtAmt1_KeyUp", p.txtPmtAmt1, New KeyEventArgs(Keys.Enter))
+                                      End Sub)
+        d.ShowDialog()
+        Dim coh = Rows("select transnum, refnum, amtrecv from cohjour")(0)
+        Assert.Equal({"28001", "1234", "100"}, {coh(0).ToString(), coh(1).ToString(), CDec(coh(2)).ToString("0")})
+    End Sub
+
     ''' <summary>An order started on the sales order screen for a NET30 customer and billed out at once.</summary>
     <Fact>
     Public Sub ReceivablesPrintsStatementOfInvoiceBilledOnCreditTerms()
