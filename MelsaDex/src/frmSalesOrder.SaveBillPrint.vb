@@ -2,8 +2,8 @@ Partial Public Class frmSalesOrder
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Marks the header row as an estimate, then calls SaveAll. SAVED and IgnoreMe are set before
-    ''' the required-box check, so they stay True even when that check stops the save.
+    ''' Marks the header row as an estimate, then calls SaveAll. IgnoreMe is set before the
+    ''' required-box check and SAVED after it, so a save that check stops leaves SAVED as it was.
     ''' </summary>
     Private Sub btnSaveEST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveEST.Click
         IgnoreLostFocus = True
@@ -19,9 +19,9 @@ Partial Public Class frmSalesOrder
         End If
 
 
-        SAVED = True
         IgnoreMe = True
         If Not CheckRequiredBoxes() Then Exit Sub
+        SAVED = True
         DS.Tables("SALESORD").Rows(0).Item("STATUS") = "ESTIMATE"
         DS.Tables("SALESORD").Rows(0).Item("transtype") = "ESTIMATE"
 
