@@ -214,8 +214,8 @@ Partial Public Class frmSalesOrder
     ''' <summary>
     ''' On Enter, loads a billed invoice into three DS tables in order: the header from salesjour,
     ''' then the customer, then the items. It binds each table and then switches the screen to its
-    ''' read-only billed layout. DataAdapter.Fill merges into tables that already exist, and the
-    ''' rest of the form reads only Rows(0) of salesord.
+    ''' read-only billed layout. The tables are cleared first, as DataAdapter.Fill merges into tables
+    ''' that already exist, and the rest of the form reads only Rows(0) of salesord.
     ''' </summary>
     Private Sub txtBillNo_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtBillNo.KeyUp
 
@@ -223,6 +223,11 @@ Partial Public Class frmSalesOrder
             ' Transnum is form-level state. Payment_CreditPosted later uses it for the postsales,
             ' SALESJOUR, delete and report steps.
             Transnum = txtBillNo.Text
+            ' The grid lets go of the last invoice's items before they are cleared for this one.
+            DgItems.DataSource = Nothing
+            For Each tbl As String In New String() {"salesord", "custmast", "so_items"}
+                If DS.Tables.Contains(tbl) Then DS.Tables(tbl).Clear()
+            Next
             ' SaveAll's command builder writes the header through this select.
             SQWKOR = "SELECT * FROM SALESORD"
 
