@@ -187,9 +187,9 @@ Public Class Invoice
                 If Not IsDBNull(.Item("freight")) Then
                     txtFreight.Value = Format(.Item("freight"), "currency")
                 End If
-                ' Zero blanks both the label and the amount. Any other value, for example 15,
-                ' shows "Discount" beside the formatted 15.
-                If .Item("discount") = 0 Then
+                ' Zero or null blanks both the label and the amount. Any other value, for example
+                ' 15, shows "Discount" beside the formatted 15.
+                If IsDBNull(.Item("discount")) OrElse .Item("discount") = 0 Then
                     txtDiscountWord.Value = ""
                     txtDiscount.Value = ""
                 Else
@@ -197,9 +197,9 @@ Public Class Invoice
                     txtDiscount.Value = Format(.Item("discount"), "currency")
                 End If
 
-                ' Straight sum of the two columns, for example totalinv 100 and Deposit -25 give
-                ' 75.
-                txtBalDue.Value = Format(.Item("totalinv") + .Item("Deposit"), "currency")
+                ' Straight sum of the two columns, a null one counted as 0, for example totalinv
+                ' 100 and Deposit -25 give 75.
+                txtBalDue.Value = Format(If(IsDBNull(.Item("totalinv")), 0, .Item("totalinv")) + If(IsDBNull(.Item("Deposit")), 0, .Item("Deposit")), "currency")
 
             End With
 
