@@ -108,6 +108,19 @@ Public Class DataAndReportTests
         Assert.Contains("$48.60", text)
     End Sub
 
+    ''' <summary>The same invoice with no discount and no deposit recorded: it prints, its balance due the total.</summary>
+    <Fact>
+    Public Sub InvoiceWithoutDiscountOrDepositPrintsTheBalanceDue()
+        BilledInvoice()
+        Exec("update salesjour set discount = null, deposit = null")
+        Dim rpt As New clsAllReports.Invoice("I5001", MelsaDex.Module1.GetConnection())
+        rpt.MakeInvoice()
+        Call New Telerik.Reporting.Processing.ReportProcessor().PrintReport(rpt, New Drawing.Printing.PrinterSettings)
+        Dim text = Printed()
+        Assert.DoesNotContain("Discount", text)
+        Assert.Equal(2, Count(text, "\$48\.60"))
+    End Sub
+
     ''' <summary>dlgWriteChecks' Continue on one PAYNOW voucher of two invoices, as the disbursements screen opens it.</summary>
     <Fact>
     Public Sub WriteChecksPrintsCheckAndBothStubs()

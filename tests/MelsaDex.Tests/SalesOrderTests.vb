@@ -295,6 +295,23 @@ Public Class SalesOrderTests
         Assert.Equal({"ESTIMATE", "220"}, {Rows("select status from salesord")(0)(0), Val("select labor from salesord").ToString()})
     End Sub
 
+    ''' <summary>
+    ''' Lines keyed, then the date emptied: Save Estimate stops at the required boxes, and EXIT still
+    ''' asks before the unsaved lines are left (No keeps the screen open).
+    ''' </summary>
+    <Fact>
+    Public Sub StoppedEstimateSaveStillAsksOnExit()
+        Dim f = AtItemList("COD001")
+        TypeIn(f, 0, 0, "P100")
+        Cell(f, 2, 0, "2")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        f.txtOrigDate.Text = ""
+        Click(f, "btnSaveEST_Click")
+        AnswerBoxes(DialogResult.No)
+        Click(f, "btnExit_Click")
+        Assert.False(f.IsDisposed)
+    End Sub
+
     ''' <summary>The payment window holds its Amount column whole, so the amount reads in full.</summary>
     <Fact>
     Public Sub DepositIsTakenOnCodOrder()
@@ -391,6 +408,24 @@ Public Class SalesOrderTests
         Click(f, "btnBillOut_Click")
         Assert.Equal(boxes + 1, BoxTexts.Count)
         Assert.False(pmt.TopMost)
+    End Sub
+
+    ''' <summary>
+    ''' One billed invoice's number typed into the invoice box with Enter, then another's: the screen
+    ''' shows the second invoice alone, with its customer and its own lines.
+    ''' </summary>
+    <Fact>
+    Public Sub SecondInvoiceNumberShowsThatInvoiceAlone()
+        Dim first = BillOut("COD001")
+        Dim second = BillOut("NET001")
+        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
+        f.Show() : Pump()
+        For Each trans In {first, second}
+            f.txtBillNo.Text = trans
+            CallPrivate(f, "txtBillNo_KeyUp", f.txtBillNo, New KeyEventArgs(Keys.Enter))
+            Pump()
+        Next
+        Assert.Equal({second, "Fleet Account", "3"}, {f.txtTransnum.Text, f.txtCustName.Text, CStr(CType(f.DgItems.DataSource, BindingSource).Count)})
     End Sub
 
     ''' <summary>A credit memo with a cash refund closes the screen and its invoice picker.</summary>
