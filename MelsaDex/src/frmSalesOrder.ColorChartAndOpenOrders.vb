@@ -85,16 +85,17 @@ Partial Public Class frmSalesOrder
     ''' txtBillNo lookup. Choosing an estimate or order (Enter) opens its items for editing.
     ''' </summary>
     Private Sub SelOpnWo_UserAction(ByVal er As String, ByVal selected As Boolean) Handles SelOpnWo.UserAction
-        ' The grid lets go of the last entry's items before they are cleared for the next one.
-        DgItems.DataSource = Nothing
-        For Each tbl As String In New String() {"salesord", "custmast", "so_items"}
-            If DS.Tables.Contains(tbl) Then DS.Tables(tbl).Clear()
-        Next
+        ' The billed lookup clears the tables itself.
         If StartUpMode = "BILLED" Then
             txtBillNo.Text = er
             txtBillNo_KeyUp(txtBillNo, New KeyEventArgs(Keys.Enter))
             Exit Sub
         End If
+        ' The grid lets go of the last entry's items before they are cleared for the next one.
+        DgItems.DataSource = Nothing
+        For Each tbl As String In New String() {"salesord", "custmast", "so_items"}
+            If DS.Tables.Contains(tbl) Then DS.Tables(tbl).Clear()
+        Next
         Transnum = er
         FillOrder()
         CustNum = DS.Tables("salesord").Rows(0).Item("custnum")
