@@ -48,7 +48,8 @@ Public Class SQL
         Try
             DA.Update(DS.Tables("univtbl"))
             DS.Tables("univtbl").AcceptChanges()
-        Catch
+        Catch ex As Exception
+            MsgBox("Failed to update: " & ex.Message)
         End Try
     End Sub
 

@@ -47,8 +47,8 @@ Public Class dlgNewPart
     Dim arg As New System.EventArgs
     ''' <summary>
     ''' Copies the caller's part and vendor into both the text boxes and the public fields, then
-    ''' picks the starting box. findpart and frmPartReceipts already supply a part number, so the
-    ''' description box takes focus; frmitemslist starts on the part number.
+    ''' picks the starting box. FindPart and frmPartReceipts already supply a part number, so the
+    ''' description box takes focus; frmItemsMenu starts on the part number.
     ''' </summary>
     Public Sub New(ByVal CalledBy As String, Optional ByVal vend_num As String = "", Optional ByVal vend_name As String = "", Optional ByVal Part As String = "")
 
@@ -62,12 +62,12 @@ Public Class dlgNewPart
         vendnum = vend_num
         vendname = vend_name
         Select Case LclCalledBy
-            Case "findpart", "frmPartReceipts"
+            Case "FindPart", "frmPartReceipts"
                 txtPartNum.Text = LclPartNum
                 txtPartName.Focus()
                 txtPartName.Enabled = True
                 txtPartName.Select()
-            Case "frmitemslist"
+            Case "frmItemsMenu"
                 txtPartNum.Focus()
                 txtPartNum.Enabled = True
                 txtPartNum.Select()

@@ -30,6 +30,7 @@ Public Class frmBindings
         CMD.Connection = CONN
         CMD.CommandText = SQ
         DA.SelectCommand = CMD
+        If DS.Tables.Contains("CustMast") Then DS.Tables.Remove("CustMast")
         CONN.Open()
         ' The table is stored as "CustMast"; the lookup below with "custmast" still finds it
         ' because DataTable name lookup ignores case when only one name matches.
@@ -56,6 +57,7 @@ Public Class frmBindings
         CMD.Connection = CONN
         CMD.CommandText = SQ
         DA.SelectCommand = CMD
+        If DS.Tables.Contains("vendmast") Then DS.Tables.Remove("vendmast")
         CONN.Open()
         DA.Fill(DS, "vendmast")
         CONN.Close()

@@ -326,7 +326,7 @@ Public Class ClockAndReceivablesTests
         f.Close()
     End Sub
 
-    ''' <summary>A cell of the queried rows is changed in the grid and SaveChanges writes it.</summary>
+    ''' <summary>A cell of the queried rows is changed in the grid and SaveChanges writes it; a save it cannot make shows a box.</summary>
     <Fact>
     Public Sub SqlWindowSavesChangedCell()
         AddCustomer("C700", "Gale Farms", 0D)
@@ -338,6 +338,14 @@ Public Class ClockAndReceivablesTests
         f.BindingContext(f.dgSQL.DataSource).EndCurrentEdit()
         f.Button4.PerformClick()
         Assert.Equal("Dana", Rows("select contact from custmast")(0)(0))
+        ' Without the key no update can be made: the save says so instead of passing for done.
+        f.txtSql.Text = "select contact from custmast"
+        f.runsql.PerformClick() : Pump()
+        f.dgSQL.Rows(0).Cells(0).Value = "Lee"
+        f.BindingContext(f.dgSQL.DataSource).EndCurrentEdit()
+        Dim boxes = BoxTexts.Count
+        f.Button4.PerformClick()
+        Assert.Equal(boxes + 1, BoxTexts.Count)
         f.Close()
     End Sub
 

@@ -493,6 +493,14 @@ Public Class SalesScreensTests
         f.Close()
     End Sub
 
+    ''' <summary>Add New Part from the part finder, which passes the part number, starts on the description; from the items menu, on the part number.</summary>
+    <Fact>
+    Public Sub NewPartStartBoxFollowsCaller()
+        Dim d As New dlgNewPart("FindPart", "", "", "CD-300")
+        Dim m As New dlgNewPart("frmItemsMenu", "", "", "")
+        Assert.Equal({"txtPartName", "txtPartNum"}, {d.ActiveControl?.Name, m.ActiveControl?.Name})
+    End Sub
+
     <Fact>
     Public Sub ReturnPartsPostsCredit()
         AddVendor("Acme Supply")
@@ -555,6 +563,21 @@ Public Class SalesScreensTests
         Click(f, f.dg2dwn, "dg2dwn_Click")
         Click(f, f.dg2up, "dg2up_Click")
         Assert.Equal({4, 0}, {CType(GetPrivate(f, "CBCust"), BindingSource).Position, CType(GetPrivate(f, "CBVend"), BindingSource).Position})
+        f.Close()
+    End Sub
+
+    ''' <summary>Bindings screen: each load button pressed twice still shows each row once.</summary>
+    <Fact>
+    Public Sub BindingsLoadTwiceShowsRowsOnce()
+        Exec("insert into custmast (custnum, billname) values ('A01', 'A'), ('B01', 'B')")
+        Exec("insert into vendmast (vendnum, vendname) values ('ACM001', 'Acme')")
+        Dim f As New frmBindings
+        f.Show() : Pump()
+        For i = 1 To 2
+            Click(f, f.btnloadcust, "btnloadcust_Click")
+            Click(f, f.btnloadvend, "btnloadvend_Click")
+        Next
+        Assert.Equal({2, 1}, {CType(GetPrivate(f, "CBCust"), BindingSource).Count, CType(GetPrivate(f, "CBVend"), BindingSource).Count})
         f.Close()
     End Sub
 
