@@ -301,7 +301,7 @@ Partial Public Class frmNotesPayable
 
         ' The balance loop below walks from the last row to the first, so it depends on this
         ' oldest-to-newest order, with jornum breaking ties on the same date.
-        SQ = "select * from VENDSTATEMENT order by TRANSDATE, jornum desc"
+        SQ = "select * from VENDSTATEMENT order by TRANSDATE, jornum"
         CMD.Connection = CONN
         CMD.CommandText = SQ
         CMD.Parameters.Clear()
@@ -405,6 +405,8 @@ Partial Public Class frmNotesPayable
                 Transnum = er
                 cmbTypeTrans.Focus()
             Case "txtTotAmt"
+                TypeTrans = cmbTypeTrans.SelectedItem
+                If TypeTrans = "" Then MsgBox("Select a Type Transaction first.") : cmbTypeTrans.Focus() : Exit Sub
                 If Not IsNumeric(er) Then MsgBox("Invalid Amount") : txtTotAmt.Text = "" : txtTotAmt.Focus() : Exit Sub
                 txtTotAmt.Text = Format(CDec(er), "C2")
                 TotAmt = CDec(er)
@@ -425,8 +427,7 @@ Partial Public Class frmNotesPayable
     End Sub
 
     Private Sub cmbTypeTrans_DropDownClosed(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbTypeTrans.DropDownClosed
-        ' DistGridSetup reads TypeTrans. If no item was ever chosen here, it stays Nothing and
-        ' none of the Select Case branches match.
+        ' The amount entry reads the chosen item again, so one chosen with the keyboard counts too.
         TypeTrans = cmbTypeTrans.SelectedItem
         txtTotAmt.Focus()
 

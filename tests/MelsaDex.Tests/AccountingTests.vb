@@ -287,6 +287,45 @@ Public Class AccountingTests
         Assert.Equal(70D, Rows("select apbal from vendmast")(0)(0))
         Assert.Equal(-30D, Rows("select actval from notespbl")(0)(0))
     End Sub
+    ''' <summary>An amount entered before a type is chosen asks for the type and builds no journal; the type then chosen with the keyboard is posted.</summary>
+    <Fact>
+    Public Sub NoteAmountWaitsForItsType()
+        NewRunFolder()
+        AddVendor("BNK001", "First Bank", "NOTE HOLDER", "265 Notes Payable", "NET30")
+        Dim f As New MelsaDex.frmNotesPayable
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "BNK001", "First Bank", "NOTE HOLDER")
+        CallPrivate(f, "btnPostChgs_Click", Nothing, Nothing)
+        CallPrivate(f, "SmartDate1_ReturnDate", #3/20/2026#, True, False, False)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTransnum, "MAR-INT")
+        AnswerBoxes(DialogResult.OK)
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "45.10")
+        Assert.Null(CType(GetPrivate(f, "DS"), DataSet).Tables("POSTPBLS"))
+        f.cmbTypeTrans.SelectedItem = "Post Interest"
+        CallPrivate(f, "txtTransnum_UsrEntry", f.txtTotAmt, "45.10")
+        Key(f.dgPblDist, 1, 0, "500")
+        CallPrivate(f, "dgPblDist_UserEnter", 1, 0)
+        Key(f.dgPblDist, 1, 2, 45.1D)
+        CallPrivate(f, "dgPblDist_UserEscape", f.dgPblDist)
+        Assert.True(f.btnPostTrans.Enabled)
+        Assert.Equal("INTEREST", GetPrivate(f, "TransType"))
+        f.Close()
+    End Sub
+    ''' <summary>Two charges on one day show the balance after each, the earlier journal first.</summary>
+    <Fact>
+    Public Sub NoteHistoryBalancesSameDayRowsInJournalOrder()
+        NewRunFolder()
+        AddVendor("BNK001", "First Bank", "NOTE HOLDER", "265 Notes Payable", "NET30")
+        Exec("update vendmast set apbal = 150")
+        Exec("insert into notespbl (jornum,vendnum,transdate,transnum,actval,transtype) values ('J1001','BNK001',?,'N1',100,'CHARGE')", #3/2/2026#)
+        Exec("insert into notespbl (jornum,vendnum,transdate,transnum,actval,transtype) values ('J1002','BNK001',?,'N2',50,'CHARGE')", #3/2/2026#)
+        Dim f As New MelsaDex.frmNotesPayable
+        f.Show() : Pump()
+        CallPrivate(f, "FindVend_UserSelect", "BNK001", "First Bank", "NOTE HOLDER")
+        Dim st = CType(GetPrivate(f, "DS"), DataSet).Tables("VENDSTATEMENT")
+        Assert.Equal({"J1001 100", "J1002 150"}, st.Rows.Cast(Of DataRow).Select(Function(r) r("jornum") & " " & r("balance")))
+        f.Close()
+    End Sub
     ''' <summary>An invoice of 100 on voucher V1001 (journal J1), as the schedule screen leaves it.</summary>
     Private Shared Sub AddVoucher(status As String, checknum As String)
         AddVendor("ACM001", "Acme Parts", "JOBBER", "201 Accounts Payable", "NET30")
