@@ -252,13 +252,14 @@ Public Class dlgTimeClockTree
             Reader.Close()
 
             If Not IsDBNull(Elapsed) Then
-                ' Days under 7.5 hours get a warning, e.g. a total of 6.25. Choosing Cancel leaves
-                ' Shown here, before the mechanic check further below runs.
+                ' Days under 7.5 hours get a warning, e.g. a total of 6.25. Choosing Cancel closes
+                ' the connection and the dialog without a punch, as No does for a first punch.
                 If Elapsed < 7.5 Then
                     SV = "Last day worked, total time was " & Elapsed & ".  If this does not seem correct then "
                     SV &= "PLEASE PRINT AND FILL OUT A REQUEST FOR TIME CLOCK CORRECTION."
                     Me.KeyPreview = True
                     If MsgBox(SV, MsgBoxStyle.OkCancel) = MsgBoxResult.Cancel Then
+                        CONN.Close() : TimeClock.EnableMe() : Me.Close()
                         Exit Sub
                     End If
                 End If

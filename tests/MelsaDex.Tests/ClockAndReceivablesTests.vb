@@ -96,6 +96,22 @@ Public Class ClockAndReceivablesTests
         d.btn9.PerformClick() : Pump()
         f.Close()
     End Sub
+    ''' <summary>A short last day whose warning is cancelled closes the dialog and the connection, with no punch.</summary>
+    <Fact>
+    Public Sub TimeClockCancelOnShortDayClosesTheDialog()
+        Dim empno = AddEmployee("Di", False)
+        Dim y = Today.AddDays(-1)
+        Exec("insert into timesheet (empno,punchdate,time1,time2,durationcode) values (?,?,?,?,'MR')", empno, y, y.AddHours(8), y.AddHours(12))
+        Exec("insert into timesheet (empno,punchdate,time1,durationcode) values (?,?,?,'ED')", empno, y, y.AddHours(12))
+        Dim f = Clock()
+        AnswerBoxes(DialogResult.Cancel)
+        Dim d = PunchDialog(f)
+        Assert.False(d.Visible)
+        Assert.Equal(ConnectionState.Closed, MelsaDex.Module1.CONN.State)
+        Assert.True(f.Enabled)
+        Assert.Equal(2, Rows("select * from timesheet").Count)
+        f.Close()
+    End Sub
 
     ''' <summary>Opens receivables and picks the customer in its finder, as the user types the name.</summary>
     Private Shared Function Receivables(name As String) As MelsaDex.frmAcctsReceivable
