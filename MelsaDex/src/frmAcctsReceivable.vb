@@ -384,11 +384,20 @@ Public Class frmAcctsReceivable
 
         Dim DRI As Integer
         Dim row As DataGridViewRow
-        ' Clears every applied amount and selection so that an earlier run leaves no trace.
+        ' Clears every applied amount and selection so that an earlier run leaves no trace. A row
+        ' that run paid in full gets its applied amount back in unpaid and is no longer paid in
+        ' full, and Remainder starts again at 0.
         For Each row In dgAR.Rows
+            With DS.Tables("custstatement").Rows(row.Index)
+                If row.Selected AndAlso .Item("paidinfull") = True Then
+                    .Item("unpaid") = .Item("unpaid") + .Item("appliedamt")
+                    .Item("paidinfull") = False
+                End If
+            End With
             row.Selected = False
             row.Cells("APPLIED").Value = 0
         Next
+        Remainder = 0
         dgAR.SelectionMode = DataGridViewSelectionMode.FullRowSelect
         dgAR.MultiSelect = False
         BSar.MoveFirst()
@@ -403,8 +412,8 @@ Public Class frmAcctsReceivable
                 .Item("paidinfull") = True
             End With
 
-            ' This early exit depends on the Remainder already stored. Otherwise the greedy pass
-            ' below also runs.
+            ' Remainder was cleared above, so an exact match exits here without the greedy pass
+            ' below.
             If Remainder = 0 Then
                 lblUnable.Text = "YOU MAY NOW POST THE TRANSACTION"
                 lblUnable.Visible = True
@@ -454,12 +463,13 @@ Public Class frmAcctsReceivable
             Remainder = txtFundsRecv.Text
             lblRemainder.Text = Format(Remainder, "c2")
             lblUnable.Visible = True
-            ' Undoes the greedy pass. Each applied amount is copied back into unpaid through the
-            ' grid cells, and paidinfull is then cleared on every row, not only the selected ones.
+            ' Undoes the greedy pass. Each applied amount is added back into unpaid through the
+            ' grid cells, so the first row, which BSar.MoveFirst selected without paying it, keeps
+            ' its unpaid. paidinfull is then cleared on every row, not only the selected ones.
             For Each row In dgAR.SelectedRows
                 ' REVERSE  
                 row.Selected = False
-                row.Cells("UNPAID").Value = row.Cells("Applied").Value
+                row.Cells("UNPAID").Value = row.Cells("UNPAID").Value + row.Cells("Applied").Value
                 row.Cells("APPLIED").Value = 0
             Next
             For Each DROW In DS.Tables("custstatement").Rows
@@ -549,11 +559,15 @@ Public Class frmAcctsReceivable
             Exit Sub
         Else : With DS.Tables("custstatement").Rows(RI)
                 If .Item("transtype") = "CREDIT" Then
+                    ' Applied is the credit negated, as the greedy pass in AutoApply applies a
+                    ' credit's negative unpaid, so posting leaves the used credit at 0. The row is
+                    ' selected so that posting marks it used.
                     Remainder = Remainder + .Item("credit")
-                    .Item("Appliedamt") = .Item("credit")
-                    .Item("unpaid") = .Item("credit") - .Item("appliedamt")
+                    .Item("Appliedamt") = -.Item("credit")
+                    .Item("unpaid") = .Item("credit") + .Item("appliedamt")
                     .Item("paidinfull") = True
                     lblRemainder.Text = Format(Remainder, "c2")
+                    dgAR.Rows(RI).Selected = True
                     Exit Sub
                 End If
             End With

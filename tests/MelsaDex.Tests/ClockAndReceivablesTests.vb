@@ -238,6 +238,69 @@ Public Class ClockAndReceivablesTests
         Assert.Equal({0D, -20D}, {CDec(f.dgAR.Rows(1).Cells("debit").Value), CDec(f.dgAR.Rows(1).Cells("unpaid").Value)})
     End Sub
 
+    ''' <summary>Cash of 50 fits neither invoice of 100 nor 70; in manual mode it is clicked onto the 100.</summary>
+    <Fact>
+    Public Sub ReceivablesFailedApplyKeepsEachUnpaid()
+        AddCustomer("C274", "Pike Farms", 170D)
+        AddInvoice("C274", "27401", #3/2/2026#, 100D)
+        AddInvoice("C274", "27402", #3/5/2026#, 70D)
+        Dim f = Receivables("Pike")
+        CashIn(f, "3/10/2026", "50")
+        f.btnManual.PerformClick()
+        CallPrivate(f, "dgAR_RowHeaderMouseClick", f.dgAR, New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        f.btnPost.PerformClick() : Pump()
+        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
+        Assert.Equal({"50 50 False", "70 0 False"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+    End Sub
+
+    ''' <summary>Cash of 50 fits neither invoice of 100 nor 70; then 70 is entered instead and pays the 70 alone.</summary>
+    <Fact>
+    Public Sub ReceivablesExactFundsAfterFailedApplyPayThatInvoice()
+        AddCustomer("C271", "Mott Farms", 170D)
+        AddInvoice("C271", "27101", #3/2/2026#, 100D)
+        AddInvoice("C271", "27102", #3/5/2026#, 70D)
+        Dim f = Receivables("Mott")
+        CashIn(f, "3/10/2026", "50")
+        CashIn(f, "3/10/2026", "70")
+        f.btnPost.PerformClick() : Pump()
+        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
+        Assert.Equal({"100 0 False", "0 70 True"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+    End Sub
+
+    ''' <summary>Cash of 70 pays the invoice of 70; then 170 is entered instead and pays both invoices.</summary>
+    <Fact>
+    Public Sub ReceivablesChangedFundsAfterAppliedPaymentPayAnew()
+        AddCustomer("C272", "Nash Farms", 170D)
+        AddInvoice("C272", "27201", #3/2/2026#, 100D)
+        AddInvoice("C272", "27202", #3/5/2026#, 70D)
+        Dim f = Receivables("Nash")
+        CashIn(f, "3/10/2026", "70")
+        CashIn(f, "3/10/2026", "170")
+        f.btnPost.PerformClick() : Pump()
+        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
+        Assert.Equal({"0 100 True", "0 70 True"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+        Assert.Equal(0D, CDec(Rows("select arbal from custmast")(0)(0)))
+    End Sub
+
+    ''' <summary>Cash of 70 in manual mode: 70 on an invoice of 100, then the credit of 20 clicked, then that 20 on an invoice of 50.</summary>
+    <Fact>
+    Public Sub ReceivablesManualCreditUsedIsPosted()
+        AddCustomer("C273", "Owen Farms", 130D)
+        AddInvoice("C273", "27301", #3/2/2026#, 100D)
+        Exec("insert into salesjour (jornum,transtype,transnum,custnum,paidinfull,credit,unpaid,originaldate,transdate) values ('J9','CREDIT','J9',?,0,20,-20,?,?)", "C273", #3/3/2026#, #3/3/2026#)
+        AddInvoice("C273", "27302", #3/4/2026#, 50D)
+        Dim f = Receivables("Owen")
+        CashIn(f, "3/10/2026", "70")
+        f.btnManual.PerformClick()
+        For Each row In {0, 1, 2}
+            CallPrivate(f, "dgAR_RowHeaderMouseClick", f.dgAR, New DataGridViewCellMouseEventArgs(-1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
+        Next
+        f.btnPost.PerformClick() : Pump()
+        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
+        Assert.Equal({"30 70 False", "30 20 False", "0 0 True"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+        Assert.Equal(60D, CDec(Rows("select arbal from custmast")(0)(0)))
+    End Sub
+
     ''' <summary>A COD balance of 100 paid by check 1234 in the payment window Bill Out opens.</summary>
     <Fact>
     Public Sub CodPaymentJournalsItsOrderAndCheckNumber()
