@@ -38,8 +38,8 @@ Partial Public Class frmSalesOrder
         'MODIFY THE VALUES IN THE SALESORD ROWS TO REFLECT THE NEW TRANSACTION TYPE AND THE SIGN CHANGES
 
         With DS.Tables("salesord").Rows(0)
-            ' transdate is later concatenated as text between # delimiters into every postsales
-            ' insert, so its short-date text form is what those rows carry.
+            ' transdate is later bound as a parameter of every postsales insert, so today's date,
+            ' without a time, is what those rows carry.
             .Item("transdate") = FormatDateTime(Now, DateFormat.ShortDate)
             .Item("originaldate") = FormatDateTime(Now, DateFormat.ShortDate)
             .Item("transtype") = "CREDIT MEMO"
@@ -74,11 +74,13 @@ Partial Public Class frmSalesOrder
 
             'THE SAME TEXT VALUES ARE PASSED AS PARAMETERS TO EACH POSTSALES ROW
             CMD.Parameters.Clear()
-            ' These four positional values bind in order to the four ? marks in each postsales
-            ' insert (jornum, compname, transnum, entitynum). They are added once and reused by
-            ' all five inserts, because only CommandText changes between them. If(x, "") sends an
-            ' empty string when a field is Nothing.
+            ' These six positional values bind in order to the six ? marks in each postsales
+            ' insert (jornum, transdate, actval, compname, transnum, entitynum). They are added
+            ' once and reused by all five inserts; between them only CommandText and the amount,
+            ' the third value, change. If(x, "") sends an empty string when a field is Nothing.
             CMD.Parameters.AddWithValue("?", If(jornum, ""))
+            CMD.Parameters.AddWithValue("?", .Item("transdate"))
+            CMD.Parameters.AddWithValue("?", 0D)
             CMD.Parameters.AddWithValue("?", If(CompName, ""))
             CMD.Parameters.AddWithValue("?", If(Transnum, ""))
             CMD.Parameters.AddWithValue("?", If(CustNum, ""))
@@ -89,7 +91,8 @@ Partial Public Class frmSalesOrder
             ' Each insert posts one account line. Its amount comes from the header field already
             ' negated above, and the transtype column gets the literal 'INVOICE'. A DBNull amount
             ' makes CDec throw, which stops the posting at this line.
-            SQ = SQ & "(?,#" & .Item("transdate") & "#,'400'," & CDec(.Item("parts")) & ",'PENDING',?,?,'INVOICE',?)"
+            SQ = SQ & "(?,?,'400',?,'PENDING',?,?,'INVOICE',?)"
+            CMD.Parameters(2).Value = CDec(.Item("parts"))
             CMD.CommandText = SQ
             CMD.ExecuteNonQuery()
 
@@ -99,20 +102,23 @@ Partial Public Class frmSalesOrder
             ' This line and the ones below copy the parts insert and change only the account
             ' literal and the header field. Their amounts keep the signs set earlier in this
             ' method.
-            SQ = SQ & "(?,#" & .Item("transdate") & "#,'401A'," & CDec(.Item("labor")) & ",'PENDING',?,?,'INVOICE',?)"
+            SQ = SQ & "(?,?,'401A',?,'PENDING',?,?,'INVOICE',?)"
+            CMD.Parameters(2).Value = CDec(.Item("labor"))
             CMD.CommandText = SQ
             CMD.ExecuteNonQuery()
 
             'DISCOUNT
             SQ = "insert into postsales (jornum,transdate,actnum,actval,poststat,compname,transnum,transtype,entitynum) values"
-            SQ = SQ & "(?,#" & .Item("transdate") & "#,'410'," & CDec(.Item("discount")) & ",'PENDING',?,?,'INVOICE',?)"
+            SQ = SQ & "(?,?,'410',?,'PENDING',?,?,'INVOICE',?)"
+            CMD.Parameters(2).Value = CDec(.Item("discount"))
             CMD.CommandText = SQ
             CMD.ExecuteNonQuery()
 
             'FREIGHT
 
             SQ = "insert into postsales (jornum,transdate,actnum,actval,poststat,compname,transnum,transtype,entitynum) values"
-            SQ = SQ & "(?,#" & .Item("transdate") & "#,'409'," & CDec(.Item("freight")) & ",'PENDING',?,?,'INVOICE',?)"
+            SQ = SQ & "(?,?,'409',?,'PENDING',?,?,'INVOICE',?)"
+            CMD.Parameters(2).Value = CDec(.Item("freight"))
             CMD.CommandText = SQ
             CMD.ExecuteNonQuery()
 
@@ -120,8 +126,9 @@ Partial Public Class frmSalesOrder
 
             SQ = "insert into postsales (jornum,transdate,actnum,actval,poststat,compname,transnum,transtype,entitynum) values"
             ' The sales tax line is the last postsales write. All five lines share the same
-            ' transdate and the same four bound parameters.
-            SQ = SQ & "(?,#" & .Item("transdate") & "#,'205'," & CDec(.Item("salestax")) & ",'PENDING',?,?,'INVOICE',?)"
+            ' transdate and the same five other bound values.
+            SQ = SQ & "(?,?,'205',?,'PENDING',?,?,'INVOICE',?)"
+            CMD.Parameters(2).Value = CDec(.Item("salestax"))
             CMD.CommandText = SQ
             CMD.ExecuteNonQuery()
 
@@ -449,7 +456,8 @@ Partial Public Class frmSalesOrder
 
     ''' <summary>
     ''' For column index 10, the shared nUpDown control is laid over the clicked cell and seeded
-    ''' from that cell's value. RowNum is stored so nUpDown_ValueChanged knows which row to reprice.
+    ''' from that cell's value, if it has one. RowNum is stored so nUpDown_ValueChanged knows which
+    ''' row to reprice.
     ''' A cell value outside 1 to 100 makes setting nUpDown.Value throw.
     ''' </summary>
     Private Sub DgItems_CellClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellClick
@@ -473,8 +481,8 @@ Partial Public Class frmSalesOrder
             ' nUpDown was added to the grid's Controls, so this position is relative to the grid.
             nUpDown.Location = New Point(CellRect.X, CellRect.Y)
 
-            'set the value
-            nUpDown.Value = DgItems.CurrentCell.Value
+            'set the value; an empty cell leaves the control's value as it is
+            If DgItems.CurrentCell.Value IsNot Nothing AndAlso Not IsDBNull(DgItems.CurrentCell.Value) Then nUpDown.Value = DgItems.CurrentCell.Value
 
             'set visible
             nUpDown.Visible = True

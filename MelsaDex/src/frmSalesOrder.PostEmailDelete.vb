@@ -8,7 +8,8 @@ Partial Public Class frmSalesOrder
     ''' <summary>
     ''' Posting runs in three stages: first the order row is edited in memory and COD payment is
     ''' recorded; then SaveAll is called; then one transaction writes the ledger, stock, journal and
-    ''' balance changes. The invoice is printed twice at the end, and the form resets and closes.
+    ''' balance changes. Once that commits, the invoice is printed twice, and the form resets and
+    ''' closes.
     ''' </summary>
     Private Sub payment_PostInvoice(ByVal BalDue As Decimal) Handles payment.PostInvoice
 
@@ -22,7 +23,7 @@ Partial Public Class frmSalesOrder
             With DS.Tables("SALESORD").Rows(0)
                 If cmbSOTerms.Text = "COD" Then
                     ' This COD payment row uses its own connection with no transaction, so a
-                    ' rollback in the later block does not remove it.
+                    ' rollback in the later block does not remove it; its Catch deletes it.
                     SQ = "INSERT INTO postsales (jornum, transdate, actnum, actval, poststat, compname, transnum, transtype, entitynum) VALUES (?, ?, ?, ?, ?, ?, ?, ?, ?)"
 
                     Using Mycomm As New OleDb.OleDbCommand(SQ, MyConn)
@@ -283,15 +284,21 @@ Partial Public Class frmSalesOrder
                 MyTrans.Commit()
 
             Catch ex As Exception
-                ' After the message and rollback the method continues, so the invoice is still
-                ' built, printed and the form reset.
+                ' After the message and rollback the COD payment row written above, outside the
+                ' transaction, is taken out too, and the method stops: nothing is printed and the
+                ' form stays open on the order.
                 MsgBox("Transaction error in Payables Posting: " & ex.Message & ". Rolled back.")
                 MyTrans.Rollback()
+                Using MyCommand As New OleDb.OleDbCommand("DELETE FROM postsales WHERE transnum = ? AND actnum = '2280'", MyConn)
+                    MyCommand.Parameters.Add("transnum", OleDb.OleDbType.VarChar).Value = Transnum
+                    MyCommand.ExecuteNonQuery()
+                End Using
+                Exit Sub
             End Try
         End Using
 
-        ' The report is built from Transnum on a fresh connection after the transaction block has
-        ' finished, whichever way it ended.
+        ' The report is built from Transnum on a fresh connection once the transaction has been
+        ' committed.
         RPT = New Invoice(Transnum, GetConnection())
         RPT.MakeInvoice()
 
@@ -340,16 +347,14 @@ Partial Public Class frmSalesOrder
 
             Case "PrintOne"
                 ' Each branch raises ResetForm only after the invoice work for that branch is
-                ' done.
-                PrintInvoice = New Invoice(Transnum, GetConnection())
-                PrintInvoice.MakeInvoice()
+                ' done. The ready report is printed as it is; building it again would raise this
+                ' event again.
+                reportprocessor.PrintReport(ReadyReport, printersettings)
                 RaiseEvent ResetForm(Me, StartUpMode)
 
             Case "PrintTwo"
                 For i As Integer = 0 To 1
-                    PrintInvoice = New Invoice(Transnum, GetConnection())
-
-                    PrintInvoice.MakeInvoice()
+                    reportprocessor.PrintReport(ReadyReport, printersettings)
                 Next
                 RaiseEvent ResetForm(Me, StartUpMode)
             Case "EmailOne"
@@ -387,11 +392,16 @@ Partial Public Class frmSalesOrder
                 myMail.Body = "The attached file is recent invoice or estimate in PDF format, do not reply to this email"
 
                 'send mail
-                mySMTP.Send(myMail)
-                ' The sent message lets go of Invoice.pdf, which the next e-mail deletes and exports
-                ' again; Mono's MailMessage.Dispose leaves the attachments open, so they go first.
-                myMail.Attachments.Dispose()
-                myMail.Dispose()
+                Try
+                    mySMTP.Send(myMail)
+                Finally
+                    ' Sent or not, the message lets go of Invoice.pdf, which the next e-mail deletes
+                    ' and exports again; Mono's MailMessage.Dispose leaves the attachments open, so
+                    ' they go first. The client closes its connection.
+                    myMail.Attachments.Dispose()
+                    myMail.Dispose()
+                    mySMTP.Dispose()
+                End Try
                 ' The message box is shown only after Send returns; a send failure throws out of
                 ' the handler before ResetForm is raised.
                 MsgBox("Mail Sent")

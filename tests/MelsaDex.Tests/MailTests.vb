@@ -71,6 +71,24 @@ Public Class MailTests
         Assert.Contains("Fleet Account", text)
     End Sub
 
+    ''' <summary>An e-mail that fails to send (the server's certificate refused) lets go of Invoice.pdf too, so the next one is sent.</summary>
+    <Fact>
+    Public Sub SalesOrderEmailAfterAFailedSendIsSent()
+        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
+        f.Show() : Pump()
+        f.txtBillNo.Text = "1042"
+        CallPrivate(f, "txtBillNo_KeyUp", f.txtBillNo, New KeyEventArgs(Keys.Enter))
+        Net.ServicePointManager.ServerCertificateValidationCallback = Function(s, c, ch, e) False
+        Try
+            Assert.ThrowsAny(Of Exception)(Sub() CallPrivate(f, "btnEmail_Click", f, EventArgs.Empty))
+        Finally
+            Net.ServicePointManager.ServerCertificateValidationCallback = Nothing
+        End Try
+        Dim eml = SentMail(Sub() CallPrivate(f, "btnEmail_Click", f, EventArgs.Empty))
+        f.Close()
+        Assert.Contains("1042", InvoiceText(eml))
+    End Sub
+
     <Fact>
     Public Sub MultiMailKeepsTheAddressListAndSendsToTheHighlightedAddresses()
         Dim f As New MultiMail

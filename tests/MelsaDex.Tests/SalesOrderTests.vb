@@ -506,4 +506,65 @@ Public Class SalesOrderTests
         Assert.Equal(left, fresh.Transnum)
         menu.Close()
     End Sub
+
+    ''' <summary>
+    ''' A COD Bill Out whose posting fails (its stock table is gone): nothing is printed, the screen
+    ''' stays on the order, and no payment line is left in postsales.
+    ''' </summary>
+    <Fact>
+    Public Sub FailedBillOutPrintsNothingAndLeavesNoPostsalesLine()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Exec("DROP TABLE partstraffic")
+        OnTop(Of dlgPayment)(Sub(d) Pay(d, d.txtPmtAmt1.Text))
+        Click(f, "btnBillOut_Click")
+        Assert.Equal({0, 0}, {Printed(), Rows("select * from postsales").Count})
+        Assert.False(f.IsDisposed)
+    End Sub
+
+    ''' <summary>With the invoice action "PrintTwo", the ready invoice is printed twice.</summary>
+    <Fact>
+    Public Sub ReadyInvoiceIsPrintedTwiceForPrintTwo()
+        Dim trans = BillOut("NET001")
+        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED", .Transnum = trans}
+        f.Show() : Pump()
+        GetType(frmSalesOrder).GetField("InvoiceAction", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, "PrintTwo")
+        Dim rpt As New clsAllReports.Invoice(trans, Module1.GetConnection())
+        rpt.MakeInvoice()
+        CallPrivate(f, "PrintInvoice_RptRdy", rpt)
+        Assert.Equal(4, Printed())
+    End Sub
+
+    ''' <summary>A credit memo made under German settings (day-first dates, decimal comma) posts today's date and its amounts.</summary>
+    <Fact>
+    Public Sub CreditMemoPostsUnderGermanSettings()
+        Dim trans = BillOut("NET001")
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("de-DE")
+        Dim f As New frmSalesOrder With {.StartUpMode = "BILLED"}
+        f.Show() : Pump()
+        f.txtBillNo.Text = trans
+        CallPrivate(f, "txtBillNo_KeyUp", f.txtBillNo, New KeyEventArgs(Keys.Enter))
+        CallPrivate(f, "Payment_CreditPosted", -206.81D)
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-US")
+        Dim p = Rows("select transdate, actval from postsales where actnum = '205'")(0)
+        Assert.Equal({Today, Val("select salestax from salesjour where transtype = 'CREDIT MEMO'")}, {CDate(p(0)), CDec(p(1))})
+        Assert.Equal(-25D, Val("select actval from postsales where actnum = '400'"))
+    End Sub
+
+    ''' <summary>
+    ''' The markup column entered on a line whose percentage is still empty. Entering it ends with a
+    ''' synthetic double click through libuser32, which the test host does not find beside the
+    ''' shadow copy of the program it runs.
+    ''' </summary>
+    <Fact>
+    Public Sub MarkupColumnIsEnteredOnALineWithNoPercentage()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        Try
+            f.DgItems.CurrentCell = f.DgItems(10, 0)
+        Catch ex As DllNotFoundException
+        End Try
+        Assert.True(CType(GetPrivate(f, "nUpDown"), NumericUpDown).Visible)
+    End Sub
 End Class
