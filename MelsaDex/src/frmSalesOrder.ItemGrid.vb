@@ -56,24 +56,26 @@ Partial Public Class frmSalesOrder
         If DS.Tables("ITEMLIST").Rows.Count > 0 Then
             lblRightCorner.Text = "EXACT MATCH, PROCEED WITH VALUES"
             SOGRIDINSTRUCTIONS.Text = "EXACT MATCH, PROCEED WITH VALUES"
-            ' A DataRow marked Deleted cannot have its fields written, so the fill is abandoned
-            ' with a warning when the grid row index lands on a deleted so_items row.
-            If DS.Tables("SO_ITEMS").Rows(e.RowIndex).RowState = DataRowState.Deleted Then
+            ' The so_items row is the one the grid row shows: a deleted row stays in Rows until the
+            ' save, so the grid row index is no index into Rows. A DataRow marked Deleted cannot
+            ' have its fields written, so the fill is abandoned with a warning on one.
+            Dim ItemRow As DataRow = CType(DgItems.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+            If ItemRow.RowState = DataRowState.Deleted Then
                 SV = "This sales order has been contamanated. Suggest it be deleted."
                 MsgBox(SV)
                 Exit Sub
             End If
             ' The item's lastcost becomes the line's cost and its listprice becomes the line's
             ' price. The other fields are copied under the same names.
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("SysPartId", DS.Tables("ITEMLIST").Rows(0).Item("syspartid"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("VendNum", DS.Tables("ITEMLIST").Rows(0).Item("VendNum"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("PartNO", DS.Tables("ITEMLIST").Rows(0).Item("PartNo"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("PartName", DS.Tables("ITEMLIST").Rows(0).Item("PartName"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("unitmeas", DS.Tables("ITEMLIST").Rows(0).Item("unitmeas"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("cost", DS.Tables("ITEMLIST").Rows(0).Item("lastcost"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("price", DS.Tables("ITEMLIST").Rows(0).Item("listprice"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("taxable", DS.Tables("ITEMLIST").Rows(0).Item("taxable"))
-            DS.Tables("so_items").Rows(e.RowIndex).SetField(Of Object)("COLORCODE", DS.Tables("ITEMLIST").Rows(0).Item("COLORCODE"))
+            ItemRow.SetField(Of Object)("SysPartId", DS.Tables("ITEMLIST").Rows(0).Item("syspartid"))
+            ItemRow.SetField(Of Object)("VendNum", DS.Tables("ITEMLIST").Rows(0).Item("VendNum"))
+            ItemRow.SetField(Of Object)("PartNO", DS.Tables("ITEMLIST").Rows(0).Item("PartNo"))
+            ItemRow.SetField(Of Object)("PartName", DS.Tables("ITEMLIST").Rows(0).Item("PartName"))
+            ItemRow.SetField(Of Object)("unitmeas", DS.Tables("ITEMLIST").Rows(0).Item("unitmeas"))
+            ItemRow.SetField(Of Object)("cost", DS.Tables("ITEMLIST").Rows(0).Item("lastcost"))
+            ItemRow.SetField(Of Object)("price", DS.Tables("ITEMLIST").Rows(0).Item("listprice"))
+            ItemRow.SetField(Of Object)("taxable", DS.Tables("ITEMLIST").Rows(0).Item("taxable"))
+            ItemRow.SetField(Of Object)("COLORCODE", DS.Tables("ITEMLIST").Rows(0).Item("COLORCODE"))
             DgItems.Refresh()
             ' A COLORCODE longer than 4 characters unlocks column 4. For example, "BLUE" (4
             ' characters) leaves the column read-only, while "GREEN" (5 characters) makes it
@@ -111,8 +113,12 @@ Partial Public Class frmSalesOrder
     ''' </summary>
     Private Sub DgItems_CellLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DgItems.CellLeave
         If Not (e.ColumnIndex = 2 Or e.ColumnIndex = 6) Then Exit Sub
-        With DS.Tables("so_items").Rows(e.RowIndex)
-            ' Mono leaves the cell of a deleted line before the grid drops it, its data row already deleted.
+        ' The line's row is the one the grid row shows, as a deleted row stays in Rows until the save.
+        ' Mono leaves the cell of a deleted line before the grid drops it, its data row already
+        ' deleted: the grid row then shows the next line's row, or none under the last line.
+        Dim ItemView As DataRowView = TryCast(DgItems.Rows(e.RowIndex).DataBoundItem, DataRowView)
+        If ItemView Is Nothing Then Exit Sub
+        With ItemView.Row
             If Type.GetType("Mono.Runtime") IsNot Nothing AndAlso (.RowState And (DataRowState.Detached Or DataRowState.Deleted)) <> 0 Then Exit Sub
             If IsDBNull(.Item("quan")) Or IsDBNull(.Item("price")) Then Exit Sub
             .Item("extprice") = .Item("quan") * .Item("price")
@@ -156,7 +162,7 @@ Partial Public Class frmSalesOrder
         If MsgBox("Delete this row.  Are you sure", MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
         ' Delete only marks the row as Deleted. It stays in Rows, which is why the renumbering
         ' loop below has to skip it.
-        DS.Tables("SO_ITEMS").Rows.Item(er).Delete()
+        CType(DgItems.Rows(er).DataBoundItem, DataRowView).Row.Delete()
         Tasknum = 0 '  next block will read current rows (non-deleted) and renumber them
         ' Example: with rows numbered 1, 2 and 3 and row 2 deleted, the remaining rows become 1
         ' and 2.
@@ -382,7 +388,7 @@ Partial Public Class frmSalesOrder
            DS.Tables("so_items").Rows.Count > so_itemCurrRow Then
 
             Dim ROW_ITEMLIST As DataRow = DS.Tables("ITEMLIST").Rows(0)
-            Dim ROW_SOITEMSROW As DataRow = DS.Tables("so_items").Rows(so_itemCurrRow)
+            Dim ROW_SOITEMSROW As DataRow = CType(DgItems.Rows(so_itemCurrRow).DataBoundItem, DataRowView).Row
 
 
             With ROW_SOITEMSROW

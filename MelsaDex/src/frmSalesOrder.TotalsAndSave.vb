@@ -255,11 +255,13 @@ Partial Public Class frmSalesOrder
             Using da As OleDb.OleDbDataAdapter = GetDataAdapter(SQITEMS, cn)
                 Dim cb As OleDb.OleDbCommandBuilder = New OleDb.OleDbCommandBuilder(da)
                 Try
-                    ' A failure here is only reported. The delete step below still runs and SAVED
-                    ' is still set to True.
+                    ' A failure here ends the save: the delete step below is skipped and SAVED is
+                    ' False, so the order does not count as saved.
                     da.Update(DS.Tables("SO_ITEMS"))
                 Catch ex As Exception
                     MsgBox("Failed to update: " & ex.Message)
+                    SAVED = False
+                    Exit Sub
                 End Try
             End Using
             'delete inserted rows that were removed by the user
@@ -369,21 +371,25 @@ Partial Public Class frmSalesOrder
             End Using
 
             Me.DgItems.RefreshEdit()
-            ' The grid row index is used directly as the so_items row index, so grid order and
-            ' table row order must match.
+            ' The so_items row is the one the current grid row shows, as a deleted row stays in
+            ' Rows until the save and the grid row index is then no index into Rows.
             so_itemCurrRow = Me.DgItems.CurrentRow.Index
+            Dim ItemRow As DataRow = CType(Me.DgItems.CurrentRow.DataBoundItem, DataRowView).Row
             If Me.DS.Tables("ITEMLIST").Rows.Count > 0 Then
                 Me.lblRightCorner.Text = "EXACT MATCH, PROCEED WITH VALUES"
                 Me.SOGRIDINSTRUCTIONS.Text = "EXACT MATCH, PROCEED WITH VALUES"
                 ' Only the first matching item is copied. lastcost becomes the line cost and
                 ' listprice becomes the line price.
-                Me.DS.Tables("so_items").Rows.Item(Me.so_itemCurrRow).SetField("SysPartId", Me.DS.Tables("ITEMLIST").Rows(0).Item("syspartid"))
-                Me.DS.Tables("so_items").Rows.Item(Me.so_itemCurrRow).SetField("PartNO", Me.DS.Tables("ITEMLIST").Rows(0).Item("PartNo"))
-                Me.DS.Tables("so_items").Rows.Item(Me.so_itemCurrRow).SetField("PartName", Me.DS.Tables("ITEMLIST").Rows(0).Item("PartName"))
-                Me.DS.Tables("so_items").Rows.Item(Me.so_itemCurrRow).SetField("unitmeas", Me.DS.Tables("ITEMLIST").Rows(0).Item("unitmeas"))
-                Me.DS.Tables("so_items").Rows.Item(Me.so_itemCurrRow).SetField("cost", Me.DS.Tables("ITEMLIST").Rows(0).Item("lastcost"))
-                Me.DS.Tables("so_items").Rows.Item(Me.so_itemCurrRow).SetField("price", Me.DS.Tables("ITEMLIST").Rows(0).Item("listprice"))
-                Me.DS.Tables("so_items").Rows.Item(Me.so_itemCurrRow).SetField("taxable", Me.DS.Tables("ITEMLIST").Rows(0).Item("taxable"))
+                ItemRow.SetField("SysPartId", Me.DS.Tables("ITEMLIST").Rows(0).Item("syspartid"))
+                ItemRow.SetField("PartNO", Me.DS.Tables("ITEMLIST").Rows(0).Item("PartNo"))
+                ItemRow.SetField("PartName", Me.DS.Tables("ITEMLIST").Rows(0).Item("PartName"))
+                ItemRow.SetField("unitmeas", Me.DS.Tables("ITEMLIST").Rows(0).Item("unitmeas"))
+                ItemRow.SetField("cost", Me.DS.Tables("ITEMLIST").Rows(0).Item("lastcost"))
+                ItemRow.SetField("price", Me.DS.Tables("ITEMLIST").Rows(0).Item("listprice"))
+                ItemRow.SetField("taxable", Me.DS.Tables("ITEMLIST").Rows(0).Item("taxable"))
+                ' The edit box takes the copied part name, so ending the edit does not write the
+                ' part number a SEARCH line was picked by over it.
+                Me.DgItems.RefreshEdit()
                 Me.DgItems.EndEdit()  'enders the edit trait from the datagrid
 
             End If

@@ -199,6 +199,61 @@ Public Class SalesOrderTests
         Assert.Equal({"P100 3"}, Rows("select partno, quan from so_items").Cast(Of DataRow).Select(Function(r) r(0) & " " & CDec(r(1))))
     End Sub
 
+    ''' <summary>
+    ''' A saved order reopened, its first line deleted (it stays in the table until the save): a
+    ''' part keyed, one picked from the similar numbers and one found by its description on new
+    ''' lines go on those lines, priced by their quantities, and the other lines keep theirs.
+    ''' </summary>
+    <Fact>
+    Public Sub LinesKeyedAfterADeletedLineFillTheLinesShown()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        f.DgItems.CurrentCell = f.DgItems(0, 0)
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
+        Pump(100)
+        CallPrivate(f, "dgItems_UserAddDRow", 2)
+        TypeIn(f, 0, 2, "P100")
+        Cell(f, 2, 2, "2")
+        CallPrivate(f, "dgItems_UserAddDRow", 3)
+        OnTop(Of dlgFindPart)(Sub(d) CallPrivate(d, "MyFindPartsGrid1_UserSelect", "P100"))
+        TypeIn(f, 0, 3, "P10")
+        Cell(f, 2, 3, "3")
+        DescribedLine(f, 4, "SEARCH", "WIP")
+        Cell(f, 2, 4, "4")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal({"SERVICE SHOP LABOR 165", "FREIGHT DELIVERY 15", "P100 WIPER BLADE 25", "P100 WIPER BLADE 37.5", "P100 WIPER BLADE 50"},
+                     Rows("select partno, partname, extprice from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) r(0) & " " & r(1) & " " & CDec(r(2))))
+    End Sub
+
+    ''' <summary>In a reopened order, the first line deleted and then the last one: the middle one stays.</summary>
+    <Fact>
+    Public Sub SecondLineDeletedIsTheOneShown()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        For Each row In {0, 1}
+            f.DgItems.CurrentCell = f.DgItems(0, row)
+            CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
+            Pump(100)
+        Next
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal("SERVICE", Rows("select partno from so_items").Cast(Of DataRow).Single()(0))
+    End Sub
+
+    ''' <summary>The database refusing the changed line: the order is not taken as saved.</summary>
+    <Fact>
+    Public Sub RefusedLineLeavesTheOrderUnsaved()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        Cell(f, 2, 0, "3")
+        Exec("CREATE TRIGGER refuse BEFORE UPDATE ON so_items BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal(2D, Val("select quan from so_items where partno = 'P100'"))
+        Assert.False(CBool(GetPrivate(f, "SAVED")))
+    End Sub
+
     ''' <summary>F2 in the part cell types SERVICE before the Enter it sends: the line is a SERVICE line.</summary>
     <Fact>
     Public Sub F2TypesServiceIntoThePartCell()
@@ -227,7 +282,7 @@ Public Class SalesOrderTests
     Public Sub SearchLineTakesThePickedPart()
         Dim f = AtItemList("COD001")
         DescribedLine(f, 0, "SEARCH", "WIP")
-        Assert.Equal({"P100", "12.5"}, {CStr(f.DgItems(0, 0).Value), CStr(CDec(f.DgItems(6, 0).Value))})
+        Assert.Equal({"P100", "WIPER BLADE", "12.5"}, {CStr(f.DgItems(0, 0).Value), CStr(f.DgItems(1, 0).Value), CStr(CDec(f.DgItems(6, 0).Value))})
     End Sub
 
     ''' <summary>After a SERVICE line, Enter on the next line's part number goes on to its quantity.</summary>
