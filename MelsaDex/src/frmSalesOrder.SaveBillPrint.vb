@@ -2,8 +2,9 @@ Partial Public Class frmSalesOrder
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Marks the header row as an estimate, then calls SaveAll. IgnoreMe is set before the
-    ''' required-box check and SAVED after it, so a save that check stops leaves SAVED as it was.
+    ''' Marks the header row as an estimate, then calls SaveAll, and stops there when SaveAll fails.
+    ''' IgnoreMe is set before the required-box check and SAVED after it, so a save that check
+    ''' stops leaves SAVED as it was.
     ''' </summary>
     Private Sub btnSaveEST_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveEST.Click
         IgnoreLostFocus = True
@@ -26,6 +27,7 @@ Partial Public Class frmSalesOrder
         DS.Tables("SALESORD").Rows(0).Item("transtype") = "ESTIMATE"
 
         SaveAll()
+        If Not SAVED Then Exit Sub
 
         Select Case StartUpMode
 
@@ -52,8 +54,8 @@ Partial Public Class frmSalesOrder
 
 
     ''' <summary>
-    ''' Works like the estimate save but writes SALESORDER into both status fields and has no mode
-    ''' guard or required-box check.
+    ''' Works like the estimate save, stopping too when SaveAll fails, but writes SALESORDER into
+    ''' both status fields and has no mode guard or required-box check.
     ''' </summary>
     Private Sub btnSaveSo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSaveSo.Click
         IgnoreLostFocus = True
@@ -65,6 +67,7 @@ Partial Public Class frmSalesOrder
         DS.Tables("SALESORD").Rows(0).Item("transtype") = "SALESORDER"
 
         SaveAll()
+        If Not SAVED Then Exit Sub
 
         Select Case StartUpMode
             Case "NEW"

@@ -249,9 +249,12 @@ Public Class SalesOrderTests
         Cell(f, 2, 0, "3")
         Exec("CREATE TRIGGER refuse BEFORE UPDATE ON so_items BEGIN SELECT RAISE(ABORT, 'refused'); END")
         CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Dim boxes = BoxTexts.Count
         Click(f, "btnSaveSo_Click")
         Assert.Equal(2D, Val("select quan from so_items where partno = 'P100'"))
         Assert.False(CBool(GetPrivate(f, "SAVED")))
+        ' The failure's box alone: no box says the order has been saved.
+        Assert.Equal(boxes + 1, BoxTexts.Count)
     End Sub
 
     ''' <summary>F2 in the part cell types SERVICE before the Enter it sends: the line is a SERVICE line.</summary>
