@@ -185,8 +185,10 @@ Partial Public Class frmSalesOrder
             Dim Er As Integer
 
             ' The clicked row's tasknum is read before the prompt, but the loop below overwrites
-            ' it anyway.
-            Task = DS.Tables("SO_ITEMS").Rows(e.RowIndex)("tasknum")
+            ' it anyway. The clicked line's row is the one the grid row shows, as a deleted row
+            ' stays in Rows until the save.
+            Dim ItemRow As DataRow = CType(DgItems.Rows(e.RowIndex).DataBoundItem, DataRowView).Row
+            Task = ItemRow("tasknum")
 
             SV = "Would you like to add an empty row below this one?"
             If MsgBox(SV, MsgBoxStyle.YesNo) = MsgBoxResult.No Then Exit Sub
@@ -204,15 +206,16 @@ Partial Public Class frmSalesOrder
 
             ' For a click on index 1 of 4 rows, the new row goes to index 2. After renumbering,
             ' tasknums run 1 to 5 and the new row gets 3.
-            DS.Tables("SO_ITEMS").Rows.InsertAt(NRow, e.RowIndex + 1)
+            DS.Tables("SO_ITEMS").Rows.InsertAt(NRow, DS.Tables("SO_ITEMS").Rows.IndexOf(ItemRow) + 1)
 
+            ' Deleted rows keep their number; their fields cannot be written.
             Er = e.RowIndex + 1
             For I = 0 To DS.Tables("SO_ITEMS").Rows.Count - 1
-                DS.Tables("SO_ITEMS").Rows(I)("tasknum") = I + 1
+                If DS.Tables("SO_ITEMS").Rows(I).RowState <> DataRowState.Deleted Then DS.Tables("SO_ITEMS").Rows(I)("tasknum") = I + 1
             Next I
 
-            ' Uses the same index in the grid, so this relies on the grid rows following the
-            ' table's row order.
+            ' The new row sits right after the clicked line's row, so the grid shows it right
+            ' below that line.
             DgItems.CurrentCell = DgItems.Rows(Er).Cells(0)
             DgItems.BeginEdit(True)
             so_itemCurrRow = e.RowIndex + 1

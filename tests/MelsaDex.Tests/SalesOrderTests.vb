@@ -241,6 +241,22 @@ Public Class SalesOrderTests
         Assert.Equal("SERVICE", Rows("select partno from so_items").Cast(Of DataRow).Single()(0))
     End Sub
 
+    ''' <summary>In a reopened order with its first line deleted, a double click on a line adds the empty line below that one.</summary>
+    <Fact>
+    Public Sub LineAddedBelowAfterADeletedLineGoesBelowTheClickedLine()
+        NewOrder("COD001")
+        Dim f = Reopen("SALESORDERS")
+        f.DgItems.CurrentCell = f.DgItems(0, 0)
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
+        Pump(100)
+        CallPrivate(f, "DgItems_CellMouseDoubleClick", f.DgItems, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+        TypeIn(f, 0, 1, "P100")
+        Cell(f, 2, 1, "3")
+        CallPrivate(f, "DgItems_UserEscape", f.DgItems)
+        Click(f, "btnSaveSo_Click")
+        Assert.Equal({"SERVICE", "P100", "FREIGHT"}, Rows("select partno from so_items order by tasknum").Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+    End Sub
+
     ''' <summary>The database refusing the changed line: the order is not taken as saved.</summary>
     <Fact>
     Public Sub RefusedLineLeavesTheOrderUnsaved()
