@@ -126,6 +126,11 @@ Public Class ClockAndReceivablesTests
     End Function
 
     ''' <summary>Enters cash of amount received on day, with no allowance.</summary>
+    ''' <summary>Each journal row's unpaid, credit and paid-in-full, by transnum, as "unpaid credit paid".</summary>
+    Private Shared Function Invoices() As IEnumerable(Of String)
+        Return Rows("select unpaid, credit, paidinfull from salesjour order by transnum").Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2)))
+    End Function
+
     Private Shared Sub CashIn(f As MelsaDex.frmAcctsReceivable, day As String, amount As String)
         f.SmartDate1.Text = day
         CallPrivate(f.SmartDate1, "ProcessCmdKey", New Message(), Keys.Enter)
@@ -265,8 +270,7 @@ Public Class ClockAndReceivablesTests
         f.btnManual.PerformClick()
         CallPrivate(f, "dgAR_RowHeaderMouseClick", f.dgAR, New DataGridViewCellMouseEventArgs(-1, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
         f.btnPost.PerformClick() : Pump()
-        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
-        Assert.Equal({"50 50 False", "70 0 False"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+        Assert.Equal({"50 50 False", "70 0 False"}, Invoices())
     End Sub
 
     ''' <summary>Cash of 50 fits neither invoice of 100 nor 70; then 70 is entered instead and pays the 70 alone.</summary>
@@ -279,8 +283,7 @@ Public Class ClockAndReceivablesTests
         CashIn(f, "3/10/2026", "50")
         CashIn(f, "3/10/2026", "70")
         f.btnPost.PerformClick() : Pump()
-        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
-        Assert.Equal({"100 0 False", "0 70 True"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+        Assert.Equal({"100 0 False", "0 70 True"}, Invoices())
     End Sub
 
     ''' <summary>Cash of 70 pays the invoice of 70; then 170 is entered instead and pays both invoices.</summary>
@@ -293,8 +296,7 @@ Public Class ClockAndReceivablesTests
         CashIn(f, "3/10/2026", "70")
         CashIn(f, "3/10/2026", "170")
         f.btnPost.PerformClick() : Pump()
-        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
-        Assert.Equal({"0 100 True", "0 70 True"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+        Assert.Equal({"0 100 True", "0 70 True"}, Invoices())
         Assert.Equal(0D, CDec(Rows("select arbal from custmast")(0)(0)))
     End Sub
 
@@ -312,8 +314,7 @@ Public Class ClockAndReceivablesTests
             CallPrivate(f, "dgAR_RowHeaderMouseClick", f.dgAR, New DataGridViewCellMouseEventArgs(-1, row, 0, 0, New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)))
         Next
         f.btnPost.PerformClick() : Pump()
-        Dim inv = Rows("select unpaid, credit, paidinfull from salesjour order by transnum")
-        Assert.Equal({"30 70 False", "30 20 False", "0 0 True"}, inv.Cast(Of DataRow).Select(Function(r) CDec(r(0)).ToString("0") & " " & CDec(r(1)).ToString("0") & " " & CBool(r(2))))
+        Assert.Equal({"30 70 False", "30 20 False", "0 0 True"}, Invoices())
         Assert.Equal(60D, CDec(Rows("select arbal from custmast")(0)(0)))
     End Sub
 

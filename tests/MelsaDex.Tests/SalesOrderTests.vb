@@ -43,6 +43,13 @@ Public Class SalesOrderTests
         f.DgItems.CurrentCell = f.DgItems(col + 1, row)
     End Sub
 
+    ''' <summary>Shift+Delete on the line, answered as the boxes are answered.</summary>
+    Private Shared Sub DeleteLine(f As frmSalesOrder, row As Integer)
+        f.DgItems.CurrentCell = f.DgItems(0, row)
+        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
+        Pump(100)
+    End Sub
+
     ''' <summary>A SERVICE or FREIGHT line: the keyword, then a description picked from the list.</summary>
     Private Shared Sub DescribedLine(f As frmSalesOrder, row As Integer, keyword As String, search As String)
         CallPrivate(f, "dgItems_UserAddDRow", row)
@@ -208,9 +215,7 @@ Public Class SalesOrderTests
     Public Sub LinesKeyedAfterADeletedLineFillTheLinesShown()
         NewOrder("COD001")
         Dim f = Reopen("SALESORDERS")
-        f.DgItems.CurrentCell = f.DgItems(0, 0)
-        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
-        Pump(100)
+        DeleteLine(f, 0)
         CallPrivate(f, "dgItems_UserAddDRow", 2)
         TypeIn(f, 0, 2, "P100")
         Cell(f, 2, 2, "2")
@@ -231,11 +236,8 @@ Public Class SalesOrderTests
     Public Sub SecondLineDeletedIsTheOneShown()
         NewOrder("COD001")
         Dim f = Reopen("SALESORDERS")
-        For Each row In {0, 1}
-            f.DgItems.CurrentCell = f.DgItems(0, row)
-            CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
-            Pump(100)
-        Next
+        DeleteLine(f, 0)
+        DeleteLine(f, 1)
         CallPrivate(f, "DgItems_UserEscape", f.DgItems)
         Click(f, "btnSaveSo_Click")
         Assert.Equal("SERVICE", Rows("select partno from so_items").Cast(Of DataRow).Single()(0))
@@ -246,9 +248,7 @@ Public Class SalesOrderTests
     Public Sub LineAddedBelowAfterADeletedLineGoesBelowTheClickedLine()
         NewOrder("COD001")
         Dim f = Reopen("SALESORDERS")
-        f.DgItems.CurrentCell = f.DgItems(0, 0)
-        CallPrivate(f.DgItems, "ProcessCmdKey", New Message(), Keys.Shift Or Keys.Delete)
-        Pump(100)
+        DeleteLine(f, 0)
         CallPrivate(f, "DgItems_CellMouseDoubleClick", f.DgItems, New DataGridViewCellMouseEventArgs(0, 0, 0, 0, New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
         TypeIn(f, 0, 1, "P100")
         Cell(f, 2, 1, "3")
