@@ -212,7 +212,10 @@ Public Class frmAcctsReceivable
                 DA.Fill(DS, "custstatement")
             End Using
         End Using
-        ' With no rows the method shows the empty grid and leaves before BSar is rebuilt.
+        ' With no rows the method shows the empty grid and leaves before the balance walk. BSar is
+        ' rebuilt first, over the empty table, so AutoApply then finds no row to pay.
+        BSar = New BindingSource
+        BSar.DataSource = DS.Tables("custstatement")
         If DS.Tables("custstatement").Rows.Count = 0 Then
             ApplyInfull = False
             dgAR.Visible = True
@@ -226,8 +229,6 @@ Public Class frmAcctsReceivable
         ' Works backwards from the newest row. Each earlier row gets the balance minus the debit
         ' plus the credit of the row after it. Example: arbal 300 and a last row with debit 100
         ' give that last row 300 and the row before it 200.
-        BSar = New BindingSource
-        BSar.DataSource = DS.Tables("custstatement")
         BSar.MoveLast()
 
         Dim bb As Object
@@ -376,8 +377,9 @@ Public Class frmAcctsReceivable
     ''' leaving 0, so Post is enabled and rows 1 and 3 are selected.
     ''' </summary>
     Private Sub AutoApply()
-        ' CDec throws on blank or non-numeric funds. A total of zero means there is nothing to
-        ' apply.
+        ' Blank funds, as when post mode is chosen again before any are entered, leave nothing to
+        ' apply; CDec throws on non-numeric funds. A total of zero means there is nothing to apply.
+        If txtFundsRecv.Text = "" Then Exit Sub
         ApplyAmt = CDec(txtFundsRecv.Text) + SalesAllowance
         If ApplyAmt = 0 Then Exit Sub
 
@@ -542,8 +544,8 @@ Public Class frmAcctsReceivable
 
         If dgAR.Rows(RI).Cells("transtype").Value = "CREDIT" And Remainder <> 0 Then
             ' The whole remainder becomes this row's credit, with paidinfull False, so posting
-            ' inserts it as a new SALESJOUR credit. Only the label shows 0; the variable is left
-            ' unchanged.
+            ' inserts it as a new SALESJOUR credit, and Remainder is 0, so a later click applies
+            ' none of that money again.
             DS.Tables("custstatement").Rows(RI).Item("appliedamt") = Remainder
             DS.Tables("custstatement").Rows(RI).Item("paidinfull") = False
             DS.Tables("custstatement").Rows(RI).Item("credit") = Remainder
@@ -555,6 +557,7 @@ Public Class frmAcctsReceivable
             btnManual.BackColor = SystemColors.GradientInactiveCaption
             btnPost.Enabled = True
             btnPost.BackColor = Color.Red
+            Remainder = 0
             lblRemainder.Text = Format(0, "c2")
             Exit Sub
         Else : With DS.Tables("custstatement").Rows(RI)

@@ -318,6 +318,49 @@ Public Class ClockAndReceivablesTests
         Assert.Equal(60D, CDec(Rows("select arbal from custmast")(0)(0)))
     End Sub
 
+    ''' <summary>Cash of 200 in manual mode on invoices of 100 and 50: the 50 clicked, then the credit of 150 it leaves, then the 100.</summary>
+    <Fact>
+    Public Sub ReceivablesManualCreditTakesTheRest()
+        AddCustomer("C275", "Ames Farms", 150D)
+        AddInvoice("C275", "27501", #3/2/2026#, 100D)
+        AddInvoice("C275", "27502", #3/4/2026#, 50D)
+        Dim f = Receivables("Ames")
+        CashIn(f, "3/10/2026", "200")
+        f.btnManual.PerformClick()
+        For Each row In {1, 2, 0}
+            Dim r As Rectangle = f.dgAR.GetRowDisplayRectangle(row, False)
+            Dim at As New IntPtr((r.Y + r.Height \ 2) << 16 Or f.dgAR.RowHeadersWidth \ 2)
+            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H201, New IntPtr(1), at))
+            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H202, IntPtr.Zero, at))
+        Next
+        f.btnPost.PerformClick() : Pump()
+        Assert.Equal({"100 0 False", "0 50 True", "-150 150 False"}, Invoices())
+        Assert.Equal(-50D, CDec(Rows("select arbal from custmast")(0)(0)))
+    End Sub
+
+    ''' <summary>A customer with no unpaid items pays cash of 50.</summary>
+    <Fact>
+    Public Sub ReceivablesFundsWithNoUnpaidItems()
+        AddCustomer("C276", "Best Farms", 0D)
+        Dim f = Receivables("Best")
+        CashIn(f, "3/10/2026", "50")
+        Assert.False(f.btnPost.Enabled)
+        f.Close()
+    End Sub
+
+    ''' <summary>History mode, then post mode again before any funds, then cash of 100 pays the invoice of 100.</summary>
+    <Fact>
+    Public Sub ReceivablesBackToPostModeBeforeFunds()
+        AddCustomer("C277", "Cobb Farms", 100D)
+        AddInvoice("C277", "27701", #3/2/2026#, 100D)
+        Dim f = Receivables("Cobb")
+        f.rbHist.Checked = True
+        f.rbPost.Checked = True
+        CashIn(f, "3/10/2026", "100")
+        f.btnPost.PerformClick() : Pump()
+        Assert.Equal({"0 100 True"}, Invoices())
+    End Sub
+
     ''' <summary>A COD balance of 100 paid by check 1234 in the payment window Bill Out opens.</summary>
     <Fact>
     Public Sub CodPaymentJournalsItsOrderAndCheckNumber()
