@@ -139,14 +139,14 @@ Public Class dlgTimeClockTree
             CmdBldr.DataAdapter = DA
             CmdBldr.RefreshSchema()
 
-            ' Any exception from the update is caught and ignored, so the dialog closes the same
-            ' way whether or not the row was saved.
+            ' A failed update is shown to the user, who is told the punch was not recorded. The
+            ' dialog then closes the same way and the clock stays usable for another try.
             Try
                 DA.Update(DS.Tables("timesheet"))
                 DS.Tables("timesheet").AcceptChanges()
 
             Catch err As Exception
-
+                MsgBox("Your punch was not recorded: " & err.Message)
             End Try
 
             TimeClock.EnableMe()
@@ -454,7 +454,7 @@ Public Class dlgTimeClockTree
             DS.Tables("timesheet").AcceptChanges()
 
         Catch err As Exception
-
+            MsgBox("Your punch was not recorded: " & err.Message)
         End Try
 
     End Sub

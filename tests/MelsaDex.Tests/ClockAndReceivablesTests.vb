@@ -448,4 +448,27 @@ Public Class ClockAndReceivablesTests
         Assert.True(f.Enabled)
         f.Close()
     End Sub
+
+    ''' <summary>A timesheet that refuses writes: a lunch punch and then a first-ever punch each say the punch was not recorded.</summary>
+    <Fact>
+    Public Sub TimeClockRefusedPunchSaysNotRecorded()
+        Dim empno = AddEmployee("Ed", False)
+        Exec("insert into timesheet (empno,punchdate,time1,durationcode) values (?,?,?,'MR')", empno, Today, Today.AddHours(8))
+        For Each w In {"insert", "update"}
+            Exec("create trigger no" & w & " before " & w & " on timesheet begin select raise(abort, 'timesheet is locked'); end")
+        Next
+        Dim f = Clock()
+        Dim boxes = BoxTexts.Count
+        PunchDialog(f).btn2.PerformClick() : Pump()
+        Assert.Equal(boxes + 1, BoxTexts.Count)
+        Assert.True(IsDBNull(Rows("select time2 from timesheet")(0)(0)))
+        Exec("delete from timesheet")
+        ' The first-punch question, then the box that the punch was not recorded.
+        PunchDialog(f)
+        Assert.Equal(boxes + 3, BoxTexts.Count)
+        Assert.Equal(0, Rows("select * from timesheet").Count)
+        Assert.Equal(ConnectionState.Closed, MelsaDex.Module1.CONN.State)
+        Assert.True(f.Enabled)
+        f.Close()
+    End Sub
 End Class
