@@ -52,8 +52,8 @@ Public Class dlgTimeClockTree
     ''' </summary>
     Private TaskString As String = ""
     ''' <summary>
-    ''' First five characters of the first checked task node, e.g. "10234" from "10234-3 Brakes".
-    ''' Every later task must share it.
+    ''' Order number of the first checked task node, the text before its "-", e.g. "10234" from
+    ''' "10234-3 Brakes". Every later task must share it.
     ''' </summary>
     Private TransNo As String = ""
     Private InQueue As String = ""
@@ -616,9 +616,8 @@ Public Class dlgTimeClockTree
             'if some of this work has already been done. The initial assumption is nothing has. This manipulation
             'runs into the next
             For Each Ditty As DataRow In DS.Tables("tasks").Rows
-                ' The text "transnum-tasknum description" is parsed by TV1_NodeMouseClick:
-                ' characters 1 to 5 give TransNo and character 7 gives the task. This only lines
-                ' up for five-character order numbers and one-digit tasks.
+                ' The text "transnum-tasknum description" is parsed by TV1_NodeMouseClick: the
+                ' text before the "-" gives TransNo and the number after it gives the task.
                 SchildNode = TV1.Nodes(NrParentNode.Index).Nodes.Add(Dr.Item("Transnum") & "-" & Ditty.Item("TaskNum") & _
                                                                      " " & Ditty.Item("txtfLD"))
                 Select Case Ditty.Item("Status")
@@ -676,10 +675,10 @@ Public Class dlgTimeClockTree
             ' The first task fixes TransNo and reveals the log-on button. A task from any other
             ' order clears the tree.
             If Len(TransNo) = 0 Then
-                TransNo = Mid(nodeClicked.Text, 1, 5)
+                TransNo = Mid(nodeClicked.Text, 1, InStr(nodeClicked.Text, "-") - 1)
                 cmdLogSelected.Visible = True
             Else
-                If TransNo <> Mid(nodeClicked.Text, 1, 5) Then
+                If TransNo <> Mid(nodeClicked.Text, 1, InStr(nodeClicked.Text, "-") - 1) Then
                     MsgBox("Invalid punch on another work order.")
                     TV1.Nodes.Clear()
                     Me.Activate()
@@ -688,9 +687,9 @@ Public Class dlgTimeClockTree
             End If
 
             NewStatCode = "TK"
-            ' For "10234-3 Brakes", character 7 is "3", which TwoChar turns into "03". A second
-            ' task 5 makes TaskString "0305".
-            TaskString += TwoChar(CInt(Mid(nodeClicked.Text, 7, 1)))
+            ' For "10234-3 Brakes", the task between the "-" and the space is "3", which TwoChar
+            ' turns into "03". A second task 5 makes TaskString "0305".
+            TaskString += TwoChar(CInt(Split(Mid(nodeClicked.Text, InStr(nodeClicked.Text, "-") + 1), " ")(0)))
             Exit Sub
         ElseIf nodeClicked.ForeColor <> Color.Blue Then 'They are not logged onto this task, so cannot log off now
             nodeClicked.Checked = True
@@ -732,9 +731,11 @@ Public Class dlgTimeClockTree
     Private Sub cmdLogSelected_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdLogSelected.Click
 
         SV = "Log on to RO " & TransNo & ", Tasks " & TaskString
-        ' Answering No only hides the button. TransNo and TaskString keep their values.
+        ' Answering No hides the button and drops the selection, so the next task chosen starts a
+        ' new one.
         If MsgBox(SV, vbYesNo) = MsgBoxResult.No Then
             cmdLogSelected.Visible = False
+            TransNo = "" : TaskString = ""
             Exit Sub
         End If
 
@@ -758,9 +759,18 @@ Public Class dlgTimeClockTree
 
         If PrevStatCode = "TK" Then IsComplete()
 
+        ' The dialog stays open, so the latest punch is read again: a further punch closes the
+        ' task row just opened, not the row Shown loaded.
+        DS.Tables("timesheet").Clear()
+        SetCommandText(SQTIME, Empno)
+        DA.SelectCommand = CMD
+        DA.Fill(DS, "timesheet")
+        Dr = DS.Tables("timesheet").Rows(0) : PrevStatCode = Dr.Item("DurationCode")
+
         TV1.Nodes.Clear()
         Me.Activate()
         cmdLogSelected.Visible = False
+        TransNo = "" : TaskString = ""
 
     End Sub
 

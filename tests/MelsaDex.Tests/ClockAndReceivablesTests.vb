@@ -78,6 +78,9 @@ Public Class ClockAndReceivablesTests
         Exec("insert into schedule (technum,refnum,startdate) values (?,'10234',?)", empno, Today)
         Exec("insert into wo_labor (transnum,tasknum,linecode,status,txtfld,flag) values ('10234',3,'TN','PND','Brakes',0)")
         Exec("insert into wo_labor (transnum,tasknum,linecode,status,txtfld,flag) values ('10234',5,'TN','PND','Rotate tires',0)")
+        Exec("insert into salesord (transnum,transtype,status,custnum,sysvehid,schtime) values ('J10001','SO','ACTIVE','C100',1,?)", Now.AddHours(1))
+        Exec("insert into schedule (technum,refnum,startdate) values (?,'J10001',?)", empno, Today)
+        Exec("insert into wo_labor (transnum,tasknum,linecode,status,txtfld,flag) values ('J10001',12,'TN','PND','Alignment',0)")
         Dim f = Clock()
         PunchDialog(f)
         Dim d = PunchDialog(f)
@@ -85,16 +88,32 @@ Public Class ClockAndReceivablesTests
         Assert.Equal("WO10234 Ford F150 : Acme Motors", d.TV1.Nodes(0).Text)
         Dim task = d.TV1.Nodes(0).Nodes(0)
         Assert.Equal("10234-3 Brakes", task.Text)
-        task.Checked = True
-        CallPrivate(d, "TV1_NodeMouseClick", d.TV1, New TreeNodeMouseClickEventArgs(task, MouseButtons.Left, 1, 0, 0))
-        d.cmdLogSelected.PerformClick() : Pump()
-        Assert.Equal({"ACT", "PND"}, Rows("select status from wo_labor order by tasknum").Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        ' No to the log-on drops the choice: the task chosen again logs on alone.
+        LogOn(d, task, DialogResult.No)
+        LogOn(d, task, DialogResult.Yes)
+        Assert.Equal({"ACT", "PND"}, Rows("select status from wo_labor where transnum = '10234' order by tasknum").Cast(Of DataRow).Select(Function(r) CStr(r(0))))
         Dim last = Rows("select * from timesheet order by [lineno] desc")(0)
         Assert.Equal("TK", last("durationcode"))
         Assert.Equal("10234", last("workorder"))
         Assert.Equal("03", last("taskstring"))
+        ' The tree built again logs on to another order, with a longer number and a two-digit task.
+        d.btn5.PerformClick() : Pump()
+        LogOn(d, d.TV1.Nodes(1).Nodes(0), DialogResult.Yes)
+        Assert.Equal("ACT", Rows("select status from wo_labor where transnum = 'J10001'")(0)(0))
+        last = Rows("select * from timesheet order by [lineno] desc")(0)
+        Assert.Equal({"TK", "J10001", "12"}, {last("durationcode"), last("workorder"), last("taskstring")})
+        ' That punch closed the first task's row: MR, then both task rows, only the last one open.
+        Assert.Equal({"MR", "TK", "TK"}, Rows("select durationcode from timesheet order by [lineno]").Cast(Of DataRow).Select(Function(r) CStr(r(0))))
+        Assert.Equal(1, Rows("select * from timesheet where time2 is null").Count)
         d.btn9.PerformClick() : Pump()
         f.Close()
+    End Sub
+    ''' <summary>Checks a task of the log-on tree and presses the log-on button, answering its box with answer.</summary>
+    Private Shared Sub LogOn(d As MelsaDex.dlgTimeClockTree, task As TreeNode, answer As DialogResult)
+        task.Checked = True
+        CallPrivate(d, "TV1_NodeMouseClick", d.TV1, New TreeNodeMouseClickEventArgs(task, MouseButtons.Left, 1, 0, 0))
+        AnswerBoxes(answer)
+        d.cmdLogSelected.PerformClick() : Pump()
     End Sub
     ''' <summary>A short last day whose warning is cancelled closes the dialog and the connection, with no punch.</summary>
     <Fact>
