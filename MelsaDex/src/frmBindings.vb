@@ -110,12 +110,12 @@ Public Class frmBindings
     End Sub
 
     Private Sub btnSet1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnSet1.Click
-        ' The text is converted implicitly to an Integer, so non-numeric input throws.
-        CBCust.Position = txtDG1setindex.Text
+        ' Text that is not a whole number, as the box's empty start, leaves the position as it is.
+        If Integer.TryParse(txtDG1setindex.Text, Index1) Then CBCust.Position = Index1
     End Sub
 
     Private Sub btnSet2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSet2.Click
-        CBVend.Position = dg2setindex.Text
+        If Integer.TryParse(dg2setindex.Text, index2) Then CBVend.Position = index2
     End Sub
 
     Private Sub CBCust_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CBCust.PositionChanged

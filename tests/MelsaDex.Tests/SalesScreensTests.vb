@@ -547,7 +547,7 @@ Public Class SalesScreensTests
         Assert.Equal("4", Rows("select onhand from itemlist where partno = 'CD-200'")(0)(0).ToString())
     End Sub
 
-    ''' <summary>Bindings screen (sales menu Button1): each up or down button steps from the row the grid is on, also after loading and past the end.</summary>
+    ''' <summary>Bindings screen (sales menu Button1): each up or down button steps from the row the grid is on, also after loading and past the end; SET POSITION with its box empty or not a number leaves the row.</summary>
     <Fact>
     Public Sub BindingsButtonsStepFromCurrentRow()
         For Each n In {"A", "B", "C", "D", "E"}
@@ -562,6 +562,9 @@ Public Class SalesScreensTests
         Click(f, f.dg2dwn, "dg2dwn_Click")
         Click(f, f.dg2dwn, "dg2dwn_Click")
         Click(f, f.dg2up, "dg2up_Click")
+        f.dg2setindex.Text = "x"
+        Click(f, f.btnSet1, "btnSet1_Click")
+        Click(f, f.btnSet2, "btnSet2_Click")
         Assert.Equal({4, 0}, {CType(GetPrivate(f, "CBCust"), BindingSource).Position, CType(GetPrivate(f, "CBVend"), BindingSource).Position})
         f.Close()
     End Sub
