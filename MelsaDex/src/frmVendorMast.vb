@@ -30,6 +30,11 @@ Public Class frmVendorMast
     ''' </summary>
     Private WithEvents FindVend As New dlgFindVend("ALL")
     Private ReturnFromFindVend As Boolean = False
+    ''' <summary>
+    ''' Set by SaveAll: False when the database refused the update, so its callers stop before
+    ''' clearing the fields or closing the form.
+    ''' </summary>
+    Private SAVED As Boolean
     Private BSvend As BindingSource
     'Fields which hold exit params
     Dim vendnum As String
@@ -290,14 +295,16 @@ Public Class frmVendorMast
     End Sub
 
     ''' <summary>
-    ''' Saves and clears the current vendor, then opens a fresh picker, modal as in Shown. The length
-    ''' test treats a vendor number longer than three characters as a loaded vendor; numbers made by
-    ''' AsignNum, three letters plus three digits, pass it.
+    ''' Saves and clears the current vendor, then opens a fresh picker, modal as in Shown; a failed
+    ''' save stops it on the vendor as it is. The length test treats a vendor number longer than
+    ''' three characters as a loaded vendor; numbers made by AsignNum, three letters plus three
+    ''' digits, pass it.
     ''' </summary>
     Private Sub btnDifVendor_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDifVendor.Click
         'Save previous vendor
         If Not IsDBNull(txtVendNum.Text) And Len(txtVendNum.Text) > 3 Then
             SaveAll()
+            If Not SAVED Then Exit Sub
             DeleteAll()
         End If
 
@@ -325,16 +332,18 @@ Public Class frmVendorMast
     End Sub
 
     ''' <summary>
-    ''' Switches to ISNEW first, so that the name entry handler calls AsignNum and copies primary
-    ''' address lines to the remit fields.
+    ''' Once the previous vendor is saved (a failed save stops it on that vendor), switches to ISNEW,
+    ''' so that the name entry handler calls AsignNum and copies primary address lines to the remit
+    ''' fields.
     ''' </summary>
     Private Sub btnNewVend_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNewVend.Click
-        Mode = Modes.ISNEW
         'Save previous vendor
         If Not IsDBNull(txtVendNum.Text) And Len(txtVendNum.Text) > 3 Then
             SaveAll()
+            If Not SAVED Then Exit Sub
             DeleteAll()
         End If
+        Mode = Modes.ISNEW
 
         If FindVend IsNot Nothing Then
             ' Then close the FindVend form.
@@ -710,7 +719,7 @@ Public Class frmVendorMast
     ''' <summary>
     ''' Both the save button and the X run this. With no vendor loaded, the form simply closes.
     ''' Otherwise type, terms and liability account must be non-empty, and the form stays open when
-    ''' a check fails.
+    ''' a check or the save fails.
     ''' </summary>
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click, btnExitIcon.Click
         ' Check data entry and SAVE VENDMAST.
@@ -735,8 +744,9 @@ Public Class frmVendorMast
             Exit Sub
         End If
 
-        ' A successful pass through the checks always ends with a save and then closing the form.
+        ' A successful pass through the checks ends with a save, and the form closes once it is saved.
         SaveAll()
+        If Not SAVED Then Exit Sub
         Me.Close()
     End Sub
 
@@ -754,6 +764,7 @@ Public Class frmVendorMast
         DR.BeginEdit()
         DR.EndEdit()
 
+        SAVED = False
         Try
             'WRITE DR RECORD TO VENDMAST*************************************************************************************************************
             Using CONN As OleDbConnection = GetConnection()
@@ -767,6 +778,7 @@ Public Class frmVendorMast
                         Dim CMDBLDR As OleDbCommandBuilder = New OleDbCommandBuilder(DA)
                         'TRANSFER FORM.DS.TABLE VENDMAST TO VENDMAST
                         Dim RC As Integer = DA.Update(DS.Tables("vendmast"))
+                        SAVED = True
                         If RC > 0 Then
                             'UPDATE Success
                         Else
@@ -778,7 +790,7 @@ Public Class frmVendorMast
             End Using
 
         Catch er As SystemException
-            ' Errors are reported in a message box and not rethrown.
+            ' Errors are reported in a message box and not rethrown; SAVED stays False.
             MsgBox("Error DESCRIPTION = " & Err.Description & "SOURCE = " & Err.Source)
 
         Finally

@@ -208,6 +208,17 @@ Public Class SalesScreensTests
         Click(f, f.btnSave, "btnSave_Click")
         Dim r = Rows("select contact1, ph1 from vendmast where vendname = 'Acme Supply'")(0)
         Assert.Equal({"Pat", "937-555-0123"}, {r(0), r(1)})
+        ' The database refuses the next save: New Vendor and Save both stay on the edited vendor.
+        Exec("CREATE TRIGGER refuse BEFORE UPDATE ON vendmast BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        f = New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        f.Show() : Pump()
+        Enter(f, "txtPriAddress_UsrEntry", f.txtPh1, "937-555-0199")
+        Click(f, f.btnNewVend, "btnNewVend_Click")
+        Assert.Equal("937-555-0199", f.txtPh1.Text)
+        Click(f, f.btnSave, "btnSave_Click")
+        Assert.True(f.Visible)
+        f.Close()
     End Sub
 
     ''' <summary>A new vendor added, then "Different Vendor" picks an existing one: its primary address does not overwrite its remit address.</summary>
