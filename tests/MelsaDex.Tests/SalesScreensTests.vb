@@ -208,6 +208,17 @@ Public Class SalesScreensTests
         Click(f, f.btnSave, "btnSave_Click")
         Dim r = Rows("select contact1, ph1 from vendmast where vendname = 'Acme Supply'")(0)
         Assert.Equal({"Pat", "937-555-0123"}, {r(0), r(1)})
+        ' The database refuses the next save: New Vendor and Save both stay on the edited vendor.
+        Exec("CREATE TRIGGER refuse BEFORE UPDATE ON vendmast BEGIN SELECT RAISE(ABORT, 'refused'); END")
+        f = New frmVendorMast("frmSalesMain")
+        OnTop(Of dlgFindVend)(Sub(d) PickVendor(d, "acme"))
+        f.Show() : Pump()
+        Enter(f, "txtPriAddress_UsrEntry", f.txtPh1, "937-555-0199")
+        Click(f, f.btnNewVend, "btnNewVend_Click")
+        Assert.Equal("937-555-0199", f.txtPh1.Text)
+        Click(f, f.btnSave, "btnSave_Click")
+        Assert.True(f.Visible)
+        f.Close()
     End Sub
 
     ''' <summary>A new vendor added, then "Different Vendor" picks an existing one: its primary address does not overwrite its remit address.</summary>
@@ -547,7 +558,7 @@ Public Class SalesScreensTests
         Assert.Equal("4", Rows("select onhand from itemlist where partno = 'CD-200'")(0)(0).ToString())
     End Sub
 
-    ''' <summary>Bindings screen (sales menu Button1): each up or down button steps from the row the grid is on, also after loading and past the end.</summary>
+    ''' <summary>Bindings screen (sales menu Button1): each up or down button steps from the row the grid is on, also after loading and past the end; SET POSITION with its box empty or not a number leaves the row.</summary>
     <Fact>
     Public Sub BindingsButtonsStepFromCurrentRow()
         For Each n In {"A", "B", "C", "D", "E"}
@@ -562,6 +573,9 @@ Public Class SalesScreensTests
         Click(f, f.dg2dwn, "dg2dwn_Click")
         Click(f, f.dg2dwn, "dg2dwn_Click")
         Click(f, f.dg2up, "dg2up_Click")
+        f.dg2setindex.Text = "x"
+        Click(f, f.btnSet1, "btnSet1_Click")
+        Click(f, f.btnSet2, "btnSet2_Click")
         Assert.Equal({4, 0}, {CType(GetPrivate(f, "CBCust"), BindingSource).Position, CType(GetPrivate(f, "CBVend"), BindingSource).Position})
         f.Close()
     End Sub
