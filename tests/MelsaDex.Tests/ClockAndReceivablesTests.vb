@@ -215,6 +215,14 @@ Public Class ClockAndReceivablesTests
         f.Close()
     End Sub
 
+    ''' <summary>A mouse press and release on the row header of row in the receivables grid.</summary>
+    Private Shared Sub ClickRowHeader(f As MelsaDex.frmAcctsReceivable, row As Integer)
+        Dim r As Rectangle = f.dgAR.GetRowDisplayRectangle(row, False)
+        Dim at As New IntPtr((r.Y + r.Height \ 2) << 16 Or f.dgAR.RowHeadersWidth \ 2)
+        CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H201, New IntPtr(1), at))
+        CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H202, IntPtr.Zero, at))
+    End Sub
+
     ''' <summary>Cash of 300 on invoices of 250 and 110, applied by a mouse press and release on each row header.</summary>
     <Fact>
     Public Sub ReceivablesManualPaymentPostsEveryClickedInvoice()
@@ -225,10 +233,7 @@ Public Class ClockAndReceivablesTests
         CashIn(f, "3/10/2026", "300")
         f.btnManual.PerformClick()
         For Each row In {0, 1}
-            Dim r As Rectangle = f.dgAR.GetRowDisplayRectangle(row, False)
-            Dim at As New IntPtr((r.Y + r.Height \ 2) << 16 Or f.dgAR.RowHeadersWidth \ 2)
-            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H201, New IntPtr(1), at))
-            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H202, IntPtr.Zero, at))
+            ClickRowHeader(f, row)
         Next
         f.btnPost.PerformClick() : Pump()
         Assert.Equal({0D, 60D}, Rows("select unpaid from salesjour order by transnum").Cast(Of DataRow).Select(Function(r) CDec(r(0))))
@@ -347,10 +352,7 @@ Public Class ClockAndReceivablesTests
         CashIn(f, "3/10/2026", "200")
         f.btnManual.PerformClick()
         For Each row In {1, 2, 0}
-            Dim r As Rectangle = f.dgAR.GetRowDisplayRectangle(row, False)
-            Dim at As New IntPtr((r.Y + r.Height \ 2) << 16 Or f.dgAR.RowHeadersWidth \ 2)
-            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H201, New IntPtr(1), at))
-            CallPrivate(f.dgAR, "WndProc", Message.Create(f.dgAR.Handle, &H202, IntPtr.Zero, at))
+            ClickRowHeader(f, row)
         Next
         f.btnPost.PerformClick() : Pump()
         Assert.Equal({"100 0 False", "0 50 True", "-150 150 False"}, Invoices())
